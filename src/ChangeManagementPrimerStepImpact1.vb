@@ -1,0 +1,41 @@
+''' <summary>
+''' The first impact page shows the impact_page1 RTF in the rich edit control it inherits from
+''' ToolStepRichEditControl.
+''' </summary>
+Public Class ChangeManagementPrimerStepImpact1
+    Inherits ToolStepRichEditControl
+
+    Sub New(ByRef toolInstance As ToolControl)
+        MyBase.New(toolInstance)
+
+
+        ' This call is required by the designer.
+        InitializeComponent()
+
+        ' Add any initialization after the InitializeComponent() call.
+
+    End Sub
+
+    Private Sub ChangeManagementPrimerStepImpact1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The stored text is fetched when the Load event fires.
+        LoadData()
+    End Sub
+
+
+    Public Overrides Sub LoadData()
+
+        ' The value must be RTF markup, because it replaces the whole RtfText. The impact heading
+        ' key is not read here.
+        devRichEditControl.RtfText = ToolInstance.DB.GetLookupValue(Common.Tools.ChangeManagementPrimer, ChangeManagementPrimerCommon.lookup_impact_page1)
+
+    End Sub
+
+    Public Overrides Sub SaveData()
+        Return
+    End Sub
+
+    Public Overrides Function ValidateData() As Boolean
+        Return True
+    End Function
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class CommonStepOperational
+    Inherits RendaVia.ToolStepControl
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class ContinuousImprovementStepResultsActionPlanOLD
+    Inherits RendaVia.ToolStepControl
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class ContinuousImprovementStepResultsActionPlanOLD
+    Inherits ToolStepControl
+
+End Class

@@ -1,0 +1,67 @@
+Partial Class ContinuousImprovementStepResultsSummary
+    Inherits RendaVia.ToolStepControl
+
+    Friend WithEvents LblLbr As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblLabor As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblRevenueSum As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblITCosts As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblExpenses As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblExpense As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblRevenue As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblInvestment As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GridView8 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridView9 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GroupControl4 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl5 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents lblOperational As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblTime As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GaugeControl1 As DevExpress.XtraGauges.Win.GaugeControl
+    Friend WithEvents devGaugeControlClinical As DevExpress.XtraGauges.Win.GaugeControl
+    Friend WithEvents DigitalGaugeClinical As DevExpress.XtraGauges.Win.Gauges.Digital.DigitalGauge
+    Private WithEvents DigitalBackgroundLayerComponent1 As DevExpress.XtraGauges.Win.Gauges.Digital.DigitalBackgroundLayerComponent
+    Friend WithEvents devGaugeControlOperational As DevExpress.XtraGauges.Win.GaugeControl
+    Friend WithEvents devGaugeOperational As DevExpress.XtraGauges.Win.Gauges.Circular.CircularGauge
+    Private WithEvents ArcScaleBackgroundLayerComponent1 As DevExpress.XtraGauges.Win.Gauges.Circular.ArcScaleBackgroundLayerComponent
+    Private WithEvents ArcScaleComponent1 As DevExpress.XtraGauges.Win.Gauges.Circular.ArcScaleComponent
+    Private WithEvents ArcScaleEffectLayerComponent1 As DevExpress.XtraGauges.Win.Gauges.Circular.ArcScaleEffectLayerComponent
+    Private WithEvents ArcScaleNeedleComponentHourOperational As DevExpress.XtraGauges.Win.Gauges.Circular.ArcScaleNeedleComponent
+    Private WithEvents ArcScaleNeedleComponent2 As DevExpress.XtraGauges.Win.Gauges.Circular.ArcScaleNeedleComponent
+    Private WithEvents ArcScaleComponent2 As DevExpress.XtraGauges.Win.Gauges.Circular.ArcScaleComponent
+    Private WithEvents ArcScaleNeedleComponent3 As DevExpress.XtraGauges.Win.Gauges.Circular.ArcScaleNeedleComponent
+    Private WithEvents ArcScaleComponent3 As DevExpress.XtraGauges.Win.Gauges.Circular.ArcScaleComponent
+    Private WithEvents ArcScaleSpindleCapComponent1 As DevExpress.XtraGauges.Win.Gauges.Circular.ArcScaleSpindleCapComponent
+    Friend WithEvents lblSatisfaction As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblClinical As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents devTabControl As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents devTabPageFinancial As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents devGridFinancial As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents gridColumnID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gridColumnType As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumnLookupCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumnHasPopup As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumnAction As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gridColumnPractice As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumnGoal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumnSpacer As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents devTabPageOperational As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents devGridExpense As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumnAction2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents RepositoryItemMemoEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit
+    Friend WithEvents GridColumn6 As DevExpress.XtraGrid.Columns.GridColumn
+
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' Adds no logic; one borderless fill-docked panel makes up the whole window.
+''' </summary>
+Public Class FormTutorial
+
+End Class

@@ -1,0 +1,38 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class VendorSelectionTool
+    Inherits RendaVia.ToolControl
+
+    'Control overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the component designer
+    'It can be modified using the designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.SuspendLayout()
+        '
+        'Appearance
+        '
+        Me.Appearance.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal
+        Me.Appearance.Options.UseBackColor = True
+        '
+        'VendorSelectionTool
+        '
+        Me.Name = "VendorSelectionTool"
+        Me.Size = New System.Drawing.Size(1041, 589)
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class
