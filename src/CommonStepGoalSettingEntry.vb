@@ -566,7 +566,7 @@ Public Class CommonStepGoalSettingEntry
 
             Else
                 'display copy form
-                Dim copy As New FormCopyData(FormCopyData.DataType.ContinuousImprovement, currentEntryYear, ToolInstance.DB)
+                Dim copy As New FormCopyData(FormCopyData.DataType.GoalSetting, currentEntryYear, ToolInstance.DB)
 
                 If copy.ShowDialog() = DialogResult.Yes Then
                     ' An option value of 0 starts the year blank, the same call as the no-data

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class ContinuousImprovementStepGoalsIntroduction
+Partial Class ContinuousImprovementStepGoalSettingIntroduction
     Inherits RendaVia.ToolStepRichEditControl
 
     'UserControl overrides dispose to clean up the component list.

@@ -1,4 +1,4 @@
-Public Class ContinuousImprovementStepGoalsIntroduction
+Public Class ContinuousImprovementStepGoalSettingIntroduction
     Inherits ToolStepRichEditControl
 
     Public Sub New(ByRef toolInstance As ToolControl)
@@ -15,6 +15,7 @@ Public Class ContinuousImprovementStepGoalsIntroduction
     ''' control is first shown.
     ''' </summary>
     Private Sub PracticeProfileStepIntroduction_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        StepTitle = "Introduction"
         LoadData()
     End Sub
 
@@ -23,7 +24,7 @@ Public Class ContinuousImprovementStepGoalsIntroduction
 
         ' The stored lookup value is assigned as RTF, so it must hold RTF markup to show as
         ' formatted text.
-        devRichEditControl.RtfText = ToolInstance.DB.GetLookupValue(Common.Tools.ContinuousImprovement, "continuous_improvement_goals_objectives_intro_page")
+        devRichEditControl.RtfText = ToolInstance.DB.GetLookupValue(Common.Tools.ContinuousImprovement, ContinuousImprovementCommon.lookup_goal_setting_intro_page)
     End Sub
 
     Public Overrides Sub SaveData()

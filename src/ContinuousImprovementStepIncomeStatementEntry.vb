@@ -528,7 +528,7 @@ Public Class ContinuousImprovementStepIncomeStatementEntry
             ' A fresh data set, so rows from the previous year are not mixed in.
             _dataSet = New DataSet()
 
-            Dim sSQL As String = Me.ToolInstance.DB.GetIncomeStatementDataSQL(devLookUpEditYear.EditValue, Common.Tools.ContinuousImprovement)
+            Dim sSQL As String = Me.ToolInstance.DB.GetIncomeStatementDataSQL(devLookUpEditYear.EditValue, 1)
 
             ' Both commands use the shared database connection.
             _dataAdapter.SelectCommand = New OleDbCommand(sSQL, Me.ToolInstance.DB.DBData.Connection)

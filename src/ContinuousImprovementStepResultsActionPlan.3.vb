@@ -147,17 +147,17 @@ Partial Public Class ContinuousImprovementStepResultsActionPlan
          ' Matches the X axis grid, measure unit and label format to the tracking period, so bars
          ' fall on months, quarters or years. Any other period leaves the chart defaults.
          Select Case Me._trackingPeriod
-             Case ContinuousImprovementCommon.TrackingPeriods.Months
+             Case ContinuousImprovementCommon.TrackingPeriods.Month
                  diagram.AxisX.DateTimeScaleOptions.GridAlignment = DateTimeGridAlignment.Month
                  diagram.AxisX.DateTimeScaleOptions.MeasureUnit = DateTimeMeasureUnit.Month
                  diagram.AxisX.Label.DateTimeOptions.Format = DateTimeFormat.Custom
                  diagram.AxisX.Label.DateTimeOptions.FormatString = "MMM yyyy"
-             Case ContinuousImprovementCommon.TrackingPeriods.Quarters
+             Case ContinuousImprovementCommon.TrackingPeriods.Quarter
                  diagram.AxisX.DateTimeScaleOptions.GridAlignment = DateTimeGridAlignment.Quarter
                  diagram.AxisX.DateTimeScaleOptions.MeasureUnit = DevExpress.XtraCharts.DateTimeMeasureUnit.Quarter
                  diagram.AxisX.Label.DateTimeOptions.Format = DateTimeFormat.QuarterAndYear
                  diagram.AxisX.Label.DateTimeOptions.FormatString = "QQ yyyy"
-             Case ContinuousImprovementCommon.TrackingPeriods.Years
+             Case ContinuousImprovementCommon.TrackingPeriods.Year
                  diagram.AxisX.DateTimeScaleOptions.GridAlignment = DateTimeGridAlignment.Year
                  diagram.AxisX.DateTimeScaleOptions.MeasureUnit = DevExpress.XtraCharts.DateTimeMeasureUnit.Year
                  diagram.AxisX.Label.DateTimeOptions.Format = DateTimeFormat.Custom
@@ -262,11 +262,11 @@ Partial Public Class ContinuousImprovementStepResultsActionPlan
              Me.InitializeChart()
 
              Select Case Me._trackingPeriod
-                 Case ContinuousImprovementCommon.TrackingPeriods.Months
+                 Case ContinuousImprovementCommon.TrackingPeriods.Month
                      chartData.PeriodType = ChartData.PeriodTypes.Month
-                 Case ContinuousImprovementCommon.TrackingPeriods.Quarters
+                 Case ContinuousImprovementCommon.TrackingPeriods.Quarter
                      chartData.PeriodType = ChartData.PeriodTypes.Quarter
-                 Case ContinuousImprovementCommon.TrackingPeriods.Years
+                 Case ContinuousImprovementCommon.TrackingPeriods.Year
                      chartData.PeriodType = ChartData.PeriodTypes.Year
              End Select
              chartData.ValueFormat = ChartData.ValueFormats.Percent

@@ -336,7 +336,7 @@ Partial Public Class ContinuousImprovementStepResultsSummary
     ''' <summary>
     ''' Updates popup option for Goal/Objective cell only
     ''' </summary>
-    Private Sub GridView1_RowCellStyle(sender As System.Object, e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs)
+    Private Sub GridView1_RowCellStyle(sender As System.Object, e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles GridView1.RowCellStyle
 
         ' In the goal/objective column, a row whose HasPopup value is true gets blue, underlined
         ' 7.8 pt Tahoma text, styled like a link. All other cells keep their default appearance.

@@ -12,7 +12,7 @@ Partial Public Class ContinuousImprovementStepResultsSummary : Inherits ToolStep
     ''' percentage, so 12.5 becomes 0.125 and shows as "12.50 %" in the current culture. Any other
     ''' unit keeps the grid's default text.
     ''' </summary>
-    Private Sub GridView1_CustomColumnDisplayText(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.CustomColumnDisplayTextEventArgs)
+    Private Sub GridView1_CustomColumnDisplayText(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.CustomColumnDisplayTextEventArgs) Handles GridView1.CustomColumnDisplayText
         ' Any exception during formatting is swallowed, so the cell keeps its default text.
         Try
             Dim unit As String = GridView1.GetRowCellValue(e.RowHandle, "UnitOfMeasure")

@@ -61,7 +61,7 @@ Partial Public Class ContinuousImprovementStepResultsSummary1
     ''' Draws the goal objective cell in blue, underlined 7.8 point Tahoma when the row's HasPopup
     ''' value is True; other cells and rows keep the grid's default look.
     ''' </summary>
-    Private Sub GridView1_RowCellStyle(ByVal sender As Object, ByVal e As RowCellStyleEventArgs)
+    Private Sub GridView1_RowCellStyle(ByVal sender As Object, ByVal e As RowCellStyleEventArgs) Handles GridView1.RowCellStyle
         If e.Column.Name = "gridColumnGoalObjective" Then
             Dim flag As Boolean = CType(GridView1.GetRowCellValue(e.RowHandle, "HasPopup"), Boolean)
             If flag Then
@@ -158,7 +158,7 @@ Partial Public Class ContinuousImprovementStepResultsSummary1
     ''' percent format, so the data holds whole percentages. Any other unit, or a non-numeric cell,
     ''' keeps the grid's own text, and any exception is swallowed so the default text stays.
     ''' </summary>
-    Private Sub GridView1_CustomColumnDisplayText(ByVal sender As Object, ByVal e As CustomColumnDisplayTextEventArgs)
+    Private Sub GridView1_CustomColumnDisplayText(ByVal sender As Object, ByVal e As CustomColumnDisplayTextEventArgs) Handles GridView1.CustomColumnDisplayText
         Try
             Dim strValue As String = CType(GridView1.GetRowCellValue(e.RowHandle, "UnitOfMeasure"), String)
             Select Case e.Column.Name

@@ -384,7 +384,7 @@ Partial Public Class ContinuousImprovementTool
 
         'Load the next step
         If loadStep <> Steps.None Then
-            LoadStep(loadStep)
+            Me.LoadStep(loadStep)
         End If
 
         ShowLoadingMessage(False)
@@ -491,7 +491,7 @@ Partial Public Class ContinuousImprovementTool
 
         'Load the next step
         If loadStep <> Steps.None Then
-            LoadStep(loadStep)
+            Me.LoadStep(loadStep)
         End If
         ShowLoadingMessage(False)
     End Sub

@@ -57,6 +57,13 @@ Public Class DB
         _dbContent.Close()
     End Sub
 
+    Public Function ConfigureSelectCommand(ByVal sql As String) As OleDb.OleDbCommand
+        Return New OleDb.OleDbCommand(sql, _dbData.Connection)
+    End Function
+    Public Function ConfigureUpdateCommand(ByVal sql As String) As OleDb.OleDbCommand
+        Return New OleDb.OleDbCommand(sql, _dbData.Connection)
+    End Function
+
     Public Function GetTools() As DataTable
         ' Reference lists such as tools, states, organization types and diseases are read from the
         ' data store, not the content store, and the DataTable it builds is returned unchanged.

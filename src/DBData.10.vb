@@ -7,7 +7,6 @@ Partial Public Class DBData
     ''' Two vbCrLf pairs leave a blank line between this fixed text and the exception message
     ''' appended after it in every Catch below.
     ''' </summary>
-    Private Const DBerrorMessagePrefix As String = "An application database error has occurred. Please contact technical support for assistance." & vbCrLf & vbCrLf & "Details: "
 
     ''' <summary>
     ''' Members are numbered from 0 in declaration order (REVGROSSFEESERVICE = 0 through EXPPHYDEV =

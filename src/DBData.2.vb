@@ -47,7 +47,7 @@ Partial Public Class DBData
                     sql = "Select Amount from CI_IncomeStatement "
                 Case IncomeStatementFieldTypes.Average
                     sql = "Select Average from CI_IncomeStatement "
-                Case IncomeStatementFieldTypes.AmountAverage
+                Case IncomeStatementFieldTypes.AmountOrAverageNonZeroValue
                     sql = "Select Amount, Average from CI_IncomeStatement "
             End Select
             ' The enum name becomes the text key. Renaming an IncomeStatementFields member changes
@@ -61,7 +61,7 @@ Partial Public Class DBData
                 Select Case incomeStatementFieldType
                     Case IncomeStatementFieldTypes.Amount, IncomeStatementFieldTypes.Average
                         If IsNumeric(DS.Tables(0).Rows(0)(0)) Then Return CSng(DS.Tables(0).Rows(0)(0)) Else Return 0
-                    Case IncomeStatementFieldTypes.AmountAverage
+                    Case IncomeStatementFieldTypes.AmountOrAverageNonZeroValue
                         ' Both columns must be numeric. If either is null, the result is 0, even
                         ' when the other holds a number.
                         If IsNumeric(DS.Tables(0).Rows(0)(0)) And IsNumeric(DS.Tables(0).Rows(0)(1)) Then

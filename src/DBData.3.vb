@@ -14,7 +14,6 @@ Partial Public Class DBData : Implements IDisposable
     ''' the caption below. The method then falls through to its default return value: False, 0 or
     ''' Nothing.
     ''' </summary>
-    Private Const DBerrorMessagePrefix As String = "An application database error has occurred. Please contact technical support for assistance." & vbCrLf & vbCrLf & "Details: "
 
 #End Region
 
@@ -86,11 +85,11 @@ Partial Public Class DBData : Implements IDisposable
             ' matches year and quarter, and Yearly matches year only. The unused Quarter or Month
             ' argument is never bound.
             Select Case TrackingPeriod
-                Case TrackingPeriods.Monthly
+                Case TrackingPeriods.Month
                     sql = sql & "YearValue = ? and MonthValue = ?"
-                Case TrackingPeriods.Quarterly
+                Case TrackingPeriods.Quarter
                     sql = sql & "YearValue = ? and QuarterValue = ?"
-                Case TrackingPeriods.Yearly
+                Case TrackingPeriods.Year
                     sql = sql & "YearValue = ?"
             End Select
 
@@ -102,13 +101,13 @@ Partial Public Class DBData : Implements IDisposable
                 ' This Select Case has to append parameters in exactly the order the clause Select
                 ' Case above added its "?" marks. A change to one must be mirrored in the other.
                 Select Case TrackingPeriod
-                    Case TrackingPeriods.Monthly
+                    Case TrackingPeriods.Month
                         .Add("@YearValue", OleDbType.Integer).Value = Year
                         .Add("@MonthValue", OleDbType.Integer).Value = Month
-                    Case TrackingPeriods.Quarterly
+                    Case TrackingPeriods.Quarter
                         .Add("@YearValue", OleDbType.Integer).Value = Year
                         .Add("@QuarterValue", OleDbType.Integer).Value = Quarter
-                    Case TrackingPeriods.Yearly
+                    Case TrackingPeriods.Year
                         .Add("@YearValue", OleDbType.Integer).Value = Year
                 End Select
             End With
@@ -259,19 +258,19 @@ Partial Public Class DBData : Implements IDisposable
                         ' Quarterly and Yearly values for new rows to appear.
                         .Add("@PeriodType", OleDbType.Integer).Value = TrackingPeriod
                         Select Case TrackingPeriod
-                            Case TrackingPeriods.Monthly
+                            Case TrackingPeriods.Month
                                 ' Monthly rows are dated on the last day of their month. The first
                                 ' of the month plus one month minus one day gives that day: April
                                 ' yields April 30, and February in a leap year yields February 29.
                                 ' This month-end date is what the fiscal-year range filters
                                 ' compare against.
                                 .Add("@PerformanceDate", OleDbType.Date).Value = CDate(Month.ToString & "/01/" & Year).AddMonths(1).AddDays(-1)
-                            Case TrackingPeriods.Quarterly
+                            Case TrackingPeriods.Quarter
                                 ' Quarterly rows take their date from the FiscalYear object's
                                 ' end-of-quarter date for the given quarter number, not from the
                                 ' calendar.
                                 .Add("@PerformanceDate", OleDbType.Date).Value = FiscalYear.QuarterNumberEndOfQuarterDate(Quarter)
-                            Case TrackingPeriods.Yearly
+                            Case TrackingPeriods.Year
                                 ' Yearly rows are dated at the fiscal year's end date.
                                 .Add("@PerformanceDate", OleDbType.Date).Value = FiscalYear.EndDate
                         End Select
@@ -337,11 +336,11 @@ Partial Public Class DBData : Implements IDisposable
             ' caller receives only the SQL string. The ORDER BY groups rows by measure type, then
             ' subtype, then measure, each by its SortValue.
             Select Case TrackingPeriod
-                Case TrackingPeriods.Monthly
+                Case TrackingPeriods.Month
                     sql.AppendLine(" WHERE CI_Performance.YearValue = " & Year.ToString & " and CI_Performance.MonthValue = " & Month.ToString & " and CI_Performance.PracticeID = " & PracticeID.ToString & " and CI_Performance.PeriodType = 1 and CI_GoalSettingActionPlan.IsSelected = true order by CI_MeasureType.SortValue asc, CI_MeasureTypeSubtype.SortValue asc, CI_MeasureTemplate.SortValue asc")
-                Case TrackingPeriods.Quarterly
+                Case TrackingPeriods.Quarter
                     sql.AppendLine(" WHERE CI_Performance.YearValue = " & Year.ToString & " and CI_Performance.QuarterValue = " & Quarter.ToString & " and CI_Performance.PracticeID = " & PracticeID.ToString & " and CI_Performance.PeriodType = 2 and CI_GoalSettingActionPlan.IsSelected = true order by CI_MeasureType.SortValue asc, CI_MeasureTypeSubtype.SortValue asc, CI_MeasureTemplate.SortValue asc")
-                Case TrackingPeriods.Yearly
+                Case TrackingPeriods.Year
                     sql.AppendLine(" WHERE CI_Performance.YearValue = " & Year.ToString & " and CI_Performance.PracticeID = " & PracticeID.ToString & " and CI_Performance.PeriodType = 3 and CI_GoalSettingActionPlan.IsSelected = true  order by CI_MeasureType.SortValue asc, CI_MeasureTypeSubtype.SortValue asc, CI_MeasureTemplate.SortValue asc")
             End Select
 

@@ -7,7 +7,6 @@ Partial Public Class DBData
     ''' Every MessageBox error report puts this fixed advice before the exception's own message, so
     ''' the user sees the guidance first and the provider's details after it.
     ''' </summary>
-    Private Const DBerrorMessagePrefix As String = "An application database error has occurred. Please contact technical support for assistance." & vbCrLf & vbCrLf & "Details: "
 
     ''' <summary>
     ''' Returns one provider's time series for a single measure, practice and period type as

@@ -8,7 +8,6 @@ Partial Public Class DBData
     ''' The two CR LF pairs leave a blank line between the fixed text and the exception message that
     ''' each Catch appends after "Details: ".
     ''' </summary>
-    Private Const DBerrorMessagePrefix As String = "An application database error has occurred. Please contact technical support for assistance." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Details: "
 
 
     ''' <summary>

@@ -9,7 +9,6 @@ Partial Public Class DBData
   ''' Prefix and caption for the error box that most methods show from their Catch block. The list
   ''' and merge methods show only ex.Message through MsgBox instead.
   ''' </summary>
-  Const DBerrorMessagePrefix As String = "An application database error has occurred. Please contact technical support for assistance." & vbCrLf & vbCrLf & "Details: "
 
 #Region "Incentive Program"
   ''' <summary>

@@ -7,7 +7,6 @@ Partial Public Class DBData : Implements IDisposable
     ''' Put in front of the exception text in the error dialogs, so the user sees this notice first
     ''' and then the technical details after a blank line.
     ''' </summary>
-    Private Const DBerrorMessagePrefix As String = "An application database error has occurred. Please contact technical support for assistance." & vbCrLf & vbCrLf & "Details: "
 #End Region
 
 #Region "Functions"
@@ -75,7 +74,7 @@ Partial Public Class DBData : Implements IDisposable
         Dim FullString As New System.Text.StringBuilder
 
         Select Case field
-            Case VendorSelectionCommon.VendorSelectionCalculatedInsertSampleTextFields.TypeOfOrg
+            Case VendorSelectionCommon.VendorSelectionCalculatedInsertSampleTextFields.OrgOrSpecialty
                 ' An empty additionalData leaves out the organization sentence, but the
                 ' specialities sentence can still appear.
                 If additionalData <> "" Then
@@ -114,7 +113,7 @@ Partial Public Class DBData : Implements IDisposable
                     FullString.AppendLine("Our specialities are " & StringSpecialities & ".")
                 End If
 
-            Case VendorSelectionCommon.VendorSelectionCalculatedInsertSampleTextFields.PatientMix
+            Case VendorSelectionCommon.VendorSelectionCalculatedInsertSampleTextFields.PatientPopulation
                 ' CInt turns additionalData into the number passed to GetPatientMixData. Text that
                 ' is not numeric throws here, and with no Try in this function the exception goes
                 ' up to the caller.
@@ -156,7 +155,7 @@ Partial Public Class DBData : Implements IDisposable
                 FullString.AppendLine("Uninsured: " & GetResponse(Common.Tools.SharedNotToolSpecific, "payers_uninsured", 1))
                 FullString.AppendLine("Other: " & GetResponse(Common.Tools.SharedNotToolSpecific, "payers_other_type", 1))
 
-            Case VendorSelectionCommon.VendorSelectionCalculatedInsertSampleTextFields.ServiceArea
+            Case VendorSelectionCommon.VendorSelectionCalculatedInsertSampleTextFields.GeographicalLocation
                 ' Only the exact values "Rural" and "Urban" add a sentence. Any other response
                 ' adds nothing, so this field can return an empty string.
                 If GetResponse(Common.Tools.SharedNotToolSpecific, "service_area", 1) = "Rural" Then
@@ -165,7 +164,7 @@ Partial Public Class DBData : Implements IDisposable
                     FullString.AppendLine("Our geographical area is urban.")
                 End If
 
-            Case VendorSelectionCommon.VendorSelectionCalculatedInsertSampleTextFields.Staff
+            Case VendorSelectionCommon.VendorSelectionCalculatedInsertSampleTextFields.StaffingMix
                 ' Like the patient mix case, a non-numeric additionalData throws from CInt to the
                 ' caller. Each staff row then becomes one line holding its StaffName value.
                 Dim staff As DataTable = GetStaffData(CInt(additionalData), 1)

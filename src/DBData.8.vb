@@ -9,7 +9,6 @@ Partial Public Class DBData
     ''' Put in front of every exception message shown by the MessageBox handlers; the two line
     ''' breaks set it apart from the technical details.
     ''' </summary>
-    Private Const DBerrorMessagePrefix As String = "An application database error has occurred. Please contact technical support for assistance." & vbCrLf & vbCrLf & "Details: "
 
 #Region " vendor selection "
 

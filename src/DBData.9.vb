@@ -14,7 +14,6 @@ Partial Public Class DBData
     ''' Every caught database error shows this text followed by the exception message, so the user
     ''' sees the provider's own wording after a fixed support notice.
     ''' </summary>
-    Private Const DBerrorMessagePrefix As String = "An application database error has occurred. Please contact technical support for assistance." & vbCrLf & vbCrLf & "Details: "
 
 #End Region
 

@@ -117,7 +117,7 @@ Public Class FavoritesBarControl
         Dim BackColor As Color = Color.FromArgb(0, 30, 75)
         ' All three panels get this same location and width, so whichever is visible sits in the
         ' same spot.
-        Dim pntFavLocation As Point = New Drawing.Point(21, 42)
+        Dim pntFavLocation As Point = New System.Drawing.Point(21, 42)
         Dim pntFavWidth As Integer = 250
 
         ' Narrows the control to one panel column (21 + 250 plus margin) instead of the designer's
@@ -251,7 +251,7 @@ Public Class FavoritesBarControl
 
         'Check mouse over the control relative to the form (rather than the individual sub controls)
         'Note, ClientRectangle seems to give the right coordinates, but the Location property returned coordinates relative to the parent form
-        Dim bounds As Drawing.Rectangle = devPanel.ClientRectangle()
+        Dim bounds As System.Drawing.Rectangle = devPanel.ClientRectangle()
         ' MouseLeave also fires when the cursor moves from a child onto devPanel itself; e.g.
         ' going from the list box onto the panel's edge leaves the cursor inside these bounds, so
         ' nothing is raised.

@@ -15,11 +15,11 @@ Imports System.Deployment.Application
 ''' </summary>
 Public Class FormMain
 
-    Public Event AltJPressed() 'Java Plug-In Help
-    Public Event AltNPressed() 'Newest Links
-    Public Event AltPPressed() 'Print
-    Public Event AltTPressed() 'Tutorial
-    Public Event AltEPressed() 'Exit
+    Public Event AltJPressed() 'Jump to page
+    Public Event AltNPressed() 'Next step
+    Public Event AltPPressed() 'Previous step
+    Public Event AltTPressed() 'Print
+    Public Event AltEPressed() 'Export
     Public Event F1Pressed()
     ''' <summary>
     ''' Created in Load and closed in FormClosing, so it is Nothing before Load runs and stays
@@ -150,6 +150,21 @@ Public Class FormMain
             _db.Close()
         End If
 
+    End Sub
+
+    ' KeyPreview (set in Load) brings every key here first; the shortcut events go to whichever
+    ' tool or viewer subscribed.
+    Private Sub FormMain_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+        Select Case e.KeyData
+            Case Keys.Alt Or Keys.J : RaiseEvent AltJPressed()
+            Case Keys.Alt Or Keys.N : RaiseEvent AltNPressed()
+            Case Keys.Alt Or Keys.P : RaiseEvent AltPPressed()
+            Case Keys.Alt Or Keys.T : RaiseEvent AltTPressed()
+            Case Keys.Alt Or Keys.E : RaiseEvent AltEPressed()
+            Case Keys.F1 : RaiseEvent F1Pressed()
+            Case Else : Return
+        End Select
+        e.Handled = True
     End Sub
 
 #End Region

@@ -26,6 +26,69 @@ Public Class FormPopupChart
     ''' </summary>
     Private _selectedFiscalYear As FiscalYear
     Private _db As DB
+
+    ''' <summary>
+    ''' Sets the fields the handlers read and draws one chart series per ChartData series, bound by
+    ''' DateValue (or NameValue) and GraphValue and tagged with its DataType, plus the "Goal" line
+    ''' when ChartData has a goal. fiscalYear may be Nothing when the date range is never filtered.
+    ''' </summary>
+    Public Sub New(data As ChartData, db As DB, fiscalYear As FiscalYear)
+        InitializeComponent()
+        _chartData = data
+        _db = db
+        _selectedFiscalYear = fiscalYear
+
+        ChartControl1.Titles.Add(New ChartTitle())
+        ChartControl1.Titles(0).Text = data.Title
+        ChartControl1.Titles.Add(New ChartTitle())
+        ChartControl1.Titles(1).Text = data.SubTitle
+
+        ChartControl1.Series.Clear()
+        For Each seriesData As ChartData.SeriesData In data.ChartSeries
+            Dim series As New Series(If(seriesData.LegendTitle <> "", seriesData.LegendTitle, seriesData.Name), seriesData.SeriesType)
+            If seriesData.Data IsNot Nothing AndAlso seriesData.Data.Columns.Contains(ChartData.DateValueFieldName) Then
+                series.ArgumentDataMember = ChartData.DateValueFieldName
+                series.ArgumentScaleType = ScaleType.DateTime
+            Else
+                series.ArgumentDataMember = ChartData.NameValueFieldName
+            End If
+            series.ValueScaleType = ScaleType.Numerical
+            series.ValueDataMembers.AddRange(New String() {ChartData.GraphValueFieldName})
+            series.DataSource = seriesData.Data
+            series.Tag = seriesData.DataType
+            ChartControl1.Series.Add(series)
+            If seriesData.DataType = ChartData.DataTypes.Provider Then _providerDataExists = True
+            If seriesData.LegendTitle <> "" Then _legendDataExists = True
+        Next
+
+        Dim diagram As XYDiagram = TryCast(ChartControl1.Diagram, XYDiagram)
+        If diagram IsNot Nothing Then
+            Select Case data.PeriodType
+                Case ChartData.PeriodTypes.Month
+                    diagram.AxisX.Label.DateTimeOptions.Format = DateTimeFormat.Custom
+                    diagram.AxisX.Label.DateTimeOptions.FormatString = "MMM yyyy"
+                Case ChartData.PeriodTypes.Quarter
+                    diagram.AxisX.Label.DateTimeOptions.Format = DateTimeFormat.QuarterAndYear
+                Case ChartData.PeriodTypes.Year
+                    diagram.AxisX.Label.DateTimeOptions.Format = DateTimeFormat.Custom
+                    diagram.AxisX.Label.DateTimeOptions.FormatString = "yyyy"
+            End Select
+            If data.ManualYAxisTopValue > 0 Then diagram.AxisY.Range.MaxValue = data.ManualYAxisTopValue
+            If data.GoalLineValue >= 0 Then
+                Dim line As New ConstantLine("Goal")
+                line.AxisValue = data.GoalLineValue
+                line.Color = System.Drawing.Color.Green
+                line.ShowInLegend = False
+                line.Visible = devCheckEditShowGoalLine.Checked
+                diagram.AxisY.ConstantLines.Add(line)
+            End If
+        End If
+
+        ' Both raise CheckedChanged, which applies them to the series and the legend.
+        devCheckShowProviders.Checked = _providerDataExists
+        devCheckShowProviders.Enabled = _providerDataExists
+        devCheckEditShowLegend.Checked = _legendDataExists
+    End Sub
     ''' <summary>
     ''' Renders the chart as it currently looks into a new 450 by 242 bitmap, including any filters,
     ''' indicators and labels the user has switched on. The caller receives a new Bitmap and is
@@ -45,7 +108,7 @@ Public Class FormPopupChart
     ''' Turns on skinned form borders and forces a look-and-feel refresh, so the skin set on
     ''' DefaultLookAndFeel1 is applied to this form.
     ''' </summary>
-    Private Sub FormPopupChart_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FormPopupChart_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DevExpress.Skins.SkinManager.EnableFormSkins()
         DevExpress.LookAndFeel.LookAndFeelHelper.ForceDefaultLookAndFeelChanged()
     End Sub
@@ -173,7 +236,7 @@ Public Class FormPopupChart
 
     ''' <summary>
     ''' Adds a unit sign to value-axis labels only; category labels are left unchanged. For example,
-    ''' with Percent a label of "50" becomes "50%", and with Currency it becomes "$50". Other
+    ''' with Percent a label of "50" becomes "50%", and with Dollar it becomes "$50". Other
     ''' formats, or no chart data, leave the text as is.
     ''' </summary>
     Private Sub chartControl1_CustomDrawAxisLabel(ByVal sender As Object, ByVal e As DevExpress.XtraCharts.CustomDrawAxisLabelEventArgs) Handles ChartControl1.CustomDrawAxisLabel
@@ -183,7 +246,7 @@ Public Class FormPopupChart
             If _chartData IsNot Nothing Then
 
                 Select Case _chartData.ValueFormat
-                    Case ChartData.ValueFormats.Currency
+                    Case ChartData.ValueFormats.Dollar
                         e.Item.Text = "$" & e.Item.Text
                     Case ChartData.ValueFormats.Percent
                         e.Item.Text = e.Item.Text & "%"

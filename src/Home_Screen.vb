@@ -364,7 +364,7 @@ Public Class Home_Screen
         Using g As Graphics = TileControl.CreateGraphics()
             If HelpMessage <> "" Then
                 g.SmoothingMode = Drawing2D.SmoothingMode.HighQuality
-                g.TextRenderingHint = Drawing.Text.TextRenderingHint.SingleBitPerPixelGridFit
+                g.TextRenderingHint = System.Drawing.Text.TextRenderingHint.SingleBitPerPixelGridFit
                 g.CompositingQuality = Drawing2D.CompositingQuality.HighQuality
                 ' Refreshing first erases the previous message before the new one is drawn on top.
                 ' The refresh is skipped when the message is unchanged, to avoid flicker on every
@@ -381,7 +381,7 @@ Public Class Home_Screen
             Else
                 '== This section clears the help messages when the mouse is hovering over a tile with no message.
                 g.SmoothingMode = Drawing2D.SmoothingMode.HighQuality
-                g.TextRenderingHint = Drawing.Text.TextRenderingHint.ClearTypeGridFit
+                g.TextRenderingHint = System.Drawing.Text.TextRenderingHint.ClearTypeGridFit
                 g.CompositingQuality = Drawing2D.CompositingQuality.HighQuality
                 ' Drawing an empty string paints nothing. The Refresh that follows is what
                 ' actually removes the old help text.

@@ -172,7 +172,7 @@ Public Class PracticeReadinessStepResults
             End If
         End If
     End Sub
-    Private Sub gridView1_FocusedRowChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs)
+    Private Sub gridView1_FocusedRowChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
         SaveData()
         Dim newFocusedRowHandle As Integer = -1
         If e.FocusedRowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle OrElse e.FocusedRowHandle = DevExpress.XtraGrid.GridControl.AutoFilterRowHandle Then
@@ -210,7 +210,7 @@ Public Class PracticeReadinessStepResults
         End If
     End Sub
 
-    Private Sub GridView1_CustomDrawgroup(sender As Object, e As FooterCellCustomDrawEventArgs)
+    Private Sub GridView1_CustomDrawgroup(sender As Object, e As FooterCellCustomDrawEventArgs) Handles GridView1.CustomDrawRowFooterCell
         Dim LineHeight = e.Bounds.Height
         Dim sb As Brush = e.Cache.GetSolidBrush(Common.ApplicationBackColor)
         Dim r As Rectangle = e.Bounds
@@ -221,10 +221,10 @@ Public Class PracticeReadinessStepResults
         e.Appearance.DrawString(e.Cache, Val, r)
         e.Handled = True
     End Sub
-    Private Sub GridView1_CustomDrawCell(sender As System.Object, e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs)
+    Private Sub GridView1_CustomDrawCell(sender As System.Object, e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs) Handles GridView1.CustomDrawCell
         If e.Column.FieldName = "fieldnamegoeshere" Then
             Dim cellbounds = CType(e.Cell, DevExpress.XtraGrid.Views.Grid.ViewInfo.GridCellInfo).Bounds
-            Dim br As New Drawing.SolidBrush(Common.FieldBorderColor)
+            Dim br As New System.Drawing.SolidBrush(Common.FieldBorderColor)
             DrawCellBorders(e.Graphics, br, cellbounds)
         End If
     End Sub
@@ -232,7 +232,7 @@ Public Class PracticeReadinessStepResults
     Private Sub DrawCellBorders(g As Graphics, borderbrush As Brush, cellbounds As Rectangle, Optional borderThickness As Integer = 1)
         Dim Rect As Rectangle = Rectangle.Inflate(cellbounds, 0 - borderThickness, 0 - borderThickness)
         g.FillRectangle(borderbrush, cellbounds) 'used to draw border
-        Dim br2 As Drawing.Brush = New SolidBrush(Common.FieldBackgroundColor)
+        Dim br2 As System.Drawing.Brush = New SolidBrush(Common.FieldBackgroundColor)
         g.FillRectangle(br2, Rect) 'fill inside of border with field backcolor
     End Sub
     ''' <summary>

@@ -181,7 +181,7 @@ Public Class PracticeReadinessStepStaffSurvey
     End Sub
 
     Private Sub devButtonNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles devButtonAdd.Click
-        Dim frmAddNewSurvey As New FormPRAddEditDeleteSurvey(FormPRAddEditDeleteSurvey.RecordModTypes.AddRecord, ToolInstance.DB)
+        Dim frmAddNewSurvey As New FormPRAddEditDeleteSurvey(FormPRAddEditDeleteSurvey.RecordModTypes.Add, ToolInstance.DB)
         If frmAddNewSurvey.ShowDialog = Windows.Forms.DialogResult.Yes Then
             ' Pending scores are saved while _surveyID still points at the previous survey, so
             ' they land on that survey and not on the new one.
@@ -198,7 +198,7 @@ Public Class PracticeReadinessStepStaffSurvey
     End Sub
 
     Private Sub devLookupExistingEvaluations_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles devButtonEdit.Click
-        Dim frmAddNewSurvey As New FormPRAddEditDeleteSurvey(FormPRAddEditDeleteSurvey.RecordModTypes.EditRecord, ToolInstance.DB)
+        Dim frmAddNewSurvey As New FormPRAddEditDeleteSurvey(FormPRAddEditDeleteSurvey.RecordModTypes.Edit, ToolInstance.DB)
         If frmAddNewSurvey.ShowDialog = Windows.Forms.DialogResult.Yes Then
             Me.SaveData()
             ' The dialog supplies the chosen survey's ID, and reloading swaps the grid over to
@@ -212,7 +212,7 @@ Public Class PracticeReadinessStepStaffSurvey
     End Sub
 
     Private Sub devButtonDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles devButtonDelete.Click
-        Dim frmAddNewSurvey As New FormPRAddEditDeleteSurvey(FormPRAddEditDeleteSurvey.RecordModTypes.DeleteRecord, ToolInstance.DB)
+        Dim frmAddNewSurvey As New FormPRAddEditDeleteSurvey(FormPRAddEditDeleteSurvey.RecordModTypes.Delete, ToolInstance.DB)
         If frmAddNewSurvey.ShowDialog = Windows.Forms.DialogResult.Yes Then
             Me.SaveData()
             Me._surveyID = frmAddNewSurvey.SurveyID

@@ -276,13 +276,13 @@ Public Class RoadMapTool
                                       "of the primary care specialties. Annals of Family Medicine, 8, 88–89. " + vbCrLf & _
                                       "http://www.annfammed.org/content/8/1/88.full.pdf+html"
 
-            Common.ShowMessage(Common.Tools.PCHMAndACORoadmap, text:=reference)
+            Common.ShowMessage(Common.Tools.PCHMAndACORoadmap, message:=reference)
         ElseIf url = "CQITOOL" Then
             e.Handled = True
 
             ' The confirmation text is filled with this tool's name and the improvement tool's
             ' name. Only OK raises the launch request; Cancel leaves the user on this page.
-            If Common.ShowMessage(Common.Tools.PCHMAndACORoadmap, String.Format(Common.GetLaunchToolConfirmationDialogText(includeText:=True), Common.GetToolName(Common.Tools.PCHMAndACORoadmap), Common.GetToolName(Common.Tools.ContinuousImprovement)), Windows.Forms.MessageBoxButtons.OKCancel) = Windows.Forms.DialogResult.OK Then RaiseLaunchToolRequestEvent(Me, New ToolControl.LaunchToolRequestEventArgs(Common.Tools.ContinuousImprovement))
+            If Common.ShowMessage(Common.Tools.PCHMAndACORoadmap, String.Format(Common.GetLaunchToolConfirmationDialogText(includeTheInFrontOfDestinationToolName:=True), Common.GetToolName(Common.Tools.PCHMAndACORoadmap), Common.GetToolName(Common.Tools.ContinuousImprovement)), Windows.Forms.MessageBoxButtons.OKCancel) = Windows.Forms.DialogResult.OK Then RaiseLaunchToolRequestEvent(Me, New ToolControl.LaunchToolRequestEventArgs(Common.Tools.ContinuousImprovement))
         End If
 
     End Sub

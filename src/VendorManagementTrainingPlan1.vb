@@ -28,9 +28,8 @@ Public Class VendorManagementTrainingPlan1
 #Region "Document Loading and Saving"
 
     ''' <summary>
-    ''' This one name is used for loading, printing and exporting. LoadData joins it to the
-    ''' application documents folder, while print and export resolve it through
-    ''' TemplateDocumentEditableFQN.
+    ''' This one name is used for loading, printing and exporting, all from the application
+    ''' documents folder.
     ''' </summary>
     Private stepDocumentName As String = "Trainingplanchecklist.rtf"
 
@@ -59,21 +58,20 @@ Public Class VendorManagementTrainingPlan1
 #End Region
 
 #Region "Print/Export"
-    Private Sub devHyperLinkPrint_OpenLink(sender As Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs)
+    Private Sub devHyperLinkPrint_OpenLink(sender As Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles devHyperLinkPrint.OpenLink
         ' Marking the event handled stops the hyperlink's default link opening.
         e.Handled = True
 
         'Save contents of the control to ensure changes are exported to file
         SaveData()
 
-        ' Previews the file resolved by TemplateDocumentEditableFQN, read in the same RTF format
-        ' used for loading.
-        Common.PrintPreviewDocument(Common.TemplateDocumentEditableFQN(stepDocumentName), stepDocumentFormat)
+        ' Previews the read-only guide, read in the same RTF format used for loading.
+        Common.PrintPreviewDocument(stepDocumentName, stepDocumentFormat)
     End Sub
 
-    Private Sub devHyperLinkEditExport_OpenLink(sender As Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs)
+    Private Sub devHyperLinkEditExport_OpenLink(sender As Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles devHyperLinkExport.OpenLink
         SaveData()
-        Common.ExportDocument(Common.TemplateDocumentEditableFQN(stepDocumentName), stepDocumentFormat)
+        Common.ExportDocument(stepDocumentName, stepDocumentFormat)
     End Sub
 #End Region
 

@@ -169,7 +169,7 @@ Public Class VendorSelectionStepDemos5
 
     Private Sub devButtonNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles devButtonAdd.Click
 
-        Dim formAdd As New FormVSAddEvaluation(FormVSAddEvaluation.AddType.AddEvaluation, _
+        Dim formAdd As New FormVSAddEvaluation(FormVSAddEvaluation.AddType.VendorEvaluation, _
                                                 ToolInstance.DB)
 
         ' Only a Yes result from the dialog creates an evaluation; any other result leaves the

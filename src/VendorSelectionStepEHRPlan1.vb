@@ -145,23 +145,23 @@ Public Class VendorSelectionStepEHRPlan1
     ''' is filled only by typing.
     ''' </summary>
     Private Sub devLinkInsertOrganizationOrSpecialty_OpenLink(sender As System.Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles devLinkInsertOrganizationOrSpecialty.OpenLink
-        InsertSampleText(VendorSelectionCommon.VendorSelectionCalculatedInsertSampleTextFields.OrganizationSpecialty, devMemoOrg, ToolInstance.DB)
+        VendorSelectionCommon.InsertSampleText(VendorSelectionCommon.VendorSelectionCalculatedInsertSampleTextFields.OrgOrSpecialty, devMemoOrg, ToolInstance.DB)
     End Sub
 
     Private Sub devLinkInsertPatientPopulation_OpenLink(sender As System.Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles devLinkInsertPatientPopulation.OpenLink
-        InsertSampleText(VendorSelectionCommon.VendorSelectionCalculatedInsertSampleTextFields.PatientPopulation, devMemoPopulation, ToolInstance.DB)
+        VendorSelectionCommon.InsertSampleText(VendorSelectionCommon.VendorSelectionCalculatedInsertSampleTextFields.PatientPopulation, devMemoPopulation, ToolInstance.DB)
     End Sub
 
     Private Sub devLinkInsertPayerMix_OpenLink(sender As System.Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles devLinkInsertPayerMix.OpenLink
-        InsertSampleText(VendorSelectionCommon.VendorSelectionCalculatedInsertSampleTextFields.PayerMix, devMemoPayerMix, ToolInstance.DB)
+        VendorSelectionCommon.InsertSampleText(VendorSelectionCommon.VendorSelectionCalculatedInsertSampleTextFields.PayerMix, devMemoPayerMix, ToolInstance.DB)
     End Sub
 
     Private Sub devLinkInsertLocation_OpenLink(sender As System.Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles devLinkInsertLocation.OpenLink
-        InsertSampleText(VendorSelectionCommon.VendorSelectionCalculatedInsertSampleTextFields.Location, devMemoLocation, ToolInstance.DB)
+        VendorSelectionCommon.InsertSampleText(VendorSelectionCommon.VendorSelectionCalculatedInsertSampleTextFields.GeographicalLocation, devMemoLocation, ToolInstance.DB)
     End Sub
 
     Private Sub devLinkInsertStaffingMix_OpenLink(sender As System.Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles devLinkInsertStaffingMix.OpenLink
-        InsertSampleText(VendorSelectionCommon.VendorSelectionCalculatedInsertSampleTextFields.StaffingMix, devMemoStaffMix, ToolInstance.DB)
+        VendorSelectionCommon.InsertSampleText(VendorSelectionCommon.VendorSelectionCalculatedInsertSampleTextFields.StaffingMix, devMemoStaffMix, ToolInstance.DB)
     End Sub
 #End Region
 

@@ -1,0 +1,175 @@
+' Tests of the data layer through DB, on fresh copies of the two databases the build makes from src/App_Data/*.sql.
+' The user's data file lives in Common.UserDocumentsFolder ($HOME/Practice Transformation Toolkit): run with HOME
+' pointing at a temporary folder, as .ci/run does. One class, so the tests run one after another on that file.
+Public Class DBTests
+    Implements IDisposable
+
+    Private Shared ReadOnly AppData As String = Path.Combine(Path.GetTempPath(), "rv-dbtests-" & Guid.NewGuid().ToString("N"), "App_Data")
+    Private ReadOnly _dataFile As String = Path.Combine(Common.UserDocumentsFolder(), "DB_RendaVia_Data.mdb")
+    Private ReadOnly _db As DB
+
+    Public Sub New()
+        Dim source As String = AppDomain.CurrentDomain.BaseDirectory
+        While Not File.Exists(Path.Combine(source, "src", "App_Data", "DB_RendaVia_Content.mdb"))
+            source = Path.GetDirectoryName(source.TrimEnd("/"c, "\"c))
+        End While
+        Directory.CreateDirectory(AppData)
+        For Each name In {"DB_RendaVia_Content.mdb", "DB_RendaVia_Data_TEMPLATE.mdb"}
+            File.Copy(Path.Combine(source, "src", "App_Data", name), Path.Combine(AppData, name), True)
+        Next
+        AppDomain.CurrentDomain.SetData("DataDirectory", AppData)
+        If File.Exists(_dataFile) Then
+            If Not _dataFile.StartsWith(Path.GetTempPath()) Then Throw New InvalidOperationException("Run the tests with HOME set to a temporary folder; " & _dataFile & " exists.")
+            File.Delete(_dataFile)
+        End If
+        ApplicationSetup.CreateUserDataDatabaseIfMissing()
+        _db = New DB
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _db.Dispose()
+        File.Delete(_dataFile)
+    End Sub
+
+    <Fact>
+    Public Sub ResponsesAreSavedAndReadBackPerTool()
+        _db.SaveResponse(Common.Tools.VendorSelection, "project_name", "EHR 2014")
+        _db.SaveResponse(Common.Tools.PracticeProfile, "project_name", "Profile")
+        _db.SaveResponse(Common.Tools.VendorSelection, "project_name", "EHR 2015")
+        _db.SaveResponse(Common.Tools.VendorSelection, "project_name", "Other practice", 2)
+
+        Assert.Equal("EHR 2015", _db.GetResponse(Common.Tools.VendorSelection, "project_name"))
+        Assert.Equal("EHR 2015", _db.GetResponse(Common.Tools.VendorSelection, "PROJECT_NAME"))
+        Assert.Equal("Profile", _db.GetResponse(Common.Tools.PracticeProfile, "project_name"))
+        Assert.Equal("Other practice", _db.GetResponse(Common.Tools.VendorSelection, "project_name", 2))
+        Assert.Equal("", _db.GetResponse(Common.Tools.VendorSelection, "never_saved"))
+    End Sub
+
+    <Fact>
+    Public Sub PracticeRecordKeepsItsName()
+        Assert.True(_db.PracticeRecordExists(1))
+        Assert.Equal(1, _db.GetApplicationLastLoadedPracticeID())
+        _db.UpdatePracticeName(1, "Main Street Clinic")
+        Assert.Equal("Main Street Clinic", _db.GetPracticeName(1))
+
+        Assert.False(_db.PracticeRecordExists(2))
+        _db.AddPracticeRecord(2, "Second Clinic")
+        Assert.True(_db.PracticeRecordExists(2))
+        Assert.Equal("Second Clinic", _db.GetPracticeName(2))
+    End Sub
+
+    <Fact>
+    Public Sub IncomeStatementYearIsAddedBlankAndCopiedFromAnotherYear()
+        Assert.False(_db.IncomeStatementDataExists(2013))
+        _db.AddIncomeStatement(2013)
+        Assert.True(_db.IncomeStatementDataExists(2013))
+        Dim year2013 As DataTable = _db.GetIncomeStatementData(2013)
+        Assert.NotEmpty(year2013.Rows)
+        Assert.All(year2013.Rows.Cast(Of DataRow), Sub(r) Assert.True(IsDBNull(r("Amount"))))
+
+        Dim update = _db.ConfigureUpdateCommand("Update CI_IncomeStatement set Amount = ? where IncomeStatementID = ?")
+        update.Parameters.AddWithValue("@Amount", 1234.5F)
+        update.Parameters.AddWithValue("@IncomeStatementID", year2013.Rows(0)("IncomeStatementID"))
+        Assert.Equal(1, update.ExecuteNonQuery())
+
+        _db.AddIncomeStatement(2014, 2013)
+        Dim year2014 As DataTable = _db.GetIncomeStatementData(2014)
+        Assert.Equal(year2013.Rows.Count, year2014.Rows.Count)
+        Dim copied = year2014.Select("IncomeStatementTemplateID = " & year2013.Rows(0)("IncomeStatementTemplateID").ToString())(0)
+        Assert.Equal(1234.5D, CDec(copied("Amount")))
+        Assert.Equal(New Integer() {2013, 2014}, _db.GetIncomeStatementYearsWithData().Rows.Cast(Of DataRow).Select(Function(r) CInt(r("YearValue"))).OrderBy(Function(y) y).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub StaffRowsAreSavedCheckedAndDeleted()
+        _db.StaffInsert(2013)
+        Assert.True(_db.StaffDataExists(2013))
+        Dim staffID As Integer = CInt(_db.GetStaffData(2013).Rows(0)("StaffID"))
+
+        _db.SaveUpdateStaff(staffID, 2013, 1, "Dr. Adams", True, New Date(2013, 1, 15), Date.MinValue, 1, 1.5)
+        Dim row As DataRow = _db.GetStaffData(2013).Rows(0)
+        Assert.Equal("Dr. Adams", row("StaffName"))
+        Assert.True(_db.StaffDateCheck(staffID, "StartDate"))
+        Assert.False(_db.StaffDateCheck(staffID, "EndDate"))
+        Assert.True(_db.StaffTypeCheck(staffID))
+        Assert.Equal(1.5F, _db.GetProviderFTECount(2013))
+
+        _db.AddStaff(2014, 2013)
+        Assert.Equal("Dr. Adams", _db.GetStaffData(2014).Rows(0)("StaffName"))
+
+        _db.DeleteStaffData(staffID)
+        Assert.Empty(_db.GetStaffData(2013).Rows)
+        Assert.Equal(1, _db.GetStaffData(2014).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub VendorSelectionMergeDataHasOneColumnPerResponse()
+        _db.SaveResponse(Common.Tools.VendorSelection, "vendor_b", "Beta")
+        _db.SaveResponse(Common.Tools.VendorSelection, "vendor_a", "Acme")
+        _db.SaveResponse(Common.Tools.PracticeProfile, "not_merged", "x")
+
+        Dim merge As DataTable = _db.GetVendorSelectionMergeData()
+        Assert.Equal(1, merge.Rows.Count)
+        Assert.Equal(New String() {"ToolID", "vendor_a", "vendor_b"}, merge.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName).ToArray())
+        Assert.Equal(9, CInt(merge.Rows(0)("ToolID")))
+        Assert.Equal("Acme", merge.Rows(0)("vendor_a"))
+        Assert.Equal("Beta", merge.Rows(0)("vendor_b"))
+    End Sub
+
+    <Fact>
+    Public Sub ReadinessSurveysAreInsertedWithTheirQuestions()
+        Dim staffSurvey As Integer = _db.InsertPracticeReadinessStaffSurvey("secret")
+        Assert.Equal(staffSurvey, _db.GetPracticeReadinessSurveyIDFromPassword("secret"))
+        Assert.Equal(1, _db.GetPracticeReadinessSurveyCount("S"))
+
+        Dim leadershipSurvey As Integer = _db.InsertPracticeReadinessLeadershipSurvey()
+        Assert.Equal(leadershipSurvey, _db.GetPracticeReadinessLeadershipSurveyID())
+        Assert.NotEqual(staffSurvey, leadershipSurvey)
+
+        Dim details As New List(Of Integer)
+        Using reader = _db.ConfigureSelectCommand(_db.PracticeReadinessSurveySelectSQL(leadershipSurvey)).ExecuteReader(CommandBehavior.Default)
+            While reader.Read()
+                details.Add(CInt(reader("SurveyDetailID")))
+            End While
+        End Using
+        Assert.NotEmpty(details)
+        For Each id In details
+            Dim update = _db.ConfigureUpdateCommand("Update PR_SurveyDetail set [Score] = ? where SurveyDetailID = ?")
+            update.Parameters.AddWithValue("@Score", 3)
+            update.Parameters.AddWithValue("@SurveyDetailID", id)
+            Assert.Equal(1, update.ExecuteNonQuery())
+        Next
+        Assert.Equal(3, CInt(_db.PracticeReadinessNonZeroAverageScorebySectionTopic(1)))
+
+        _db.DeletePracticeReadinessSurvey(leadershipSurvey)
+        Assert.Equal(-1, _db.GetPracticeReadinessLeadershipSurveyID())
+        _db.DeleteAllPracticeReadinessSurveyData()
+        Assert.Equal(0, _db.GetPracticeReadinessSurveyCount())
+    End Sub
+
+    <Fact>
+    Public Sub FavoritesAreMarkedAndUnmarked()
+        Assert.False(_db.IsPageMarkedAsFavorite(Common.Tools.PracticeReadiness, 2))
+        _db.MarkUnMarkPageAsFavorite(True, Common.Tools.PracticeReadiness, 2)
+        Assert.True(_db.IsPageMarkedAsFavorite(Common.Tools.PracticeReadiness, 2))
+        Dim favorites As DataTable = _db.GetFavorites()
+        Assert.Equal(1, favorites.Rows.Count)
+        Assert.Equal("2,2", favorites.Rows(0)("LinkInfo"))
+
+        _db.MarkUnMarkPageAsFavorite(False, Common.Tools.PracticeReadiness, 2)
+        Assert.False(_db.IsPageMarkedAsFavorite(Common.Tools.PracticeReadiness, 2))
+        Assert.Empty(_db.GetFavorites().Rows)
+    End Sub
+
+    <Fact>
+    Public Sub SearchFindsPagesByTitle()
+        Dim found As DataTable = _db.GetToolPagesMatchingSearchCriteria("SURVEY")
+        Assert.NotEmpty(found.Rows)
+        Assert.All(found.Rows.Cast(Of DataRow), Sub(r) Assert.Contains("survey", r("PageTitle").ToString().ToLower()))
+        Assert.Contains(found.Rows.Cast(Of DataRow), Function(r) r("LinkInfo").ToString() = CInt(Common.Tools.PracticeReadiness) & ",2")
+
+        Assert.Empty(_db.GetToolPagesMatchingSearchCriteria("no such page").Rows)
+        Assert.True(_db.GetToolPagesMatchingSearchCriteria("*").Rows.Count > found.Rows.Count)
+    End Sub
+
+End Class
