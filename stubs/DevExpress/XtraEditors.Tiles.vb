@@ -240,6 +240,11 @@ Namespace DevExpress.XtraEditors
             If e.Button = MouseButtons.Left AndAlso info.InItem Then info.ItemInfo.Item.PerformItemClick()
         End Sub
 
+        ' Mono can still deliver a mouse move queued before a tile's click took this control off its form.
+        Protected Overrides Sub OnMouseMove(e As MouseEventArgs)
+            If FindForm() IsNot Nothing Then MyBase.OnMouseMove(e)
+        End Sub
+
         Protected Overrides Sub OnMouseWheel(e As MouseEventArgs)
             MyBase.OnMouseWheel(e)
             Position -= e.Delta

@@ -1,34 +1,12 @@
 ' Tests of the data layer through DB, on fresh copies of the two databases the build makes from src/App_Data/*.sql.
-' The user's data file lives in Common.UserDocumentsFolder ($HOME/Practice Transformation Toolkit): run with HOME
-' pointing at a temporary folder, as .ci/run does. One class, so the tests run one after another on that file.
+<Collection("Program")>
 Public Class DBTests
     Implements IDisposable
 
-    Private Shared ReadOnly AppData As String = Path.Combine(Path.GetTempPath(), "rv-dbtests-" & Guid.NewGuid().ToString("N"), "App_Data")
-    Private ReadOnly _dataFile As String = Path.Combine(Common.UserDocumentsFolder(), "DB_RendaVia_Data.mdb")
-    Private ReadOnly _db As DB
-
-    Public Sub New()
-        Dim source As String = AppDomain.CurrentDomain.BaseDirectory
-        While Not File.Exists(Path.Combine(source, "src", "App_Data", "DB_RendaVia_Content.mdb"))
-            source = Path.GetDirectoryName(source.TrimEnd("/"c, "\"c))
-        End While
-        Directory.CreateDirectory(AppData)
-        For Each name In {"DB_RendaVia_Content.mdb", "DB_RendaVia_Data_TEMPLATE.mdb"}
-            File.Copy(Path.Combine(source, "src", "App_Data", name), Path.Combine(AppData, name), True)
-        Next
-        AppDomain.CurrentDomain.SetData("DataDirectory", AppData)
-        If File.Exists(_dataFile) Then
-            If Not _dataFile.StartsWith(Path.GetTempPath()) Then Throw New InvalidOperationException("Run the tests with HOME set to a temporary folder; " & _dataFile & " exists.")
-            File.Delete(_dataFile)
-        End If
-        ApplicationSetup.CreateUserDataDatabaseIfMissing()
-        _db = New DB
-    End Sub
+    Private ReadOnly _db As DB = TestSupport.FreshDatabases()
 
     Public Sub Dispose() Implements IDisposable.Dispose
         _db.Dispose()
-        File.Delete(_dataFile)
     End Sub
 
     <Fact>
