@@ -299,7 +299,7 @@ Namespace DevExpress.XtraEditors
                     Next
                 Next
             Next
-            MyBase.OnPaint(e)
+            If FindForm() IsNot Nothing Then MyBase.OnPaint(e) ' not a paint queued before it left its form: the program's Paint handler reads the form
         End Sub
     End Class
 

@@ -62,7 +62,11 @@ Namespace DevExpress.XtraRichEdit
         Private _viewType As RichEditViewType = RichEditViewType.PrintLayout
         Private _fileName As String
         Private _fileFormat As DocumentFormat
-        Private _unmergedRtf As String
+        ''' <summary>While merged data shows: where each merged value stands and the «Name» field it replaced.</summary>
+        Private _merged As List(Of MergedField)
+        Private Class MergedField
+            Public Start As Integer, Length As Integer, Token As String
+        End Class
 
         Public Sub New()
             DetectUrls = False
@@ -146,7 +150,7 @@ Namespace DevExpress.XtraRichEdit
                 Return Formats.WriteLinks(Me)
             End Get
             Set(value As String)
-                _unmergedRtf = Nothing
+                _merged = Nothing
                 SetRtf(value)
                 ApplyMailMerge()
             End Set
@@ -253,7 +257,7 @@ Namespace DevExpress.XtraRichEdit
         ''' <summary>Keeps link ranges on their text: ranges after an edit shift, ranges it touches are dropped.</summary>
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             Dim t = MyBase.Text, o = If(_lastText, "")
-            If Links IsNot Nothing AndAlso Links.Count > 0 AndAlso t <> o AndAlso Not _untracked Then
+            If Links IsNot Nothing AndAlso (Links.Count > 0 OrElse _merged IsNot Nothing) AndAlso t <> o AndAlso Not _untracked Then
                 Dim p = 0, s = 0
                 While p < o.Length AndAlso p < t.Length AndAlso o(p) = t(p)
                     p += 1
@@ -266,6 +270,12 @@ Namespace DevExpress.XtraRichEdit
                 For Each l In Links
                     If l.Start >= oEnd Then l.Start += d
                 Next
+                If _merged IsNot Nothing Then
+                    _merged.RemoveAll(Function(f) f.Start < oEnd AndAlso f.Start + f.Length > p)
+                    For Each f In _merged
+                        If f.Start >= oEnd Then f.Start += d
+                    Next
+                End If
             End If
             _lastText = t
             MyBase.OnTextChanged(e)
@@ -323,32 +333,49 @@ Namespace DevExpress.XtraRichEdit
 
         ''' <summary>Shows the first row of Options.MailMerge.DataSource in the «Name» fields, or the fields again.</summary>
         Friend Sub ApplyMailMerge()
-            If _unmergedRtf IsNot Nothing Then SetRtf(_unmergedRtf)
-            _unmergedRtf = Nothing
+            If _merged IsNot Nothing Then SetRtf(UnmergedRtf())
+            _merged = Nothing
             Dim row As DataRow = Nothing
             Dim src = Options.MailMerge.DataSource
             If TypeOf src Is DataTable AndAlso DirectCast(src, DataTable).Rows.Count > 0 Then row = DirectCast(src, DataTable).Rows(0)
             If TypeOf src Is DataView AndAlso DirectCast(src, DataView).Count > 0 Then row = DirectCast(src, DataView)(0).Row
             If TypeOf src Is DataRow Then row = src
             If row Is Nothing OrElse Not Options.MailMerge.ViewMergedData Then Return
-            Dim keep = RtfText
+            Dim merged As New List(Of MergedField)
             Using tmp As New RichTextBox
                 tmp.Rtf = Formats.CleanRtf(Rtf)
                 For Each c As DataColumn In row.Table.Columns
                     Dim token = "«" & c.ColumnName & "»", v = If(row.IsNull(c), "", row(c).ToString()), i = tmp.Text.IndexOf(token, StringComparison.OrdinalIgnoreCase)
                     While i >= 0
+                        Dim field As New MergedField With {.Start = i, .Length = v.Length, .Token = tmp.Text.Substring(i, token.Length)}
                         tmp.Select(i, token.Length)
                         tmp.SelectedText = v
                         For Each l In Links
                             If l.Start > i Then l.Start += v.Length - token.Length
                         Next
+                        For Each f In merged
+                            If f.Start > i Then f.Start += v.Length - token.Length
+                        Next
+                        merged.Add(field)
                         i = tmp.Text.IndexOf(token, i + v.Length, StringComparison.OrdinalIgnoreCase)
                     End While
                 Next
                 SetRtfUntracked(Formats.CleanRtf(tmp.Rtf))
             End Using
-            _unmergedRtf = keep
+            _merged = merged
         End Sub
+
+        ''' <summary>The RTF with the user's edits, each merged value still there turned back into its «Name» field.</summary>
+        Private Function UnmergedRtf() As String
+            Using c As New RichEditControl
+                c.SetRtfUntracked(Formats.CleanRtf(Rtf))
+                c.Links.AddRange(Links.Select(Function(l) New API.Native.Hyperlink(c, l.Start, l.Length) With {.NavigateUri = l.NavigateUri}))
+                For Each f In _merged.OrderByDescending(Function(x) x.Start)
+                    c.Replace(f.Start, f.Length, f.Token)
+                Next
+                Return c.RtfText
+            End Using
+        End Function
 #End Region
 
 #Region "Files"
@@ -390,12 +417,19 @@ Namespace DevExpress.XtraRichEdit
 
         Public Sub SaveDocument(fileName As String, documentFormat As DocumentFormat)
             If documentFormat = DocumentFormat.Undefined Then documentFormat = FormatOf(fileName)
-            Select Case documentFormat
-                Case DocumentFormat.Rtf, DocumentFormat.Doc : IO.File.WriteAllText(fileName, RtfText, System.Text.Encoding.GetEncoding(28591))
-                Case DocumentFormat.Html : IO.File.WriteAllText(fileName, HtmlText)
-                Case DocumentFormat.OpenXml : Formats.WriteDocx(fileName, Me)
-                Case Else : IO.File.WriteAllText(fileName, MyBase.Text.Replace(vbLf, Environment.NewLine))
-            End Select
+            If _merged IsNot Nothing Then
+                ' Merged values only show; the file keeps the fields.
+                Using c As New RichEditControl With {.RtfText = UnmergedRtf()}
+                    c.SaveDocument(fileName, documentFormat)
+                End Using
+            Else
+                Select Case documentFormat
+                    Case DocumentFormat.Rtf, DocumentFormat.Doc : IO.File.WriteAllText(fileName, RtfText, System.Text.Encoding.GetEncoding(28591))
+                    Case DocumentFormat.Html : IO.File.WriteAllText(fileName, HtmlText)
+                    Case DocumentFormat.OpenXml : Formats.WriteDocx(fileName, Me)
+                    Case Else : IO.File.WriteAllText(fileName, MyBase.Text.Replace(vbLf, Environment.NewLine))
+                End Select
+            End If
             _fileName = fileName
             _fileFormat = documentFormat
             Modified = False

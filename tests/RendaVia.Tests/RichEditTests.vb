@@ -1,0 +1,70 @@
+' The Vendor Selection Tool's document pages: the user's editable copy with its merge data, and export.
+<Collection("Program")>
+Public Class RichEditTests
+
+    <Fact>
+    Public Sub TheCharterPageEditsACopyShowingTheAnswersAndKeepsItsFieldsAndTheUsersEdits()
+        TestSupport.FreshDataFolders()
+        Using db As New DB
+            db.SaveResponse(Common.Tools.VendorSelection, "charter_purpose", "Replace the paper charts")
+        End Using
+        Dim copy = Common.TemplateDocumentEditableFQN("ProjectCharterScope_v2.doc")
+        Dim main As New FormMain
+        TestSupport.RunForm(main, Sub()
+                                      Dim tool = VendorSelectionDriving.Open(main)
+                                      VendorSelectionDriving.ClickNext(tool)
+                                      VendorSelectionDriving.ClickLink(CType(tool.LoadedStep, VendorSelectionStepCharterAndScope).devRichEditControl, "Projectcharterstep4")
+                                      Dim rich = Assert.IsType(Of VendorSelectionStepCharterAndScope4)(tool.LoadedStep).EditableDocControl1.RichEditControl
+                                      Assert.True(File.Exists(copy))
+                                      Assert.Contains("Replace the paper charts", rich.Text)
+                                      Assert.DoesNotContain("«charter_purpose»", rich.Text)
+                                      rich.Select(rich.TextLength, 0)
+                                      rich.SelectedText = vbLf & "Our own closing note"
+                                      VendorSelectionDriving.ClickNext(tool)
+                                      VendorSelectionDriving.ClickPrevious(tool)
+                                      rich = Assert.IsType(Of VendorSelectionStepCharterAndScope4)(tool.LoadedStep).EditableDocControl1.RichEditControl
+                                      Assert.Contains("Replace the paper charts", rich.Text)
+                                      Assert.Contains("Our own closing note", rich.Text)
+                                  End Sub)
+        Using saved As New RichTextBox
+            saved.Rtf = File.ReadAllText(copy, Text.Encoding.GetEncoding(28591))
+            Assert.Contains("«charter_purpose»", saved.Text)
+            Assert.DoesNotContain("Replace the paper charts", saved.Text)
+            Assert.Contains("Our own closing note", saved.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExportingTheReferenceCheckDocumentWritesADocx()
+        TestSupport.FreshDataFolders()
+        Dim target = Path.Combine(Common.UserDocumentsFolder(), "our references.docx")
+        Dim main As New FormMain
+        TestSupport.RunForm(main, Sub()
+                                      Dim tool = VendorSelectionDriving.Open(main)
+                                      VendorSelectionDriving.ClickSection(tool, "Demonstrations")
+                                      VendorSelectionDriving.ClickLink(CType(tool.LoadedStep, VendorSelectionStepDemos).devRichEditControl, "Referencechecking")
+                                      Dim page = Assert.IsType(Of VendorSelectionStepDemos8)(tool.LoadedStep)
+                                      SavingAs(target, Sub() VendorSelectionDriving.Click(page.devHyperLinkExport))
+                                  End Sub)
+        Dim bytes = File.ReadAllBytes(target)
+        Assert.Equal("PK", Text.Encoding.ASCII.GetString(bytes, 0, 2))
+    End Sub
+
+    ' Runs action; the Save As dialog it opens is given fileName and its Save button clicked.
+    Private Sub SavingAs(fileName As String, action As Action)
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                           If Not f.Modal OrElse Not f.Visible OrElse f.Tag Is timer Then Continue For
+                                           f.Tag = timer
+                                           Dim controls = VendorSelectionDriving.Descendants(f).ToList()
+                                           controls.OfType(Of ComboBox).First(Function(c) c.Text.EndsWith(".docx")).Text = fileName
+                                           f.BeginInvoke(Sub() controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick())
+                                       Next
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+    End Sub
+
+End Class

@@ -1,0 +1,133 @@
+' The Vendor Selection Tool's jobs, driven as the user drives them: the home tile, the Next button, the section menu
+' and the links in its pages.
+<Collection("Program")>
+Public Class VendorSelectionTests
+
+    <Fact>
+    Public Sub TheSiteVisitsSectionShowsItsPageFromTheLookupTable()
+        TestSupport.FreshDataFolders()
+        Dim main As New FormMain
+        TestSupport.RunForm(main, Sub()
+                                      Dim tool = VendorSelectionDriving.Open(main)
+                                      VendorSelectionDriving.ClickSection(tool, "Site Visits")
+                                      Dim page = Assert.IsType(Of VendorSelectionStepSiteVisits)(tool.LoadedStep)
+                                      Using db As New DB, expected As New RichTextBox
+                                          expected.Rtf = db.GetLookupValue(Common.Tools.VendorSelection, VendorSelectionCommon.lookup_site_visits_intro)
+                                          Assert.Equal(expected.Text.Trim(), page.devRichEditControl.Text.Trim())
+                                      End Using
+                                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ALinkInAContentPageMovesTheToolAndTheLinkOutOfTheToolAsksFirst()
+        TestSupport.FreshDataFolders()
+        Dim main As New FormMain
+        TestSupport.RunForm(main, Sub()
+                                      Dim tool = VendorSelectionDriving.Open(main)
+                                      VendorSelectionDriving.ClickNext(tool)
+                                      Dim asked = TestSupport.Answering(DialogResult.Cancel, Sub() VendorSelectionDriving.ClickLink(CType(tool.LoadedStep, VendorSelectionStepCharterAndScope).devRichEditControl, "Implementationphaseintroduction"))
+                                      Assert.Single(asked)
+                                      Assert.Same(tool, main.pnlTool.Controls(0))
+                                      VendorSelectionDriving.ClickLink(CType(tool.LoadedStep, VendorSelectionStepCharterAndScope).devRichEditControl, "Projectcharterstep1")
+                                      Assert.IsType(Of VendorSelectionStepCharterAndScope1)(tool.LoadedStep)
+                                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AnEvaluationAddedThroughTheAddFormShowsInTheResultsAndATwinIsRefused()
+        TestSupport.FreshDataFolders()
+        Dim main As New FormMain
+        TestSupport.RunForm(main, Sub()
+                                      Dim tool = VendorSelectionDriving.Open(main)
+                                      VendorSelectionDriving.ClickSection(tool, "Demonstrations")
+                                      VendorSelectionDriving.ClickLink(CType(tool.LoadedStep, VendorSelectionStepDemos).devRichEditControl, "Evaluatescenarios")
+                                      VendorSelectionDriving.ClickNext(tool)
+                                      Dim scoring = Assert.IsType(Of VendorSelectionStepDemos5)(tool.LoadedStep)
+                                      Assert.Empty(AddEvaluation(scoring, "Acme EHR", "Dana"))
+                                      Assert.Contains("An evaluation for this vendor and staff member already exists.", Assert.Single(AddEvaluation(scoring, "Acme EHR", "Dana")))
+                                      VendorSelectionDriving.ClickNext(tool)
+                                      Dim results = Assert.IsType(Of VendorSelectionStepDemos6)(tool.LoadedStep)
+                                      Dim grid = results.devPivotGrid.Controls.OfType(Of DataGridView).Single()
+                                      Assert.Contains(grid.Columns.Cast(Of DataGridViewColumn), Function(c) c.HeaderText.Contains("Acme EHR"))
+                                  End Sub)
+    End Sub
+
+    ' Clicks Add on the scoring page and fills the add form as the user does; a second modal (the program's message)
+    ' is answered OK and the add form then cancelled. Returns the messages seen.
+    Private Function AddEvaluation(scoring As VendorSelectionStepDemos5, vendor As String, staff As String) As List(Of String)
+        Dim seen As New List(Of String)
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                           If Not f.Modal OrElse Not f.Visible OrElse f.DialogResult <> DialogResult.None Then Continue For
+                                           Dim add = TryCast(f, FormVSAddEvaluation)
+                                           If add Is Nothing Then
+                                               Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)?.GetValue(f)
+                                               seen.Add(f.Text & "|" & If(text, String.Join(" ", VendorSelectionDriving.Descendants(f).Select(Function(c) c.Text))))
+                                               f.DialogResult = DialogResult.OK
+                                           ElseIf seen.Count > 0 Then
+                                               add.BeginInvoke(Sub() add.devButtonCancel.PerformClick())
+                                           ElseIf add.devtxtVendorName.Text = "" Then
+                                               add.devtxtVendorName.Text = vendor
+                                               add.devTxtStaffOrReferenceName.Text = staff
+                                               add.BeginInvoke(Sub() add.devButtonAdd.PerformClick())
+                                           End If
+                                       Next
+                                   End Sub
+            timer.Start()
+            scoring.devButtonAdd.PerformClick()
+        End Using
+        Return seen
+    End Function
+
+End Class
+
+''' <summary>The user's ways through the Vendor Selection Tool, shared by its tests.</summary>
+Friend Module VendorSelectionDriving
+
+    ''' <summary>
+    ''' Clicks the home screen's Vendor Selection tile and returns the tool it opens. The program reads its documents
+    ''' beside the running exe (here the test host's), so the build's Documents folder is copied there first.
+    ''' </summary>
+    Function Open(main As FormMain) As VendorSelectionTool
+        Dim documents = Common.GetApplicationDocumentsFolderLocation().Replace("\", "/")
+        For Each source In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Documents"))
+            Directory.CreateDirectory(documents)
+            If Not File.Exists(Path.Combine(documents, Path.GetFileName(source))) Then File.Copy(source, Path.Combine(documents, Path.GetFileName(source)))
+        Next
+        CType(main.pnlTool.Controls(0), Home_Screen).TileItemVendorSelection.PerformItemClick()
+        Return Assert.IsType(Of VendorSelectionTool)(main.pnlTool.Controls(0))
+    End Function
+
+    Sub ClickNext(tool As ToolControl)
+        tool.ButtonPanelNavigation.Controls.OfType(Of Button).Single(Function(b) b.Text = "Next").PerformClick()
+    End Sub
+
+    Sub ClickPrevious(tool As ToolControl)
+        tool.ButtonPanelNavigation.Controls.OfType(Of Button).Single(Function(b) b.Text = "Previous").PerformClick()
+    End Sub
+
+    ''' <summary>Clicks the section menu's entry with this title.</summary>
+    Sub ClickSection(tool As ToolControl, title As String)
+        Click(Descendants(tool.ToolSectionMenuControl1).OfType(Of Label).First(Function(l) l.Visible AndAlso l.Text.Trim() = title))
+    End Sub
+
+    ''' <summary>A click on a control, as the mouse gives it (Click raised through OnClick).</summary>
+    Sub Click(c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Clicks the middle of the text shown (a link's text) in a rich-edit control, with no key held.</summary>
+    Sub ClickLink(rich As DevExpress.XtraRichEdit.RichEditControl, shown As String)
+        Dim i = rich.Text.IndexOf(shown, StringComparison.Ordinal)
+        Assert.True(i >= 0, shown & " is not shown")
+        Dim pt = rich.GetPositionFromCharIndex(i + shown.Length \ 2)
+        Dim args As New MouseEventArgs(MouseButtons.Left, 1, pt.X + 1, pt.Y + 2, 0)
+        GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(rich, {args})
+    End Sub
+
+    Function Descendants(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Descendants(x)))
+    End Function
+
+End Module
