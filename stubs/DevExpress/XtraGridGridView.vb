@@ -434,6 +434,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
                         Exit Select
                     End If
                     cell = combo
+                Case "RadioGroup"
+                    Dim t As New DataTable, vt = If(item.Items.Count > 0 AndAlso item.Items(0).Value IsNot Nothing, item.Items(0).Value.GetType(), GetType(String))
+                    t.Columns.Add("Value", vt) : t.Columns.Add("Description")
+                    For Each i In item.Items : t.Rows.Add(i.Value, i.Description) : Next
+                    cell = New DataGridViewComboBoxCell() With {.DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing, .FlatStyle = FlatStyle.Flat, .DataSource = t, .DisplayMember = "Description", .ValueMember = "Value"}
+                    v = ConvertTo(v, vt)
                 Case "HyperLinkEdit"
                     cell = New DataGridViewLinkCell() With {.TrackVisitedState = False}
                 Case "ButtonEdit"

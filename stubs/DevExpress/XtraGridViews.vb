@@ -541,8 +541,35 @@ Namespace DevExpress.XtraGrid.Views.Base
             If cache.TryGetValue(col, v) Then Return v
             Dim e As New CustomColumnDataEventArgs(col, listIndex, Nothing, True)
             RaiseEvent CustomUnboundColumnData(Me, e)
+            If e.Value Is Nothing AndAlso Not String.IsNullOrEmpty(col.UnboundExpression) Then e.Value = Evaluate(col.UnboundExpression, row)
             cache(col) = e.Value
             Return e.Value
+        End Function
+
+        ' An unbound column's expression on a row: DateDiffDay and [fields] become literals and DataTable.Compute does
+        ' the arithmetic; a blank field makes the result blank.
+        Private Shared Function Evaluate(expression As String, row As DataRow) As Object
+            Dim blank = False, inv = Globalization.CultureInfo.InvariantCulture
+            Dim field = Function(name As String) As Object
+                            Dim v = If(row.Table.Columns.Contains(name), row(name), DBNull.Value)
+                            If IsDBNull(v) Then blank = True
+                            Return v
+                        End Function
+            expression = Text.RegularExpressions.Regex.Replace(expression, "DateDiffDay\(\s*\[(\w+)\]\s*,\s*\[(\w+)\]\s*\)",
+                Function(m) If(IsDBNull(field(m.Groups(1).Value)) Or IsDBNull(field(m.Groups(2).Value)), "0", CStr((CDate(row(m.Groups(2).Value)).Date - CDate(row(m.Groups(1).Value)).Date).Days)))
+            expression = Text.RegularExpressions.Regex.Replace(expression, "\[(\w+)\]",
+                Function(m)
+                    Dim v = field(m.Groups(1).Value)
+                    If TypeOf v Is String Then Return "'" & CStr(v).Replace("'", "''") & "'"
+                    If TypeOf v Is Date Then Return "#" & CDate(v).ToString("MM/dd/yyyy", inv) & "#"
+                    Return If(IsDBNull(v), "0", Convert.ToString(v, inv))
+                End Function)
+            If blank Then Return DBNull.Value
+            Try
+                Return New DataTable().Compute(expression, "")
+            Catch ex As Exception
+                Return DBNull.Value
+            End Try
         End Function
 
         Public Function GetListSourceRowCellValue(listSourceRowIndex As Integer, field As Object) As Object

@@ -136,7 +136,7 @@ Namespace DevExpress.XtraSpreadsheet
             If TypeOf _wb Is HSSFWorkbook Then
                 st.FillForegroundColor = CType(_wb, HSSFWorkbook).GetCustomPalette().FindSimilarColor(color.R, color.G, color.B).Indexed
             Else
-                CType(st, XSSFCellStyle).SetFillForegroundColor(New XSSFColor(New Byte() {color.R, color.G, color.B}))
+                CType(st, XSSFCellStyle).SetFillForegroundColor(New XSSFColor(New Byte() {255, color.R, color.G, color.B}))
             End If
             _styles(key) = st
             Return st
@@ -285,8 +285,18 @@ Namespace DevExpress.XtraSpreadsheet.UI
     ''' <summary>A bar button that runs its CommandName on the controller's spreadsheet.</summary>
     Public Class SpreadsheetCommandBarButtonItem
         Inherits DevExpress.XtraBars.BarButtonItem
-        Public Property CommandName As String = ""
+        Private _command As String = ""
         Friend Target As SpreadsheetControl
+        ''' <summary>The command to run; an item without a caption shows the command's name (FileSave: "Save").</summary>
+        Public Property CommandName As String
+            Get
+                Return _command
+            End Get
+            Set(value As String)
+                _command = value
+                If Caption = "" Then Caption = value.Replace("File", "")
+            End Set
+        End Property
         Public Sub New()
             AddHandler ItemClick, Sub(s, e) If Target IsNot Nothing Then Target.RunCommand(CommandName)
         End Sub
