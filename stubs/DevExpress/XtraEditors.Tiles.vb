@@ -300,7 +300,7 @@ Namespace DevExpress.XtraEditors
                     Next
                 Next
             Next
-            If FindForm() IsNot Nothing Then MyBase.OnPaint(e) ' not a paint queued before it left its form: the program's Paint handler reads the form
+            MyBase.OnPaint(e)
         End Sub
     End Class
 
