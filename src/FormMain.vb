@@ -153,18 +153,25 @@ Public Class FormMain
     End Sub
 
     ' KeyPreview (set in Load) brings every key here first; the shortcut events go to whichever
-    ' tool or viewer subscribed.
+    ' tool or viewer subscribed and is still shown (tools never unsubscribe when they are left).
     Private Sub FormMain_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyData
-            Case Keys.Alt Or Keys.J : RaiseEvent AltJPressed()
-            Case Keys.Alt Or Keys.N : RaiseEvent AltNPressed()
-            Case Keys.Alt Or Keys.P : RaiseEvent AltPPressed()
-            Case Keys.Alt Or Keys.T : RaiseEvent AltTPressed()
-            Case Keys.Alt Or Keys.E : RaiseEvent AltEPressed()
-            Case Keys.F1 : RaiseEvent F1Pressed()
+            Case Keys.Alt Or Keys.J : RaiseToShown(AltJPressedEvent)
+            Case Keys.Alt Or Keys.N : RaiseToShown(AltNPressedEvent)
+            Case Keys.Alt Or Keys.P : RaiseToShown(AltPPressedEvent)
+            Case Keys.Alt Or Keys.T : RaiseToShown(AltTPressedEvent)
+            Case Keys.Alt Or Keys.E : RaiseToShown(AltEPressedEvent)
+            Case Keys.F1 : RaiseToShown(F1PressedEvent)
             Case Else : Return
         End Select
         e.Handled = True
+    End Sub
+
+    Private Sub RaiseToShown(handlers As [Delegate])
+        If handlers Is Nothing Then Return
+        For Each d In handlers.GetInvocationList()
+            If Not TypeOf d.Target Is Control OrElse CType(d.Target, Control).FindForm() IsNot Nothing Then d.DynamicInvoke()
+        Next
     End Sub
 
 #End Region

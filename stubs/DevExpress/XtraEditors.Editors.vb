@@ -601,7 +601,7 @@ Namespace DevExpress.XtraEditors
             Editor.Controls.Clear()
             For k = 0 To Properties.Items.Count - 1
                 Dim index = k
-                Dim rb As New RadioButton With {.Text = Properties.Items(k).Description, .AutoSize = False, .Enabled = Properties.Items(k).Enabled}
+                Dim rb As New Choice With {.Text = Properties.Items(k).Description, .AutoSize = False, .Enabled = Properties.Items(k).Enabled}
                 AddHandler rb.CheckedChanged, Sub(s, e) If rb.Checked Then UserChanged(Properties.Items(index).Value)
                 Editor.Controls.Add(rb)
             Next
@@ -649,6 +649,16 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub ApplyProperties()
             Editor.BackColor = If(Properties.Appearance.BackColor.IsEmpty, BackColor, Properties.Appearance.BackColor)
         End Sub
+        ' A choice whose SelectedIndexChanged closes the form: Mono still touches the disposed button after the click.
+        Private Class Choice
+            Inherits RadioButton
+            Protected Overrides Sub WndProc(ByRef m As Message)
+                Try
+                    MyBase.WndProc(m)
+                Catch ex As ObjectDisposedException When IsDisposed
+                End Try
+            End Sub
+        End Class
     End Class
 
     ''' <summary>A picture; EditValue is the Image.</summary>

@@ -192,13 +192,18 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
+        ' Centred content is placed by the rows its tiles take, so a tall control keeps the group texts clear of what sits above.
         Private Sub CalcLayout(offset As Integer)
-            _view.Groups.Clear()
-            Dim colW = Cell * 2 + Indent
             Dim avail = Math.Max(Cell, ClientSize.Height - Padding.Vertical - TextArea)
             Dim rows = Math.Max(1, (avail + Indent) \ (Cell + Indent))
-            Dim used = rows * (Cell + Indent) - Indent
-            Dim top = Padding.Top + If(VerticalContentAlignment = VertAlignment.Center, Math.Max(0, (avail - used) \ 2), 0)
+            Dim used = Arrange(offset, rows, Padding.Top)
+            If VerticalContentAlignment = VertAlignment.Center Then Arrange(offset, rows, Padding.Top + Math.Max(0, (avail - used) \ 2))
+        End Sub
+
+        Private Function Arrange(offset As Integer, rows As Integer, top As Integer) As Integer
+            _view.Groups.Clear()
+            Dim colW = Cell * 2 + Indent
+            Dim used = Cell
             Dim x = Padding.Left - offset
             For Each g In Groups
                 If Not g.Visible Then Continue For
@@ -211,18 +216,20 @@ Namespace DevExpress.XtraEditors
                     If row >= rows Then row = 0 : col += 1
                     Dim r As New Rectangle(x + col * (colW + Indent) + half * (Cell + Indent), top + TextArea + row * (Cell + Indent), If(wide, colW, Cell), Cell)
                     gi.Items.Add(New TileItemViewInfo(it, r))
+                    used = Math.Max(used, r.Bottom - top - TextArea)
                     If wide OrElse half = 1 Then half = 0 : row += 1 Else half = 1
                 Next
                 Dim cols = If(gi.Items.Count = 0, 1, col + 1)
                 Dim w = cols * (colW + Indent) - Indent
                 gi.TextBounds = New Rectangle(x, top, w, AppearanceGroupText.Font.Height)
-                gi.Bounds = New Rectangle(x, top + TextArea, w, used)
-                gi.OuterBounds = New Rectangle(x, top, w, TextArea + used)
+                gi.Bounds = New Rectangle(x, top + TextArea, w, rows * (Cell + Indent) - Indent)
+                gi.OuterBounds = New Rectangle(x, top, w, TextArea + gi.Bounds.Height)
                 _view.Groups.Add(gi)
                 x += w + GroupIndent
             Next
             _contentWidth = x - GroupIndent + offset + Padding.Right
-        End Sub
+            Return used
+        End Function
 
         Public Function CalcHitInfo(pt As Point) As TileControlHitInfo
             Dim info As New TileControlHitInfo
@@ -240,7 +247,7 @@ Namespace DevExpress.XtraEditors
             If e.Button = MouseButtons.Left AndAlso info.InItem Then info.ItemInfo.Item.PerformItemClick()
         End Sub
 
-        ' Mono can still deliver a mouse move queued before a tile's click took this control off its form.
+        ' Mono can still deliver a mouse move or paint queued before a tile's click took this control off its form.
         Protected Overrides Sub OnMouseMove(e As MouseEventArgs)
             If FindForm() IsNot Nothing Then MyBase.OnMouseMove(e)
         End Sub
@@ -264,6 +271,7 @@ Namespace DevExpress.XtraEditors
         End Function
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            If FindForm() Is Nothing Then Return
             Dim g = e.Graphics
             If BackgroundImage IsNot Nothing Then g.DrawImage(BackgroundImage, ClientRectangle) Else g.Clear(BackColor)
             For Each gi In ViewInfo.Groups

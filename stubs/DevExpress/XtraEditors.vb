@@ -280,7 +280,36 @@ Namespace DevExpress.XtraEditors
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
         End Sub
         Public ReadOnly Property Appearance As New AppearanceObject
+        ''' <summary>True draws each item's text as lines split at &lt;br&gt;, a line holding &lt;b&gt; in bold.</summary>
         Public Property AllowHtmlDraw As DefaultBoolean
+            Get
+                Return _html
+            End Get
+            Set(value As DefaultBoolean)
+                _html = value
+                DrawMode = If(value = DefaultBoolean.True, DrawMode.OwnerDrawVariable, DrawMode.Normal)
+            End Set
+        End Property
+        Private _html As DefaultBoolean
+        Private Function HtmlLines(index As Integer) As String()
+            Return System.Text.RegularExpressions.Regex.Split(GetItemText(Items(index)), "<br>", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+        End Function
+        Protected Overrides Sub OnMeasureItem(e As MeasureItemEventArgs)
+            e.ItemHeight = HtmlLines(e.Index).Length * Font.Height + 6
+            MyBase.OnMeasureItem(e)
+        End Sub
+        Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
+            e.DrawBackground()
+            If e.Index < 0 Then Return
+            Dim y = e.Bounds.Y + 3
+            For Each line In HtmlLines(e.Index)
+                Using f As New Font(Font, If(line.IndexOf("<b>", StringComparison.OrdinalIgnoreCase) >= 0, FontStyle.Bold, FontStyle.Regular)), br As New SolidBrush(e.ForeColor)
+                    e.Graphics.DrawString(System.Text.RegularExpressions.Regex.Replace(line, "<[^>]*>", ""), f, br, e.Bounds.X + 2, y)
+                End Using
+                y += Font.Height
+            Next
+            MyBase.OnDrawItem(e)
+        End Sub
         Public Property HighlightedItemStyle As HighlightStyle
         Public Property HotTrackItems As Boolean
         Public Property HotTrackSelectMode As HotTrackSelectMode
