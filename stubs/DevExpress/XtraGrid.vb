@@ -103,7 +103,7 @@ Namespace DevExpress.XtraGrid
 
         Private _mainView As BaseView
         Private _dataSource As Object
-        Private ReadOnly _caption As New Label With {.Dock = DockStyle.Top, .AutoSize = False, .Height = 24, .Visible = False, .TextAlign = ContentAlignment.MiddleLeft}
+        Private ReadOnly _caption As New Label With {.Dock = DockStyle.Top, .AutoSize = False, .Height = 24, .Visible = False, .TextAlign = ContentAlignment.MiddleCenter}
 
         Public ReadOnly Property ViewCollection As New List(Of BaseView)
         Public ReadOnly Property RepositoryItems As New List(Of DevExpress.XtraEditors.Repository.RepositoryItem)
