@@ -3,14 +3,13 @@ Imports DevExpress.Utils
 
 Namespace DevExpress.XtraWaitForm
 
-    ''' <summary>A borderless top-most form shown while work is going on; derived forms show the
-    ''' caption and description they are given.</summary>
+    ''' <summary>A borderless form shown while work is going on (not top-most, so a message box the work
+    ''' raises shows above it); derived forms show the caption and description they are given.</summary>
     Public Class WaitForm
         Inherits Form
         Public Sub New()
             FormBorderStyle = FormBorderStyle.None
             ShowInTaskbar = False
-            TopMost = True
             BackColor = Color.White
         End Sub
         Public Overridable Sub SetCaption(caption As String)
