@@ -186,4 +186,21 @@ Public Class HomeTests
     End Sub
 
 
+    <Fact>
+    Public Sub EveryHomeTileOpensItsToolAndTheToolsHomeButtonReturnsHome()
+        Dim main = StartMain()
+        TestSupport.RunForm(main, Sub()
+                                      Dim tiles = Home(main).TileControl.Groups.SelectMany(Function(g) g.Items).Where(Function(i) i.Visible).Select(Function(i) i.Name).ToList()
+                                      Assert.Equal(12, tiles.Count)
+                                      For Each name In tiles
+                                          Dim tile = Home(main).TileControl.Groups.SelectMany(Function(g) g.Items).Single(Function(i) i.Name = name)
+                                          Assert.Empty(TestSupport.Answering(DialogResult.OK, Sub() tile.PerformItemClick()))
+                                          Dim tool = Assert.IsAssignableFrom(Of ToolControl)(main.pnlTool.Controls(0))
+                                          Assert.Empty(TestSupport.Answering(DialogResult.OK, Sub() Press(tool, "Home")))
+                                          Assert.Equal("Practice Transformation Toolkit", main.Text)
+                                          Home(main)
+                                      Next
+                                  End Sub)
+    End Sub
+
 End Class
