@@ -127,9 +127,10 @@ Namespace DevExpress.XtraEditors
             ApplyAppearance()
             ShowValue()
         End Sub
+        ' A text box keeps its own window colour rather than the page's; its appearance can still set one.
         Protected Overrides Sub OnBackColorChanged(e As EventArgs)
             MyBase.OnBackColorChanged(e)
-            Editor.BackColor = BackColor
+            If Not TypeOf Editor Is TextBoxBase Then Editor.BackColor = BackColor
         End Sub
         Protected Overrides Sub OnEnabledChanged(e As EventArgs)
             MyBase.OnEnabledChanged(e)
