@@ -192,15 +192,16 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
-        ' Centred content is placed by the rows its tiles take, so a tall control keeps the group texts clear of what sits above.
+        ' The groups' bounds end below the rows their tiles take, and centred content is placed by them, so a tall
+        ' control keeps the group texts clear of what sits above.
         Private Sub CalcLayout(offset As Integer)
             Dim avail = Math.Max(Cell, ClientSize.Height - Padding.Vertical - TextArea)
             Dim rows = Math.Max(1, (avail + Indent) \ (Cell + Indent))
-            Dim used = Arrange(offset, rows, Padding.Top)
-            If VerticalContentAlignment = VertAlignment.Center Then Arrange(offset, rows, Padding.Top + Math.Max(0, (avail - used) \ 2))
+            Dim used = Arrange(offset, rows, Padding.Top, 0)
+            Arrange(offset, rows, Padding.Top + If(VerticalContentAlignment = VertAlignment.Center, Math.Max(0, (avail - used) \ 2), 0), used)
         End Sub
 
-        Private Function Arrange(offset As Integer, rows As Integer, top As Integer) As Integer
+        Private Function Arrange(offset As Integer, rows As Integer, top As Integer, height As Integer) As Integer
             _view.Groups.Clear()
             Dim colW = Cell * 2 + Indent
             Dim used = Cell
@@ -222,8 +223,8 @@ Namespace DevExpress.XtraEditors
                 Dim cols = If(gi.Items.Count = 0, 1, col + 1)
                 Dim w = cols * (colW + Indent) - Indent
                 gi.TextBounds = New Rectangle(x, top, w, AppearanceGroupText.Font.Height)
-                gi.Bounds = New Rectangle(x, top + TextArea, w, rows * (Cell + Indent) - Indent)
-                gi.OuterBounds = New Rectangle(x, top, w, TextArea + gi.Bounds.Height)
+                gi.Bounds = New Rectangle(x, top + TextArea, w, height)
+                gi.OuterBounds = New Rectangle(x, top, w, TextArea + height)
                 _view.Groups.Add(gi)
                 x += w + GroupIndent
             Next
