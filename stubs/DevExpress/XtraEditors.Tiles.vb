@@ -169,8 +169,20 @@ Namespace DevExpress.XtraEditors
         Public Property ShowText As Boolean
         Public Property VerticalContentAlignment As VertAlignment
 
+        Private ReadOnly _bar As New HScrollBar With {.Dock = DockStyle.Bottom, .Visible = False}
+
         Public Sub New()
             SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.UserPaint Or ControlStyles.ResizeRedraw, True)
+            Controls.Add(_bar)
+            AddHandler _bar.ValueChanged, Sub() Position = _bar.Value
+        End Sub
+
+        ' With ScrollMode ScrollBar, a scroll bar shows when the tiles are wider than the control.
+        Protected Overrides Sub OnResize(e As EventArgs)
+            MyBase.OnResize(e)
+            Position = _position
+            _bar.Maximum = Math.Max(0, _contentWidth - 1) : _bar.LargeChange = Math.Max(1, ClientSize.Width)
+            _bar.Visible = ScrollMode = TileControlScrollMode.ScrollBar AndAlso _contentWidth > ClientSize.Width
         End Sub
 
         ''' <summary>Horizontal scroll offset of the tiles, in pixels.</summary>
@@ -181,6 +193,7 @@ Namespace DevExpress.XtraEditors
             Set(value As Integer)
                 CalcLayout(0)
                 _position = Math.Max(0, Math.Min(value, Math.Max(0, _contentWidth - ClientSize.Width)))
+                If _bar.Value <> _position AndAlso _position <= _bar.Maximum Then _bar.Value = _position
                 Invalidate()
             End Set
         End Property
