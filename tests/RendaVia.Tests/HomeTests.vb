@@ -181,10 +181,9 @@ Public Class HomeTests
                                       Assert.Same(home_.TileControl, home_.GetChildAtPoint(link))
                                       TestSupport.Answering(DialogResult.OK, Sub() Click(home_.TileControl, link))
                                       Assert.IsType(Of DocumentViewer)(main.pnlTool.Controls(0))
-                                      home_.TileControl.Refresh()
+                                      home_.TileControl.Refresh() ' a paint that reaches the home screen after it is left
                                   End Sub)
     End Sub
-
 
     <Fact>
     Public Sub EveryHomeTileOpensItsToolAndTheToolsHomeButtonReturnsHome()
