@@ -46,7 +46,17 @@ Namespace DevExpress.XtraEditors
         Inherits Label
         Public ReadOnly Property Appearance As New AppearanceObject
         Public Property AllowHtmlString As Boolean
-        Public Property AutoSizeMode As LabelAutoSizeMode = LabelAutoSizeMode.Default
+        Public Property AutoSizeMode As LabelAutoSizeMode
+            Get
+                Return _sizeMode
+            End Get
+            Set(value As LabelAutoSizeMode)
+                _sizeMode = value
+                If value = LabelAutoSizeMode.None OrElse value = LabelAutoSizeMode.Vertical Then MyBase.AutoSize = False
+                FitHeight()
+            End Set
+        End Property
+        Private _sizeMode As LabelAutoSizeMode
         Public Property ImageAlignToText As ImageAlignToText
         Public Property ToolTip As String
         Public Property LineLocation As LineLocation
@@ -93,6 +103,24 @@ Namespace DevExpress.XtraEditors
                 _tip.SetToolTip(Me, ToolTip)
             End If
             MyBase.OnMouseEnter(e)
+        End Sub
+        ' AutoSizeMode Vertical: the text wraps at the label's width and the height follows it.
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            MyBase.OnTextChanged(e)
+            FitHeight()
+        End Sub
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            MyBase.OnFontChanged(e)
+            FitHeight()
+        End Sub
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            FitHeight()
+        End Sub
+        Private Sub FitHeight()
+            If AutoSizeMode <> LabelAutoSizeMode.Vertical OrElse Dock = DockStyle.Fill OrElse Width <= Padding.Horizontal Then Return
+            Dim h = TextRenderer.MeasureText(Text, Font, New Size(Width - Padding.Horizontal, 0), TextFormatFlags.WordBreak).Height + Padding.Vertical
+            If Height <> Math.Max(h, MinimumSize.Height) Then Height = Math.Max(h, MinimumSize.Height)
         End Sub
     End Class
 
