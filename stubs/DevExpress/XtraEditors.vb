@@ -87,7 +87,30 @@ Namespace DevExpress.XtraEditors
             End If
             Dim a = Align(Appearance.TextOptions.HAlignment, Appearance.TextOptions.VAlignment)
             If TextAlign <> a Then TextAlign = a
-            MyBase.OnPaint(e)
+            If AllowHtmlString AndAlso Text.Contains("<") Then PaintHtml(e.Graphics) Else MyBase.OnPaint(e)
+        End Sub
+        ' AllowHtmlString: the markup the program writes, <color=r,g,b>...</color>, <b>...</b> and <br>, drawn left to right.
+        Private Sub PaintHtml(g As Graphics)
+            Dim x As Single = Padding.Left, y As Single = Padding.Top, fore = ForeColor, bold = False
+            Dim format = New StringFormat(StringFormat.GenericTypographic) With {.FormatFlags = StringFormatFlags.MeasureTrailingSpaces}
+            For Each part In System.Text.RegularExpressions.Regex.Split(Text, "(<[^>]*>)")
+                Dim tag = part.ToLowerInvariant().Replace(" ", "")
+                If tag.StartsWith("<color=") Then
+                    Dim c = tag.Substring(7).TrimEnd(">"c).Split(","c).Select(Function(v) CInt(v)).ToArray()
+                    fore = Color.FromArgb(c(0), c(1), c(2))
+                ElseIf tag = "</color>" Then
+                    fore = ForeColor
+                ElseIf tag = "<b>" OrElse tag = "</b>" Then
+                    bold = tag = "<b>"
+                ElseIf tag = "<br>" Then
+                    x = Padding.Left : y += Font.Height
+                ElseIf part <> "" Then
+                    Using f As New Font(Font, If(bold, FontStyle.Bold, Font.Style)), br As New SolidBrush(fore)
+                        g.DrawString(part, f, br, x, y, format)
+                        x += g.MeasureString(part, f, PointF.Empty, format).Width
+                    End Using
+                End If
+            Next
         End Sub
         Public Overrides Property AutoSize As Boolean
             Get
