@@ -127,9 +127,10 @@ Namespace DevExpress.XtraEditors
             ApplyAppearance()
             ShowValue()
         End Sub
+        ' A text box keeps its own window colour rather than the page's; its appearance can still set one.
         Protected Overrides Sub OnBackColorChanged(e As EventArgs)
             MyBase.OnBackColorChanged(e)
-            Editor.BackColor = BackColor
+            If Not TypeOf Editor Is TextBoxBase Then Editor.BackColor = BackColor
         End Sub
         Protected Overrides Sub OnEnabledChanged(e As EventArgs)
             MyBase.OnEnabledChanged(e)
@@ -601,7 +602,7 @@ Namespace DevExpress.XtraEditors
             Editor.Controls.Clear()
             For k = 0 To Properties.Items.Count - 1
                 Dim index = k
-                Dim rb As New RadioButton With {.Text = Properties.Items(k).Description, .AutoSize = False, .Enabled = Properties.Items(k).Enabled}
+                Dim rb As New Choice With {.Text = Properties.Items(k).Description, .AutoSize = False, .Enabled = Properties.Items(k).Enabled}
                 AddHandler rb.CheckedChanged, Sub(s, e) If rb.Checked Then UserChanged(Properties.Items(index).Value)
                 Editor.Controls.Add(rb)
             Next
@@ -649,6 +650,16 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub ApplyProperties()
             Editor.BackColor = If(Properties.Appearance.BackColor.IsEmpty, BackColor, Properties.Appearance.BackColor)
         End Sub
+        ' A choice whose SelectedIndexChanged closes the form: Mono still touches the disposed button after the click.
+        Private Class Choice
+            Inherits RadioButton
+            Protected Overrides Sub WndProc(ByRef m As Message)
+                Try
+                    MyBase.WndProc(m)
+                Catch ex As ObjectDisposedException When IsDisposed
+                End Try
+            End Sub
+        End Class
     End Class
 
     ''' <summary>A picture; EditValue is the Image.</summary>

@@ -169,8 +169,20 @@ Namespace DevExpress.XtraEditors
         Public Property ShowText As Boolean
         Public Property VerticalContentAlignment As VertAlignment
 
+        Private ReadOnly _bar As New HScrollBar With {.Dock = DockStyle.Bottom, .Visible = False}
+
         Public Sub New()
             SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.UserPaint Or ControlStyles.ResizeRedraw, True)
+            Controls.Add(_bar)
+            AddHandler _bar.ValueChanged, Sub() Position = _bar.Value
+        End Sub
+
+        ' With ScrollMode ScrollBar, a scroll bar shows when the tiles are wider than the control.
+        Protected Overrides Sub OnResize(e As EventArgs)
+            MyBase.OnResize(e)
+            Position = _position
+            _bar.Maximum = Math.Max(0, _contentWidth - 1) : _bar.LargeChange = Math.Max(1, ClientSize.Width)
+            _bar.Visible = ScrollMode = TileControlScrollMode.ScrollBar AndAlso _contentWidth > ClientSize.Width
         End Sub
 
         ''' <summary>Horizontal scroll offset of the tiles, in pixels.</summary>
@@ -181,6 +193,7 @@ Namespace DevExpress.XtraEditors
             Set(value As Integer)
                 CalcLayout(0)
                 _position = Math.Max(0, Math.Min(value, Math.Max(0, _contentWidth - ClientSize.Width)))
+                If _bar.Value <> _position AndAlso _position <= _bar.Maximum Then _bar.Value = _position
                 Invalidate()
             End Set
         End Property
@@ -192,13 +205,19 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
+        ' The groups' bounds end below the rows their tiles take, and centred content is placed by them, so a tall
+        ' control keeps the group texts clear of what sits above.
         Private Sub CalcLayout(offset As Integer)
-            _view.Groups.Clear()
-            Dim colW = Cell * 2 + Indent
             Dim avail = Math.Max(Cell, ClientSize.Height - Padding.Vertical - TextArea)
             Dim rows = Math.Max(1, (avail + Indent) \ (Cell + Indent))
-            Dim used = rows * (Cell + Indent) - Indent
-            Dim top = Padding.Top + If(VerticalContentAlignment = VertAlignment.Center, Math.Max(0, (avail - used) \ 2), 0)
+            Dim used = Arrange(offset, rows, Padding.Top, 0)
+            Arrange(offset, rows, Padding.Top + If(VerticalContentAlignment = VertAlignment.Center, Math.Max(0, (avail - used) \ 2), 0), used)
+        End Sub
+
+        Private Function Arrange(offset As Integer, rows As Integer, top As Integer, height As Integer) As Integer
+            _view.Groups.Clear()
+            Dim colW = Cell * 2 + Indent
+            Dim used = Cell
             Dim x = Padding.Left - offset
             For Each g In Groups
                 If Not g.Visible Then Continue For
@@ -211,18 +230,20 @@ Namespace DevExpress.XtraEditors
                     If row >= rows Then row = 0 : col += 1
                     Dim r As New Rectangle(x + col * (colW + Indent) + half * (Cell + Indent), top + TextArea + row * (Cell + Indent), If(wide, colW, Cell), Cell)
                     gi.Items.Add(New TileItemViewInfo(it, r))
+                    used = Math.Max(used, r.Bottom - top - TextArea)
                     If wide OrElse half = 1 Then half = 0 : row += 1 Else half = 1
                 Next
                 Dim cols = If(gi.Items.Count = 0, 1, col + 1)
                 Dim w = cols * (colW + Indent) - Indent
                 gi.TextBounds = New Rectangle(x, top, w, AppearanceGroupText.Font.Height)
-                gi.Bounds = New Rectangle(x, top + TextArea, w, used)
-                gi.OuterBounds = New Rectangle(x, top, w, TextArea + used)
+                gi.Bounds = New Rectangle(x, top + TextArea, w, height)
+                gi.OuterBounds = New Rectangle(x, top, w, TextArea + height)
                 _view.Groups.Add(gi)
                 x += w + GroupIndent
             Next
             _contentWidth = x - GroupIndent + offset + Padding.Right
-        End Sub
+            Return used
+        End Function
 
         Public Function CalcHitInfo(pt As Point) As TileControlHitInfo
             Dim info As New TileControlHitInfo
@@ -240,7 +261,7 @@ Namespace DevExpress.XtraEditors
             If e.Button = MouseButtons.Left AndAlso info.InItem Then info.ItemInfo.Item.PerformItemClick()
         End Sub
 
-        ' Mono can still deliver a mouse move queued before a tile's click took this control off its form.
+        ' Mono can still deliver a mouse move or paint queued before a tile's click took this control off its form.
         Protected Overrides Sub OnMouseMove(e As MouseEventArgs)
             If FindForm() IsNot Nothing Then MyBase.OnMouseMove(e)
         End Sub

@@ -46,7 +46,17 @@ Namespace DevExpress.XtraEditors
         Inherits Label
         Public ReadOnly Property Appearance As New AppearanceObject
         Public Property AllowHtmlString As Boolean
-        Public Property AutoSizeMode As LabelAutoSizeMode = LabelAutoSizeMode.Default
+        Public Property AutoSizeMode As LabelAutoSizeMode
+            Get
+                Return _sizeMode
+            End Get
+            Set(value As LabelAutoSizeMode)
+                _sizeMode = value
+                If value = LabelAutoSizeMode.None OrElse value = LabelAutoSizeMode.Vertical Then MyBase.AutoSize = False
+                FitHeight()
+            End Set
+        End Property
+        Private _sizeMode As LabelAutoSizeMode
         Public Property ImageAlignToText As ImageAlignToText
         Public Property ToolTip As String
         Public Property LineLocation As LineLocation
@@ -77,7 +87,30 @@ Namespace DevExpress.XtraEditors
             End If
             Dim a = Align(Appearance.TextOptions.HAlignment, Appearance.TextOptions.VAlignment)
             If TextAlign <> a Then TextAlign = a
-            MyBase.OnPaint(e)
+            If AllowHtmlString AndAlso Text.Contains("<") Then PaintHtml(e.Graphics) Else MyBase.OnPaint(e)
+        End Sub
+        ' AllowHtmlString: the markup the program writes, <color=r,g,b>...</color>, <b>...</b> and <br>, drawn left to right.
+        Private Sub PaintHtml(g As Graphics)
+            Dim x As Single = Padding.Left, y As Single = Padding.Top, fore = ForeColor, bold = False
+            Dim format = New StringFormat(StringFormat.GenericTypographic) With {.FormatFlags = StringFormatFlags.MeasureTrailingSpaces}
+            For Each part In System.Text.RegularExpressions.Regex.Split(Text, "(<[^>]*>)")
+                Dim tag = part.ToLowerInvariant().Replace(" ", "")
+                If tag.StartsWith("<color=") Then
+                    Dim c = tag.Substring(7).TrimEnd(">"c).Split(","c).Select(Function(v) CInt(v)).ToArray()
+                    fore = Color.FromArgb(c(0), c(1), c(2))
+                ElseIf tag = "</color>" Then
+                    fore = ForeColor
+                ElseIf tag = "<b>" OrElse tag = "</b>" Then
+                    bold = tag = "<b>"
+                ElseIf tag = "<br>" Then
+                    x = Padding.Left : y += Font.Height
+                ElseIf part <> "" Then
+                    Using f As New Font(Font, If(bold, FontStyle.Bold, Font.Style)), br As New SolidBrush(fore)
+                        g.DrawString(part, f, br, x, y, format)
+                        x += g.MeasureString(part, f, PointF.Empty, format).Width
+                    End Using
+                End If
+            Next
         End Sub
         Public Overrides Property AutoSize As Boolean
             Get
@@ -93,6 +126,24 @@ Namespace DevExpress.XtraEditors
                 _tip.SetToolTip(Me, ToolTip)
             End If
             MyBase.OnMouseEnter(e)
+        End Sub
+        ' AutoSizeMode Vertical: the text wraps at the label's width and the height follows it.
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            MyBase.OnTextChanged(e)
+            FitHeight()
+        End Sub
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            MyBase.OnFontChanged(e)
+            FitHeight()
+        End Sub
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            FitHeight()
+        End Sub
+        Private Sub FitHeight()
+            If AutoSizeMode <> LabelAutoSizeMode.Vertical OrElse Dock = DockStyle.Fill OrElse Width <= Padding.Horizontal Then Return
+            Dim h = TextRenderer.MeasureText(Text, Font, New Size(Width - Padding.Horizontal, 0), TextFormatFlags.WordBreak).Height + Padding.Vertical
+            If Height <> Math.Max(h, MinimumSize.Height) Then Height = Math.Max(h, MinimumSize.Height)
         End Sub
     End Class
 
@@ -280,7 +331,36 @@ Namespace DevExpress.XtraEditors
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
         End Sub
         Public ReadOnly Property Appearance As New AppearanceObject
+        ''' <summary>True draws each item's text as lines split at &lt;br&gt;, a line holding &lt;b&gt; in bold.</summary>
         Public Property AllowHtmlDraw As DefaultBoolean
+            Get
+                Return _html
+            End Get
+            Set(value As DefaultBoolean)
+                _html = value
+                DrawMode = If(value = DefaultBoolean.True, DrawMode.OwnerDrawVariable, DrawMode.Normal)
+            End Set
+        End Property
+        Private _html As DefaultBoolean
+        Private Function HtmlLines(index As Integer) As String()
+            Return System.Text.RegularExpressions.Regex.Split(GetItemText(Items(index)), "<br>", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+        End Function
+        Protected Overrides Sub OnMeasureItem(e As MeasureItemEventArgs)
+            e.ItemHeight = HtmlLines(e.Index).Length * Font.Height + 6
+            MyBase.OnMeasureItem(e)
+        End Sub
+        Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
+            e.DrawBackground()
+            If e.Index < 0 Then Return
+            Dim y = e.Bounds.Y + 3
+            For Each line In HtmlLines(e.Index)
+                Using f As New Font(Font, If(line.IndexOf("<b>", StringComparison.OrdinalIgnoreCase) >= 0, FontStyle.Bold, FontStyle.Regular)), br As New SolidBrush(e.ForeColor)
+                    e.Graphics.DrawString(System.Text.RegularExpressions.Regex.Replace(line, "<[^>]*>", ""), f, br, e.Bounds.X + 2, y)
+                End Using
+                y += Font.Height
+            Next
+            MyBase.OnDrawItem(e)
+        End Sub
         Public Property HighlightedItemStyle As HighlightStyle
         Public Property HotTrackItems As Boolean
         Public Property HotTrackSelectMode As HotTrackSelectMode
