@@ -170,7 +170,20 @@ Namespace DevExpress.XtraRichEdit
                 SetRtfUntracked(Resolve(value, found))
                 Links.AddRange(found)
             End If
+            _shownZoom = 1
+            ShowZoom(ActiveView.ZoomFactor)
         End Sub
+
+        ''' <summary>Mono's text box draws no zoom factor: the document's font sizes are scaled from its unzoomed RTF instead.</summary>
+        Friend Sub ShowZoom(z As Single)
+            If z = _shownZoom OrElse Not Rtf.StartsWith("{\rtf") Then Return
+            If _shownZoom = 1 Then _unzoomedRtf = Rtf
+            Dim sel = SelectionStart
+            SetRtfUntracked(System.Text.RegularExpressions.Regex.Replace(_unzoomedRtf, "\\fs(\d+)", Function(m) "\fs" & Math.Max(1, CInt(CInt(m.Groups(1).Value) * z))))
+            Me.Select(sel, 0)
+            _shownZoom = z
+        End Sub
+        Private _shownZoom As Single = 1, _unzoomedRtf As String
 
         ''' <summary>Sets the RTF without moving links (the caller keeps them right).</summary>
         Private Sub SetRtfUntracked(value As String)
@@ -555,11 +568,7 @@ Namespace DevExpress.XtraRichEdit
         Friend Sub Apply()
             If _owner.ActiveView IsNot Me Then Return
             _owner.BackColor = _back
-            Dim z = Math.Max(0.1F, Math.Min(_zoom, 10.0F))
-            Try
-                If _owner.ZoomFactor <> z Then _owner.ZoomFactor = z
-            Catch ex As Exception
-            End Try
+            _owner.ShowZoom(Math.Max(0.1F, Math.Min(_zoom, 10.0F)))
         End Sub
     End Class
 

@@ -79,6 +79,19 @@ Public Class ContentToolTests
     End Sub
 
     <Fact>
+    Public Sub TheZoomBarEnlargesTheContentPage()
+        WithHome(Sub(main, home)
+                     home.TileItemPCHMAndACORoadmap.PerformItemClick()
+                     Dim tool = Assert.IsType(Of RoadMapTool)(main.pnlTool.Controls(0))
+                     Dim page = Assert.IsType(Of RoadMapStepToolIntroduction)(tool.LoadedStep).devRichEditControl
+                     Dim width = Function() page.GetPositionFromCharIndex(10).X - page.GetPositionFromCharIndex(0).X
+                     Dim before = width()
+                     tool.ZoomTrackBar.EditValue = 200
+                     Assert.InRange(width(), before * 2 - 5, before * 2 + 5)
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PrintingAContentPageFromItsPreviewPrintsThePageText()
         Dim file = Path.Combine(Path.GetTempPath(), "content-page-" & Guid.NewGuid().ToString("N") & ".ps")
         WithHome(Sub(main, home)
