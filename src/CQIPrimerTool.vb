@@ -119,7 +119,7 @@ Public Class CQIPrimerTool
     Private Sub ProviderIncentiveTool_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.ToolID = Common.Tools.ContinuousQualityImprovementPrimer
         Me.AutoGenerateHeadingAndSubheading = True
-        Me.FindForm().Text = "Practice Transformation Toolkit - Change Management Primer"
+        Me.FindForm().Text = "Practice Transformation Toolkit - Continuous Quality Improvement Strategies Primer"
 
         sectionList.Add(New ToolSectionMenuControl.Section(sectionTitleIntroduction, My.Resources.section_signpost3))
         sectionList.Add(New ToolSectionMenuControl.Section(sectionTitleMU, My.Resources.section_page))

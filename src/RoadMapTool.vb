@@ -79,7 +79,7 @@ Public Class RoadMapTool
         Me.ToolID = Common.Tools.PCHMAndACORoadmap
         Me.AutoGenerateHeadingAndSubheading = True
 
-        Me.FindForm.Text = "Practice Transformation Toolkit - Practice Goal Setting Tool"
+        Me.FindForm.Text = "Practice Transformation Toolkit - PCMH and ACO Roadmaps"
 
 
         sectionList.Add(New ToolSectionMenuControl.Section(sectionTitleIntroduction, My.Resources.section_signpost3))
