@@ -656,6 +656,7 @@ Namespace DevExpress.XtraEditors
         Inherits BaseEdit
         Public Sub New()
             MyBase.New(New PictureBox() With {.SizeMode = PictureBoxSizeMode.CenterImage}, New RepositoryItemPictureEdit())
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
         End Sub
         Public Shadows ReadOnly Property Properties As RepositoryItemPictureEdit
             Get

@@ -286,6 +286,12 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property DocumentFormat As Object
         Public ReadOnly Property OptionsVerticalScrollbar As New RichTextScrollbarOptions
         Public Property ShowCaretInReadOnly As Boolean = True
+        ' HTML content shows as its text: a line break for each <br>, other tags dropped.
+        Public Overrides Function GetDisplayText(value As Object) As String
+            Dim shown = MyBase.GetDisplayText(value)
+            If Convert.ToString(DocumentFormat) <> "Html" Then Return shown
+            Return Net.WebUtility.HtmlDecode(Text.RegularExpressions.Regex.Replace(Text.RegularExpressions.Regex.Replace(shown, "<br\s*/?>", vbCrLf, Text.RegularExpressions.RegexOptions.IgnoreCase), "<[^>]*>", ""))
+        End Function
     End Class
 
     Public Class RepositoryItemSparklineEdit

@@ -725,6 +725,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
                         e.Handled = True
                         Return
                     End If
+                    If TypeOf cell Is DataGridViewComboBoxCell AndAlso Not cell.IsInEditMode Then
+                        ' Mono's combo cell shows no text for its value: the editor's display text is drawn.
+                        e.PaintBackground(e.CellBounds, False)
+                        TextRenderer.DrawText(e.Graphics, DisplayTextOf(d.Handle, col, cell.Value, TryCast(cell.Tag, DevExpress.XtraEditors.Repository.RepositoryItem)), e.CellStyle.Font,
+                                              Rectangle.Inflate(e.CellBounds, -2, 0), e.CellStyle.ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
+                        e.Handled = True
+                        Return
+                    End If
                     Dim a = StyleFor(d.Handle, col)
                     Dim text = If(TypeOf cell Is DataGridViewTextBoxCell, Convert.ToString(e.FormattedValue), "")
                     Dim ce As New RowCellCustomDrawEventArgs(cache, e.Graphics, e.CellBounds, a, d.Handle, col, cell.Value, text)
