@@ -528,7 +528,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Function
 
         Private Function IsUnbound(col As GridColumn) As Boolean
-            Return col.UnboundType <> DevExpress.Data.UnboundColumnType.Bound OrElse List Is Nothing OrElse Not List.Table.Columns.Contains(col.FieldName)
+            ' A column marked unbound whose field the bound table has still shows that field.
+            Return List Is Nothing OrElse Not List.Table.Columns.Contains(col.FieldName)
         End Function
 
         Friend Function GetListValue(listIndex As Integer, col As GridColumn) As Object
