@@ -114,8 +114,12 @@ Namespace DevExpress.XtraGrid.Views.Layout
             table.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 100))
             For Each col In cols
                 Dim v = GetRowCellValue(h, col)
-                Dim de As New RowCellCustomDrawEventArgs(Nothing, Nothing, Rectangle.Empty, New DevExpress.Utils.AppearanceObject(), h, col, v, DisplayTextOf(h, col, v))
-                RaiseEvent CustomDrawCardFieldValue(Me, de)
+                ' The card's fields are controls: custom drawing goes to a scratch bitmap, its display text to the field.
+                Dim de As RowCellCustomDrawEventArgs
+                Using scratch As New Bitmap(120, 20), g = Graphics.FromImage(scratch)
+                    de = New RowCellCustomDrawEventArgs(New DevExpress.Utils.Drawing.GraphicsCache(g), g, New Rectangle(0, 0, 120, 20), New DevExpress.Utils.AppearanceObject(), h, col, v, DisplayTextOf(h, col, v))
+                    RaiseEvent CustomDrawCardFieldValue(Me, de)
+                End Using
                 Dim se As New Events.LayoutViewFieldValueStyleEventArgs(h, col, New DevExpress.Utils.AppearanceObject())
                 RaiseEvent CustomFieldValueStyle(Me, se)
                 Dim valueControl = MakeValueControl(h, col, v, de.DisplayText, card.Width - 120)

@@ -5,8 +5,14 @@ Namespace DevExpress.XtraTab
 
     Public Class XtraTabControl
         Inherits TabControl
+        Implements System.ComponentModel.ISupportInitialize
         Private ReadOnly _pages As XtraTabPageCollection
         Public Event SelectedPageChanged As EventHandler
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
 
         Public Sub New()
             _pages = New XtraTabPageCollection(Me)

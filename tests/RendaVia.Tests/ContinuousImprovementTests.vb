@@ -61,6 +61,51 @@ Public Class ContinuousImprovementTests
                                   End Sub)
     End Sub
 
+    <Fact>
+    Public Sub TrackedMeasureValueIsSavedAndTheActionPlanBuildsItsGaugeAndChartFromIt()
+        TestSupport.FreshDataFolders()
+        Dim main As New FormMain
+        TestSupport.RunForm(main, Sub()
+                                      Dim tool = OpenTool(main)
+                                      ClickSection(tool, "Goal Setting Review")
+                                      ClickButton(tool, "Next")
+                                      Dim goals = Assert.IsType(Of CommonStepGoalSettingEntry)(tool.LoadedStep)
+                                      Dim measure = CStr(goals.GridView1.GetRowCellValue(0, "Measure"))
+                                      Dim tick = CellOf(goals.devGrid, 0, "IsSelected")
+                                      GridOf(goals.devGrid).CurrentCell = tick
+                                      tick.Value = True
+                                      TypeInCell(goals.devGrid, 0, "Goal", "90")
+                                      ClickButton(tool, "Next")
+                                      ClickButton(tool, "Next")
+                                      ClickButton(tool, "Next")
+                                      Dim track = Assert.IsType(Of ContinuousImprovementStepTrackPerformanceEntry)(tool.LoadedStep)
+                                      Assert.Equal(measure, CStr(track.GridView1.GetRowCellValue(0, "Measure")))
+                                      TypeInCell(track.devGrid, 0, "PracticeAverage", "75")
+                                      ClickButton(tool, "Next")
+                                      Using db As New DB
+                                          Dim saved = db.ConfigureUpdateCommand("select PracticeAverage from CI_Performance where PracticeAverage is not null").ExecuteScalar()
+                                          Assert.Equal(75D, CDec(saved))
+                                      End Using
+
+                                      ClickSection(tool, "Action Plan")
+                                      ClickButton(tool, "Next")
+                                      Dim plan = Assert.IsType(Of ContinuousImprovementStepResultsActionPlan)(tool.LoadedStep)
+                                      Assert.Equal(measure, CStr(plan.LayoutView1.GetRowCellValue(0, "Measure")))
+                                      Assert.IsAssignableFrom(Of System.Drawing.Image)(plan.LayoutView1.GetRowCellValue(0, "GoalGauge"))
+                                      Assert.IsAssignableFrom(Of System.Drawing.Image)(plan.LayoutView1.GetRowCellValue(0, "ChartImage"))
+                                      Dim gauge = CType(PrivateField(plan, "circularGauge"), DevExpress.XtraGauges.Win.Gauges.Circular.CircularGauge)
+                                      Assert.Equal(90.0F, CSng(gauge.Scales(0).Value))
+                                      Dim chart = CType(PrivateField(plan, "_chartControl"), DevExpress.XtraCharts.ChartControl)
+                                      Assert.Equal({75.0}, chart.Series(0).Points.Cast(Of DevExpress.XtraCharts.SeriesPoint).Select(Function(pt) pt.Values(0)))
+                                      Dim goalLine = Assert.Single(CType(chart.Diagram, DevExpress.XtraCharts.XYDiagram).AxisY.ConstantLines.Cast(Of DevExpress.XtraCharts.ConstantLine))
+                                      Assert.Equal(90, CInt(goalLine.AxisValue))
+                                  End Sub)
+    End Sub
+
+    Private Shared Function PrivateField(o As Object, name As String) As Object
+        Return o.GetType().GetField(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(o)
+    End Function
+
     ' ---- helpers: the user's clicks and keys ----
 
     Private Shared Function OpenTool(main As FormMain) As ContinuousImprovementTool
