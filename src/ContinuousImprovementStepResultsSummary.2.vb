@@ -340,7 +340,7 @@ Partial Public Class ContinuousImprovementStepResultsSummary
 
         ' In the goal/objective column, a row whose HasPopup value is true gets blue, underlined
         ' 7.8 pt Tahoma text, styled like a link. All other cells keep their default appearance.
-        If e.Column.Name = "gridColumnGoalObjective" Then
+        If e.Column.Name = "GridColumnAction" Then
             Dim popup As Boolean = CBool(GridView1.GetRowCellValue(e.RowHandle, "HasPopup"))
             If popup Then
                 e.Appearance.ForeColor = Color.Blue

@@ -62,7 +62,7 @@ Partial Public Class ContinuousImprovementStepResultsSummary1
     ''' value is True; other cells and rows keep the grid's default look.
     ''' </summary>
     Private Sub GridView1_RowCellStyle(ByVal sender As Object, ByVal e As RowCellStyleEventArgs) Handles GridView1.RowCellStyle
-        If e.Column.Name = "gridColumnGoalObjective" Then
+        If e.Column.Name = "GridColumnAction" Then
             Dim flag As Boolean = CType(GridView1.GetRowCellValue(e.RowHandle, "HasPopup"), Boolean)
             If flag Then
                 e.Appearance.ForeColor = Color.Blue

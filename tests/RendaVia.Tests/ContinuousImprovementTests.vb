@@ -102,6 +102,47 @@ Public Class ContinuousImprovementTests
                                   End Sub)
     End Sub
 
+    <Fact>
+    Public Sub RoiSummaryShowsTheYearsMeasuresAsDollarsAndLinksTheOnesWithDetails()
+        TestSupport.FreshDataFolders()
+        Using db As New DB
+            Dim year = New FiscalYear(Today, db).StartYear
+            For Each row In {New Object() {"Increase collections", 1234.5, 1}, New Object() {"Reduce no-shows", 300, 0}}
+                Dim insert = db.ConfigureUpdateCommand("insert into CI_Final (type, PracticeID, YearValue, Measure, ROIToDate, ROIGoal, HasPopup) values ('Financial_Rev', 1, ?, ?, ?, 2000, ?)")
+                insert.Parameters.AddWithValue("@YearValue", year)
+                insert.Parameters.AddWithValue("@Measure", row(0))
+                insert.Parameters.AddWithValue("@ROIToDate", row(1))
+                insert.Parameters.AddWithValue("@HasPopup", row(2))
+                insert.ExecuteNonQuery()
+            Next
+        End Using
+        Dim main As New FormMain
+        TestSupport.RunForm(main, Sub()
+                                      Dim tool = OpenTool(main)
+                                      ClickSection(tool, "ROI Summary")
+                                      ClickButton(tool, "Next")
+                                      ClickButton(tool, "Next")
+                                      Dim summary = Assert.IsType(Of ContinuousImprovementStepResultsSummary1)(tool.LoadedStep)
+                                      Assert.Equal("$1,235", Shown(summary.devGridFinancial, 0, "ROIToDate").Value)
+                                      Assert.Equal("$2,000", Shown(summary.devGridFinancial, 0, "ROIGoal").Value)
+                                      Dim linked = Shown(summary.devGridFinancial, 0, "Measure").CellStyle
+                                      Assert.Equal(System.Drawing.Color.Blue, linked.ForeColor)
+                                      Assert.True(linked.Font.Underline)
+                                      Assert.NotEqual(System.Drawing.Color.Blue, Shown(summary.devGridFinancial, 1, "Measure").CellStyle.ForeColor)
+                                      Dim asked = WithDialog(Of FormSummary1)(Sub(f) f.Close(), Sub() ClickCell(summary.devGridFinancial, 0, "Measure", 5))
+                                      Assert.Contains("Increase collections", Assert.Single(asked))
+                                  End Sub)
+    End Sub
+
+    ' The text and style the grid shows for a cell, as its formatting gives them.
+    Private Shared Function Shown(grid As Control, rowHandle As Integer, fieldName As String) As DataGridViewCellFormattingEventArgs
+        Dim dgv = GridOf(grid)
+        Dim cell = CellOf(grid, rowHandle, fieldName)
+        Dim args As New DataGridViewCellFormattingEventArgs(cell.ColumnIndex, cell.RowIndex, cell.Value, GetType(String), New DataGridViewCellStyle(cell.InheritedStyle))
+        GetType(DataGridView).GetMethod("OnCellFormatting", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dgv, {args})
+        Return args
+    End Function
+
     Private Shared Function PrivateField(o As Object, name As String) As Object
         Return o.GetType().GetField(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(o)
     End Function
