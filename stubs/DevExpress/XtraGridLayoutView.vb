@@ -57,6 +57,15 @@ Namespace DevExpress.XtraGrid.Views.Layout
 
         Private ReadOnly _panel As New FlowLayoutPanel() With {.AutoScroll = True, .BackColor = SystemColors.Window}
         Private ReadOnly _cards As New List(Of Panel)
+        Private ReadOnly _posts As New List(Of Action)
+
+        ' Posts the text typed into the cards' memo fields.
+        Public Overrides Function PostEditor() As Boolean
+            For Each post In _posts.ToList()
+                post()
+            Next
+            Return True
+        End Function
 
         Public ReadOnly Property Appearance As New ViewAppearances()
         Public ReadOnly Property AppearancePrint As New ViewAppearances()
@@ -145,6 +154,15 @@ Namespace DevExpress.XtraGrid.Views.Layout
                     If img Is Nothing AndAlso TypeOf v Is Byte() Then img = Image.FromStream(New IO.MemoryStream(DirectCast(v, Byte())))
                     If img Is Nothing Then Exit Select
                     Return New PictureBox() With {.Image = img, .SizeMode = PictureBoxSizeMode.Zoom, .Width = width, .Height = Math.Min(img.Height, 220)}
+                Case "MemoEdit"
+                    If Not col.IsEditable OrElse item.ReadOnly Then Exit Select
+                    ' An editable memo field is typed into on the card; the value is posted when the box is left.
+                    Dim tb As New TextBox() With {.Multiline = True, .ScrollBars = ScrollBars.Vertical, .Width = width, .Height = 60, .Text = If(IsDBNull(v), "", Convert.ToString(v))}
+                    Dim post As Action = Sub() If Not tb.IsDisposed AndAlso tb.Text <> Convert.ToString(GetRowCellValue(h, col)) Then UserEdit(h, col, tb.Text)
+                    _posts.Add(post)
+                    AddHandler tb.Validated, Sub() post()
+                    AddHandler tb.Disposed, Sub() _posts.Remove(post)
+                    Return tb
                 Case "CheckEdit"
                     Dim cb As New CheckBox() With {.AutoSize = True, .Checked = Not (v Is Nothing OrElse IsDBNull(v)) AndAlso IsNumeric(v) AndAlso CDbl(v) <> 0 OrElse Convert.ToString(v) = "True", .Enabled = col.IsEditable}
                     AddHandler cb.CheckedChanged, Sub() UserEdit(h, col, cb.Checked)

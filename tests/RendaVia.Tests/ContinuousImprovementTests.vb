@@ -99,6 +99,13 @@ Public Class ContinuousImprovementTests
                                       Assert.Equal({75.0}, chart.Series(0).Points.Cast(Of DevExpress.XtraCharts.SeriesPoint).Select(Function(pt) pt.Values(0)))
                                       Dim goalLine = Assert.Single(CType(chart.Diagram, DevExpress.XtraCharts.XYDiagram).AxisY.ConstantLines.Cast(Of DevExpress.XtraCharts.ConstantLine))
                                       Assert.Equal(90, CInt(goalLine.AxisValue))
+                                      Dim steps = AllControls(plan.devGrid).OfType(Of TextBox).Single(Function(b) b.Multiline)
+                                      steps.Focus()
+                                      steps.Text = "Call patients with balances"
+                                      ClickButton(tool, "Next")
+                                      Using db As New DB
+                                          Assert.Equal("Call patients with balances", CStr(db.ConfigureUpdateCommand("select StepsForImprovement from CI_GoalSettingActionPlan where IsSelected = 1").ExecuteScalar()))
+                                      End Using
                                   End Sub)
     End Sub
 
