@@ -40,7 +40,17 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Property ShowViewCaption As Boolean                 ' caption label above the grid
         Public Property RowAutoHeight As Boolean
         Public Property ColumnAutoWidth As Boolean = True
+        Private _newItemRowPosition As DevExpress.XtraGrid.Views.Grid.NewItemRowPosition
+        Friend Changed As Action                                   ' the view shows the new-item row again
         Public Property NewItemRowPosition As DevExpress.XtraGrid.Views.Grid.NewItemRowPosition
+            Get
+                Return _newItemRowPosition
+            End Get
+            Set(value As DevExpress.XtraGrid.Views.Grid.NewItemRowPosition)
+                _newItemRowPosition = value
+                If Changed IsNot Nothing Then Changed()
+            End Set
+        End Property
         Public Property GroupFooterShowMode As DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode = DevExpress.XtraGrid.Views.Grid.GroupFooterShowMode.VisibleIfExpanded
         Public Property ShowFilterPanelMode As ShowFilterPanelMode
         Public Property ShowHorizontalLines As Object
@@ -55,7 +65,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Property CardArrangeRule As Object
         Public Property ShowCardCaption As Boolean = True
         Public Property ViewMode As Object
-        Public Property AllowAddRows As Object                     ' new-item row unless DefaultBoolean.False
+        Public Property AllowAddRows As Object                     ' the view adds the new-item row's row itself unless DefaultBoolean.False
         Public Property AllowDeleteRows As Object
         Public Property AllowFixedGroups As Object
         Public Property AutoExpandAllGroups As Boolean             ' groups start expanded
@@ -205,6 +215,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private WithEvents _dgv As New GridDataGridView()
         Private _sync As Integer
         Private _inCellChange As Boolean
+        Private _syncPending As Boolean
         Private _cols As New List(Of GridColumn)
 
         Public ReadOnly Property Appearance As New ViewAppearances()
@@ -218,6 +229,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property OptionsMenu As New ViewOptionSet()
         Public ReadOnly Property OptionsFilter As New ViewOptionSet()
         Public Property GroupFormat As String = "{0}: [#image]{1} {2}"
+
+        Public Sub New()
+            OptionsView.Changed = Sub() If _dgv.IsHandleCreated Then LayoutChanged() Else Rebuild()
+        End Sub
         Public Property GroupRowHeight As Integer
         Public Property RowSeparatorHeight As Integer
         Public Property ColumnPanelRowHeight As Integer = -1
@@ -275,7 +290,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Protected Overrides ReadOnly Property NewItemRowOnTop As Boolean
             Get
-                Return OptionsView.NewItemRowPosition <> NewItemRowPosition.None AndAlso Convert.ToString(OptionsBehavior.AllowAddRows) <> "False"
+                Return OptionsView.NewItemRowPosition <> NewItemRowPosition.None
             End Get
         End Property
 
@@ -523,7 +538,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Protected Overrides Sub SyncFocusUI()
             If _inCellChange AndAlso _dgv.IsHandleCreated Then
-                _dgv.BeginInvoke(New MethodInvoker(AddressOf SyncFocusUI))
+                _syncPending = True ' done once the grid's own cell change is over (a message box may open meanwhile)
                 Return
             End If
             Dim i = DisplayIndexOf(FocusedRowHandle)
@@ -553,6 +568,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Finally
                     _inCellChange = False
                 End Try
+                If _syncPending Then _syncPending = False : _dgv.BeginInvoke(New MethodInvoker(AddressOf SyncFocusUI))
                 If prev <> d.Handle Then _dgv.Invalidate()
             End If
         End Sub
@@ -563,10 +579,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If d.Kind = 4 Then
                 ' The new-item row: the step's ShownEditor handler (or this view) adds the real row.
                 e.Cancel = True
+                SetFocus(d.Handle, False) ' the cell the grid chose on its own when the rows were filled
                 _dgv.BeginInvoke(New MethodInvoker(Sub()
                                                        Dim before = Rows.Count
                                                        RaiseEvent ShownEditor(Me, EventArgs.Empty)
-                                                       If Rows.Count = before AndAlso IsNewItemRow(FocusedRowHandle) Then AddNewRow()
+                                                       If Rows.Count = before AndAlso IsNewItemRow(FocusedRowHandle) AndAlso Convert.ToString(OptionsBehavior.AllowAddRows) <> "False" Then AddNewRow()
                                                        FocusedColumn = col
                                                        If Not IsNewItemRow(FocusedRowHandle) Then _dgv.BeginEdit(True)
                                                    End Sub))
@@ -611,6 +628,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If d.Kind <> 0 Then Return
             Dim cell = _dgv.Rows(e.RowIndex).Cells(e.ColumnIndex)
             Dim v = cell.Value
+            Dim combo = TryCast(cell, DataGridViewComboBoxCell), t = If(combo Is Nothing, Nothing, TryCast(combo.DataSource, DataTable))
+            If t IsNot Nothing AndAlso TypeOf v Is String Then ' Mono's combo cell keeps the text picked: the row's value is its value member
+                Dim hit = t.Rows.Cast(Of DataRow).FirstOrDefault(Function(r) Convert.ToString(r(combo.DisplayMember)) = CStr(v))
+                If hit IsNot Nothing Then v = hit(combo.ValueMember)
+            End If
             Dim old = GetRowCellValue(d.Handle, _cols(e.ColumnIndex))
             If CompareValues(old, v) = 0 AndAlso (old Is Nothing OrElse IsDBNull(old)) = (v Is Nothing OrElse IsDBNull(v)) Then Return
             If KindOf(cell.Tag) = "LookUpEdit" Then CObj(cell.Tag).RaiseEditValueChanged(New EditorValue(v), EventArgs.Empty)
