@@ -259,6 +259,12 @@ Namespace DevExpress.XtraEditors.Controls
 
     Public Class CheckedListBoxItemCollection
         Inherits System.Collections.ObjectModel.Collection(Of CheckedListBoxItem)
+        ' The item whose Value equals value.
+        Default Public Overloads ReadOnly Property Item(itemValue As Object) As CheckedListBoxItem
+            Get
+                Return Me.FirstOrDefault(Function(i) Object.Equals(i.Value, itemValue))
+            End Get
+        End Property
         Public Sub AddRange(items As CheckedListBoxItem())
             For Each i In items
                 Add(i)

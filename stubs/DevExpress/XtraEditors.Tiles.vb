@@ -264,6 +264,7 @@ Namespace DevExpress.XtraEditors
         End Function
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            If FindForm() Is Nothing Then Return
             Dim g = e.Graphics
             If BackgroundImage IsNot Nothing Then g.DrawImage(BackgroundImage, ClientRectangle) Else g.Clear(BackColor)
             For Each gi In ViewInfo.Groups

@@ -451,8 +451,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     cell = combo
                 Case "HyperLinkEdit"
                     cell = New DataGridViewLinkCell() With {.TrackVisitedState = False}
-                Case "ButtonEdit"
-                    cell = New DataGridViewButtonCell()
                 Case "PictureEdit"
                     cell = New DataGridViewImageCell() With {.ImageLayout = DataGridViewImageCellLayout.Zoom}
                     cell.Style.NullValue = Nothing
@@ -654,7 +652,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim cell = _dgv.Rows(e.RowIndex).Cells(e.ColumnIndex)
             Select Case KindOf(cell.Tag)
                 Case "HyperLinkEdit" : CObj(cell.Tag).RaiseClick(New EditorValue(cell.Value), EventArgs.Empty)
-                Case "ButtonEdit" : RaiseButtonClick(cell.Tag, cell.Value)
             End Select
         End Sub
 
@@ -666,11 +663,31 @@ Namespace DevExpress.XtraGrid.Views.Grid
             ElseIf d.Kind = 0 Then
                 Dim r = _dgv.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False)
                 RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(New MouseEventArgs(e.Button, e.Clicks, r.X + e.X, r.Y + e.Y, e.Delta), d.Handle, _cols(e.ColumnIndex)))
+                ' A click on one of a button editor's buttons (drawn at the cell's right) raises ButtonClick for that button.
+                Dim item = TryCast(_dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).Tag, DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)
+                Dim hit = If(item Is Nothing OrElse KindOf(item) <> "ButtonEdit", Nothing, EditorButtonRects(item, New Rectangle(0, 0, r.Width, r.Height)).FirstOrDefault(Function(b) b.Value.Contains(e.Location)).Key)
+                If hit IsNot Nothing Then
+                    PostEditor()
+                    item.RaiseButtonClick(New EditorValue(GetRowCellValue(d.Handle, _cols(e.ColumnIndex))), New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(hit))
+                    Return
+                End If
             End If
             ' Editors open on a click, as in the original grid.
             If (d.Kind = 0 OrElse d.Kind = 4) AndAlso e.Button = MouseButtons.Left AndAlso Not _dgv.IsCurrentCellInEditMode AndAlso
                _dgv.CurrentCell IsNot Nothing AndAlso _dgv.CurrentCell.RowIndex = e.RowIndex AndAlso _dgv.CurrentCell.ColumnIndex = e.ColumnIndex Then _dgv.BeginEdit(True)
         End Sub
+
+        ' The visible buttons of a button editor, from the right edge of bounds leftwards.
+        Friend Shared Function EditorButtonRects(item As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit, bounds As Rectangle) As List(Of KeyValuePair(Of DevExpress.XtraEditors.Controls.EditorButton, Rectangle))
+            Dim result As New List(Of KeyValuePair(Of DevExpress.XtraEditors.Controls.EditorButton, Rectangle))
+            Dim x = bounds.Right
+            For Each b In item.Buttons.Where(Function(eb) eb.Visible).Reverse()
+                Dim w = If(b.Width > 0, b.Width, 18)
+                x -= w
+                result.Insert(0, New KeyValuePair(Of DevExpress.XtraEditors.Controls.EditorButton, Rectangle)(b, New Rectangle(x, bounds.Y + 1, w, bounds.Height - 2)))
+            Next
+            Return result
+        End Function
 
         Private Sub Dgv_MouseMove(sender As Object, e As MouseEventArgs) Handles _dgv.MouseMove
             RaiseEvent MouseMove(Me, e)
@@ -758,6 +775,15 @@ Namespace DevExpress.XtraGrid.Views.Grid
                         e.PaintBackground(e.CellBounds, False)
                         TextRenderer.DrawText(e.Graphics, ce.DisplayText, If(a.FontSet, a.Font, e.CellStyle.Font), e.CellBounds, If(a.ForeColor <> Color.Empty, a.ForeColor, e.CellStyle.ForeColor),
                                               TextFormatFlags.VerticalCenter Or TextFormatFlags.WordBreak Or TextFormatFlags.EndEllipsis)
+                        e.Handled = True
+                    End If
+                    If KindOf(cell.Tag) = "ButtonEdit" Then
+                        If Not e.Handled Then e.Paint(e.ClipBounds, DataGridViewPaintParts.All)
+                        For Each b In EditorButtonRects(cell.Tag, e.CellBounds)
+                            ButtonRenderer.DrawButton(e.Graphics, b.Value, System.Windows.Forms.VisualStyles.PushButtonState.Normal)
+                            If b.Key.Image IsNot Nothing Then e.Graphics.DrawImage(b.Key.Image, Rectangle.Inflate(b.Value, -2, -2))
+                            TextRenderer.DrawText(e.Graphics, If(b.Key.Caption, "").PadRight(1).Substring(0, 1), e.CellStyle.Font, b.Value, SystemColors.ControlText)
+                        Next
                         e.Handled = True
                     End If
                 Case 1

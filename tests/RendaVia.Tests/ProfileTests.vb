@@ -4,8 +4,8 @@
 Public Class ProfileTests
 
     ' Opens the tool behind a home tile in a running FormMain, runs steps with the tool, closes without the prompt.
-    Private Shared Sub WithTool(tile As Func(Of Home_Screen, DevExpress.XtraEditors.TileItem), steps As Action(Of ToolControl))
-        TestSupport.FreshDataFolders()
+    Private Shared Sub WithTool(tile As Func(Of Home_Screen, DevExpress.XtraEditors.TileItem), steps As Action(Of ToolControl), Optional fresh As Boolean = True)
+        If fresh Then TestSupport.FreshDataFolders()
         Dim main As New FormMain
         TestSupport.RunForm(main, Sub()
                                       Application.DoEvents() ' the home screen is painted before the user clicks a tile
@@ -31,6 +31,25 @@ Public Class ProfileTests
     Private Shared Function Grid(c As Control) As DataGridView
         Return If(TryCast(c, DataGridView), c.Controls.Cast(Of Control).Select(Function(x) Grid(x)).FirstOrDefault(Function(x) x IsNot Nothing))
     End Function
+
+    ' The grid's display row whose cell in field shows text.
+    Private Shared Function RowOf(gridControl As Control, field As String, text As String) As Integer
+        Dim dgv = Grid(gridControl)
+        Dim col = dgv.Columns.Cast(Of DataGridViewColumn).First(Function(c) CType(c.Tag, DevExpress.XtraGrid.Columns.GridColumn).FieldName = field)
+        Return dgv.Rows.Cast(Of DataGridViewRow).First(Function(r) Convert.ToString(r.Cells(col.Index).Value) = text).Index
+    End Function
+
+    ' Runs action while a dialog of type T that opens is handled by answer (which closes it).
+    Private Shared Sub Handling(Of T As Form)(answer As Action(Of T), action As Action)
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
+                                       If f IsNot Nothing Then timer.Stop() : answer(f)
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+    End Sub
 
     ' Types text into the cell of the given display row and field, as the user does: select, edit, leave the cell.
     Private Shared Sub TypeCell(gridControl As Control, row As Integer, field As String, text As String)
@@ -61,7 +80,7 @@ Public Class ProfileTests
                      Dim seen = TestSupport.Answering(DialogResult.OK, Sub()
                      Section(tool, "Staffing Mix")
                      Dim page = Assert.IsType(Of CommonStepStaffMix)(tool.LoadedStep)
-                     page.devLookUpEditYear.EditValue = 2022
+                     page.devLookUpEditYear.EditValue = 2022 ' the year list runs 2012-2022
                      TypeCell(page.devGrid, 0, "StaffName", "Ann Lee")
                      TypeCell(page.devGrid, 1, "StaffTypeID", "Nurse")
                      TypeCell(page.devGrid, 1, "TotalEmployees", "2")
@@ -74,6 +93,97 @@ Public Class ProfileTests
                          Dim staff = db.GetStaffData(2022, 1)
                          Assert.Equal({"Ann Lee"}, staff.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("StaffName"))))
                      End Using
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ContactInformationTypedIsSavedAndShownAgainOnReopening()
+        WithTool(Function(h) h.TileItemPracticeProfile,
+                 Sub(tool)
+                     Press(tool.ButtonPanelNavigation, 1)
+                     Dim page = Assert.IsType(Of CommonStepContactInformation)(tool.LoadedStep)
+                     Dim asked = TestSupport.Answering(DialogResult.OK, Sub() Press(tool.ButtonPanelNavigation, 1))
+                     Assert.Equal({"Practice Transformation Toolkit|Practice name is required." & vbNewLine & "Service area is required." & vbNewLine}, asked)
+                     page.txtPracticeName.EditValue = "Lakeside FP"
+                     page.txtCity.EditValue = "Springfield"
+                     page.cmbState.EditValue = "Arizona"
+                     page.RadioGroupServiceArea.EditValue = "Rural"
+                     Press(tool.ButtonPanelNavigation, 1)
+                     Assert.IsType(Of CommonStepOperational)(tool.LoadedStep)
+                     Press(tool.ButtonPanelNavigation, 0)
+                     page = Assert.IsType(Of CommonStepContactInformation)(tool.LoadedStep)
+                     Assert.Equal({"Lakeside FP", "Springfield", "Arizona", "Rural"}, {page.txtPracticeName.Text, page.txtCity.Text, CStr(page.cmbState.EditValue), CStr(page.RadioGroupServiceArea.EditValue)})
+                     Assert.Equal("Lakeside FP", tool.DB.GetPracticeName(1))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ANewStaffYearIsCopiedFromAnotherYearThroughTheAddYearDialog()
+        TestSupport.FreshDataFolders()
+        Using db As New DB
+            db.SaveUpdateStaff(-1, 2021, 4, "Ann Lee", True, Nothing, Nothing, 2, 1.5, 1)
+        End Using
+        WithTool(Function(h) h.TileItemPracticeProfile,
+                 Sub(tool)
+                     Handling(Of FormCopyData)(Sub(f)
+                                                   f.devLookUpEditCopyYear.EditValue = 2021
+                                                   f.devButtonAddYear.PerformClick()
+                                               End Sub, Sub() Section(tool, "Staffing Mix"))
+                     Dim page = Assert.IsType(Of CommonStepStaffMix)(tool.LoadedStep)
+                     Assert.Equal("Ann Lee", page.GridView1.GetRowCellValue(0, "StaffName"))
+                 End Sub, fresh:=False)
+        Using db As New DB
+            Assert.Equal({"Ann Lee"}, db.GetStaffData(Today.Year, 1).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("StaffName"))))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LeavingAnIncompleteStaffRowIsRefusedAndFocusReturnsToIt()
+        WithTool(Function(h) h.TileItemPracticeProfile,
+                 Sub(tool)
+                     Section(tool, "Staffing Mix")
+                     Dim page = Assert.IsType(Of CommonStepStaffMix)(tool.LoadedStep)
+                     TypeCell(page.devGrid, 0, "StaffName", "Ann Lee")
+                     Dim asked = TestSupport.Answering(DialogResult.OK, Sub() page.GridView1.FocusedRowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle)
+                     Assert.Equal({"Practice Profile Tool|The staff type is required." & vbNewLine & "The total staff number is required." & vbNewLine}, asked)
+                     Assert.Equal(0, page.GridView1.FocusedRowHandle)
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AGoalTypedInTheGoalGridIsShownAsAPercentTicksTrackAndIsSaved()
+        WithTool(Function(h) h.TileItemGoalSetting,
+                 Sub(tool)
+                     Press(tool.ButtonPanelNavigation, 1)
+                     Press(tool.ButtonPanelNavigation, 1)
+                     Dim page = Assert.IsType(Of CommonStepGoalSettingEntry)(tool.LoadedStep)
+                     TypeCell(page.devGrid, RowOf(page.devGrid, "Measure", "Increase collections"), "Goal", "90")
+                     Dim h = page.GridView1.FocusedRowHandle
+                     Assert.Equal("Increase collections", page.GridView1.GetRowCellValue(h, "Measure"))
+                     Assert.True(CBool(page.GridView1.GetRowCellValue(h, "IsSelected")))
+                     Assert.Equal("90%", page.GridView1.GetRowCellDisplayText(h, "Goal"))
+                     Press(tool.ButtonPanelNavigation, 1)
+                     Assert.IsType(Of GoalSettingStepPage)(tool.LoadedStep)
+                     Dim saved = tool.DB.GetGoalSettingData(Today.Year).Rows.Cast(Of DataRow).Single(Function(r) Not IsDBNull(r("Goal")))
+                     Assert.Equal({"Increase collections", "90", "True"}, {CStr(saved("Measure")), CStr(saved("Goal")), CStr(CBool(saved("IsSelected")))})
+                     Assert.Equal(1, tool.DB.GetSelectedGoalCount(Today.Year))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FocusMovedOntoAGoalGroupRowGoesOnToADataRow()
+        WithTool(Function(h) h.TileItemGoalSetting,
+                 Sub(tool)
+                     Section(tool, "Goal Setting")
+                     Press(tool.ButtonPanelNavigation, 1)
+                     Dim view = Assert.IsType(Of CommonStepGoalSettingEntry)(tool.LoadedStep).GridView1
+                     view.FocusedRowHandle = 0
+                     Dim group = -1
+                     While Not view.IsGroupRow(group) OrElse view.GetVisibleIndex(group) < view.GetVisibleIndex(0)
+                         group -= 1
+                     End While
+                     view.FocusedRowHandle = group
+                     Assert.Equal(1, view.FocusedRowHandle)
                  End Sub)
     End Sub
 
