@@ -273,6 +273,10 @@ Namespace DevExpress.XtraEditors
                 EditValue = v
             End Set
         End Property
+        ' The value is a number: a blank response read from the database gives 0 (the payer mix adds the values up).
+        Protected Overrides Function NormalizeValue(value As Object) As Object
+            Return If(value IsNot Nothing AndAlso IsNumeric(value), CDec(value), 0D)
+        End Function
         Protected Overrides Sub DisplayValue(value As Object)
             Dim d = If(value IsNot Nothing AndAlso IsNumeric(value), CDec(value), 0D)
             Spin.Value = Math.Max(Spin.Minimum, Math.Min(Spin.Maximum, d))

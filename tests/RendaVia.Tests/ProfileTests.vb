@@ -187,4 +187,44 @@ Public Class ProfileTests
                  End Sub)
     End Sub
 
+    <Fact>
+    Public Sub PatientCountsTypedAreSavedAndShownAgainOnReopening()
+        WithTool(Function(h) h.TileItemPracticeProfile,
+                 Sub(tool)
+                     Section(tool, "Patient Mix")
+                     Dim page = Assert.IsType(Of CommonStepPatients)(tool.LoadedStep)
+                     page.devLookUpEditYear.EditValue = 2022
+                     page.SpinEditBirthTo9.EditValue = 120
+                     Press(tool.ButtonPanelNavigation, 1)
+                     Assert.IsType(Of CommonStepDiseasesAndConditions)(tool.LoadedStep)
+                     Press(tool.ButtonPanelNavigation, 0)
+                     page = Assert.IsType(Of CommonStepPatients)(tool.LoadedStep)
+                     page.devLookUpEditYear.EditValue = 2022
+                     Assert.Equal(120, CInt(page.SpinEditBirthTo9.EditValue))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub APayerMixNotTotallingAHundredIsRefused()
+        WithTool(Function(h) h.TileItemPracticeProfile,
+                 Sub(tool)
+                     Section(tool, "Payer Mix and Incentives")
+                     Dim page = Assert.IsType(Of CommonStepPayerMix)(tool.LoadedStep)
+                     page.SpinEditIndemnity.EditValue = 90
+                     Dim asked = TestSupport.Answering(DialogResult.OK, Sub() Press(tool.ButtonPanelNavigation, 1))
+                     Assert.Contains("Please specify a payer mix that equals 100%.", asked.Single())
+                     Assert.Same(page, tool.LoadedStep)
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheCompletePageMarksTheProfileToolCompleted()
+        WithTool(Function(h) h.TileItemPracticeProfile,
+                 Sub(tool)
+                     Section(tool, "Complete")
+                     Assert.IsType(Of PracticeProfileStepComplete)(tool.LoadedStep)
+                     Assert.Equal("1", tool.DB.GetResponse(Common.Tools.PracticeProfile, Common.toolCompleted))
+                 End Sub)
+    End Sub
+
 End Class
