@@ -227,4 +227,40 @@ Public Class ProfileTests
                  End Sub)
     End Sub
 
+    <Fact>
+    Public Sub AnOtherConditionWithoutSpecifyIsRefused()
+        WithTool(Function(h) h.TileItemPracticeProfile,
+                 Sub(tool)
+                     Section(tool, "Diseases and Conditions")
+                     Dim page = Assert.IsType(Of CommonStepDiseasesAndConditions)(tool.LoadedStep)
+                     Dim list = CType(page.devLookupDisease1.Properties.DataSource, DataTable)
+                     page.devLookupDisease1.EditValue = list.Rows.Cast(Of DataRow).Single(Function(r) CStr(r(page.devLookupDisease1.Properties.DisplayMember)) = "Other")(page.devLookupDisease1.Properties.ValueMember)
+                     Dim asked = TestSupport.Answering(DialogResult.OK, Sub() Press(tool.ButtonPanelNavigation, 1))
+                     Assert.Contains("Please enter a value for Specify for the first condition.", asked.Single())
+                     Assert.Same(page, tool.LoadedStep)
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheGoalCellsChartButtonOpensTheMeasuresChart()
+        WithTool(Function(h) h.TileItemGoalSetting,
+                 Sub(tool)
+                     Section(tool, "Goal Setting")
+                     Press(tool.ButtonPanelNavigation, 1)
+                     Dim page = Assert.IsType(Of CommonStepGoalSettingEntry)(tool.LoadedStep)
+                     Dim dgv = Grid(page.devGrid)
+                     Dim row = RowOf(page.devGrid, "Measure", "Increase collections")
+                     Dim col = dgv.Columns.Cast(Of DataGridViewColumn).First(Function(c) CType(c.Tag, DevExpress.XtraGrid.Columns.GridColumn).FieldName = "Goal").Index
+                     dgv.CurrentCell = dgv.Rows(row).Cells(col)
+                     Dim cell = dgv.GetCellDisplayRectangle(col, row, False)
+                     Dim chart As FormPopupChart = Nothing
+                     Handling(Of FormPopupChart)(Sub(f)
+                                                     chart = f
+                                                     f.Close()
+                                                 End Sub,
+                                                 Sub() GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(dgv, {New DataGridViewCellMouseEventArgs(col, row, cell.Width - 5, cell.Height \ 2, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))}))
+                     Assert.NotNull(chart)
+                 End Sub)
+    End Sub
+
 End Class
