@@ -16,8 +16,9 @@ Public Module TestSupport
 
     ''' <summary>
     ''' Copies the two databases the build made from src/App_Data/*.sql into the data directory that
-    ''' Common.SetDataDirectoryLocation chooses for this process (two folders above it), removes the user's data
-    ''' file and lets ApplicationSetup make it again from the template, as a first start does.
+    ''' Common.SetDataDirectoryLocation chooses for this process (two folders above it) and the documents into the
+    ''' folder beside the running exe, empties the user's folder and lets ApplicationSetup make the user's data file
+    ''' again from the template, as a first start does.
     ''' </summary>
     Public Sub FreshDataFolders()
         Dim source As String = AppDomain.CurrentDomain.BaseDirectory
@@ -30,9 +31,16 @@ Public Module TestSupport
         For Each name In {"DB_RendaVia_Content.mdb", "DB_RendaVia_Data_TEMPLATE.mdb"}
             File.Copy(Path.Combine(source, "src", "App_Data", name), Path.Combine(appData, name), True)
         Next
-        If File.Exists(UserDataFile) Then
-            If Not UserDataFile.StartsWith(Path.GetTempPath()) Then Throw New InvalidOperationException("Run the tests with HOME set to a temporary folder; " & UserDataFile & " exists.")
-            File.Delete(UserDataFile)
+        ' The program reads its documents beside the running exe (here the test host's): the build's copy goes there.
+        Dim documents = Common.GetApplicationDocumentsFolderLocation().Replace("\", "/")
+        Directory.CreateDirectory(documents)
+        For Each document In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Documents"))
+            File.Copy(document, Path.Combine(documents, Path.GetFileName(document)), True)
+        Next
+        Dim userFolder = Common.UserDocumentsFolder()
+        If Directory.Exists(userFolder) Then
+            If Not userFolder.StartsWith(Path.GetTempPath()) Then Throw New InvalidOperationException("Run the tests with HOME set to a temporary folder; " & userFolder & " exists.")
+            Directory.Delete(userFolder, True)
         End If
         ApplicationSetup.CreateUserDataDatabaseIfMissing()
     End Sub

@@ -33,9 +33,6 @@ Public Class VendorManagementTests
     <Fact>
     Public Sub CriticalIssuesSheetColoursTheStatusTheUserTypesCountsOpenIssuesAndKeepsTheUsersCopy()
         TestSupport.FreshDataFolders()
-        ' The program finds its Documents folder beside the running executable, which under the test host is not
-        ' RendaVia's: the user's copy is made from the template the build put beside the tests.
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Documents", "CriticalIssuesTrackingLog.xlsx"), UserCopy, True)
         Dim main As New FormMain
         TestSupport.RunForm(main, Sub()
                                       Dim tool = OpenPage(main, "Tracking Communications", 4)

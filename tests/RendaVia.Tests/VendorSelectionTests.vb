@@ -85,16 +85,8 @@ End Class
 ''' <summary>The user's ways through the Vendor Selection Tool, shared by its tests.</summary>
 Friend Module VendorSelectionDriving
 
-    ''' <summary>
-    ''' Clicks the home screen's Vendor Selection tile and returns the tool it opens. The program reads its documents
-    ''' beside the running exe (here the test host's), so the build's Documents folder is copied there first.
-    ''' </summary>
+    ''' <summary>Clicks the home screen's Vendor Selection tile and returns the tool it opens.</summary>
     Function Open(main As FormMain) As VendorSelectionTool
-        Dim documents = Common.GetApplicationDocumentsFolderLocation().Replace("\", "/")
-        For Each source In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Documents"))
-            Directory.CreateDirectory(documents)
-            If Not File.Exists(Path.Combine(documents, Path.GetFileName(source))) Then File.Copy(source, Path.Combine(documents, Path.GetFileName(source)))
-        Next
         CType(main.pnlTool.Controls(0), Home_Screen).TileItemVendorSelection.PerformItemClick()
         Return Assert.IsType(Of VendorSelectionTool)(main.pnlTool.Controls(0))
     End Function
