@@ -333,6 +333,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Overrides ReadOnly Property ActiveEditor As Object
             Get
                 Dim c = _dgv.CurrentCell
+                If _richEdit IsNot Nothing Then Return _richEdit
                 If c Is Nothing OrElse Not _dgv.IsCurrentCellInEditMode Then Return Nothing
                 Return New EditorValue(If(TypeOf c Is DataGridViewComboBoxCell OrElse TypeOf c Is DataGridViewCheckBoxCell, c.EditedFormattedValue, If(_dgv.EditingControl IsNot Nothing, CObj(_dgv.EditingControl.Text), c.Value)))
             End Get
@@ -488,7 +489,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 If Appearance.Row.FontSet Then _dgv.DefaultCellStyle.Font = Appearance.Row.Font
                 If Appearance.Empty.BackColor <> Color.Empty Then _dgv.BackgroundColor = Appearance.Empty.BackColor
                 _dgv.ColumnHeadersDefaultCellStyle.WrapMode = DataGridViewTriState.True
-                _dgv.AutoSizeRowsMode = If(OptionsView.RowAutoHeight, DataGridViewAutoSizeRowsMode.AllCells, DataGridViewAutoSizeRowsMode.None)
                 For Each c In _cols
                     Dim dc As New DataGridViewColumn(New DataGridViewTextBoxCell()) With {
                         .HeaderText = If(c.OptionsColumn.ShowCaption, c.Caption, ""), .Name = c.Name, .Tag = c,
@@ -514,6 +514,38 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Try
             SyncFocusUI()
             ApplyLook()
+            FitRowHeights()
+        End Sub
+
+        ' With RowAutoHeight each data row is as high as its cells' text wrapped in their widths (Mono's own row
+        ' sizing measures one line).
+        Private Sub FitRowHeights() Handles _dgv.ColumnWidthChanged
+            If Not OptionsView.RowAutoHeight OrElse _sync > 0 Then Return
+            For Each r As DataGridViewRow In _dgv.Rows
+                If InfoOf(r.Index).Kind <> 0 Then Continue For
+                r.Height = r.Cells.Cast(Of DataGridViewCell).Where(Function(c) TypeOf c Is DataGridViewTextBoxCell).Select(Function(c) TextRenderer.MeasureText(Convert.ToString(c.FormattedValue), If(c.InheritedStyle.Font, _dgv.Font),
+                           New Size(Math.Max(1, c.OwningColumn.Width - 4), 0), TextFormatFlags.WordBreak).Height + 6).Concat({_dgv.RowTemplate.Height}).Max()
+            Next
+        End Sub
+
+        ' A rich-text cell clicked shows its document in a read-only rich editor over the cell, the ActiveEditor (its
+        ' links follow a plain click) until the current cell changes or the grid scrolls.
+        Private _richEdit As DevExpress.XtraEditors.RichTextEdit
+        Private Sub ShowRichEditor(rowIndex As Integer, colIndex As Integer)
+            CloseRichEditor()
+            Dim cell = _dgv.Rows(rowIndex).Cells(colIndex), box As New DevExpress.XtraRichEdit.RichEditControl() With {.ReadOnly = True, .ScrollBars = RichTextBoxScrollBars.None, .BackColor = cell.InheritedStyle.BackColor}
+            box.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+            box.Options.Hyperlinks.ModifierKeys = Keys.None
+            If Convert.ToString(CObj(cell.Tag).DocumentFormat) = "Html" Then box.HtmlText = Convert.ToString(cell.Value) Else box.RtfText = Convert.ToString(cell.Value)
+            box.ShowZoom(If(cell.InheritedStyle.Font, _dgv.Font).SizeInPoints / 10) ' the document's 10pt shown in the cell's font size
+            _richEdit = New DevExpress.XtraEditors.RichTextEdit(box) With {.Bounds = _dgv.GetCellDisplayRectangle(colIndex, rowIndex, False)}
+            _dgv.Controls.Add(_richEdit)
+            RaiseEvent ShownEditor(Me, EventArgs.Empty)
+        End Sub
+        Private Sub CloseRichEditor() Handles _dgv.CurrentCellChanged, _dgv.Scroll
+            If _richEdit Is Nothing Then Return
+            _richEdit.Dispose()
+            _richEdit = Nothing
         End Sub
 
         Friend Overrides Sub RefreshRowUI(rowHandle As Integer)
@@ -672,6 +704,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 ' A click on one of a button editor's buttons (drawn at the cell's right) raises ButtonClick for that button.
                 Dim item = TryCast(_dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).Tag, DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)
                 Dim hit = If(item Is Nothing OrElse KindOf(item) <> "ButtonEdit", Nothing, EditorButtonRects(item, New Rectangle(0, 0, r.Width, r.Height)).FirstOrDefault(Function(b) b.Value.Contains(e.Location)).Key)
+                If KindOf(_dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).Tag) = "RichTextEdit" Then ShowRichEditor(e.RowIndex, e.ColumnIndex) : Return
                 If hit IsNot Nothing Then
                     PostEditor()
                     item.RaiseButtonClick(New EditorValue(GetRowCellValue(d.Handle, _cols(e.ColumnIndex))), New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(hit))
