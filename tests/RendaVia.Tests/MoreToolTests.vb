@@ -1,0 +1,117 @@
+' The content tools' further pages and the small home-screen jobs, opened as the user opens them.
+<Collection("Program")>
+Public Class MoreToolTests
+
+    <Fact>
+    Public Sub TheTickedIncentiveProgramsShowTheirDetailsThenOtherProgramsCompletesTheTool()
+        WithHome(Sub(main, home)
+                     home.TileItemProviderIncentive.PerformItemClick()
+                     Dim tool = Assert.IsType(Of ProviderIncentiveTool)(main.pnlTool.Controls(0))
+                     Press(tool.ButtonPanelNavigation, "Next")
+                     Dim eligibility = Assert.IsType(Of ProviderIncentiveStepCheckEligibility)(tool.LoadedStep)
+                     eligibility.cmbMedicaidProvider.EditValue = "1"
+                     eligibility.cmbMedicareProvider.EditValue = "1"
+                     eligibility.cmbState.EditValue = "Alaska"
+                     Press(tool.ButtonPanelNavigation, "Next")
+                     Dim programs = Assert.IsType(Of ProviderIncentiveStepSelectPrograms)(tool.LoadedStep)
+                     Dim boxes = programs.FlowLayoutPanelLeft.Controls.Cast(Of Control).Concat(programs.FlowLayoutPanelRight.Controls.Cast(Of Control)).ToList()
+                     ' The Medicaid program's info icon shows its description and a link to the state's Medicaid page.
+                     Invoke(boxes.Single(Function(c) c.Name = "devPic_Program_Medicaid_EHR"), "OnClick", EventArgs.Empty)
+                     Dim info = programs.devRichEditControl
+                     Assert.Equal("Provider incentive program selection info medicaid ehr" & vbLf & "Alaska State Medicaid Information", info.Text.TrimEnd())
+                     Dim opened As String = Nothing
+                     AddHandler info.HyperlinkClick, Sub(s, e)
+                                                         opened = e.Hyperlink.NavigateUri
+                                                         e.Handled = True
+                                                     End Sub
+                     ClickLink(info, "Alaska State Medicaid Information")
+                     Using db As New DB
+                         Assert.Equal(db.GetMedicaidURL("Alaska"), opened)
+                     End Using
+                     Invoke(boxes.Single(Function(c) c.Name = "devPic_Program_Medicare_PQRS"), "OnClick", EventArgs.Empty)
+                     Assert.Equal("Provider incentive program selection info medicare pqrs", info.Text.TrimEnd())
+
+                     For Each key In {"Program_Medicaid_EHR", "Program_Medicare_PQRS"}
+                         CType(boxes.Single(Function(c) c.Name = "devCheckBox_" & key), DevExpress.XtraEditors.CheckEdit).Checked = True
+                     Next
+                     Press(tool.ButtonPanelNavigation, "Next")
+                     Dim details = Assert.IsType(Of ProviderIncentiveStepProgramDetails)(tool.LoadedStep)
+                     Assert.Equal("Provider incentive program details medicaid ehr" & vbLf & "Provider incentive program details medicare pqrs", details.devRichEditControl.Text.Trim())
+                     Assert.Equal("Provider incentive program details instruction", details.lblInstruction.Text)
+                     Press(tool.ButtonPanelNavigation, "Next")
+                     Dim others = Assert.IsType(Of ProviderIncentiveStepOtherPrograms)(tool.LoadedStep)
+                     Assert.Equal("Provider incentive other programs", others.devRichEditControl.Text.Trim())
+                     Assert.Equal("1", tool.DB.GetResponse(Common.Tools.ProviderIncentive, "ToolCompleted"))
+                     Press(tool.ButtonPanelNavigation, "Previous")
+                     Assert.IsType(Of ProviderIncentiveStepProgramDetails)(tool.LoadedStep)
+                     Press(tool.ButtonPanelNavigation, "Next")
+                     Press(tool.ButtonPanelNavigation, "Next")
+                     Assert.IsType(Of ProviderIncentiveStepToolComplete)(tool.LoadedStep)
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheIntroductionsLinksWaitForEligibilityAndWithNoProgramTickedDetailsAreSkippedAndEmpty()
+        WithHome(Sub(main, home)
+                     home.TileItemProviderIncentive.PerformItemClick()
+                     Dim tool = Assert.IsType(Of ProviderIncentiveTool)(main.pnlTool.Controls(0))
+                     Dim intro = Assert.IsType(Of ProviderIncentiveStepIntroduction)(tool.LoadedStep).devRichEditControl
+                     Assert.Equal({"Provider Incentive Tool|Please complete Check Eligibility before moving to this section."},
+                                  TestSupport.Answering(DialogResult.OK, Sub() ClickLink(intro, "Pistep4")))
+                     Assert.IsType(Of ProviderIncentiveStepIntroduction)(tool.LoadedStep)
+                     ClickLink(intro, "Pistep1")
+                     Dim eligibility = Assert.IsType(Of ProviderIncentiveStepCheckEligibility)(tool.LoadedStep)
+                     eligibility.cmbMedicaidProvider.EditValue = "0"
+                     eligibility.cmbMedicareProvider.EditValue = "1"
+                     eligibility.cmbState.EditValue = "Ohio"
+                     Press(tool.ButtonPanelNavigation, "Next")
+                     Press(tool.ButtonPanelNavigation, "Next")
+                     ' Nothing ticked: Next passes Program Details by, and Previous comes back the same way.
+                     Assert.IsType(Of ProviderIncentiveStepOtherPrograms)(tool.LoadedStep)
+                     Press(tool.ButtonPanelNavigation, "Previous")
+                     Assert.IsType(Of ProviderIncentiveStepSelectPrograms)(tool.LoadedStep)
+                     ClickSection(tool, "Program Details")
+                     Dim details = Assert.IsType(Of ProviderIncentiveStepProgramDetails)(tool.LoadedStep)
+                     Assert.Equal("", details.devRichEditControl.Text.Trim())
+                     Assert.Equal("Provider incentive program details no selection instruction", details.lblInstruction.Text)
+                 End Sub)
+    End Sub
+
+    ' ---- driving the program as the user does ----
+
+    ' FormMain on fresh data, with the tutorial's start-up window turned off as its check box does.
+    Private Shared Sub WithHome(steps As Action(Of FormMain, Home_Screen))
+        TestSupport.FreshDataFolders()
+        Using db As New DB
+            db.SaveResponse(Common.Tools.WelcomeAndTutorial, "ShowTutorialAtStartUp", "0")
+        End Using
+        Dim main As New FormMain
+        TestSupport.RunForm(main, Sub() steps(main, CType(main.pnlTool.Controls(0), Home_Screen)))
+    End Sub
+
+    Private Shared Sub Press(panel As Control, caption As String)
+        panel.Controls.OfType(Of Button).Single(Function(b) b.Text = caption).PerformClick()
+    End Sub
+
+    ''' <summary>Clicks the middle of the first occurrence of linkText in a rich edit.</summary>
+    Private Shared Sub ClickLink(edit As DevExpress.XtraRichEdit.RichEditControl, linkText As String)
+        Dim at = edit.GetPositionFromCharIndex(edit.Text.IndexOf(linkText, StringComparison.Ordinal) + linkText.Length \ 2)
+        edit.Select(0, 0)
+        Invoke(edit, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, at.X + 1, at.Y + 3, 0))
+    End Sub
+
+    Private Shared Sub ClickSection(tool As ToolControl, title As String)
+        Dim label = Descendants(tool.ToolSectionMenuControl1).OfType(Of DevExpress.XtraEditors.LabelControl).First(Function(l) l.Text.Trim() = title)
+        Invoke(label, "OnClick", EventArgs.Empty)
+    End Sub
+
+    Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
+        Return {c}.Concat(c.Controls.Cast(Of Control).SelectMany(Function(x) Descendants(x)))
+    End Function
+
+    Private Shared Sub Invoke(target As Object, method As String, e As EventArgs)
+        Dim m = target.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing)
+        m.Invoke(target, {e})
+    End Sub
+
+End Class
