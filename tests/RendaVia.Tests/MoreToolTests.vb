@@ -77,6 +77,72 @@ Public Class MoreToolTests
                  End Sub)
     End Sub
 
+    <Fact>
+    Public Sub EveryPageOfTheChangeManagementPrimerShowsItsTextAndItsCompleteLinkOpensTheIncentiveTool()
+        WithHome(Sub(main, home)
+                     home.TileItemChangeManagementPrimer.PerformItemClick()
+                     Dim tool = Assert.IsType(Of ChangeManagementPrimerTool)(main.pnlTool.Controls(0))
+                     Dim pages = WalkToTheEnd(tool)
+                     Assert.Equal(34, pages.Count)
+                     Assert.All(pages, Sub(p) Assert.NotEqual("", p.Value))
+                     ' The overview pages show their .htm guide.
+                     Assert.Equal("Paper to EHR Overview", pages("ChangeManagementPrimerStepPaperToEHR5"))
+                     Assert.Equal("Patient Centered Overview", pages("ChangeManagementPrimerStepPatientCentered5"))
+                     Dim asked = TestSupport.Answering(DialogResult.OK, Sub() ClickLink(Assert.IsType(Of ChangeManagementPrimerStepComplete)(tool.LoadedStep).devRichEditControl, "Providerincentivetool"))
+                     Assert.Contains("the Provider Incentive Tool.", Assert.Single(asked))
+                     Assert.IsType(Of ProviderIncentiveTool)(main.pnlTool.Controls(0))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EveryPageOfTheCQIPrimerShowsItsTextAndItsCompleteLinkOpensTheRoadmaps()
+        WithHome(Sub(main, home)
+                     home.TileItemContinousQualityImprovementPrimer.PerformItemClick()
+                     Dim tool = Assert.IsType(Of CQIPrimerTool)(main.pnlTool.Controls(0))
+                     Dim pages = WalkToTheEnd(tool)
+                     Assert.Equal(15, pages.Count)
+                     Assert.All(pages, Sub(p) Assert.NotEqual("", p.Value))
+                     Assert.Equal("Which Strategy Chart", pages("CQIPrimerStepWhichStrategy"))
+                     Assert.Equal("1", tool.DB.GetResponse(Common.Tools.ContinuousQualityImprovementPrimer, "ToolCompleted"))
+                     TestSupport.Answering(DialogResult.OK, Sub() ClickLink(Assert.IsType(Of CQIPrimerToolStepComplete)(tool.LoadedStep).devRichEditControl, "Roadmap"))
+                     Assert.IsType(Of RoadMapTool)(main.pnlTool.Controls(0))
+                 End Sub)
+    End Sub
+
+    ''' <summary>Presses Next until it is disabled; returns each page's type name and the text of its rich edits.</summary>
+    Private Shared Function WalkToTheEnd(tool As ToolControl) As Dictionary(Of String, String)
+        Dim pages As New Dictionary(Of String, String)
+        Do
+            pages.Add(tool.LoadedStep.GetType().Name, String.Join(" ", Descendants(tool.LoadedStep).OfType(Of DevExpress.XtraRichEdit.RichEditControl).Select(Function(r) r.Text.Trim())).Trim())
+            Dim [next] = tool.ButtonPanelNavigation.Controls.OfType(Of Button).Single(Function(b) b.Text = "Next")
+            If Not [next].Enabled Then Return pages
+            [next].PerformClick()
+        Loop
+    End Function
+
+    <Fact>
+    Public Sub PrintPrimerPrintsThePrimersDocument()
+        Dim file = Path.Combine(Path.GetTempPath(), "primer-" & Guid.NewGuid().ToString("N") & ".ps")
+        WithHome(Sub(main, home)
+                     home.TileItemContinousQualityImprovementPrimer.PerformItemClick()
+                     Dim tool = Assert.IsType(Of CQIPrimerTool)(main.pnlTool.Controls(0))
+                     WhenShown(Of PrintPreviewDialog)(Sub(preview)
+                                                          preview.Document.PrinterSettings.PrintToFile = True
+                                                          preview.Document.PrinterSettings.PrintFileName = file
+                                                          Dim bar = preview.Controls.OfType(Of ToolBar).Single()
+                                                          Invoke(bar, "OnButtonClick", New ToolBarButtonClickEventArgs(bar.Buttons(0)))
+                                                          preview.Close()
+                                                      End Sub,
+                                                      Sub() Press(tool.ButtonPanelMain, "Print Primer"))
+                 End Sub)
+        Using gs = Process.Start(New ProcessStartInfo("ps2ascii", """" & file & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim text = gs.StandardOutput.ReadToEnd()
+            gs.WaitForExit()
+            Assert.Contains("Continuous Quality Improvement Primer", text)
+        End Using
+        IO.File.Delete(file)
+    End Sub
+
     ' ---- driving the program as the user does ----
 
     ' FormMain on fresh data, with the tutorial's start-up window turned off as its check box does.
@@ -108,6 +174,29 @@ Public Class MoreToolTests
     Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
         Return {c}.Concat(c.Controls.Cast(Of Control).SelectMany(Function(x) Descendants(x)))
     End Function
+
+    ''' <summary>Runs action, which opens a modal form of type T; steps drive that form once it is shown.</summary>
+    Private Shared Sub WhenShown(Of T As Form)(steps As Action(Of T), action As Action)
+        Dim failure As Exception = Nothing, shown = False
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
+                                       If f Is Nothing Then Return
+                                       timer.Stop()
+                                       shown = True
+                                       Try
+                                           steps(f)
+                                       Catch ex As Exception
+                                           failure = ex
+                                           f.Close()
+                                       End Try
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+        Assert.True(shown, GetType(T).Name & " was not shown")
+    End Sub
 
     Private Shared Sub Invoke(target As Object, method As String, e As EventArgs)
         Dim m = target.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing)
