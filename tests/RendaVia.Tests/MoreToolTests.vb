@@ -135,12 +135,45 @@ Public Class MoreToolTests
                                                       End Sub,
                                                       Sub() Press(tool.ButtonPanelMain, "Print Primer"))
                  End Sub)
-        Using gs = Process.Start(New ProcessStartInfo("ps2ascii", """" & file & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            Dim text = gs.StandardOutput.ReadToEnd()
-            gs.WaitForExit()
-            Assert.Contains("Continuous Quality Improvement Primer", text)
-        End Using
-        IO.File.Delete(file)
+        Assert.Contains("Continuous Quality Improvement Primer", PostScriptText(file))
+    End Sub
+
+    <Fact>
+    Public Sub ThePracticePlansPagesLeadToCompleteWhoseLinkOpensVendorSelection()
+        WithHome(Sub(main, home)
+                     home.TileItemPracticePlans.PerformItemClick()
+                     Dim tool = Assert.IsType(Of PracticePlansTool)(main.pnlTool.Controls(0))
+                     Dim pages = WalkToTheEnd(tool)
+                     Assert.Equal({"Practice plan intro page", "Practice plan privacy security page", "Practice plan meaninful use page", "Practice plan health information exchange page", "Practice plan workflow redesign page", "Practice plan complete page"},
+                                  pages.Values.Select(Function(t) t.Split(CChar(vbLf))(0).Trim()))
+                     TestSupport.Answering(DialogResult.OK, Sub() ClickLink(Assert.IsType(Of PracticePlansStepComplete)(tool.LoadedStep).devRichEditControl, "Vendorselection"))
+                     Assert.IsType(Of VendorSelectionTool)(main.pnlTool.Controls(0))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheTutorialsNavigationAndPageTypesPagesShowAndPrintTheirText()
+        Dim file = Path.Combine(Path.GetTempPath(), "tutorial-" & Guid.NewGuid().ToString("N") & ".ps")
+        WithHome(Sub(main, home)
+                     Click(Descendants(home.devLinkWelcomeTutorial).OfType(Of LinkLabel).Single())
+                     Dim tutorial = Application.OpenForms.OfType(Of FormTutorial).Single()
+                     Dim tool = Descendants(tutorial).OfType(Of TutorialTool).Single()
+                     Dim pages = WalkToTheEnd(tool)
+                     Assert.Equal("Tutorial tools overview", pages("TutorialStepToolIntroduction"))
+                     Assert.Equal("Tutorial page types", pages("TutorialStepPageTypes"))
+                     Press(tool.ButtonPanelNavigation, "Previous")
+                     Assert.IsType(Of TutorialStepPageTypes)(tool.LoadedStep)
+                     WhenShown(Of PrintPreviewDialog)(Sub(preview)
+                                                          preview.Document.PrinterSettings.PrintToFile = True
+                                                          preview.Document.PrinterSettings.PrintFileName = file
+                                                          Dim bar = preview.Controls.OfType(Of ToolBar).Single()
+                                                          Invoke(bar, "OnButtonClick", New ToolBarButtonClickEventArgs(bar.Buttons(0)))
+                                                          preview.Close()
+                                                      End Sub,
+                                                      Sub() Press(tool.ButtonPanelMain, "Print"))
+                     tutorial.Close()
+                 End Sub)
+        Assert.Contains("Tutorial page types", PostScriptText(file))
     End Sub
 
     ' ---- driving the program as the user does ----
@@ -196,6 +229,24 @@ Public Class MoreToolTests
         End Using
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
         Assert.True(shown, GetType(T).Name & " was not shown")
+    End Sub
+
+    ' The printer's file is PostScript; ghostscript (which the PDF printer uses) reads its text back.
+    Private Shared Function PostScriptText(file As String) As String
+        Using gs = Process.Start(New ProcessStartInfo("ps2ascii", """" & file & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim text = gs.StandardOutput.ReadToEnd()
+            gs.WaitForExit()
+            IO.File.Delete(file)
+            Return text
+        End Using
+    End Function
+
+    ' A click on a control as the mouse gives it: button down and up at its middle.
+    Private Shared Sub Click(c As Control)
+        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Dim at = New IntPtr((c.Height \ 2) << 16 Or (c.Width \ 2))
+        wndProc.Invoke(c, {Message.Create(c.Handle, &H201, New IntPtr(1), at)})
+        If Not c.IsDisposed Then wndProc.Invoke(c, {Message.Create(c.Handle, &H202, IntPtr.Zero, at)})
     End Sub
 
     Private Shared Sub Invoke(target As Object, method As String, e As EventArgs)
