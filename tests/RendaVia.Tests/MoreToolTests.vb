@@ -176,6 +176,91 @@ Public Class MoreToolTests
         Assert.Contains("Tutorial page types", PostScriptText(file))
     End Sub
 
+    <Fact>
+    Public Sub TheHomeTilesShowTheEnteredData()
+        TestSupport.FreshDataFolders()
+        Dim year = New FiscalYear(Today, New DB).StartYear
+        Using db As New DB
+            db.SaveResponse(Common.Tools.WelcomeAndTutorial, "ShowTutorialAtStartUp", "0")
+            db.InsertPracticeReadinessStaffSurvey("lake1")
+            db.InsertPracticeReadinessStaffSurvey("lake2")
+            db.AddGoalSetting(year)
+            Dim measure = CInt(db.GetGoalSettingData(year).Rows(0)("MeasureTemplateID"))
+            db.FormSummary1UpdateGoalSettingActionPlan(80, True, measure, 1, year)
+            db.SaveResponse(Common.Tools.VendorManagement, VendorManagementCommon.lookup_open_issue_count, "1")
+            ' The go-live date as the implementation timeline's grid saves it.
+            Using cmd = db.DBData.Connection.CreateCommand()
+                cmd.CommandText = "Update EHRImplementationTimeline set PlannedStartDate = ? where TimelineID = 5"
+                Dim p = cmd.CreateParameter()
+                p.Value = Today.AddDays(10)
+                cmd.Parameters.Add(p)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        Dim main As New FormMain
+        TestSupport.RunForm(main, Sub()
+                                      Dim home = CType(main.pnlTool.Controls(0), Home_Screen)
+                                      Dim lines = Function(tile As DevExpress.XtraEditors.TileItem) tile.Elements.Skip(1).Select(Function(e) e.Text).ToList()
+                                      Assert.Equal({"2 surveys completed"}, lines(home.TileItemPracticeReadiness))
+                                      Assert.Equal({"1 goal"}, lines(home.TileItemGoalSetting))
+                                      Assert.Equal({"Planned go-live date is " & vbCrLf & Today.AddDays(10).ToString("MMM dd, yyyy") & " (10 days to go)"}, lines(home.TileItemProjectManagementPlan))
+                                      Assert.Equal({"Tracking 1 open issue"}, lines(home.TileItemVendorManagement))
+                                      Assert.Empty(lines(home.TileItemContinuousImprovement))
+                                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheUninstallLinkShowsHowToUninstall()
+        WithHome(Sub(main, home)
+                     Dim shown As String = Nothing
+                     WhenShown(Of FormUninstallInfo)(Sub(f)
+                                                         shown = f.devRichEditControl.Text.Trim()
+                                                         f.ButtonClose.PerformClick()
+                                                     End Sub, Sub() Click(Descendants(home.devLinkUninstall).OfType(Of LinkLabel).Single()))
+                     Assert.Equal("Uninstall app", shown)
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub JumpToPageOpensEachListedPageOfTheContentTools()
+        WithHome(Sub(main, home)
+                     For Each tile In {"TileItemChangeManagementPrimer", "TileItemContinousQualityImprovementPrimer", "TileItemPracticePlans"}
+                         CType(main.pnlTool.Controls(0), Home_Screen).TileControl.Groups.SelectMany(Function(g) g.Items).Single(Function(i) i.Name = tile).PerformItemClick()
+                         Dim tool = CType(main.pnlTool.Controls(0), ToolControl)
+                         Dim walked = WalkToTheEnd(tool).Keys.ToList()
+                         Dim list = tool.DB.GetJumpToPageList(tool.ToolID)
+                         Assert.Equal(walked.Count, list.Rows.Count)
+                         For Each row As DataRow In list.Rows
+                             JumpTo(tool, CStr(row("PageTitle")))
+                             Assert.Equal(walked(CInt(row("StepID")) - 1), tool.LoadedStep.GetType().Name)
+                         Next
+                         TestSupport.Answering(DialogResult.OK, Sub() Press(tool.ButtonPanelExit, "Home"))
+                     Next
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub APrimerPageMarkedFavoriteIsOpenedAgainFromTheFavoritesBar()
+        WithHome(Sub(main, home)
+                     home.TileItemChangeManagementPrimer.PerformItemClick()
+                     Dim tool = Assert.IsType(Of ChangeManagementPrimerTool)(main.pnlTool.Controls(0))
+                     JumpTo(tool, "Rip and replace page 5")
+                     Press(tool.ButtonPanelMain, "Favorite")
+                     Press(tool.ButtonPanelExit, "Home")
+                     Dim bar = CType(main.pnlTool.Controls(0), Home_Screen).FavoritesBarControl1
+                     ' The window as the user has it (the window manager maximises it); the home screen's paint fits the bar to it.
+                     main.Size = Screen.PrimaryScreen.WorkingArea.Size
+                     main.Refresh()
+                     Click(Descendants(CType(main.pnlTool.Controls(0), Home_Screen).devLinkFavorites).OfType(Of LinkLabel).Single())
+                     Assert.Equal(1, bar.devListBoxFavorites.Items.Count)
+                     Dim list = Descendants(bar.devListBoxFavorites).OfType(Of ListBox).First()
+                     Click(list, list.GetItemRectangle(0).Location + New Drawing.Size(5, 5))
+                     tool = Assert.IsType(Of ChangeManagementPrimerTool)(main.pnlTool.Controls(0))
+                     Assert.IsType(Of ChangeManagementPrimerStepRipReplace5)(tool.LoadedStep)
+                     Assert.Equal("Rip and Replace Overview", Descendants(CType(tool.LoadedStep, Control)).OfType(Of DevExpress.XtraRichEdit.RichEditControl).Single().Text.Trim())
+                 End Sub)
+    End Sub
+
     ' ---- driving the program as the user does ----
 
     ' FormMain on fresh data, with the tutorial's start-up window turned off as its check box does.
@@ -241,12 +326,23 @@ Public Class MoreToolTests
         End Using
     End Function
 
-    ' A click on a control as the mouse gives it: button down and up at its middle.
-    Private Shared Sub Click(c As Control)
+    ' A click on a control as the mouse gives it: button down and up, at its middle or at point.
+    Private Shared Sub Click(c As Control, Optional point As Drawing.Point? = Nothing)
         Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-        Dim at = New IntPtr((c.Height \ 2) << 16 Or (c.Width \ 2))
+        Dim p = If(point, New Drawing.Point(c.Width \ 2, c.Height \ 2))
+        Dim at = New IntPtr(p.Y << 16 Or p.X)
         wndProc.Invoke(c, {Message.Create(c.Handle, &H201, New IntPtr(1), at)})
         If Not c.IsDisposed Then wndProc.Invoke(c, {Message.Create(c.Handle, &H202, IntPtr.Zero, at)})
+    End Sub
+
+    ' Presses Jump and clicks the page title in the Jump to Page dialog.
+    Private Shared Sub JumpTo(tool As ToolControl, pageTitle As String)
+        WhenShown(Of FormJumpToPage)(Sub(f)
+                                         Dim grid = Descendants(f).OfType(Of DataGridView).Single()
+                                         Dim cell = grid.Rows.Cast(Of DataGridViewRow).SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell)).First(Function(c) pageTitle.Equals(c.Value))
+                                         grid.CurrentCell = cell
+                                         GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(cell.ColumnIndex, cell.RowIndex)})
+                                     End Sub, Sub() Press(tool.ButtonPanelMain, "Jump"))
     End Sub
 
     Private Shared Sub Invoke(target As Object, method As String, e As EventArgs)
