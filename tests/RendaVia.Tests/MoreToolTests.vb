@@ -1,0 +1,353 @@
+' The content tools' further pages and the small home-screen jobs, opened as the user opens them.
+<Collection("Program")>
+Public Class MoreToolTests
+
+    <Fact>
+    Public Sub TheTickedIncentiveProgramsShowTheirDetailsThenOtherProgramsCompletesTheTool()
+        WithHome(Sub(main, home)
+                     home.TileItemProviderIncentive.PerformItemClick()
+                     Dim tool = Assert.IsType(Of ProviderIncentiveTool)(main.pnlTool.Controls(0))
+                     Press(tool.ButtonPanelNavigation, "Next")
+                     Dim eligibility = Assert.IsType(Of ProviderIncentiveStepCheckEligibility)(tool.LoadedStep)
+                     eligibility.cmbMedicaidProvider.EditValue = "1"
+                     eligibility.cmbMedicareProvider.EditValue = "1"
+                     eligibility.cmbState.EditValue = "Alaska"
+                     Press(tool.ButtonPanelNavigation, "Next")
+                     Dim programs = Assert.IsType(Of ProviderIncentiveStepSelectPrograms)(tool.LoadedStep)
+                     Dim boxes = programs.FlowLayoutPanelLeft.Controls.Cast(Of Control).Concat(programs.FlowLayoutPanelRight.Controls.Cast(Of Control)).ToList()
+                     ' The Medicaid program's info icon shows its description and a link to the state's Medicaid page.
+                     Invoke(boxes.Single(Function(c) c.Name = "devPic_Program_Medicaid_EHR"), "OnClick", EventArgs.Empty)
+                     Dim info = programs.devRichEditControl
+                     Assert.Equal("Provider incentive program selection info medicaid ehr" & vbLf & "Alaska State Medicaid Information", info.Text.TrimEnd())
+                     Dim opened As String = Nothing
+                     AddHandler info.HyperlinkClick, Sub(s, e)
+                                                         opened = e.Hyperlink.NavigateUri
+                                                         e.Handled = True
+                                                     End Sub
+                     ClickLink(info, "Alaska State Medicaid Information")
+                     Using db As New DB
+                         Assert.Equal(db.GetMedicaidURL("Alaska"), opened)
+                     End Using
+                     Invoke(boxes.Single(Function(c) c.Name = "devPic_Program_Medicare_PQRS"), "OnClick", EventArgs.Empty)
+                     Assert.Equal("Provider incentive program selection info medicare pqrs", info.Text.TrimEnd())
+
+                     For Each key In {"Program_Medicaid_EHR", "Program_Medicare_PQRS"}
+                         CType(boxes.Single(Function(c) c.Name = "devCheckBox_" & key), DevExpress.XtraEditors.CheckEdit).Checked = True
+                     Next
+                     Press(tool.ButtonPanelNavigation, "Next")
+                     Dim details = Assert.IsType(Of ProviderIncentiveStepProgramDetails)(tool.LoadedStep)
+                     Assert.Equal("Provider incentive program details medicaid ehr" & vbLf & "Provider incentive program details medicare pqrs", details.devRichEditControl.Text.Trim())
+                     Assert.Equal("Provider incentive program details instruction", details.lblInstruction.Text)
+                     Press(tool.ButtonPanelNavigation, "Next")
+                     Dim others = Assert.IsType(Of ProviderIncentiveStepOtherPrograms)(tool.LoadedStep)
+                     Assert.Equal("Provider incentive other programs", others.devRichEditControl.Text.Trim())
+                     Assert.Equal("1", tool.DB.GetResponse(Common.Tools.ProviderIncentive, "ToolCompleted"))
+                     Press(tool.ButtonPanelNavigation, "Previous")
+                     Assert.IsType(Of ProviderIncentiveStepProgramDetails)(tool.LoadedStep)
+                     Press(tool.ButtonPanelNavigation, "Next")
+                     Press(tool.ButtonPanelNavigation, "Next")
+                     Assert.IsType(Of ProviderIncentiveStepToolComplete)(tool.LoadedStep)
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheIntroductionsLinksWaitForEligibilityAndWithNoProgramTickedDetailsAreSkippedAndEmpty()
+        WithHome(Sub(main, home)
+                     home.TileItemProviderIncentive.PerformItemClick()
+                     Dim tool = Assert.IsType(Of ProviderIncentiveTool)(main.pnlTool.Controls(0))
+                     Dim intro = Assert.IsType(Of ProviderIncentiveStepIntroduction)(tool.LoadedStep).devRichEditControl
+                     Assert.Equal({"Provider Incentive Tool|Please complete Check Eligibility before moving to this section."},
+                                  TestSupport.Answering(DialogResult.OK, Sub() ClickLink(intro, "Pistep4")))
+                     Assert.IsType(Of ProviderIncentiveStepIntroduction)(tool.LoadedStep)
+                     ClickLink(intro, "Pistep1")
+                     Dim eligibility = Assert.IsType(Of ProviderIncentiveStepCheckEligibility)(tool.LoadedStep)
+                     eligibility.cmbMedicaidProvider.EditValue = "0"
+                     eligibility.cmbMedicareProvider.EditValue = "1"
+                     eligibility.cmbState.EditValue = "Ohio"
+                     Press(tool.ButtonPanelNavigation, "Next")
+                     Press(tool.ButtonPanelNavigation, "Next")
+                     ' Nothing ticked: Next passes Program Details by, and Previous comes back the same way.
+                     Assert.IsType(Of ProviderIncentiveStepOtherPrograms)(tool.LoadedStep)
+                     Press(tool.ButtonPanelNavigation, "Previous")
+                     Assert.IsType(Of ProviderIncentiveStepSelectPrograms)(tool.LoadedStep)
+                     ClickSection(tool, "Program Details")
+                     Dim details = Assert.IsType(Of ProviderIncentiveStepProgramDetails)(tool.LoadedStep)
+                     Assert.Equal("", details.devRichEditControl.Text.Trim())
+                     Assert.Equal("Provider incentive program details no selection instruction", details.lblInstruction.Text)
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EveryPageOfTheChangeManagementPrimerShowsItsTextAndItsCompleteLinkOpensTheIncentiveTool()
+        WithHome(Sub(main, home)
+                     home.TileItemChangeManagementPrimer.PerformItemClick()
+                     Dim tool = Assert.IsType(Of ChangeManagementPrimerTool)(main.pnlTool.Controls(0))
+                     Dim pages = WalkToTheEnd(tool)
+                     Assert.Equal(34, pages.Count)
+                     Assert.All(pages, Sub(p) Assert.NotEqual("", p.Value))
+                     ' The overview pages show their .htm guide.
+                     Assert.Equal("Paper to EHR Overview", pages("ChangeManagementPrimerStepPaperToEHR5"))
+                     Assert.Equal("Patient Centered Overview", pages("ChangeManagementPrimerStepPatientCentered5"))
+                     Dim asked = TestSupport.Answering(DialogResult.OK, Sub() ClickLink(Assert.IsType(Of ChangeManagementPrimerStepComplete)(tool.LoadedStep).devRichEditControl, "Providerincentivetool"))
+                     Assert.Contains("the Provider Incentive Tool.", Assert.Single(asked))
+                     Assert.IsType(Of ProviderIncentiveTool)(main.pnlTool.Controls(0))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EveryPageOfTheCQIPrimerShowsItsTextAndItsCompleteLinkOpensTheRoadmaps()
+        WithHome(Sub(main, home)
+                     home.TileItemContinousQualityImprovementPrimer.PerformItemClick()
+                     Dim tool = Assert.IsType(Of CQIPrimerTool)(main.pnlTool.Controls(0))
+                     Dim pages = WalkToTheEnd(tool)
+                     Assert.Equal(15, pages.Count)
+                     Assert.All(pages, Sub(p) Assert.NotEqual("", p.Value))
+                     Assert.Equal("Which Strategy Chart", pages("CQIPrimerStepWhichStrategy"))
+                     Assert.Equal("1", tool.DB.GetResponse(Common.Tools.ContinuousQualityImprovementPrimer, "ToolCompleted"))
+                     TestSupport.Answering(DialogResult.OK, Sub() ClickLink(Assert.IsType(Of CQIPrimerToolStepComplete)(tool.LoadedStep).devRichEditControl, "Roadmap"))
+                     Assert.IsType(Of RoadMapTool)(main.pnlTool.Controls(0))
+                 End Sub)
+    End Sub
+
+    ''' <summary>Presses Next until it is disabled; returns each page's type name and the text of its rich edits.</summary>
+    Private Shared Function WalkToTheEnd(tool As ToolControl) As Dictionary(Of String, String)
+        Dim pages As New Dictionary(Of String, String)
+        Do
+            pages.Add(tool.LoadedStep.GetType().Name, String.Join(" ", Descendants(tool.LoadedStep).OfType(Of DevExpress.XtraRichEdit.RichEditControl).Select(Function(r) r.Text.Trim())).Trim())
+            Dim [next] = tool.ButtonPanelNavigation.Controls.OfType(Of Button).Single(Function(b) b.Text = "Next")
+            If Not [next].Enabled Then Return pages
+            [next].PerformClick()
+        Loop
+    End Function
+
+    <Fact>
+    Public Sub PrintPrimerPrintsThePrimersDocument()
+        Dim file = Path.Combine(Path.GetTempPath(), "primer-" & Guid.NewGuid().ToString("N") & ".ps")
+        WithHome(Sub(main, home)
+                     home.TileItemContinousQualityImprovementPrimer.PerformItemClick()
+                     Dim tool = Assert.IsType(Of CQIPrimerTool)(main.pnlTool.Controls(0))
+                     WhenShown(Of PrintPreviewDialog)(Sub(preview)
+                                                          preview.Document.PrinterSettings.PrintToFile = True
+                                                          preview.Document.PrinterSettings.PrintFileName = file
+                                                          Dim bar = preview.Controls.OfType(Of ToolBar).Single()
+                                                          Invoke(bar, "OnButtonClick", New ToolBarButtonClickEventArgs(bar.Buttons(0)))
+                                                          preview.Close()
+                                                      End Sub,
+                                                      Sub() Press(tool.ButtonPanelMain, "Print Primer"))
+                 End Sub)
+        Assert.Contains("Continuous Quality Improvement Primer", PostScriptText(file))
+    End Sub
+
+    <Fact>
+    Public Sub ThePracticePlansPagesLeadToCompleteWhoseLinkOpensVendorSelection()
+        WithHome(Sub(main, home)
+                     home.TileItemPracticePlans.PerformItemClick()
+                     Dim tool = Assert.IsType(Of PracticePlansTool)(main.pnlTool.Controls(0))
+                     Dim pages = WalkToTheEnd(tool)
+                     Assert.Equal({"Practice plan intro page", "Practice plan privacy security page", "Practice plan meaninful use page", "Practice plan health information exchange page", "Practice plan workflow redesign page", "Practice plan complete page"},
+                                  pages.Values.Select(Function(t) t.Split(CChar(vbLf))(0).Trim()))
+                     TestSupport.Answering(DialogResult.OK, Sub() ClickLink(Assert.IsType(Of PracticePlansStepComplete)(tool.LoadedStep).devRichEditControl, "Vendorselection"))
+                     Assert.IsType(Of VendorSelectionTool)(main.pnlTool.Controls(0))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheTutorialsNavigationAndPageTypesPagesShowAndPrintTheirText()
+        Dim file = Path.Combine(Path.GetTempPath(), "tutorial-" & Guid.NewGuid().ToString("N") & ".ps")
+        WithHome(Sub(main, home)
+                     Click(Descendants(home.devLinkWelcomeTutorial).OfType(Of LinkLabel).Single())
+                     Dim tutorial = Application.OpenForms.OfType(Of FormTutorial).Single()
+                     Dim tool = Descendants(tutorial).OfType(Of TutorialTool).Single()
+                     Dim pages = WalkToTheEnd(tool)
+                     Assert.Equal("Tutorial tools overview", pages("TutorialStepToolIntroduction"))
+                     Assert.Equal("Tutorial page types", pages("TutorialStepPageTypes"))
+                     Press(tool.ButtonPanelNavigation, "Previous")
+                     Assert.IsType(Of TutorialStepPageTypes)(tool.LoadedStep)
+                     WhenShown(Of PrintPreviewDialog)(Sub(preview)
+                                                          preview.Document.PrinterSettings.PrintToFile = True
+                                                          preview.Document.PrinterSettings.PrintFileName = file
+                                                          Dim bar = preview.Controls.OfType(Of ToolBar).Single()
+                                                          Invoke(bar, "OnButtonClick", New ToolBarButtonClickEventArgs(bar.Buttons(0)))
+                                                          preview.Close()
+                                                      End Sub,
+                                                      Sub() Press(tool.ButtonPanelMain, "Print"))
+                     tutorial.Close()
+                 End Sub)
+        Assert.Contains("Tutorial page types", PostScriptText(file))
+    End Sub
+
+    <Fact>
+    Public Sub TheHomeTilesShowTheEnteredData()
+        TestSupport.FreshDataFolders()
+        Dim year = New FiscalYear(Today, New DB).StartYear
+        Using db As New DB
+            db.SaveResponse(Common.Tools.WelcomeAndTutorial, "ShowTutorialAtStartUp", "0")
+            db.InsertPracticeReadinessStaffSurvey("lake1")
+            db.InsertPracticeReadinessStaffSurvey("lake2")
+            db.AddGoalSetting(year)
+            Dim measure = CInt(db.GetGoalSettingData(year).Rows(0)("MeasureTemplateID"))
+            db.FormSummary1UpdateGoalSettingActionPlan(80, True, measure, 1, year)
+            db.SaveResponse(Common.Tools.VendorManagement, VendorManagementCommon.lookup_open_issue_count, "1")
+            ' The go-live date as the implementation timeline's grid saves it.
+            Using cmd = db.DBData.Connection.CreateCommand()
+                cmd.CommandText = "Update EHRImplementationTimeline set PlannedStartDate = ? where TimelineID = 5"
+                Dim p = cmd.CreateParameter()
+                p.Value = Today.AddDays(10)
+                cmd.Parameters.Add(p)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        Dim main As New FormMain
+        TestSupport.RunForm(main, Sub()
+                                      Dim home = CType(main.pnlTool.Controls(0), Home_Screen)
+                                      Dim lines = Function(tile As DevExpress.XtraEditors.TileItem) tile.Elements.Skip(1).Select(Function(e) e.Text).ToList()
+                                      Assert.Equal({"2 surveys completed"}, lines(home.TileItemPracticeReadiness))
+                                      Assert.Equal({"1 goal"}, lines(home.TileItemGoalSetting))
+                                      Assert.Equal({"Planned go-live date is " & vbCrLf & Today.AddDays(10).ToString("MMM dd, yyyy") & " (10 days to go)"}, lines(home.TileItemProjectManagementPlan))
+                                      Assert.Equal({"Tracking 1 open issue"}, lines(home.TileItemVendorManagement))
+                                      Assert.Empty(lines(home.TileItemContinuousImprovement))
+                                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheUninstallLinkShowsHowToUninstall()
+        WithHome(Sub(main, home)
+                     Dim shown As String = Nothing
+                     WhenShown(Of FormUninstallInfo)(Sub(f)
+                                                         shown = f.devRichEditControl.Text.Trim()
+                                                         f.ButtonClose.PerformClick()
+                                                     End Sub, Sub() Click(Descendants(home.devLinkUninstall).OfType(Of LinkLabel).Single()))
+                     Assert.Equal("Uninstall app", shown)
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub JumpToPageOpensEachListedPageOfTheContentTools()
+        WithHome(Sub(main, home)
+                     For Each tile In {"TileItemChangeManagementPrimer", "TileItemContinousQualityImprovementPrimer", "TileItemPracticePlans"}
+                         CType(main.pnlTool.Controls(0), Home_Screen).TileControl.Groups.SelectMany(Function(g) g.Items).Single(Function(i) i.Name = tile).PerformItemClick()
+                         Dim tool = CType(main.pnlTool.Controls(0), ToolControl)
+                         Dim walked = WalkToTheEnd(tool).Keys.ToList()
+                         Dim list = tool.DB.GetJumpToPageList(tool.ToolID)
+                         Assert.Equal(walked.Count, list.Rows.Count)
+                         For Each row As DataRow In list.Rows
+                             JumpTo(tool, CStr(row("PageTitle")))
+                             Assert.Equal(walked(CInt(row("StepID")) - 1), tool.LoadedStep.GetType().Name)
+                         Next
+                         TestSupport.Answering(DialogResult.OK, Sub() Press(tool.ButtonPanelExit, "Home"))
+                     Next
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub APrimerPageMarkedFavoriteIsOpenedAgainFromTheFavoritesBar()
+        WithHome(Sub(main, home)
+                     home.TileItemChangeManagementPrimer.PerformItemClick()
+                     Dim tool = Assert.IsType(Of ChangeManagementPrimerTool)(main.pnlTool.Controls(0))
+                     JumpTo(tool, "Rip and replace page 5")
+                     Press(tool.ButtonPanelMain, "Favorite")
+                     Press(tool.ButtonPanelExit, "Home")
+                     Dim bar = CType(main.pnlTool.Controls(0), Home_Screen).FavoritesBarControl1
+                     ' The window as the user has it (the window manager maximises it); the home screen's paint fits the bar to it.
+                     main.Size = Screen.PrimaryScreen.WorkingArea.Size
+                     main.Refresh()
+                     Click(Descendants(CType(main.pnlTool.Controls(0), Home_Screen).devLinkFavorites).OfType(Of LinkLabel).Single())
+                     Assert.Equal(1, bar.devListBoxFavorites.Items.Count)
+                     Dim list = Descendants(bar.devListBoxFavorites).OfType(Of ListBox).First()
+                     Click(list, list.GetItemRectangle(0).Location + New Drawing.Size(5, 5))
+                     tool = Assert.IsType(Of ChangeManagementPrimerTool)(main.pnlTool.Controls(0))
+                     Assert.IsType(Of ChangeManagementPrimerStepRipReplace5)(tool.LoadedStep)
+                     Assert.Equal("Rip and Replace Overview", Descendants(CType(tool.LoadedStep, Control)).OfType(Of DevExpress.XtraRichEdit.RichEditControl).Single().Text.Trim())
+                 End Sub)
+    End Sub
+
+    ' ---- driving the program as the user does ----
+
+    ' FormMain on fresh data, with the tutorial's start-up window turned off as its check box does.
+    Private Shared Sub WithHome(steps As Action(Of FormMain, Home_Screen))
+        TestSupport.FreshDataFolders()
+        Using db As New DB
+            db.SaveResponse(Common.Tools.WelcomeAndTutorial, "ShowTutorialAtStartUp", "0")
+        End Using
+        Dim main As New FormMain
+        TestSupport.RunForm(main, Sub() steps(main, CType(main.pnlTool.Controls(0), Home_Screen)))
+    End Sub
+
+    Private Shared Sub Press(panel As Control, caption As String)
+        panel.Controls.OfType(Of Button).Single(Function(b) b.Text = caption).PerformClick()
+    End Sub
+
+    ''' <summary>Clicks the middle of the first occurrence of linkText in a rich edit.</summary>
+    Private Shared Sub ClickLink(edit As DevExpress.XtraRichEdit.RichEditControl, linkText As String)
+        Dim at = edit.GetPositionFromCharIndex(edit.Text.IndexOf(linkText, StringComparison.Ordinal) + linkText.Length \ 2)
+        edit.Select(0, 0)
+        Invoke(edit, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, at.X + 1, at.Y + 3, 0))
+    End Sub
+
+    Private Shared Sub ClickSection(tool As ToolControl, title As String)
+        Dim label = Descendants(tool.ToolSectionMenuControl1).OfType(Of DevExpress.XtraEditors.LabelControl).First(Function(l) l.Text.Trim() = title)
+        Invoke(label, "OnClick", EventArgs.Empty)
+    End Sub
+
+    Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
+        Return {c}.Concat(c.Controls.Cast(Of Control).SelectMany(Function(x) Descendants(x)))
+    End Function
+
+    ''' <summary>Runs action, which opens a modal form of type T; steps drive that form once it is shown.</summary>
+    Private Shared Sub WhenShown(Of T As Form)(steps As Action(Of T), action As Action)
+        Dim failure As Exception = Nothing, shown = False
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
+                                       If f Is Nothing Then Return
+                                       timer.Stop()
+                                       shown = True
+                                       Try
+                                           steps(f)
+                                       Catch ex As Exception
+                                           failure = ex
+                                           f.Close()
+                                       End Try
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+        Assert.True(shown, GetType(T).Name & " was not shown")
+    End Sub
+
+    ' The printer's file is PostScript; ghostscript (which the PDF printer uses) reads its text back.
+    Private Shared Function PostScriptText(file As String) As String
+        Using gs = Process.Start(New ProcessStartInfo("ps2ascii", """" & file & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim text = gs.StandardOutput.ReadToEnd()
+            gs.WaitForExit()
+            IO.File.Delete(file)
+            Return text
+        End Using
+    End Function
+
+    ' A click on a control as the mouse gives it: button down and up, at its middle or at point.
+    Private Shared Sub Click(c As Control, Optional point As Drawing.Point? = Nothing)
+        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Dim p = If(point, New Drawing.Point(c.Width \ 2, c.Height \ 2))
+        Dim at = New IntPtr(p.Y << 16 Or p.X)
+        wndProc.Invoke(c, {Message.Create(c.Handle, &H201, New IntPtr(1), at)})
+        If Not c.IsDisposed Then wndProc.Invoke(c, {Message.Create(c.Handle, &H202, IntPtr.Zero, at)})
+    End Sub
+
+    ' Presses Jump and clicks the page title in the Jump to Page dialog.
+    Private Shared Sub JumpTo(tool As ToolControl, pageTitle As String)
+        WhenShown(Of FormJumpToPage)(Sub(f)
+                                         Dim grid = Descendants(f).OfType(Of DataGridView).Single()
+                                         Dim cell = grid.Rows.Cast(Of DataGridViewRow).SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell)).First(Function(c) pageTitle.Equals(c.Value))
+                                         grid.CurrentCell = cell
+                                         GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(cell.ColumnIndex, cell.RowIndex)})
+                                     End Sub, Sub() Press(tool.ButtonPanelMain, "Jump"))
+    End Sub
+
+    Private Shared Sub Invoke(target As Object, method As String, e As EventArgs)
+        Dim m = target.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing)
+        m.Invoke(target, {e})
+    End Sub
+
+End Class
