@@ -2,8 +2,8 @@ Public Class FormVSAddEvaluation
     Private _db As DB
     Private _addType As AddType
     ''' <summary>
-    ''' AddType only changes the wording of the title, heading, label and messages; both values run
-    ''' the same blank check and the same existence check.
+    ''' AddType changes the wording of the title, heading, label and messages and the table the
+    ''' existence check looks in; both values run the same blank check.
     ''' </summary>
     Public Enum AddType
         VendorEvaluation = 0
@@ -56,8 +56,8 @@ Public Class FormVSAddEvaluation
         End If
 
         ' The check gets the untrimmed text, with the staff or reference name first and the vendor
-        ' name second.
-        If _db.VendorSelectionEvaluationScoreExists(devTxtStaffOrReferenceName.Text, devtxtVendorName.Text) Then
+        ' name second, in the evaluation or the reference scores.
+        If If(_addType = AddType.VendorEvaluation, _db.VendorSelectionEvaluationScoreExists(devTxtStaffOrReferenceName.Text, devtxtVendorName.Text), _db.VendorSelectionReferenceScoreExists(devTxtStaffOrReferenceName.Text, devtxtVendorName.Text)) Then
             Dim sMsg As String = ""
             If _addType = AddType.VendorEvaluation Then
                 sMsg = "An evaluation for this vendor and staff member already exists."
