@@ -328,7 +328,10 @@ Namespace DevExpress.XtraGrid.Columns
         Public ReadOnly Property SummaryItem As GridSummaryItem
             Get
                 If Summary.Count = 0 Then Summary.Add(New GridColumnSummaryItem())
-                Return Summary(0)
+                ' The value over the rows as they are now, not only as the footer last painted it.
+                Dim item = Summary(0), f = If(String.IsNullOrEmpty(item.FieldName), FieldName, item.FieldName)
+                If View IsNot Nothing Then item.SummaryValue = item.Calculate(Enumerable.Range(0, View.DataRowCount).Select(Function(h) View.GetRowCellValue(h, f)).ToList())
+                Return item
             End Get
         End Property
 

@@ -150,46 +150,46 @@ Public Class ContinuousImprovementTests
         Return args
     End Function
 
-    Private Shared Function PrivateField(o As Object, name As String) As Object
+    Friend Shared Function PrivateField(o As Object, name As String) As Object
         Return o.GetType().GetField(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(o)
     End Function
 
     ' ---- helpers: the user's clicks and keys ----
 
-    Private Shared Function OpenTool(main As FormMain) As ContinuousImprovementTool
+    Friend Shared Function OpenTool(main As FormMain) As ContinuousImprovementTool
         CType(main.pnlTool.Controls(0), Home_Screen).TileItemContinuousImprovement.PerformItemClick()
         Return Assert.IsType(Of ContinuousImprovementTool)(main.pnlTool.Controls(0))
     End Function
 
-    Private Shared Sub ClickSection(tool As ToolControl, title As String)
+    Friend Shared Sub ClickSection(tool As ToolControl, title As String)
         RaiseClick(AllControls(tool).OfType(Of DevExpress.XtraEditors.LabelControl).First(Function(l) l.Visible AndAlso l.Text.Trim() = title))
     End Sub
 
-    Private Shared Sub ClickButton(parent As Control, text As String)
+    Friend Shared Sub ClickButton(parent As Control, text As String)
         AllControls(parent).OfType(Of Button).First(Function(b) b.Visible AndAlso b.Text = text).PerformClick()
     End Sub
 
-    Private Shared Sub RaiseClick(c As Control)
+    Friend Shared Sub RaiseClick(c As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
     End Sub
 
-    Private Shared Function AllControls(parent As Control) As IEnumerable(Of Control)
+    Friend Shared Function AllControls(parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
 
-    Private Shared Function GridOf(grid As Control) As DataGridView
+    Friend Shared Function GridOf(grid As Control) As DataGridView
         Return AllControls(grid).OfType(Of DataGridView).First()
     End Function
 
     ' Finds the shown cell of a data row (by its row handle) and column, as the user sees it.
-    Private Shared Function CellOf(grid As Control, rowHandle As Integer, fieldName As String) As DataGridViewCell
+    Friend Shared Function CellOf(grid As Control, rowHandle As Integer, fieldName As String) As DataGridViewCell
         Dim dgv = GridOf(grid)
         Dim col = dgv.Columns.Cast(Of DataGridViewColumn).First(Function(c) CType(c.Tag, DevExpress.XtraGrid.Columns.GridColumn).FieldName = fieldName)
         Dim rows = dgv.Rows.Cast(Of DataGridViewRow).Where(Function(r) CInt(r.Tag.GetType().GetField("Handle").GetValue(r.Tag)) = rowHandle AndAlso CInt(r.Tag.GetType().GetField("Kind").GetValue(r.Tag)) = 0)
         Return rows.First().Cells(col.Index)
     End Function
 
-    Private Shared Sub TypeInCell(grid As Control, rowHandle As Integer, fieldName As String, text As String)
+    Friend Shared Sub TypeInCell(grid As Control, rowHandle As Integer, fieldName As String, text As String)
         Dim dgv = GridOf(grid)
         dgv.CurrentCell = CellOf(grid, rowHandle, fieldName)
         Assert.True(dgv.BeginEdit(True))
@@ -198,7 +198,7 @@ Public Class ContinuousImprovementTests
     End Sub
 
     ' Clicks the grid cell at x pixels from its left (negative: from its right edge).
-    Private Shared Sub ClickCell(grid As Control, rowHandle As Integer, fieldName As String, x As Integer)
+    Friend Shared Sub ClickCell(grid As Control, rowHandle As Integer, fieldName As String, x As Integer)
         Dim dgv = GridOf(grid)
         Dim cell = CellOf(grid, rowHandle, fieldName)
         dgv.CurrentCell = cell
@@ -210,7 +210,7 @@ Public Class ContinuousImprovementTests
 
     ' Runs action; the first modal form of type T it opens is handed to act (which must close it). Returns the texts of
     ' the labels on that form.
-    Private Shared Function WithDialog(Of T As Form)(act As Action(Of T), action As Action) As List(Of String)
+    Friend Shared Function WithDialog(Of T As Form)(act As Action(Of T), action As Action) As List(Of String)
         Dim seen As New List(Of String)
         Dim failure As Exception = Nothing
         Using timer As New Timer With {.Interval = 50}
