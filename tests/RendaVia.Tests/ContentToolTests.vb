@@ -107,68 +107,15 @@ Public Class ContentToolTests
                                                       End Sub,
                                                       Sub() Press(tool.ButtonPanelMain, "Print"))
                  End Sub)
-        ' The printer's file is PostScript; ghostscript (which the PDF printer uses) reads its text back.
-        Using gs = Process.Start(New ProcessStartInfo("ps2ascii", """" & file & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            Dim text = gs.StandardOutput.ReadToEnd()
-            gs.WaitForExit()
-            Assert.Contains("Roadmap pcmh page", text)
-        End Using
-        IO.File.Delete(file)
+        Assert.Contains("Roadmap pcmh page", PostScriptText(file))
     End Sub
 
     ' ---- driving the program as the user does ----
-
-    ' FormMain on fresh data, with the tutorial's start-up window turned off as its check box does.
-    Private Shared Sub WithHome(steps As Action(Of FormMain, Home_Screen))
-        TestSupport.FreshDataFolders()
-        Using db As New DB
-            db.SaveResponse(Common.Tools.WelcomeAndTutorial, "ShowTutorialAtStartUp", "0")
-        End Using
-        Dim main As New FormMain
-        TestSupport.RunForm(main, Sub() steps(main, CType(main.pnlTool.Controls(0), Home_Screen)))
-    End Sub
-
-    Private Shared Sub Press(panel As Control, caption As String)
-        panel.Controls.OfType(Of Button).Single(Function(b) b.Text = caption).PerformClick()
-    End Sub
 
     ''' <summary>Clicks the "Introduction" link painted under the home screen's group (0 Assessment … 3 Evaluation).</summary>
     Private Shared Sub ClickIntroduction(home As Home_Screen, group As Integer)
         Dim text = CType(home.TileControl, DevExpress.XtraEditors.ITileControl).ViewInfo.Groups(group).TextBounds
         Invoke(home.TileControl, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, text.X + 5, text.Y + 25, 0))
-    End Sub
-
-    ''' <summary>Clicks the middle of the first occurrence of linkText in a rich edit.</summary>
-    Private Shared Sub ClickLink(edit As DevExpress.XtraRichEdit.RichEditControl, linkText As String)
-        Dim at = edit.GetPositionFromCharIndex(edit.Text.IndexOf(linkText, StringComparison.Ordinal) + linkText.Length \ 2)
-        edit.Select(0, 0)
-        Invoke(edit, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, at.X + 1, at.Y + 3, 0))
-    End Sub
-
-    ''' <summary>Runs action, which opens a modal form of type T; steps drive that form once it is shown.</summary>
-    Private Shared Sub WhenShown(Of T As Form)(steps As Action(Of T), action As Action)
-        Dim failure As Exception = Nothing
-        Using timer As New Timer With {.Interval = 50}
-            AddHandler timer.Tick, Sub()
-                                       Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
-                                       If f Is Nothing Then Return
-                                       timer.Stop()
-                                       Try
-                                           steps(f)
-                                       Catch ex As Exception
-                                           failure = ex
-                                           f.Close()
-                                       End Try
-                                   End Sub
-            timer.Start()
-            action()
-        End Using
-        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
-    End Sub
-
-    Private Shared Sub Invoke(target As Object, method As String, e As EventArgs)
-        Dim m = target.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing)
-        m.Invoke(target, {e})
     End Sub
 
 End Class

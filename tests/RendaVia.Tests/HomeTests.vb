@@ -27,15 +27,6 @@ Public Class HomeTests
         All(Of Button)(tool).Single(Function(b) b.Text = caption AndAlso b.Visible).PerformClick()
     End Sub
 
-    ' A click on a control as the mouse gives it: button down and up, at its middle or at point.
-    Private Shared Sub Click(c As Control, Optional point As Drawing.Point? = Nothing)
-        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-        Dim p = If(point, New Drawing.Point(c.Width \ 2, c.Height \ 2))
-        Dim at = New IntPtr(p.Y << 16 Or p.X)
-        wndProc.Invoke(c, {Message.Create(c.Handle, &H201, New IntPtr(1), at)})
-        If Not c.IsDisposed Then wndProc.Invoke(c, {Message.Create(c.Handle, &H202, IntPtr.Zero, at)})
-    End Sub
-
     ' Runs action; work is done on the modal dialog of type T it opens, once that dialog shows.
     Private Shared Sub OnDialog(Of T As Form)(work As Action(Of T), action As Action)
         Dim done = False
@@ -89,7 +80,7 @@ Public Class HomeTests
                                       Dim tutorial = Application.OpenForms.OfType(Of FormTutorial).Single()
                                       Dim showAtStart = All(Of DevExpress.XtraEditors.CheckEdit)(tutorial).Single(Function(c) c.Name = "devCheckShowTutorialAtStartup")
                                       Assert.True(showAtStart.Checked)
-                                      Click(showAtStart)
+                                      MouseClick(showAtStart)
                                       tutorial.Close()
                                   End Sub)
         main = Global.RendaVia.My.MyProject.Forms.FormMain
@@ -103,14 +94,14 @@ Public Class HomeTests
     Public Sub StartHereWithAnEvaluatedEHRClosesTheTutorialAndOpensTheEvaluationIntroduction()
         Dim main = StartMain()
         TestSupport.RunForm(main, Sub()
-                                      Click(All(Of LinkLabel)(Home(main).devLinkWelcomeTutorial).Single())
+                                      MouseClick(All(Of LinkLabel)(Home(main).devLinkWelcomeTutorial).Single())
                                       Dim tutorial = Application.OpenForms.OfType(Of FormTutorial).Single()
                                       Dim tool = All(Of TutorialTool)(tutorial).Single()
                                       For i = 1 To 4
                                           Press(tool, "Next")
                                       Next
                                       Dim choices = All(Of RadioButton)(Assert.IsType(Of TutorialStepGettingStarted)(tool.LoadedStep).RadioGroupEHR).ToList()
-                                      Dim asked = TestSupport.Answering(DialogResult.OK, Sub() Click(choices(2)))
+                                      Dim asked = TestSupport.Answering(DialogResult.OK, Sub() MouseClick(choices(2)))
                                       Assert.Equal("Getting Started|The tutorial will now close and you will be taken to" & vbCrLf & "a detailed introduction of the Evaluation & Continuous Quality Improvement Phase.", asked(0))
                                       Assert.True(tutorial.IsDisposed)
                                       Assert.IsType(Of DocumentViewer)(main.pnlTool.Controls(0))
@@ -127,7 +118,7 @@ Public Class HomeTests
                                                                    version = f.lblVersion.Text
                                                                    text = f.devRichEditControl.Text
                                                                    f.ButtonClose.PerformClick()
-                                                               End Sub, Sub() Click(All(Of LinkLabel)(Home(main).devLinkAbout).Single()))
+                                                               End Sub, Sub() MouseClick(All(Of LinkLabel)(Home(main).devLinkAbout).Single()))
                                       Assert.Equal(GetType(FormMain).Assembly.GetName().Version.ToString() & " (Internal version available when deployed.)", version)
                                       Using box As New RichTextBox With {.Rtf = main.DB.GetLookupValue(Common.Tools.Help, "help_app_about")}
                                           Assert.Equal(box.Text.Trim(), text.Trim())
@@ -158,7 +149,7 @@ Public Class HomeTests
         Dim main = StartMain()
         TestSupport.RunForm(main, Sub()
                                       Dim bar = Home(main).FavoritesBarControl1
-                                      Click(All(Of LinkLabel)(Home(main).devLinkSearch).Single())
+                                      MouseClick(All(Of LinkLabel)(Home(main).devLinkSearch).Single())
                                       Assert.True(bar.devPanelSearch.Visible)
                                       bar.devButtonEditSearch.Text = "staff"
                                       Dim hits = bar.devListSearchResults.Items.Cast(Of Object).Select(Function(i) i.ToString()).ToList()
@@ -179,7 +170,7 @@ Public Class HomeTests
                                       Dim group = CType(home_.TileControl, DevExpress.XtraEditors.ITileControl).ViewInfo.Groups(0)
                                       Dim link = New Drawing.Point(group.TextBounds.X + 20, group.TextBounds.Y + 25)
                                       Assert.Same(home_.TileControl, home_.GetChildAtPoint(link))
-                                      TestSupport.Answering(DialogResult.OK, Sub() Click(home_.TileControl, link))
+                                      TestSupport.Answering(DialogResult.OK, Sub() MouseClick(home_.TileControl, link))
                                       Assert.IsType(Of DocumentViewer)(main.pnlTool.Controls(0))
                                       home_.TileControl.Refresh() ' a paint that reaches the home screen after it is left
                                   End Sub)

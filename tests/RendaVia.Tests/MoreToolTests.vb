@@ -155,7 +155,7 @@ Public Class MoreToolTests
     Public Sub TheTutorialsNavigationAndPageTypesPagesShowAndPrintTheirText()
         Dim file = Path.Combine(Path.GetTempPath(), "tutorial-" & Guid.NewGuid().ToString("N") & ".ps")
         WithHome(Sub(main, home)
-                     Click(Descendants(home.devLinkWelcomeTutorial).OfType(Of LinkLabel).Single())
+                     MouseClick(Descendants(home.devLinkWelcomeTutorial).OfType(Of LinkLabel).Single())
                      Dim tutorial = Application.OpenForms.OfType(Of FormTutorial).Single()
                      Dim tool = Descendants(tutorial).OfType(Of TutorialTool).Single()
                      Dim pages = WalkToTheEnd(tool)
@@ -216,7 +216,7 @@ Public Class MoreToolTests
                      WhenShown(Of FormUninstallInfo)(Sub(f)
                                                          shown = f.devRichEditControl.Text.Trim()
                                                          f.ButtonClose.PerformClick()
-                                                     End Sub, Sub() Click(Descendants(home.devLinkUninstall).OfType(Of LinkLabel).Single()))
+                                                     End Sub, Sub() MouseClick(Descendants(home.devLinkUninstall).OfType(Of LinkLabel).Single()))
                      Assert.Equal("Uninstall app", shown)
                  End Sub)
     End Sub
@@ -251,10 +251,10 @@ Public Class MoreToolTests
                      ' The window as the user has it (the window manager maximises it); the home screen's paint fits the bar to it.
                      main.Size = Screen.PrimaryScreen.WorkingArea.Size
                      main.Refresh()
-                     Click(Descendants(CType(main.pnlTool.Controls(0), Home_Screen).devLinkFavorites).OfType(Of LinkLabel).Single())
+                     MouseClick(Descendants(CType(main.pnlTool.Controls(0), Home_Screen).devLinkFavorites).OfType(Of LinkLabel).Single())
                      Assert.Equal(1, bar.devListBoxFavorites.Items.Count)
                      Dim list = Descendants(bar.devListBoxFavorites).OfType(Of ListBox).First()
-                     Click(list, list.GetItemRectangle(0).Location + New Drawing.Size(5, 5))
+                     MouseClick(list, list.GetItemRectangle(0).Location + New Drawing.Size(5, 5))
                      tool = Assert.IsType(Of ChangeManagementPrimerTool)(main.pnlTool.Controls(0))
                      Assert.IsType(Of ChangeManagementPrimerStepRipReplace5)(tool.LoadedStep)
                      Assert.Equal("Rip and Replace Overview", Descendants(CType(tool.LoadedStep, Control)).OfType(Of DevExpress.XtraRichEdit.RichEditControl).Single().Text.Trim())
@@ -262,78 +262,6 @@ Public Class MoreToolTests
     End Sub
 
     ' ---- driving the program as the user does ----
-
-    ' FormMain on fresh data, with the tutorial's start-up window turned off as its check box does.
-    Private Shared Sub WithHome(steps As Action(Of FormMain, Home_Screen))
-        TestSupport.FreshDataFolders()
-        Using db As New DB
-            db.SaveResponse(Common.Tools.WelcomeAndTutorial, "ShowTutorialAtStartUp", "0")
-        End Using
-        Dim main As New FormMain
-        TestSupport.RunForm(main, Sub() steps(main, CType(main.pnlTool.Controls(0), Home_Screen)))
-    End Sub
-
-    Private Shared Sub Press(panel As Control, caption As String)
-        panel.Controls.OfType(Of Button).Single(Function(b) b.Text = caption).PerformClick()
-    End Sub
-
-    ''' <summary>Clicks the middle of the first occurrence of linkText in a rich edit.</summary>
-    Private Shared Sub ClickLink(edit As DevExpress.XtraRichEdit.RichEditControl, linkText As String)
-        Dim at = edit.GetPositionFromCharIndex(edit.Text.IndexOf(linkText, StringComparison.Ordinal) + linkText.Length \ 2)
-        edit.Select(0, 0)
-        Invoke(edit, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, at.X + 1, at.Y + 3, 0))
-    End Sub
-
-    Private Shared Sub ClickSection(tool As ToolControl, title As String)
-        Dim label = Descendants(tool.ToolSectionMenuControl1).OfType(Of DevExpress.XtraEditors.LabelControl).First(Function(l) l.Text.Trim() = title)
-        Invoke(label, "OnClick", EventArgs.Empty)
-    End Sub
-
-    Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
-        Return {c}.Concat(c.Controls.Cast(Of Control).SelectMany(Function(x) Descendants(x)))
-    End Function
-
-    ''' <summary>Runs action, which opens a modal form of type T; steps drive that form once it is shown.</summary>
-    Private Shared Sub WhenShown(Of T As Form)(steps As Action(Of T), action As Action)
-        Dim failure As Exception = Nothing, shown = False
-        Using timer As New Timer With {.Interval = 50}
-            AddHandler timer.Tick, Sub()
-                                       Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
-                                       If f Is Nothing Then Return
-                                       timer.Stop()
-                                       shown = True
-                                       Try
-                                           steps(f)
-                                       Catch ex As Exception
-                                           failure = ex
-                                           f.Close()
-                                       End Try
-                                   End Sub
-            timer.Start()
-            action()
-        End Using
-        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
-        Assert.True(shown, GetType(T).Name & " was not shown")
-    End Sub
-
-    ' The printer's file is PostScript; ghostscript (which the PDF printer uses) reads its text back.
-    Private Shared Function PostScriptText(file As String) As String
-        Using gs = Process.Start(New ProcessStartInfo("ps2ascii", """" & file & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            Dim text = gs.StandardOutput.ReadToEnd()
-            gs.WaitForExit()
-            IO.File.Delete(file)
-            Return text
-        End Using
-    End Function
-
-    ' A click on a control as the mouse gives it: button down and up, at its middle or at point.
-    Private Shared Sub Click(c As Control, Optional point As Drawing.Point? = Nothing)
-        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-        Dim p = If(point, New Drawing.Point(c.Width \ 2, c.Height \ 2))
-        Dim at = New IntPtr(p.Y << 16 Or p.X)
-        wndProc.Invoke(c, {Message.Create(c.Handle, &H201, New IntPtr(1), at)})
-        If Not c.IsDisposed Then wndProc.Invoke(c, {Message.Create(c.Handle, &H202, IntPtr.Zero, at)})
-    End Sub
 
     ' Presses Jump and clicks the page title in the Jump to Page dialog.
     Private Shared Sub JumpTo(tool As ToolControl, pageTitle As String)
@@ -343,11 +271,6 @@ Public Class MoreToolTests
                                          grid.CurrentCell = cell
                                          GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(cell.ColumnIndex, cell.RowIndex)})
                                      End Sub, Sub() Press(tool.ButtonPanelMain, "Jump"))
-    End Sub
-
-    Private Shared Sub Invoke(target As Object, method As String, e As EventArgs)
-        Dim m = target.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing)
-        m.Invoke(target, {e})
     End Sub
 
 End Class

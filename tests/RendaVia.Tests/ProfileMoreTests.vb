@@ -7,12 +7,12 @@ Public Class ProfileMoreTests
 
     <Fact>
     Public Sub OperationalInformationIsRequiredThenSavedAndShownAgain()
-        WithTool(Function(h) h.TileItemPracticeProfile,
+        ProfileTests.WithTool(Function(h) h.TileItemPracticeProfile,
                  Sub(tool)
-                     Section(tool, "Operational Information")
+                     ProfileTests.Section(tool, "Operational Information")
                      Dim page = Assert.IsType(Of CommonStepOperational)(tool.LoadedStep)
                      page.chkSpecialityOther.Checked = True
-                     Dim asked = TestSupport.Answering(DialogResult.OK, Sub() Press(tool.ButtonPanelNavigation, 1)).Single()
+                     Dim asked = TestSupport.Answering(DialogResult.OK, Sub() ProfileTests.Press(tool.ButtonPanelNavigation, 1)).Single()
                      Assert.Contains("Please specify an organization type.", asked)
                      Assert.Contains("Please specify an other speciality.", asked)
                      Assert.Same(page, tool.LoadedStep)
@@ -20,9 +20,9 @@ Public Class ProfileMoreTests
                      page.txtSpecialityOther.Text = "Sports medicine"
                      page.chkServiceLaboratory.Checked = True
                      page.devLookupFiscalStartMonth.EditValue = 7
-                     Press(tool.ButtonPanelNavigation, 0)
+                     ProfileTests.Press(tool.ButtonPanelNavigation, 0)
                      Assert.IsType(Of CommonStepContactInformation)(tool.LoadedStep)
-                     Section(tool, "Operational Information")
+                     ProfileTests.Section(tool, "Operational Information")
                      page = Assert.IsType(Of CommonStepOperational)(tool.LoadedStep)
                      Assert.Equal({"Sports medicine", "True", "7"}, {page.txtSpecialityOther.Text, CStr(page.chkServiceLaboratory.Checked), CStr(page.devLookupFiscalStartMonth.EditValue)})
                      Assert.NotNull(page.cmbOrganizationType.EditValue)
@@ -32,21 +32,21 @@ Public Class ProfileMoreTests
 
     <Fact>
     Public Sub PrioritiesAreRequiredThenSavedAndShownAgain()
-        WithTool(Function(h) h.TileItemPracticeProfile,
+        ProfileTests.WithTool(Function(h) h.TileItemPracticeProfile,
                  Sub(tool)
-                     Section(tool, "Priorities")
+                     ProfileTests.Section(tool, "Priorities")
                      Dim page = Assert.IsType(Of CommonStepPriority)(tool.LoadedStep)
                      page.ChkPayforPerformance.Checked = True
-                     Dim asked = TestSupport.Answering(DialogResult.OK, Sub() Press(tool.ButtonPanelNavigation, 1)).Single()
+                     Dim asked = TestSupport.Answering(DialogResult.OK, Sub() ProfileTests.Press(tool.ButtonPanelNavigation, 1)).Single()
                      Assert.Equal(Common.GetToolName(Common.Tools.PracticeProfile) & "|Please select where you are in your EHR implementation lifecycle." & vbNewLine &
                                   "Please select if you currently planning on upgrading or replacing your EHR. " & vbNewLine &
                                   "Please specify an other pay for performance program." & vbNewLine, asked)
                      page.RadioGroupPracticePriority.EditValue = page.RadioGroupPracticePriority.Properties.Items(1).Value
                      page.RadioGroupReplaceEHR.EditValue = page.RadioGroupReplaceEHR.Properties.Items(0).Value
                      page.txtPayForPerformanceOther.Text = "Blue plan"
-                     Press(tool.ButtonPanelNavigation, 1)
+                     ProfileTests.Press(tool.ButtonPanelNavigation, 1)
                      Assert.IsType(Of PracticeProfileStepComplete)(tool.LoadedStep)
-                     Press(tool.ButtonPanelNavigation, 0)
+                     ProfileTests.Press(tool.ButtonPanelNavigation, 0)
                      page = Assert.IsType(Of CommonStepPriority)(tool.LoadedStep)
                      Assert.Equal(page.RadioGroupPracticePriority.Properties.Items(1).Value, page.RadioGroupPracticePriority.EditValue)
                      Assert.Equal(page.RadioGroupReplaceEHR.Properties.Items(0).Value, page.RadioGroupReplaceEHR.EditValue)
@@ -62,9 +62,9 @@ Public Class ProfileMoreTests
         Using db As New DB
             db.SaveUpdateStaff(-1, Today.Year, 4, "Ann Lee", True, Nothing, Nothing, 2, 1.5, 1)
         End Using
-        WithTool(Function(h) h.TileItemPracticeProfile,
+        ProfileTests.WithTool(Function(h) h.TileItemPracticeProfile,
                  Sub(tool)
-                     Section(tool, "Staffing Mix")
+                     ProfileTests.Section(tool, "Staffing Mix")
                      Assert.IsType(Of CommonStepStaffMix)(tool.LoadedStep)
                      PrintsAndExports(tool, "StaffingMix.xls", "Ann Lee")
                  End Sub, fresh:=False)
@@ -76,9 +76,9 @@ Public Class ProfileMoreTests
         Using db As New DB
             db.SaveUpdateStaff(-1, Today.Year, 4, "Ann Lee", True, Nothing, Nothing, 2, 1.5, 1)
         End Using
-        WithTool(Function(h) h.TileItemPracticeProfile,
+        ProfileTests.WithTool(Function(h) h.TileItemPracticeProfile,
                  Sub(tool)
-                     Section(tool, "Staffing Mix")
+                     ProfileTests.Section(tool, "Staffing Mix")
                      Dim page = Assert.IsType(Of CommonStepStaffMix)(tool.LoadedStep)
                      Dim row = RowOf(page.devGrid, "StaffName", "Ann Lee")
                      TestSupport.Answering(DialogResult.No, Sub() ClickCell(page.devGrid, row, "rdelete"))
@@ -94,10 +94,10 @@ Public Class ProfileMoreTests
 
     <Fact>
     Public Sub TheGoalGridPrintsAPreviewAndExportsItsRows()
-        WithTool(Function(h) h.TileItemGoalSetting,
+        ProfileTests.WithTool(Function(h) h.TileItemGoalSetting,
                  Sub(tool)
-                     Section(tool, "Goal Setting")
-                     Press(tool.ButtonPanelNavigation, 1)
+                     ProfileTests.Section(tool, "Goal Setting")
+                     ProfileTests.Press(tool.ButtonPanelNavigation, 1)
                      Assert.IsType(Of CommonStepGoalSettingEntry)(tool.LoadedStep)
                      PrintsAndExports(tool, "GoalSetting.xls", "Increase collections")
                  End Sub)
@@ -105,10 +105,10 @@ Public Class ProfileMoreTests
 
     <Fact>
     Public Sub TheGoalFilterButtonsShowTheirMeasuresAndUntickingAGoalAsksToRemoveIt()
-        WithTool(Function(h) h.TileItemGoalSetting,
+        ProfileTests.WithTool(Function(h) h.TileItemGoalSetting,
                  Sub(tool)
-                     Section(tool, "Goal Setting")
-                     Press(tool.ButtonPanelNavigation, 1)
+                     ProfileTests.Section(tool, "Goal Setting")
+                     ProfileTests.Press(tool.ButtonPanelNavigation, 1)
                      Dim page = Assert.IsType(Of CommonStepGoalSettingEntry)(tool.LoadedStep)
                      Dim view = page.GridView1
                      Dim all = view.DataRowCount
@@ -126,7 +126,7 @@ Public Class ProfileMoreTests
                      Assert.Equal({"Increase collections"}, measures())
                      Assert.Equal({"Remove any existing goal?"},
                                   TestSupport.Answering(DialogResult.Yes, Sub() TypeCell(page.devGrid, RowOf(page.devGrid, "Measure", "Increase collections"), "IsSelected", "False")).Select(Function(s) s.Split("|"c)(1)))
-                     Press(tool.ButtonPanelNavigation, 1)
+                     ProfileTests.Press(tool.ButtonPanelNavigation, 1)
                      Assert.Empty(tool.DB.GetGoalSettingData(Today.Year).Rows.Cast(Of DataRow).Where(Function(r) Not IsDBNull(r("Goal"))))
                      Assert.Equal(0, tool.DB.GetSelectedGoalCount(Today.Year))
                  End Sub)
@@ -160,7 +160,7 @@ Public Class ProfileMoreTests
     Public Sub TheResultsChartPrintAndExportButtonsShowTheChartThePreviewAndWriteTheFile()
         WithResults(Sub(tool, results)
                         Dim chart As FormPopupChart = Nothing
-                        Handling(Of FormPopupChart)(Sub(f)
+                        ProfileTests.Handling(Of FormPopupChart)(Sub(f)
                                                         chart = f
                                                         f.Close()
                                                     End Sub, Sub() PressMain(tool, "Chart"))
@@ -180,9 +180,9 @@ Public Class ProfileMoreTests
             update.Parameters.AddWithValue("@Score", 3)
             update.ExecuteNonQuery()
         End Using
-        WithTool(Function(h) h.TileItemPracticeReadiness,
+        ProfileTests.WithTool(Function(h) h.TileItemPracticeReadiness,
                  Sub(tool)
-                     Section(tool, "Results")
+                     ProfileTests.Section(tool, "Results")
                      steps(tool, Assert.IsType(Of PracticeReadinessStepResults)(tool.LoadedStep))
                  End Sub, fresh:=False)
     End Sub
@@ -191,7 +191,7 @@ Public Class ProfileMoreTests
     ' folder, answering No to opening it.
     Private Shared Sub PrintsAndExports(tool As ToolControl, suggested As String, text As String)
         Dim preview As PrintPreviewDialog = Nothing
-        Handling(Of PrintPreviewDialog)(Sub(f)
+        ProfileTests.Handling(Of PrintPreviewDialog)(Sub(f)
                                             preview = f
                                             f.Close()
                                         End Sub, Sub() PressMain(tool, "Print"))
@@ -220,38 +220,11 @@ Public Class ProfileMoreTests
         File.Delete(target)
     End Sub
 
-    Private Shared Sub WithTool(tile As Func(Of Home_Screen, DevExpress.XtraEditors.TileItem), steps As Action(Of ToolControl), Optional fresh As Boolean = True)
-        If fresh Then TestSupport.FreshDataFolders()
-        Dim main As New FormMain
-        TestSupport.RunForm(main, Sub()
-                                      Application.DoEvents()
-                                      tile(CType(main.pnlTool.Controls(0), Home_Screen)).PerformItemClick()
-                                      Application.DoEvents()
-                                      steps(CType(main.pnlTool.Controls(0), ToolControl))
-                                  End Sub)
-    End Sub
-
-    ' Clicks a button of the tool's bottom bar (navigation: 0 Previous, 1 Next).
-    Private Shared Sub Press(panel As DevExpress.XtraBars.Docking2010.WindowsUIButtonPanel, index As Integer)
-        panel.Controls.OfType(Of Button)().ElementAt(index).PerformClick()
-        Application.DoEvents()
-    End Sub
-
     ' Clicks the button with this caption in the tool's main bar (Print, Export, Chart).
     Private Shared Sub PressMain(tool As ToolControl, caption As String)
         tool.ButtonPanelMain.Controls.OfType(Of Button).Single(Function(b) b.Text = caption).PerformClick()
         Application.DoEvents()
     End Sub
-
-    Private Shared Sub Section(tool As ToolControl, title As String)
-        Dim label = Descendants(tool.ToolSectionMenuControl1).First(Function(c) Trim(c.Text) = title)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(label, {EventArgs.Empty})
-        Application.DoEvents()
-    End Sub
-
-    Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
-        Return {c}.Concat(c.Controls.Cast(Of Control).SelectMany(Function(x) Descendants(x)))
-    End Function
 
     Private Shared Function Grid(c As Control) As DataGridView
         Return Descendants(c).OfType(Of DataGridView).First()
@@ -276,18 +249,6 @@ Public Class ProfileMoreTests
         GetType(DataGridView).GetMethod("OnCellMouseClick", flags).Invoke(dgv, {New DataGridViewCellMouseEventArgs(col, row, r.Width \ 2, r.Height \ 2, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
         If TypeOf dgv.CurrentCell Is DataGridViewLinkCell Then GetType(DataGridView).GetMethod("OnCellContentClick", flags).Invoke(dgv, {New DataGridViewCellEventArgs(col, row)})
         Application.DoEvents()
-    End Sub
-
-    ' Runs action while a dialog of type T that opens is handled by answer (which closes it).
-    Private Shared Sub Handling(Of T As Form)(answer As Action(Of T), action As Action)
-        Using timer As New Timer With {.Interval = 50}
-            AddHandler timer.Tick, Sub()
-                                       Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
-                                       If f IsNot Nothing Then timer.Stop() : answer(f)
-                                   End Sub
-            timer.Start()
-            action()
-        End Using
     End Sub
 
     ' Types text into the cell of the given display row and field as the user does: select, edit, leave the cell.

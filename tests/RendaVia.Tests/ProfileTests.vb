@@ -4,7 +4,7 @@
 Public Class ProfileTests
 
     ' Opens the tool behind a home tile in a running FormMain, runs steps with the tool, closes without the prompt.
-    Private Shared Sub WithTool(tile As Func(Of Home_Screen, DevExpress.XtraEditors.TileItem), steps As Action(Of ToolControl), Optional fresh As Boolean = True)
+    Friend Shared Sub WithTool(tile As Func(Of Home_Screen, DevExpress.XtraEditors.TileItem), steps As Action(Of ToolControl), Optional fresh As Boolean = True)
         If fresh Then TestSupport.FreshDataFolders()
         Dim main As New FormMain
         TestSupport.RunForm(main, Sub()
@@ -16,13 +16,13 @@ Public Class ProfileTests
     End Sub
 
     ' Clicks a button of the tool's bottom bar (navigation: 0 Previous, 1 Next).
-    Private Shared Sub Press(panel As DevExpress.XtraBars.Docking2010.WindowsUIButtonPanel, index As Integer)
+    Friend Shared Sub Press(panel As DevExpress.XtraBars.Docking2010.WindowsUIButtonPanel, index As Integer)
         panel.Controls.OfType(Of Button)().ElementAt(index).PerformClick()
         Application.DoEvents()
     End Sub
 
     ' Clicks the section of the tool's menu that carries this title.
-    Private Shared Sub Section(tool As ToolControl, title As String)
+    Friend Shared Sub Section(tool As ToolControl, title As String)
         Dim label = tool.ToolSectionMenuControl1.Controls.Cast(Of Control).SelectMany(Function(c) c.Controls.Cast(Of Control)().Concat({c})).First(Function(c) Trim(c.Text) = title)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(label, {EventArgs.Empty})
         Application.DoEvents()
@@ -40,7 +40,7 @@ Public Class ProfileTests
     End Function
 
     ' Runs action while a dialog of type T that opens is handled by answer (which closes it).
-    Private Shared Sub Handling(Of T As Form)(answer As Action(Of T), action As Action)
+    Friend Shared Sub Handling(Of T As Form)(answer As Action(Of T), action As Action)
         Using timer As New Timer With {.Interval = 50}
             AddHandler timer.Tick, Sub()
                                        Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)

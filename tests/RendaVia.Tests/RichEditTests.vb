@@ -13,7 +13,7 @@ Public Class RichEditTests
         TestSupport.RunForm(main, Sub()
                                       Dim tool = VendorSelectionDriving.Open(main)
                                       VendorSelectionDriving.ClickNext(tool)
-                                      VendorSelectionDriving.ClickLink(CType(tool.LoadedStep, VendorSelectionStepCharterAndScope).devRichEditControl, "Projectcharterstep4")
+                                      Driving.ClickLink(CType(tool.LoadedStep, VendorSelectionStepCharterAndScope).devRichEditControl, "Projectcharterstep4")
                                       Dim rich = Assert.IsType(Of VendorSelectionStepCharterAndScope4)(tool.LoadedStep).EditableDocControl1.RichEditControl
                                       Assert.True(File.Exists(copy))
                                       Assert.Contains("Replace the paper charts", rich.Text)
@@ -41,10 +41,10 @@ Public Class RichEditTests
         Dim main As New FormMain
         TestSupport.RunForm(main, Sub()
                                       Dim tool = VendorSelectionDriving.Open(main)
-                                      VendorSelectionDriving.ClickSection(tool, "Demonstrations")
-                                      VendorSelectionDriving.ClickLink(CType(tool.LoadedStep, VendorSelectionStepDemos).devRichEditControl, "Referencechecking")
+                                      Driving.ClickSection(tool, "Demonstrations")
+                                      Driving.ClickLink(CType(tool.LoadedStep, VendorSelectionStepDemos).devRichEditControl, "Referencechecking")
                                       Dim page = Assert.IsType(Of VendorSelectionStepDemos8)(tool.LoadedStep)
-                                      SavingAs(target, Sub() VendorSelectionDriving.Click(page.devHyperLinkExport))
+                                      SavingAs(target, Sub() Driving.Click(page.devHyperLinkExport))
                                   End Sub)
         Dim bytes = File.ReadAllBytes(target)
         Assert.Equal("PK", Text.Encoding.ASCII.GetString(bytes, 0, 2))
@@ -57,7 +57,7 @@ Public Class RichEditTests
                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                            If Not f.Modal OrElse Not f.Visible OrElse f.Tag Is timer Then Continue For
                                            f.Tag = timer
-                                           Dim controls = VendorSelectionDriving.Descendants(f).ToList()
+                                           Dim controls = Driving.Descendants(f).ToList()
                                            controls.OfType(Of ComboBox).First(Function(c) c.Text.EndsWith(".docx")).Text = fileName
                                            f.BeginInvoke(Sub() controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick())
                                        Next

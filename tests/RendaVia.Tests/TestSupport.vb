@@ -113,3 +113,95 @@ Public Module TestSupport
     End Sub
 
 End Module
+
+''' <summary>The user's ways through the program's windows, shared by the tests.</summary>
+Friend Module Driving
+
+    ''' <summary>FormMain on fresh data, with the tutorial's start-up window turned off as its check box does.</summary>
+    Sub WithHome(steps As Action(Of FormMain, Home_Screen))
+        TestSupport.FreshDataFolders()
+        Using db As New DB
+            db.SaveResponse(Common.Tools.WelcomeAndTutorial, "ShowTutorialAtStartUp", "0")
+        End Using
+        Dim main As New FormMain
+        TestSupport.RunForm(main, Sub() steps(main, CType(main.pnlTool.Controls(0), Home_Screen)))
+    End Sub
+
+    ''' <summary>Presses the button with this caption on a button panel.</summary>
+    Sub Press(panel As Control, caption As String)
+        panel.Controls.OfType(Of Button).Single(Function(b) b.Text = caption).PerformClick()
+    End Sub
+
+    ''' <summary>Clicks the section menu's entry with this title.</summary>
+    Sub ClickSection(tool As ToolControl, title As String)
+        Click(Descendants(tool.ToolSectionMenuControl1).OfType(Of Label).First(Function(l) l.Visible AndAlso l.Text.Trim() = title))
+    End Sub
+
+    ''' <summary>A click on a control, as the mouse gives it (Click raised through OnClick).</summary>
+    Sub Click(c As Control)
+        Invoke(c, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>A click on a control as the mouse gives it: button down and up, at its middle or at point.</summary>
+    Sub MouseClick(c As Control, Optional point As Drawing.Point? = Nothing)
+        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Dim p = If(point, New Drawing.Point(c.Width \ 2, c.Height \ 2))
+        Dim at = New IntPtr(p.Y << 16 Or p.X)
+        wndProc.Invoke(c, {Message.Create(c.Handle, &H201, New IntPtr(1), at)})
+        If Not c.IsDisposed Then wndProc.Invoke(c, {Message.Create(c.Handle, &H202, IntPtr.Zero, at)})
+    End Sub
+
+    ''' <summary>Clicks the middle of the text shown (a link's text) in a rich-edit control, with no key held.</summary>
+    Sub ClickLink(edit As DevExpress.XtraRichEdit.RichEditControl, linkText As String)
+        Dim i = edit.Text.IndexOf(linkText, StringComparison.Ordinal)
+        Assert.True(i >= 0, linkText & " is not shown")
+        Dim at = edit.GetPositionFromCharIndex(i + linkText.Length \ 2)
+        edit.Select(0, 0)
+        Invoke(edit, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, at.X + 1, at.Y + 3, 0))
+    End Sub
+
+    ''' <summary>The control and all the controls inside it.</summary>
+    Function Descendants(c As Control) As IEnumerable(Of Control)
+        Return {c}.Concat(c.Controls.Cast(Of Control).SelectMany(Function(x) Descendants(x)))
+    End Function
+
+    ''' <summary>Runs action, which opens a modal form of type T; steps drive that form once it is shown.</summary>
+    Sub WhenShown(Of T As Form)(steps As Action(Of T), action As Action)
+        Dim failure As Exception = Nothing, shown = False
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
+                                       If f Is Nothing Then Return
+                                       timer.Stop()
+                                       shown = True
+                                       Try
+                                           steps(f)
+                                       Catch ex As Exception
+                                           failure = ex
+                                           f.Close()
+                                       End Try
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+        Assert.True(shown, GetType(T).Name & " was not shown")
+    End Sub
+
+    ''' <summary>Calls a control's protected On… method, as Windows Forms does when the user acts.</summary>
+    Sub Invoke(target As Object, method As String, e As EventArgs)
+        Dim m = target.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing)
+        m.Invoke(target, {e})
+    End Sub
+
+    ''' <summary>The text of a printer's file: it is PostScript, which ghostscript (the PDF printer uses it) reads back.</summary>
+    Function PostScriptText(file As String) As String
+        Using gs = Process.Start(New ProcessStartInfo("ps2ascii", """" & file & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim text = gs.StandardOutput.ReadToEnd()
+            gs.WaitForExit()
+            IO.File.Delete(file)
+            Return text
+        End Using
+    End Function
+
+End Module

@@ -19,21 +19,21 @@ Public Class VendorMoreTests
                                       Dim tool = VendorSelectionDriving.Open(main)
                                       VendorSelectionDriving.ClickNext(tool) : VendorSelectionDriving.ClickNext(tool)
                                       Dim charter = Assert.IsType(Of VendorSelectionStepCharterAndScope1)(tool.LoadedStep)
-                                      VendorSelectionDriving.Click(charter.devLinkInsertPurpose)
+                                      Driving.Click(charter.devLinkInsertPurpose)
                                       Assert.Equal(tool.DB.GetLookupValue(Common.Tools.VendorSelection, "vendor_selection_project_charter_and_scope_sample_text_purpose"), charter.devMemoPurpose.Text)
 
-                                      VendorSelectionDriving.ClickSection(tool, "EHR Plan")
+                                      Driving.ClickSection(tool, "EHR Plan")
                                       For i = 1 To 3 : VendorSelectionDriving.ClickNext(tool) : Next
                                       Dim plan = Assert.IsType(Of VendorSelectionStepEHRPlan1)(tool.LoadedStep)
                                       For Each link In {plan.devLinkInsertOrganizationOrSpecialty, plan.devLinkInsertPayerMix, plan.devLinkInsertLocation}
-                                          Assert.Empty(TestSupport.Answering(DialogResult.Yes, Sub() VendorSelectionDriving.Click(link)))
+                                          Assert.Empty(TestSupport.Answering(DialogResult.Yes, Sub() Driving.Click(link)))
                                       Next
                                       Assert.Equal("Our type of organization is FQHC." & Environment.NewLine & "Our specialities are Family Practice, Oncology." & Environment.NewLine, plan.devMemoOrg.Text)
                                       Assert.Contains("PPO: 40" & Environment.NewLine & "HMO: " & Environment.NewLine, plan.devMemoPayerMix.Text)
                                       plan.devMemoLocation.Text = "Two towns"
-                                      Assert.Equal({"Vendor Selection|Replace existing text?"}, TestSupport.Answering(DialogResult.No, Sub() VendorSelectionDriving.Click(plan.devLinkInsertLocation)))
+                                      Assert.Equal({"Vendor Selection|Replace existing text?"}, TestSupport.Answering(DialogResult.No, Sub() Driving.Click(plan.devLinkInsertLocation)))
                                       Assert.Equal("Two towns", plan.devMemoLocation.Text)
-                                      TestSupport.Answering(DialogResult.Yes, Sub() VendorSelectionDriving.Click(plan.devLinkInsertLocation))
+                                      TestSupport.Answering(DialogResult.Yes, Sub() Driving.Click(plan.devLinkInsertLocation))
                                       Assert.Equal("Our geographical area is rural." & Environment.NewLine, plan.devMemoLocation.Text)
 
                                       VendorSelectionDriving.ClickNext(tool)
@@ -58,7 +58,7 @@ Public Class VendorMoreTests
         Dim main As New FormMain
         TestSupport.RunForm(main, Sub()
                                       Dim tool = VendorSelectionDriving.Open(main)
-                                      VendorSelectionDriving.ClickSection(tool, "Requirements for RFP")
+                                      Driving.ClickSection(tool, "Requirements for RFP")
                                       VendorSelectionDriving.ClickNext(tool)
                                       Dim rfp = Assert.IsType(Of VendorSelectionStepRequirementsForRFP1)(tool.LoadedStep)
                                       rfp.devDateIssueRFP.EditValue = #3/4/2026#
@@ -76,8 +76,8 @@ Public Class VendorMoreTests
         Dim main As New FormMain
         TestSupport.RunForm(main, Sub()
                                       Dim tool = VendorSelectionDriving.Open(main)
-                                      VendorSelectionDriving.ClickSection(tool, "Demonstrations")
-                                      VendorSelectionDriving.ClickLink(CType(tool.LoadedStep, VendorSelectionStepDemos).devRichEditControl, "Referencechecking")
+                                      Driving.ClickSection(tool, "Demonstrations")
+                                      Driving.ClickLink(CType(tool.LoadedStep, VendorSelectionStepDemos).devRichEditControl, "Referencechecking")
                                       VendorSelectionDriving.ClickNext(tool)
                                       Dim scoring = Assert.IsType(Of VendorSelectionStepDemos9)(tool.LoadedStep)
                                       Assert.Equal({"Add Vendor Reference"}, AddReference(scoring, "Acme EHR", "Pat"))
@@ -126,7 +126,7 @@ Public Class VendorMoreTests
         TestSupport.RunForm(main, Sub()
                                       Dim tool = VendorSelectionDriving.Open(main)
                                       Assert.Equal("", tool.DB.GetResponse(Common.Tools.VendorSelection, "ToolCompleted"))
-                                      VendorSelectionDriving.ClickSection(tool, "Finalize the Contract")
+                                      Driving.ClickSection(tool, "Finalize the Contract")
                                       Assert.IsType(Of VendorSelectionStepToolComplete)(tool.LoadedStep)
                                       Assert.Equal("1", tool.DB.GetResponse(Common.Tools.VendorSelection, "ToolCompleted"))
                                       VendorSelectionDriving.ClickNext(tool)
@@ -151,10 +151,10 @@ Public Class VendorMoreTests
                                       Dim sheet = page.EmbeddedSpreadsheetControl1.SpreadsheetControl
                                       Dim grid = ProjectManagementTests.Grids(sheet).First()
                                       ProjectManagementTests.TypeInto(grid, grid.Rows(6).Cells(5), "Open")
-                                      SavingAs(exported, Sub() VendorSelectionDriving.Click(page.devHyperLinkExport))
+                                      SavingAs(exported, Sub() Driving.Click(page.devHyperLinkExport))
                                       Assert.Equal("Open", Loaded(exported).Cells("F7").DisplayText)
 
-                                      Dim reload = VendorSelectionDriving.Descendants(page).OfType(Of ToolStrip).SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)).First(Function(i) i.Text = "Reload Template")
+                                      Dim reload = Driving.Descendants(page).OfType(Of ToolStrip).SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)).First(Function(i) i.Text = "Reload Template")
                                       Dim asked = TestSupport.Answering(DialogResult.Yes, Sub() reload.PerformClick())
                                       Assert.Equal(2, asked.Count)
                                       Assert.Equal("", sheet.ActiveWorksheet.Cells("F7").DisplayText)
@@ -186,10 +186,10 @@ Public Class VendorMoreTests
                                           End If
                                           ProjectManagementTests.ClickNext(tool)
                                       Next
-                                      VendorSelectionDriving.ClickSection(tool, "Best Practices")
+                                      Driving.ClickSection(tool, "Best Practices")
                                       ProjectManagementTests.ClickNext(tool)
                                       Dim page = Assert.IsType(Of VendorManagementBestPractices1)(tool.LoadedStep)
-                                      SavingAs(exported, Sub() VendorSelectionDriving.Click(page.devHyperLinkExport))
+                                      SavingAs(exported, Sub() Driving.Click(page.devHyperLinkExport))
                                   End Sub)
         Using saved As New RichTextBox
             saved.Rtf = File.ReadAllText(exported)
@@ -204,7 +204,7 @@ Public Class VendorMoreTests
         TestSupport.RunForm(main, Sub()
                                       CType(main.pnlTool.Controls(0), Home_Screen).TileItemProjectManagementPlan.PerformItemClick()
                                       Dim tool = CType(main.pnlTool.Controls(0), ProjectManagementTool)
-                                      VendorSelectionDriving.ClickSection(tool, "Project Management Templates")
+                                      Driving.ClickSection(tool, "Project Management Templates")
                                       Dim page = Assert.IsType(Of ProjectManagementStepTemplate)(tool.LoadedStep)
                                       Assert.Equal(ContentText(tool.DB.GetLookupValue(Common.Tools.ProjectManagementPlan, "project_management_tool_template_page")), page.devRichEditControl.Text.Trim())
                                   End Sub)
@@ -213,7 +213,7 @@ Public Class VendorMoreTests
     Private Shared Function OpenVendorManagement(main As FormMain, section As String) As VendorManagementTool
         CType(main.pnlTool.Controls(0), Home_Screen).TileItemVendorManagement.PerformItemClick()
         Dim tool = CType(main.pnlTool.Controls(0), VendorManagementTool)
-        VendorSelectionDriving.ClickSection(tool, section)
+        Driving.ClickSection(tool, section)
         Return tool
     End Function
 
@@ -231,7 +231,7 @@ Public Class VendorMoreTests
                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                            If Not f.Modal OrElse Not f.Visible OrElse f.Tag Is timer Then Continue For
                                            f.Tag = timer
-                                           Dim controls = VendorSelectionDriving.Descendants(f).ToList()
+                                           Dim controls = Driving.Descendants(f).ToList()
                                            controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
                                            f.BeginInvoke(Sub() controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick())
                                        Next

@@ -9,7 +9,7 @@ Public Class VendorSelectionTests
         Dim main As New FormMain
         TestSupport.RunForm(main, Sub()
                                       Dim tool = VendorSelectionDriving.Open(main)
-                                      VendorSelectionDriving.ClickSection(tool, "Site Visits")
+                                      Driving.ClickSection(tool, "Site Visits")
                                       Dim page = Assert.IsType(Of VendorSelectionStepSiteVisits)(tool.LoadedStep)
                                       Using db As New DB, expected As New RichTextBox
                                           expected.Rtf = db.GetLookupValue(Common.Tools.VendorSelection, VendorSelectionCommon.lookup_site_visits_intro)
@@ -25,10 +25,10 @@ Public Class VendorSelectionTests
         TestSupport.RunForm(main, Sub()
                                       Dim tool = VendorSelectionDriving.Open(main)
                                       VendorSelectionDriving.ClickNext(tool)
-                                      Dim asked = TestSupport.Answering(DialogResult.Cancel, Sub() VendorSelectionDriving.ClickLink(CType(tool.LoadedStep, VendorSelectionStepCharterAndScope).devRichEditControl, "Implementationphaseintroduction"))
+                                      Dim asked = TestSupport.Answering(DialogResult.Cancel, Sub() Driving.ClickLink(CType(tool.LoadedStep, VendorSelectionStepCharterAndScope).devRichEditControl, "Implementationphaseintroduction"))
                                       Assert.Single(asked)
                                       Assert.Same(tool, main.pnlTool.Controls(0))
-                                      VendorSelectionDriving.ClickLink(CType(tool.LoadedStep, VendorSelectionStepCharterAndScope).devRichEditControl, "Projectcharterstep1")
+                                      Driving.ClickLink(CType(tool.LoadedStep, VendorSelectionStepCharterAndScope).devRichEditControl, "Projectcharterstep1")
                                       Assert.IsType(Of VendorSelectionStepCharterAndScope1)(tool.LoadedStep)
                                   End Sub)
     End Sub
@@ -39,8 +39,8 @@ Public Class VendorSelectionTests
         Dim main As New FormMain
         TestSupport.RunForm(main, Sub()
                                       Dim tool = VendorSelectionDriving.Open(main)
-                                      VendorSelectionDriving.ClickSection(tool, "Demonstrations")
-                                      VendorSelectionDriving.ClickLink(CType(tool.LoadedStep, VendorSelectionStepDemos).devRichEditControl, "Evaluatescenarios")
+                                      Driving.ClickSection(tool, "Demonstrations")
+                                      Driving.ClickLink(CType(tool.LoadedStep, VendorSelectionStepDemos).devRichEditControl, "Evaluatescenarios")
                                       VendorSelectionDriving.ClickNext(tool)
                                       Dim scoring = Assert.IsType(Of VendorSelectionStepDemos5)(tool.LoadedStep)
                                       Assert.Empty(AddEvaluation(scoring, "Acme EHR", "Dana"))
@@ -63,7 +63,7 @@ Public Class VendorSelectionTests
                                            Dim add = TryCast(f, FormVSAddEvaluation)
                                            If add Is Nothing Then
                                                Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)?.GetValue(f)
-                                               seen.Add(f.Text & "|" & If(text, String.Join(" ", VendorSelectionDriving.Descendants(f).Select(Function(c) c.Text))))
+                                               seen.Add(f.Text & "|" & If(text, String.Join(" ", Driving.Descendants(f).Skip(1).Select(Function(c) c.Text))))
                                                f.DialogResult = DialogResult.OK
                                            ElseIf seen.Count > 0 Then
                                                add.BeginInvoke(Sub() add.devButtonCancel.PerformClick())
@@ -98,28 +98,5 @@ Friend Module VendorSelectionDriving
     Sub ClickPrevious(tool As ToolControl)
         tool.ButtonPanelNavigation.Controls.OfType(Of Button).Single(Function(b) b.Text = "Previous").PerformClick()
     End Sub
-
-    ''' <summary>Clicks the section menu's entry with this title.</summary>
-    Sub ClickSection(tool As ToolControl, title As String)
-        Click(Descendants(tool.ToolSectionMenuControl1).OfType(Of Label).First(Function(l) l.Visible AndAlso l.Text.Trim() = title))
-    End Sub
-
-    ''' <summary>A click on a control, as the mouse gives it (Click raised through OnClick).</summary>
-    Sub Click(c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>Clicks the middle of the text shown (a link's text) in a rich-edit control, with no key held.</summary>
-    Sub ClickLink(rich As DevExpress.XtraRichEdit.RichEditControl, shown As String)
-        Dim i = rich.Text.IndexOf(shown, StringComparison.Ordinal)
-        Assert.True(i >= 0, shown & " is not shown")
-        Dim pt = rich.GetPositionFromCharIndex(i + shown.Length \ 2)
-        Dim args As New MouseEventArgs(MouseButtons.Left, 1, pt.X + 1, pt.Y + 2, 0)
-        GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(rich, {args})
-    End Sub
-
-    Function Descendants(c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Descendants(x)))
-    End Function
 
 End Module
