@@ -27,19 +27,40 @@ CREATE TABLE CI_MeasureTemplate (MeasureTemplateID INT PRIMARY KEY, TypeSubTypeI
   IsSSP BOOLEAN DEFAULT 0, SSPID TEXT COLLATE NOCASE, SSPThresholdType TEXT COLLATE NOCASE, SSPThreshold TEXT COLLATE NOCASE, SSPType TEXT COLLATE NOCASE,
   IsACO BOOLEAN DEFAULT 0, ACOID TEXT COLLATE NOCASE, ACOThresholdType TEXT COLLATE NOCASE, ACOThreshold TEXT COLLATE NOCASE, ACOType TEXT COLLATE NOCASE,
   Comments TEXT COLLATE NOCASE, Comments_Time TEXT COLLATE NOCASE);
+-- What each ROI measure draws on for the ROI summary: its type (Financial_Rev, Financial_Exp, Financial_Lbr, Mortality), the income statement accounts (Code),
+-- the detail's goal label and order, whether its ROI counts the practice's performance and goal (needcal) and its time savings (Timecal), and defaults.
+CREATE TABLE CI_MeasureTemplateROI (MeasureTemplateID INT, type TEXT COLLATE NOCASE, Code TEXT COLLATE NOCASE, goaltype TEXT COLLATE NOCASE, sort INT, needcal BOOLEAN DEFAULT 0, Timecal BOOLEAN DEFAULT 0,
+  default1 REAL, default1_desc TEXT COLLATE NOCASE, default2 REAL, default2_desc TEXT COLLATE NOCASE);
 CREATE TABLE CI_GoalSettingActionPlan (GoalSettingActionPlanID INTEGER PRIMARY KEY, MeasureTemplateID INT, YearValue INT, PracticeID INT, DataEntryType TEXT COLLATE NOCASE, Goal REAL, IsSelected BOOLEAN, Comment TEXT COLLATE NOCASE, StepsForImprovement TEXT COLLATE NOCASE);
 CREATE TABLE CI_Performance (PerformanceID INTEGER PRIMARY KEY, PracticeID INT, MeasureTemplateID INT, PeriodType INT, PerformanceDate DATETIME, MonthValue INT, QuarterValue INT, YearValue INT, PracticeAverage REAL, Comment TEXT COLLATE NOCASE, GoalSettingActionPlanID INT);
 CREATE TABLE CI_PerformanceProvider (PerformanceProviderID INTEGER PRIMARY KEY, PerformanceID INT, StaffID INT, NumeratorValue REAL, DenominatorValue REAL, AverageValue REAL);
 CREATE TABLE CI_GoalsObjectivesUnitsOfMeasure (UnitOfMeasure TEXT COLLATE NOCASE, SortValue INT);
 CREATE TABLE CI_MeasuresGoalsObjectives (ID INT PRIMARY KEY, Type TEXT COLLATE NOCASE, TypeSubTypeID INT, Measure TEXT COLLATE NOCASE, UnitOfMeasure TEXT COLLATE NOCASE, Practice REAL, Average REAL, Goal REAL, Selected BOOLEAN DEFAULT 0, MType TEXT COLLATE NOCASE, Help TEXT COLLATE NOCASE, LookupCode TEXT COLLATE NOCASE, HasPopup BOOLEAN DEFAULT 0, Citation TEXT COLLATE NOCASE, SortValue INT, NQF TEXT COLLATE NOCASE, ConditionCategory TEXT COLLATE NOCASE, OtherRelatedPrograms TEXT COLLATE NOCASE, MUNumber TEXT COLLATE NOCASE, Stage TEXT COLLATE NOCASE, MeasureType TEXT COLLATE NOCASE, Threshold TEXT COLLATE NOCASE, ExclusionAvailable BOOLEAN DEFAULT 0, ExclusionSelected BOOLEAN DEFAULT 0, HelpURL TEXT COLLATE NOCASE, StepsForImprovement TEXT COLLATE NOCASE, RemoveFromActionPlan BOOLEAN DEFAULT 0);
--- ROI summary objects (Jet saved queries whose definitions are not in the program): tables with the columns the program reads.
-CREATE TABLE CI_Final (ID INTEGER PRIMARY KEY, type TEXT COLLATE NOCASE, PracticeID INT, YearValue INT, Measure TEXT COLLATE NOCASE, ROIToDate REAL, ROIGoal REAL, ROIToDateL REAL, ROIGoalL REAL, LookupCode TEXT COLLATE NOCASE, HasPopup BOOLEAN DEFAULT 0);
-CREATE TABLE CI_FinalSum (type TEXT COLLATE NOCASE, PracticeID INT, YearValue INT, Total REAL, TotalL REAL);
-CREATE TABLE CI_FinalSum_Mortality (type TEXT COLLATE NOCASE, MPracticeID INT, MYearValue INT, Total REAL);
-CREATE TABLE CI_ITCosts (type TEXT COLLATE NOCASE, PracticeID INT, YearValue INT, Total REAL);
-CREATE TABLE CI_Details (Measure TEXT COLLATE NOCASE, PracticeID INT, YearValue INT, goaltype TEXT COLLATE NOCASE, Category TEXT COLLATE NOCASE, Amount1 REAL, Amount5 REAL, Amount7 REAL, sort INT, Practice REAL, Goal REAL, needcal BOOLEAN DEFAULT 0, PatientNum1 REAL, StaffFTENum REAL, default1 REAL, default1_desc TEXT COLLATE NOCASE, default2 REAL, default2_desc TEXT COLLATE NOCASE, MeasureTemplateID INT);
-CREATE TABLE CI_Details_TimeLbr (Measure TEXT COLLATE NOCASE, PracticeID INT, YearValue INT, Category TEXT COLLATE NOCASE, Amount5 REAL, AmountTime REAL, AmountLbr REAL, Timecal BOOLEAN DEFAULT 0, MeasureTemplateID INT);
-CREATE TABLE CI_Details_mortality_f (Measure TEXT COLLATE NOCASE, ROIToDate REAL, ROIGoal REAL, MPracticeID INT, MYearValue INT, MMeasureTemplateID INT, PracticeID INT, YearValue INT, Amount5 REAL, Practice REAL, Goal REAL, needcal BOOLEAN DEFAULT 0);
+-- ROI summary objects (saved queries in Jet): views over the user's goals, performance, income statement, patient visits and staff.
+-- One CI_Details row per ROI measure's account (CI_MeasureTemplateROI) for each practice and year with goal rows; the ROI of an amount is
+-- Amount x Practice/100 (to date) and Amount x Goal/100 (goal) when needcal, else the amount, as ROI Details (FormSummary1) counts it.
+CREATE VIEW CI_Details AS SELECT CI_MeasureTemplate.Measure, g.PracticeID, g.YearValue, r.goaltype, a.Account AS Category, i.Amount AS Amount1, i.Amount AS Amount5, i.Amount AS Amount7, r.sort,
+  (SELECT AVG(p.PracticeAverage) FROM CI_Performance p WHERE p.MeasureTemplateID = g.MeasureTemplateID AND p.PracticeID = g.PracticeID AND p.YearValue = g.YearValue) AS Practice, g.Goal, r.needcal,
+  (SELECT SUM(m.PatientNum) FROM CI_PatientMix m WHERE m.Variable = 'patients_visits' AND m.PracticeID = g.PracticeID AND m.YearValue = g.YearValue) AS PatientNum1,
+  (SELECT SUM(s.FTE) FROM Staff s WHERE s.PracticeID = g.PracticeID AND s.YearValue = g.YearValue) AS StaffFTENum,
+  r.default1, r.default1_desc, r.default2, r.default2_desc, g.MeasureTemplateID, r.type, r.Timecal
+  FROM CI_GoalSettingActionPlan g JOIN CI_MeasureTemplate ON CI_MeasureTemplate.MeasureTemplateID = g.MeasureTemplateID AND CI_MeasureTemplate.IsROI
+  JOIN CI_MeasureTemplateROI r ON r.MeasureTemplateID = g.MeasureTemplateID JOIN CI_IncomeStatementTemplate a ON a.Code = r.Code
+  LEFT JOIN CI_IncomeStatement i ON i.IncomeStatementTemplateID = a.IncomeStatementTemplateID AND i.PracticeID = g.PracticeID AND i.YearValue = g.YearValue;
+CREATE VIEW CI_Details_TimeLbr AS SELECT Measure, PracticeID, YearValue, Category, Amount5, Amount5 AS AmountTime, Amount5 AS AmountLbr, Timecal, MeasureTemplateID FROM CI_Details;
+-- Time savings (ROIToDate, ROIGoal of Financial_Lbr) count the Timecal rows as the time details do; the L columns count every row.
+CREATE VIEW CI_Final AS SELECT MeasureTemplateID AS ID, type, PracticeID, YearValue, Measure,
+  TOTAL(IIF(type <> 'Financial_Lbr' OR Timecal, ROIToDate, 0)) AS ROIToDate, TOTAL(IIF(type <> 'Financial_Lbr' OR Timecal, ROIGoal, 0)) AS ROIGoal,
+  TOTAL(ROIToDate) AS ROIToDateL, TOTAL(ROIGoal) AS ROIGoalL, NULL AS LookupCode, 1 AS HasPopup
+  FROM (SELECT *, IIF(needcal, Amount1 * IFNULL(Practice, 0) / 100, Amount1) AS ROIToDate, IIF(needcal, Amount1 * IFNULL(Goal, 0) / 100, Amount1) AS ROIGoal FROM CI_Details)
+  GROUP BY type, MeasureTemplateID, Measure, PracticeID, YearValue;
+CREATE VIEW CI_FinalSum AS SELECT type, PracticeID, YearValue, TOTAL(ROIToDate) AS Total, TOTAL(ROIToDateL) AS TotalL FROM CI_Final GROUP BY type, PracticeID, YearValue;
+CREATE VIEW CI_Details_mortality_f AS SELECT Measure, IIF(needcal, Amount5 * IFNULL(Practice, 0) / 100, Amount5) AS ROIToDate, IIF(needcal, Amount5 * IFNULL(Goal, 0) / 100, Amount5) AS ROIGoal,
+  PracticeID AS MPracticeID, YearValue AS MYearValue, MeasureTemplateID AS MMeasureTemplateID, PracticeID, YearValue, Amount5, Practice, Goal, needcal
+  FROM (SELECT Measure, PracticeID, YearValue, MeasureTemplateID, TOTAL(Amount5) AS Amount5, Practice, Goal, needcal FROM CI_Details WHERE type = 'Mortality' GROUP BY MeasureTemplateID, Measure, PracticeID, YearValue);
+CREATE VIEW CI_FinalSum_Mortality AS SELECT 'Mortality' AS type, MPracticeID, MYearValue, TOTAL(ROIToDate) AS Total FROM CI_Details_mortality_f GROUP BY MPracticeID, MYearValue;
+CREATE VIEW CI_ITCosts AS SELECT 'IT_Costs' AS type, i.PracticeID, i.YearValue, TOTAL(i.Amount) AS Total
+  FROM CI_IncomeStatement i JOIN CI_IncomeStatementTemplate a ON a.IncomeStatementTemplateID = i.IncomeStatementTemplateID WHERE a.Code IN ('EXPITANN', 'EXPITACQ') GROUP BY i.PracticeID, i.YearValue;
 CREATE TABLE EHRImplementationTimeline (TimelineID INT PRIMARY KEY, SortValue INT, "Group" TEXT COLLATE NOCASE, Task TEXT COLLATE NOCASE, PlannedStartDate DATETIME, PlannedEndDate DATETIME, ActualStartDate DATETIME, ActualEndDate DATETIME);
 CREATE TABLE PR_SectionTopic (SectionTopicID INT PRIMARY KEY, Section TEXT COLLATE NOCASE, Topic TEXT COLLATE NOCASE, SectionSortValue INT, TopicSortValue INT, Guidance TEXT COLLATE NOCASE NOT NULL DEFAULT '');
 CREATE TABLE PR_Resource (ResourceID INT PRIMARY KEY, SectionTopicID INT, LinkTitle TEXT COLLATE NOCASE, LinkURL TEXT COLLATE NOCASE);
@@ -409,6 +430,8 @@ INSERT INTO CI_MeasureTemplate (MeasureTemplateID, TypeSubTypeID, Measure, DataE
 INSERT INTO CI_MeasureTemplate (MeasureTemplateID, TypeSubTypeID, Measure, DataEntryType, SortValue, NQF, ConditionCategory, Average, IsROI) VALUES (4, 4, 'Diabetes: HbA1c control', 'R', 4, '0059', 'Diabetes', 70.0, 0);
 INSERT INTO CI_MeasureTemplate (MeasureTemplateID, TypeSubTypeID, Measure, DataEntryType, SortValue, NQF, ConditionCategory, Average, IsROI) VALUES (5, 5, 'Controlling high blood pressure', 'P', 5, '0018', 'Hypertension', 65.0, 0);
 INSERT INTO CI_MeasureTemplate (MeasureTemplateID, TypeSubTypeID, Measure, DataEntryType, SortValue, NQF, ConditionCategory, Average, IsROI) VALUES (6, 6, 'Patients satisfied with care', 'P', 6, 'N/A', '', 80.0, 0);
+INSERT INTO CI_MeasureTemplateROI VALUES (1, 'Financial_Rev', 'REVCOLLFEESERVICE', 'Revenue', 1, 1, 0, NULL, NULL, NULL, NULL);
+INSERT INTO CI_MeasureTemplateROI VALUES (1, 'Financial_Rev', 'REVCOLLMEDMAT', 'Revenue', 2, 1, 0, NULL, NULL, NULL, NULL);
 INSERT INTO PR_SectionTopic VALUES (1, 'Leadership', 'Vision', 1, 1, 'Guidance for Leadership: Vision.');
 INSERT INTO PR_SectionTopic VALUES (2, 'Leadership', 'Commitment', 1, 2, 'Guidance for Leadership: Commitment.');
 INSERT INTO PR_SectionTopic VALUES (3, 'Workflow', 'Processes', 2, 1, 'Guidance for Workflow: Processes.');

@@ -110,34 +110,38 @@ Public Class ContinuousImprovementTests
     End Sub
 
     <Fact>
-    Public Sub RoiSummaryShowsTheYearsMeasuresAsDollarsAndLinksTheOnesWithDetails()
+    Public Sub RoiSummaryShowsTheMeasuresRoiAndItsDetailsWindowSavesTheGoal()
         TestSupport.FreshDataFolders()
+        Dim year As Integer
         Using db As New DB
-            Dim year = New FiscalYear(Today, db).StartYear
-            For Each row In {New Object() {"Increase collections", 1234.5, 1}, New Object() {"Reduce no-shows", 300, 0}}
-                Dim insert = db.ConfigureUpdateCommand("insert into CI_Final (type, PracticeID, YearValue, Measure, ROIToDate, ROIGoal, HasPopup) values ('Financial_Rev', 1, ?, ?, ?, 2000, ?)")
-                insert.Parameters.AddWithValue("@YearValue", year)
-                insert.Parameters.AddWithValue("@Measure", row(0))
-                insert.Parameters.AddWithValue("@ROIToDate", row(1))
-                insert.Parameters.AddWithValue("@HasPopup", row(2))
-                insert.ExecuteNonQuery()
-            Next
+            year = New FiscalYear(Today, db).StartYear
+            DBTests.EnterRoiYear(db, year)
         End Using
         Dim main As New FormMain
         TestSupport.RunForm(main, Sub()
                                       Dim tool = OpenTool(main)
                                       ClickSection(tool, "ROI Summary")
                                       ClickButton(tool, "Next")
+                                      Dim totals = Assert.IsType(Of ContinuousImprovementStepResultsSummary)(tool.LoadedStep)
+                                      Assert.Equal({"$205,000", "$15,000", "$190,000"}, {totals.LblRevenueSum, totals.LblITCosts, totals.LblInvestment}.Select(Function(l) l.Text.Trim()))
                                       ClickButton(tool, "Next")
                                       Dim summary = Assert.IsType(Of ContinuousImprovementStepResultsSummary1)(tool.LoadedStep)
-                                      Assert.Equal("$1,235", Shown(summary.devGridFinancial, 0, "ROIToDate").Value)
-                                      Assert.Equal("$2,000", Shown(summary.devGridFinancial, 0, "ROIGoal").Value)
+                                      Assert.Equal("$205,000", Shown(summary.devGridFinancial, 0, "ROIToDate").Value)
+                                      Assert.Equal("$237,500", Shown(summary.devGridFinancial, 0, "ROIGoal").Value)
                                       Dim linked = Shown(summary.devGridFinancial, 0, "Measure").CellStyle
                                       Assert.Equal(System.Drawing.Color.Blue, linked.ForeColor)
                                       Assert.True(linked.Font.Underline)
-                                      Assert.NotEqual(System.Drawing.Color.Blue, Shown(summary.devGridFinancial, 1, "Measure").CellStyle.ForeColor)
-                                      Dim asked = WithDialog(Of FormSummary1)(Sub(f) f.Close(), Sub() ClickCell(summary.devGridFinancial, 0, "Measure", 5))
-                                      Assert.Contains("Increase collections", Assert.Single(asked))
+                                      Dim figures As String() = Nothing, saved As List(Of String) = Nothing
+                                      WithDialog(Of FormSummary1)(Sub(f)
+                                                                      TypeInCell(f.DevGrid1, 0, "Fiscal Year ROI Goal", "90")
+                                                                      figures = {f.LblROI.Text.Trim(), f.LblFutureROI.Text.Trim()}
+                                                                      saved = TestSupport.Answering(DialogResult.OK, Sub() ClickButton(f, "Save"))
+                                                                  End Sub, Sub() ClickCell(summary.devGridFinancial, 0, "Measure", 5))
+                                      Assert.Equal({"$205,000", "$225,000"}, figures)
+                                      Assert.Contains(saved, Function(text) text.EndsWith("|Data updated."))
+                                      Using db As New DB
+                                          Assert.Equal(90.0, CDbl(db.GetGoalSettingData(year).Select("MeasureTemplateID = 1")(0)("Goal")))
+                                      End Using
                                   End Sub)
     End Sub
 

@@ -150,4 +150,43 @@ Public Class DBTests
         Assert.True(_db.GetToolPagesMatchingSearchCriteria("*").Rows.Count > found.Rows.Count)
     End Sub
 
+    <Fact>
+    Public Sub RoiSummaryAndDetailsAreComputedFromTheYearsIncomeGoalAndPerformance()
+        EnterRoiYear(_db, 2014)
+        Assert.Equal(205000.0, CDbl(_db.CISummaryFormGetSumData("Financial_Rev", 2014).Rows(0)("Total")))
+        Assert.Equal(15000.0, CDbl(_db.CISummaryFormGetITData("IT_Costs", 2014).Rows(0)("Total")))
+        Dim measure As DataRow = _db.CISummary1FormGetMergeData("Financial_Rev", 2014).Rows(0)
+        Assert.Equal({"Increase collections", "205000", "237500"}, {measure("Measure"), measure("ROIToDate"), measure("ROIGoal")}.Select(Function(v) v.ToString()))
+        Dim details = _db.CISummary1FormGetPassData("Increase collections", 2014).Rows.Cast(Of DataRow)
+        Assert.Equal({"Revcollfeeservice 200000", "Revcollmedmat 50000"}, details.Select(Function(r) r("Revenue Variables").ToString() & " " & r("Amount").ToString()))
+        Dim percent As DataRow = _db.CISummary1FormGetPercentData("Increase collections", 2014).Rows(0)
+        Assert.Equal({82.0, 95.0}, {CDbl(percent("Practice to Date")), CDbl(percent("Fiscal Year ROI Goal"))})
+    End Sub
+
+    ''' <summary>
+    ''' Enters a year as the Continuous Improvement pages save it: for the ROI measure "Increase collections" its
+    ''' collections accounts (200,000 and 50,000) and IT costs (15,000), its goal (95%) and two months' performance (80%, 84%).
+    ''' </summary>
+    Friend Shared Sub EnterRoiYear(db As DB, year As Integer)
+        db.AddIncomeStatement(year)
+        Dim amounts As New Dictionary(Of String, Decimal) From {{"REVCOLLFEESERVICE", 200000D}, {"REVCOLLMEDMAT", 50000D}, {"EXPITANN", 12000D}, {"EXPITACQ", 3000D}}
+        For Each row As DataRow In db.GetIncomeStatementData(year).Rows
+            If Not amounts.ContainsKey(CStr(row("Code"))) Then Continue For
+            Dim update = db.ConfigureUpdateCommand("Update CI_IncomeStatement set Amount = ? where IncomeStatementID = ?")
+            update.Parameters.AddWithValue("@Amount", amounts(CStr(row("Code"))))
+            update.Parameters.AddWithValue("@IncomeStatementID", row("IncomeStatementID"))
+            update.ExecuteNonQuery()
+        Next
+        db.AddGoalSetting(year)
+        db.FormSummary1UpdateGoalSettingActionPlan(95, True, 1, 1, year)
+        For Each monthAverage In New Dictionary(Of Integer, Integer) From {{11, 80}, {12, 84}}
+            Dim tracked As New DataTable
+            tracked.Load(db.ConfigureSelectCommand(db.InsertPerformanceDataAndGetSQL(ContinuousImprovementCommon.TrackingPeriods.Month, New FiscalYear(Today, db), year, 4, monthAverage.Key, 1)).ExecuteReader(CommandBehavior.Default))
+            Dim update = db.ConfigureUpdateCommand("Update CI_Performance set PracticeAverage = ? where PerformanceID = ?")
+            update.Parameters.AddWithValue("@PracticeAverage", monthAverage.Value)
+            update.Parameters.AddWithValue("@PerformanceID", tracked.Rows(0)("PerformanceID"))
+            update.ExecuteNonQuery()
+        Next
+    End Sub
+
 End Class
