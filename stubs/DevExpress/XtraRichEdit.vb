@@ -181,7 +181,7 @@ Namespace DevExpress.XtraRichEdit
         ''' <summary>Mono's text box draws no zoom factor: the document's font sizes are scaled from its unzoomed RTF instead.</summary>
         Friend Sub ShowZoom(z As Single)
             If z = _shownZoom OrElse Not Rtf.StartsWith("{\rtf") Then Return
-            If _shownZoom = 1 Then _unzoomedRtf = Rtf
+            If _shownZoom = 1 Then _unzoomedRtf = Formats.CleanRtf(Rtf)
             Dim sel = SelectionStart
             SetRtfUntracked(System.Text.RegularExpressions.Regex.Replace(_unzoomedRtf, "\\fs(\d+)", Function(m) "\fs" & Math.Max(1, CInt(CInt(m.Groups(1).Value) * z))))
             Me.Select(sel, 0)
@@ -202,9 +202,15 @@ Namespace DevExpress.XtraRichEdit
         Friend Sub InsertRtf(pos As Integer, rtf As String)
             Dim found As New List(Of API.Native.Hyperlink)
             If rtf.TrimStart().StartsWith("{\rtf") Then rtf = Resolve(rtf, found) Else rtf = "{\rtf1\ansi " & RtfWriter.Esc(rtf) & "}"
+            ' Mono keeps an inserted closing \par inside its line: the last paragraph is ended as text.
+            Dim ended = Formats.CleanRtf(rtf) <> rtf
             Edit(Sub()
+                     Dim before = TextLength
                      Me.Select(pos, 0)
-                     SelectedRtf = rtf
+                     SelectedRtf = Formats.CleanRtf(rtf)
+                     If Not ended Then Return
+                     Me.Select(pos + TextLength - before, 0)
+                     SelectedText = vbLf
                  End Sub)
             For Each l In found
                 l.Start += pos

@@ -37,6 +37,8 @@ Public Class MoreToolTests
                      Press(tool.ButtonPanelNavigation, "Next")
                      Dim details = Assert.IsType(Of ProviderIncentiveStepProgramDetails)(tool.LoadedStep)
                      Assert.Equal("Provider incentive program details medicaid ehr" & vbLf & "Provider incentive program details medicare pqrs", details.devRichEditControl.Text.Trim())
+                     ' Each program's text ends its own line on the screen.
+                     Assert.Equal({"Provider incentive program details medicaid ehr", "Provider incentive program details medicare pqrs"}, details.devRichEditControl.Lines.Take(2))
                      Assert.Equal("Provider incentive program details instruction", details.lblInstruction.Text)
                      Press(tool.ButtonPanelNavigation, "Next")
                      Dim others = Assert.IsType(Of ProviderIncentiveStepOtherPrograms)(tool.LoadedStep)
