@@ -1,7 +1,7 @@
 ' Stand-in for DevExpress.XtraRichEdit (RichEditControl, its options, views, events, commands and
 ' search form) and DevExpress.XtraRichEdit.API.Native (the small document API the program calls),
-' written from this program's calls. RichEditControl is a RichTextBox; hyperlinks are kept as
-' character ranges over its text and raise HyperlinkClick when clicked.
+' written from this program's calls. RichEditControl is a RichTextBox; hyperlinks and merge fields
+' are kept as character ranges over its text; links raise HyperlinkClick when clicked.
 Namespace DevExpress.XtraRichEdit
 
     Public Enum DocumentFormat
@@ -58,15 +58,15 @@ Namespace DevExpress.XtraRichEdit
         Public Event SearchFormShowing As EventHandler(Of SearchFormShowingEventArgs)
 
         Friend ReadOnly Links As New List(Of API.Native.Hyperlink)
+        ''' <summary>The MERGEFIELD fields: where each stands, its name and the result it was loaded with.</summary>
+        Friend ReadOnly MergeFields As New List(Of MergeField)
+        Friend Class MergeField
+            Public Start As Integer, Length As Integer, Name As String, Result As String
+        End Class
         Private _lastText As String = ""
         Private _viewType As RichEditViewType = RichEditViewType.PrintLayout
         Private _fileName As String
         Private _fileFormat As DocumentFormat
-        ''' <summary>While merged data shows: where each merged value stands and the «Name» field it replaced.</summary>
-        Private _merged As List(Of MergedField)
-        Private Class MergedField
-            Public Start As Integer, Length As Integer, Token As String
-        End Class
 
         Public Sub New()
             DetectUrls = False
@@ -144,13 +144,12 @@ Namespace DevExpress.XtraRichEdit
         End Function
 
 #Region "Content"
-        ''' <summary>RTF of the document; HYPERLINK fields become clickable links, merge fields show as «Name».</summary>
+        ''' <summary>RTF of the document; HYPERLINK fields become clickable links, merge fields show their result.</summary>
         Public Property RtfText As String
             Get
                 Return Formats.WriteLinks(Me)
             End Get
             Set(value As String)
-                _merged = Nothing
                 SetRtf(value)
                 ApplyMailMerge()
             End Set
@@ -167,12 +166,14 @@ Namespace DevExpress.XtraRichEdit
 
         Private Sub SetRtf(value As String)
             Links.Clear()
+            MergeFields.Clear()
             If value Is Nothing OrElse Not value.TrimStart().StartsWith("{\rtf") Then
                 Text = If(value, "")
             Else
-                Dim found As New List(Of API.Native.Hyperlink)
-                SetRtfUntracked(Resolve(value, found))
+                Dim found As New List(Of API.Native.Hyperlink), fields As New List(Of MergeField)
+                SetRtfUntracked(Resolve(value, found, fields))
                 Links.AddRange(found)
+                MergeFields.AddRange(fields)
             End If
             _shownZoom = 1
             ShowZoom(ActiveView.ZoomFactor)
@@ -181,13 +182,18 @@ Namespace DevExpress.XtraRichEdit
         ''' <summary>Mono's text box draws no zoom factor: the document's font sizes are scaled from its unzoomed RTF instead.</summary>
         Friend Sub ShowZoom(z As Single)
             If z = _shownZoom OrElse Not Rtf.StartsWith("{\rtf") Then Return
-            If _shownZoom = 1 Then _unzoomedRtf = Formats.CleanRtf(Rtf)
+            ' Text edited since the last zoom is taken back to full size with it.
+            If _shownZoom = 1 OrElse MyBase.Text <> _zoomedText Then _unzoomedRtf = Scaled(Formats.CleanRtf(Rtf), 1 / _shownZoom)
             Dim sel = SelectionStart
-            SetRtfUntracked(System.Text.RegularExpressions.Regex.Replace(_unzoomedRtf, "\\fs(\d+)", Function(m) "\fs" & Math.Max(1, CInt(CInt(m.Groups(1).Value) * z))))
+            SetRtfUntracked(Scaled(_unzoomedRtf, z))
             Me.Select(sel, 0)
             _shownZoom = z
+            _zoomedText = MyBase.Text
         End Sub
-        Private _shownZoom As Single = 1, _unzoomedRtf As String
+        Private _shownZoom As Single = 1, _unzoomedRtf As String, _zoomedText As String
+        Private Shared Function Scaled(rtf As String, z As Single) As String
+            Return System.Text.RegularExpressions.Regex.Replace(rtf, "\\fs(\d+)", Function(m) "\fs" & Math.Max(1, CInt(CInt(m.Groups(1).Value) * z)))
+        End Function
 
         ''' <summary>Sets the RTF without moving links (the caller keeps them right).</summary>
         Private Sub SetRtfUntracked(value As String)
@@ -200,8 +206,8 @@ Namespace DevExpress.XtraRichEdit
         Private _untracked As Boolean
 
         Friend Sub InsertRtf(pos As Integer, rtf As String)
-            Dim found As New List(Of API.Native.Hyperlink)
-            If rtf.TrimStart().StartsWith("{\rtf") Then rtf = Resolve(rtf, found) Else rtf = "{\rtf1\ansi " & RtfWriter.Esc(rtf) & "}"
+            Dim found As New List(Of API.Native.Hyperlink), fields As New List(Of MergeField)
+            If rtf.TrimStart().StartsWith("{\rtf") Then rtf = Resolve(rtf, found, fields) Else rtf = "{\rtf1\ansi " & RtfWriter.Esc(rtf) & "}"
             ' Mono keeps an inserted closing \par inside its line: the last paragraph is ended as text.
             Dim ended = Formats.CleanRtf(rtf) <> rtf
             Edit(Sub()
@@ -215,6 +221,10 @@ Namespace DevExpress.XtraRichEdit
             For Each l In found
                 l.Start += pos
                 Links.Add(l)
+            Next
+            For Each f In fields
+                f.Start += pos
+                MergeFields.Add(f)
             Next
         End Sub
 
@@ -236,12 +246,12 @@ Namespace DevExpress.XtraRichEdit
         ''' <summary>
         ''' Lays rtf out in an off-screen box (editing a shown box through its selection is unreliable
         ''' on Mono), turns the ~~HLn~~text~~/HL~~ markers PrepareRtf leaves into blue underlined
-        ''' links added to found, and returns the resulting RTF.
+        ''' links added to found or merge fields added to fields, and returns the resulting RTF.
         ''' </summary>
-        Private Function Resolve(rtf As String, found As List(Of API.Native.Hyperlink)) As String
-            Dim uris As New List(Of String)
+        Private Function Resolve(rtf As String, found As List(Of API.Native.Hyperlink), fields As List(Of MergeField)) As String
+            Dim instructions As New List(Of String)
             Using tmp As New RichTextBox
-                tmp.Rtf = Formats.PrepareRtf(rtf, uris)
+                tmp.Rtf = Formats.PrepareRtf(rtf, instructions)
                 Do
                     Dim t = tmp.Text, s = t.IndexOf("~~HL", StringComparison.Ordinal)
                     If s < 0 Then Exit Do
@@ -253,10 +263,16 @@ Namespace DevExpress.XtraRichEdit
                     tmp.SelectedText = ""
                     tmp.Select(s, m + 2 - s)
                     tmp.SelectedText = ""
+                    Dim uri As String = Nothing, merge As String = Nothing
+                    Formats.ParseField(If(n < instructions.Count, instructions(n), ""), uri, merge)
+                    If merge IsNot Nothing Then
+                        fields.Add(New MergeField With {.Start = s, .Length = e - (m + 2), .Name = merge, .Result = tmp.Text.Substring(s, e - (m + 2))})
+                        Continue Do
+                    End If
                     tmp.Select(s, e - (m + 2))
                     tmp.SelectionColor = Color.Blue
                     If tmp.SelectionFont IsNot Nothing Then tmp.SelectionFont = New Font(tmp.SelectionFont, tmp.SelectionFont.Style Or FontStyle.Underline)
-                    found.Add(New API.Native.Hyperlink(Me, s, e - (m + 2)) With {.NavigateUri = If(n < uris.Count, uris(n), "")})
+                    found.Add(New API.Native.Hyperlink(Me, s, e - (m + 2)) With {.NavigateUri = If(uri, "")})
                 Loop
                 Return Formats.CleanRtf(tmp.Rtf)
             End Using
@@ -276,7 +292,7 @@ Namespace DevExpress.XtraRichEdit
         ''' <summary>Keeps link ranges on their text: ranges after an edit shift, ranges it touches are dropped.</summary>
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             Dim t = MyBase.Text, o = If(_lastText, "")
-            If Links IsNot Nothing AndAlso (Links.Count > 0 OrElse _merged IsNot Nothing) AndAlso t <> o AndAlso Not _untracked Then
+            If Links IsNot Nothing AndAlso (Links.Count > 0 OrElse MergeFields.Count > 0) AndAlso t <> o AndAlso Not _untracked Then
                 Dim p = 0, s = 0
                 While p < o.Length AndAlso p < t.Length AndAlso o(p) = t(p)
                     p += 1
@@ -289,12 +305,10 @@ Namespace DevExpress.XtraRichEdit
                 For Each l In Links
                     If l.Start >= oEnd Then l.Start += d
                 Next
-                If _merged IsNot Nothing Then
-                    _merged.RemoveAll(Function(f) f.Start < oEnd AndAlso f.Start + f.Length > p)
-                    For Each f In _merged
-                        If f.Start >= oEnd Then f.Start += d
-                    Next
-                End If
+                MergeFields.RemoveAll(Function(f) f.Start < oEnd AndAlso f.Start + f.Length > p)
+                For Each f In MergeFields
+                    If f.Start >= oEnd Then f.Start += d
+                Next
             End If
             _lastText = t
             MyBase.OnTextChanged(e)
@@ -350,51 +364,34 @@ Namespace DevExpress.XtraRichEdit
             End If
         End Sub
 
-        ''' <summary>Shows the first row of Options.MailMerge.DataSource in the «Name» fields, or the fields again.</summary>
+        ''' <summary>Shows the first row of Options.MailMerge.DataSource in the merge fields, or each field's loaded result.</summary>
         Friend Sub ApplyMailMerge()
-            If _merged IsNot Nothing Then SetRtf(UnmergedRtf())
-            _merged = Nothing
+            If MergeFields.Count = 0 Then Return
             Dim row As DataRow = Nothing
             Dim src = Options.MailMerge.DataSource
             If TypeOf src Is DataTable AndAlso DirectCast(src, DataTable).Rows.Count > 0 Then row = DirectCast(src, DataTable).Rows(0)
             If TypeOf src Is DataView AndAlso DirectCast(src, DataView).Count > 0 Then row = DirectCast(src, DataView)(0).Row
             If TypeOf src Is DataRow Then row = src
-            If row Is Nothing OrElse Not Options.MailMerge.ViewMergedData Then Return
-            Dim merged As New List(Of MergedField)
+            If Not Options.MailMerge.ViewMergedData Then row = Nothing
             Using tmp As New RichTextBox
                 tmp.Rtf = Formats.CleanRtf(Rtf)
-                For Each c As DataColumn In row.Table.Columns
-                    Dim token = "«" & c.ColumnName & "»", v = If(row.IsNull(c), "", row(c).ToString()), i = tmp.Text.IndexOf(token, StringComparison.OrdinalIgnoreCase)
-                    While i >= 0
-                        Dim field As New MergedField With {.Start = i, .Length = v.Length, .Token = tmp.Text.Substring(i, token.Length)}
-                        tmp.Select(i, token.Length)
-                        tmp.SelectedText = v
-                        For Each l In Links
-                            If l.Start > i Then l.Start += v.Length - token.Length
-                        Next
-                        For Each f In merged
-                            If f.Start > i Then f.Start += v.Length - token.Length
-                        Next
-                        merged.Add(field)
-                        i = tmp.Text.IndexOf(token, i + v.Length, StringComparison.OrdinalIgnoreCase)
-                    End While
+                For Each f In MergeFields.OrderByDescending(Function(x) x.Start)
+                    Dim v = If(row Is Nothing OrElse Not row.Table.Columns.Contains(f.Name), f.Result, If(row.IsNull(f.Name), "", row(f.Name).ToString()))
+                    Dim before = tmp.TextLength
+                    tmp.Select(f.Start, f.Length)
+                    tmp.SelectedText = v
+                    Dim d = tmp.TextLength - before
+                    For Each l In Links
+                        If l.Start > f.Start Then l.Start += d
+                    Next
+                    For Each g In MergeFields
+                        If g.Start > f.Start Then g.Start += d
+                    Next
+                    f.Length += d
                 Next
                 SetRtfUntracked(Formats.CleanRtf(tmp.Rtf))
             End Using
-            _merged = merged
         End Sub
-
-        ''' <summary>The RTF with the user's edits, each merged value still there turned back into its «Name» field.</summary>
-        Private Function UnmergedRtf() As String
-            Using c As New RichEditControl
-                c.SetRtfUntracked(Formats.CleanRtf(Rtf))
-                c.Links.AddRange(Links.Select(Function(l) New API.Native.Hyperlink(c, l.Start, l.Length) With {.NavigateUri = l.NavigateUri}))
-                For Each f In _merged.OrderByDescending(Function(x) x.Start)
-                    c.Replace(f.Start, f.Length, f.Token)
-                Next
-                Return c.RtfText
-            End Using
-        End Function
 #End Region
 
 #Region "Files"
@@ -436,19 +433,12 @@ Namespace DevExpress.XtraRichEdit
 
         Public Sub SaveDocument(fileName As String, documentFormat As DocumentFormat)
             If documentFormat = DocumentFormat.Undefined Then documentFormat = FormatOf(fileName)
-            If _merged IsNot Nothing Then
-                ' Merged values only show; the file keeps the fields.
-                Using c As New RichEditControl With {.RtfText = UnmergedRtf()}
-                    c.SaveDocument(fileName, documentFormat)
-                End Using
-            Else
-                Select Case documentFormat
-                    Case DocumentFormat.Rtf, DocumentFormat.Doc : IO.File.WriteAllText(fileName, RtfText, System.Text.Encoding.GetEncoding(28591))
-                    Case DocumentFormat.Html : IO.File.WriteAllText(fileName, HtmlText)
-                    Case DocumentFormat.OpenXml : Formats.WriteDocx(fileName, Me)
-                    Case Else : IO.File.WriteAllText(fileName, MyBase.Text.Replace(vbLf, Environment.NewLine))
-                End Select
-            End If
+            Select Case documentFormat
+                Case DocumentFormat.Rtf, DocumentFormat.Doc : IO.File.WriteAllText(fileName, RtfText, System.Text.Encoding.GetEncoding(28591))
+                Case DocumentFormat.Html : IO.File.WriteAllText(fileName, HtmlText)
+                Case DocumentFormat.OpenXml : Formats.WriteDocx(fileName, Me)
+                Case Else : IO.File.WriteAllText(fileName, MyBase.Text.Replace(vbLf, Environment.NewLine))
+            End Select
             _fileName = fileName
             _fileFormat = documentFormat
             Modified = False

@@ -67,14 +67,17 @@ Namespace DevExpress.XtraRichEdit
             Dim k = s.IndexOf(tag, StringComparison.Ordinal)
             If k < 0 Then Return ""
             Dim open = s.LastIndexOf("{"c, k), close = MatchBrace(s, open)
-            Return s.Substring(k + tag.Length, Math.Max(0, close - k - tag.Length))
+            k += tag.Length
+            If k < close AndAlso s(k) = " "c Then k += 1 ' the space that ends the control word
+            Return s.Substring(k, Math.Max(0, close - k))
         End Function
 
         ''' <summary>
-        ''' Replaces each field group by its result: a HYPERLINK's result is wrapped in ~~HLn~~ … ~~/HL~~
-        ''' markers (n indexes uris) for RichEditControl to turn into a link; a MERGEFIELD becomes «Name».
+        ''' Replaces each field group by its result: a HYPERLINK's or MERGEFIELD's result is wrapped in
+        ''' ~~HLn~~ … ~~/HL~~ markers (n indexes instructions) for RichEditControl to turn into a link or
+        ''' merge field.
         ''' </summary>
-        Friend Function PrepareRtf(rtf As String, uris As List(Of String)) As String
+        Friend Function PrepareRtf(rtf As String, instructions As List(Of String)) As String
             Dim sb As New System.Text.StringBuilder, i = 0
             Do
                 Dim f = rtf.IndexOf("{\field", i, StringComparison.Ordinal)
@@ -82,13 +85,11 @@ Namespace DevExpress.XtraRichEdit
                 sb.Append(rtf, i, f - i)
                 Dim fEnd = MatchBrace(rtf, f), body = rtf.Substring(f, fEnd - f + 1)
                 Dim instr = System.Text.RegularExpressions.Regex.Replace(GroupBody(body, "\fldinst"), "(?<!\\)\\[a-zA-Z]+-?\d* ?|[{}]", "")
-                Dim result = PrepareRtf(GroupBody(body, "\fldrslt"), uris), uri As String = Nothing, merge As String = Nothing
+                Dim result = PrepareRtf(GroupBody(body, "\fldrslt"), instructions), uri As String = Nothing, merge As String = Nothing
                 ParseField(instr, uri, merge)
-                If uri IsNot Nothing Then
-                    uris.Add(uri)
-                    sb.Append("{~~HL" & (uris.Count - 1) & "~~" & If(result.Trim() = "", RtfWriter.Esc(uri), result) & "~~/HL~~}")
-                ElseIf merge IsNot Nothing Then
-                    sb.Append("{" & RtfWriter.Esc("«" & merge & "»") & "}")
+                If uri IsNot Nothing OrElse merge IsNot Nothing Then
+                    instructions.Add(instr)
+                    sb.Append("{~~HL" & (instructions.Count - 1) & "~~" & If(uri IsNot Nothing AndAlso result.Trim() = "", RtfWriter.Esc(uri), result) & "~~/HL~~}")
                 Else
                     sb.Append("{" & result & "}")
                 End If
@@ -103,20 +104,22 @@ Namespace DevExpress.XtraRichEdit
             Return System.Text.RegularExpressions.Regex.Replace(rtf, "\\par\s*}\s*$", "}")
         End Function
 
-        ''' <summary>The editor's RTF with its links written back as HYPERLINK fields.</summary>
+        ''' <summary>The editor's RTF with its links and merge fields written back as HYPERLINK and MERGEFIELD fields.</summary>
         Friend Function WriteLinks(c As RichEditControl) As String
-            If c.Links.Count = 0 Then Return CleanRtf(c.Rtf)
+            Dim fields = c.Links.Select(Function(l) (l.Start, l.Length, Instruction:="HYPERLINK """ & RtfWriter.Esc(l.NavigateUri) & """")).Concat(
+                         c.MergeFields.Select(Function(f) (f.Start, f.Length, Instruction:="MERGEFIELD " & f.Name))).ToList()
+            If fields.Count = 0 Then Return CleanRtf(c.Rtf)
             Using tmp As New RichTextBox
                 tmp.Rtf = CleanRtf(c.Rtf)
-                For Each l In c.Links.OrderByDescending(Function(x) x.Start)
-                    If l.Start + l.Length > tmp.TextLength Then Continue For
-                    tmp.Select(l.Start + l.Length, 0)
+                For Each f In fields.OrderByDescending(Function(x) x.Start)
+                    If f.Start + f.Length > tmp.TextLength Then Continue For
+                    tmp.Select(f.Start + f.Length, 0)
                     tmp.SelectedText = "~~/HL~~"
-                    tmp.Select(l.Start, 0)
-                    tmp.SelectedText = "~~HL" & c.Links.IndexOf(l) & "~~"
+                    tmp.Select(f.Start, 0)
+                    tmp.SelectedText = "~~HL" & fields.IndexOf(f) & "~~"
                 Next
                 Dim r = System.Text.RegularExpressions.Regex.Replace(tmp.Rtf, "~~HL(\d+)~~",
-                    Function(m) "{\field{\*\fldinst{HYPERLINK """ & RtfWriter.Esc(c.Links(CInt(m.Groups(1).Value)).NavigateUri) & """}}{\fldrslt{")
+                    Function(m) "{\field{\*\fldinst{" & fields(CInt(m.Groups(1).Value)).Instruction & "}}{\fldrslt{")
                 Return CleanRtf(r.Replace("~~/HL~~", "}}}"))
             End Using
         End Function
@@ -235,7 +238,7 @@ Namespace DevExpress.XtraRichEdit
                 _started = True
                 _link = uri IsNot Nothing
                 If _link Then _w.LinkStart(uri)
-                If merge IsNot Nothing Then _w.Text("«" & merge & "»")
+                If merge IsNot Nothing Then _w.Raw("{\field{\*\fldinst MERGEFIELD " & merge & "}{\fldrslt " & RtfWriter.Esc("«" & merge & "»") & "}}")
                 _suppress = merge IsNot Nothing
             End Sub
             Private Sub EndField()

@@ -3,33 +3,52 @@
 Public Class RichEditTests
 
     <Fact>
-    Public Sub TheCharterPageEditsACopyShowingTheAnswersAndKeepsItsFieldsAndTheUsersEdits()
+    Public Sub TheCharterPageEditsACopyShowingTheAnswersThatItsPrintAndExportCarryAndMergesTheAnswersAgainWhenReopened()
         TestSupport.FreshDataFolders()
         Using db As New DB
             db.SaveResponse(Common.Tools.VendorSelection, "charter_purpose", "Replace the paper charts")
         End Using
         Dim copy = Common.TemplateDocumentEditableFQN("ProjectCharterScope_v2.doc")
+        Dim exported = Path.Combine(Common.UserDocumentsFolder(), "our charter.doc")
+        Dim printed = Path.Combine(Path.GetTempPath(), "charter-" & Guid.NewGuid().ToString("N") & ".ps")
         Dim main As New FormMain
         TestSupport.RunForm(main, Sub()
                                       Dim tool = VendorSelectionDriving.Open(main)
                                       VendorSelectionDriving.ClickNext(tool)
                                       Driving.ClickLink(CType(tool.LoadedStep, VendorSelectionStepCharterAndScope).devRichEditControl, "Projectcharterstep4")
-                                      Dim rich = Assert.IsType(Of VendorSelectionStepCharterAndScope4)(tool.LoadedStep).EditableDocControl1.RichEditControl
+                                      Dim page = Assert.IsType(Of VendorSelectionStepCharterAndScope4)(tool.LoadedStep)
+                                      Dim rich = page.EditableDocControl1.RichEditControl
                                       Assert.True(File.Exists(copy))
                                       Assert.Contains("Replace the paper charts", rich.Text)
                                       Assert.DoesNotContain("«charter_purpose»", rich.Text)
+                                      ' Typed while zoomed in; the zoom is then set back.
+                                      page.EmbeddedDocumentSettingsControl1.ZoomTrackBar.EditValue = 150
                                       rich.Select(rich.TextLength, 0)
                                       rich.SelectedText = vbLf & "Our own closing note"
+                                      page.EmbeddedDocumentSettingsControl1.ZoomTrackBar.EditValue = 100
+                                      ' Print Page and Export Page save the copy and read it back with no merge data.
+                                      SavingAs(exported, Sub() Driving.Click(page.devHyperLinkExport))
+                                      Driving.WhenShown(Of PrintPreviewDialog)(Sub(preview)
+                                                                                   preview.Document.PrinterSettings.PrintToFile = True
+                                                                                   preview.Document.PrinterSettings.PrintFileName = printed
+                                                                                   Dim bar = preview.Controls.OfType(Of ToolBar).Single()
+                                                                                   Driving.Invoke(bar, "OnButtonClick", New ToolBarButtonClickEventArgs(bar.Buttons(0)))
+                                                                                   preview.Close()
+                                                                               End Sub,
+                                                                               Sub() Driving.Click(page.devHyperLinkPrint))
+                                      tool.DB.SaveResponse(Common.Tools.VendorSelection, "charter_purpose", "Go paperless")
                                       VendorSelectionDriving.ClickNext(tool)
                                       VendorSelectionDriving.ClickPrevious(tool)
                                       rich = Assert.IsType(Of VendorSelectionStepCharterAndScope4)(tool.LoadedStep).EditableDocControl1.RichEditControl
-                                      Assert.Contains("Replace the paper charts", rich.Text)
+                                      Assert.Contains("Go paperless", rich.Text)
                                       Assert.Contains("Our own closing note", rich.Text)
                                   End Sub)
-        Using saved As New RichTextBox
-            saved.Rtf = File.ReadAllText(copy, Text.Encoding.GetEncoding(28591))
-            Assert.Contains("«charter_purpose»", saved.Text)
-            Assert.DoesNotContain("Replace the paper charts", saved.Text)
+        Assert.Contains("Replace the paper charts", Driving.PostScriptText(printed))
+        Assert.Contains("MERGEFIELD charter_purpose", File.ReadAllText(exported))
+        Using saved As New DevExpress.XtraRichEdit.RichEditControl
+            saved.LoadDocument(exported)
+            Assert.Contains("Replace the paper charts", saved.Text)
+            Assert.DoesNotContain("«charter_purpose»", saved.Text)
             Assert.Contains("Our own closing note", saved.Text)
         End Using
     End Sub
@@ -58,7 +77,7 @@ Public Class RichEditTests
                                            If Not f.Modal OrElse Not f.Visible OrElse f.Tag Is timer Then Continue For
                                            f.Tag = timer
                                            Dim controls = Driving.Descendants(f).ToList()
-                                           controls.OfType(Of ComboBox).First(Function(c) c.Text.EndsWith(".docx")).Text = fileName
+                                           controls.OfType(Of ComboBox).First(Function(c) c.Text.EndsWith(Path.GetExtension(fileName))).Text = fileName
                                            f.BeginInvoke(Sub() controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick())
                                        Next
                                    End Sub
