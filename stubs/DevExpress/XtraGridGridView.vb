@@ -408,7 +408,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return DirectCast(_dgv.Rows(rowIndex).Tag, RowInfo)
         End Function
 
-        Private Function EditorFor(h As Integer, col As GridColumn) As Object
+        Friend Overrides Function EditorFor(h As Integer, col As GridColumn) As Object
             Dim e As New CustomRowCellEditEventArgs(h, col, GetRowCellValue(h, col), col.ColumnEdit)
             RaiseEvent CustomRowCellEdit(Me, e)
             RaiseEvent CustomRowCellEditForEditing(Me, e)
@@ -861,16 +861,21 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private Sub Dgv_RowPostPaint(sender As Object, e As DataGridViewRowPostPaintEventArgs) Handles _dgv.RowPostPaint
             Dim d = InfoOf(e.RowIndex)
             If d.Kind <> 1 OrElse _cols.Count = 0 Then Return
-            Dim col = GroupColumns(d.Level)
-            Dim v = GetListValue(Rows(d.First), col)
-            Dim summary = String.Join(", ", GroupSummary.Where(Function(s) s.ShowInGroupColumnFooter Is Nothing).Select(Function(s) s.FormatValue(s.Calculate(Enumerable.Range(d.First, d.Last - d.First + 1).Select(Function(h) GetRowCellValue(h, If(Columns(s.FieldName), col))).ToList()))).Where(Function(t) t <> ""))
-            Dim text = String.Format(GroupFormat.Replace("[#image]", ""), col.Caption, DisplayTextOf(d.Handle, col, v), If(summary = "", "", "(" & summary & ")")).Trim()
+            Dim text = GroupText(d.Level, d.Handle, d.First, d.Last)
             Dim r = _dgv.GetRowDisplayRectangle(e.RowIndex, False)
             r.X += 4 + d.Level * 16 + If(_dgv.RowHeadersVisible, _dgv.RowHeadersWidth, 0)
             Dim f = If(Appearance.GroupRow.FontSet, Appearance.GroupRow.Font, _dgv.DefaultCellStyle.Font)
             TextRenderer.DrawText(e.Graphics, If(d.Expanded, "▾ ", "▸ ") & text, f, r, If(Appearance.GroupRow.ForeColor <> Color.Empty, Appearance.GroupRow.ForeColor, SystemColors.ControlText),
                                   TextFormatFlags.VerticalCenter Or TextFormatFlags.Left Or TextFormatFlags.EndEllipsis)
         End Sub
+
+        ' A group row's text: the group format over the column's caption, the group's value and its summaries (rows first to last).
+        Friend Function GroupText(level As Integer, handle As Integer, first As Integer, last As Integer) As String
+            Dim col = GroupColumns(level)
+            Dim v = GetListValue(Rows(first), col)
+            Dim summary = String.Join(", ", GroupSummary.Where(Function(s) s.ShowInGroupColumnFooter Is Nothing).Select(Function(s) s.FormatValue(s.Calculate(Enumerable.Range(first, last - first + 1).Select(Function(h) GetRowCellValue(h, If(Columns(s.FieldName), col))).ToList()))).Where(Function(t) t <> ""))
+            Return String.Format(GroupFormat.Replace("[#image]", ""), col.Caption, DisplayTextOf(handle, col, v), If(summary = "", "", "(" & summary & ")")).Trim()
+        End Function
 
         Friend Shared Sub DrawSparkline(g As Graphics, bounds As Rectangle, value As Object)
             Dim vals = If(TryCast(value, IEnumerable), New Object() {}).Cast(Of Object)().Where(Function(v) IsNumeric(v)).Select(Function(v) CDbl(v)).ToList()

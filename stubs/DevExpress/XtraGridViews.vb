@@ -688,7 +688,12 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Overrides Function GetRowCellDisplayText(rowHandle As Integer, field As Object) As String
             Dim col = ColumnOf(field)
             If col Is Nothing Then Return Convert.ToString(GetRowCellValue(rowHandle, field))
-            Return DisplayTextOf(rowHandle, col, GetRowCellValue(rowHandle, col))
+            Return DisplayTextOf(rowHandle, col, GetRowCellValue(rowHandle, col), TryCast(EditorFor(rowHandle, col), DevExpress.XtraEditors.Repository.RepositoryItem))
+        End Function
+
+        ' The editor a row's cell shows its value with: the column's, unless the view asks the program per row.
+        Friend Overridable Function EditorFor(h As Integer, col As GridColumn) As Object
+            Return col.ColumnEdit
         End Function
 
         Friend Function DisplayTextOf(rowHandle As Integer, col As GridColumn, value As Object, Optional item As DevExpress.XtraEditors.Repository.RepositoryItem = Nothing) As String

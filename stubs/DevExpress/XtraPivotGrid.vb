@@ -205,7 +205,7 @@ Namespace DevExpress.XtraPivotGrid
         End Function
 
         ' Header lines and data lines of the pivot table, as shown and exported.
-        Private Sub Compute(headers As List(Of String), lines As List(Of Object()))
+        Friend Sub Compute(headers As List(Of String), lines As List(Of Object()))
             Dim src = Source()
             Dim rowF = Fields.Where(Function(f) f.Area = PivotArea.RowArea).ToList()
             Dim colF = Fields.Where(Function(f) f.Area = PivotArea.ColumnArea).ToList()
