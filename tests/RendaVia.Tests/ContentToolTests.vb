@@ -93,21 +93,12 @@ Public Class ContentToolTests
 
     <Fact>
     Public Sub PrintingAContentPageFromItsPreviewPrintsThePageText()
-        Dim file = Path.Combine(Path.GetTempPath(), "content-page-" & Guid.NewGuid().ToString("N") & ".ps")
         WithHome(Sub(main, home)
                      home.TileItemPCHMAndACORoadmap.PerformItemClick()
                      Dim tool = Assert.IsType(Of RoadMapTool)(main.pnlTool.Controls(0))
                      Press(tool.ButtonPanelNavigation, "Next")
-                     WhenShown(Of PrintPreviewDialog)(Sub(preview)
-                                                          preview.Document.PrinterSettings.PrintToFile = True
-                                                          preview.Document.PrinterSettings.PrintFileName = file
-                                                          Dim bar = preview.Controls.OfType(Of ToolBar).Single()
-                                                          Invoke(bar, "OnButtonClick", New ToolBarButtonClickEventArgs(bar.Buttons(0)))
-                                                          preview.Close()
-                                                      End Sub,
-                                                      Sub() Press(tool.ButtonPanelMain, "Print"))
+                     Assert.Contains("Roadmap pcmh page", PrintedText(Sub() Press(tool.ButtonPanelMain, "Print")))
                  End Sub)
-        Assert.Contains("Roadmap pcmh page", PostScriptText(file))
     End Sub
 
     ' ---- driving the program as the user does ----

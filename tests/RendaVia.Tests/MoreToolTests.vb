@@ -122,20 +122,11 @@ Public Class MoreToolTests
 
     <Fact>
     Public Sub PrintPrimerPrintsThePrimersDocument()
-        Dim file = Path.Combine(Path.GetTempPath(), "primer-" & Guid.NewGuid().ToString("N") & ".ps")
         WithHome(Sub(main, home)
                      home.TileItemContinousQualityImprovementPrimer.PerformItemClick()
                      Dim tool = Assert.IsType(Of CQIPrimerTool)(main.pnlTool.Controls(0))
-                     WhenShown(Of PrintPreviewDialog)(Sub(preview)
-                                                          preview.Document.PrinterSettings.PrintToFile = True
-                                                          preview.Document.PrinterSettings.PrintFileName = file
-                                                          Dim bar = preview.Controls.OfType(Of ToolBar).Single()
-                                                          Invoke(bar, "OnButtonClick", New ToolBarButtonClickEventArgs(bar.Buttons(0)))
-                                                          preview.Close()
-                                                      End Sub,
-                                                      Sub() Press(tool.ButtonPanelMain, "Print Primer"))
+                     Assert.Contains("Continuous Quality Improvement Primer", PrintedText(Sub() Press(tool.ButtonPanelMain, "Print Primer")))
                  End Sub)
-        Assert.Contains("Continuous Quality Improvement Primer", PostScriptText(file))
     End Sub
 
     <Fact>
@@ -153,7 +144,6 @@ Public Class MoreToolTests
 
     <Fact>
     Public Sub TheTutorialsNavigationAndPageTypesPagesShowAndPrintTheirText()
-        Dim file = Path.Combine(Path.GetTempPath(), "tutorial-" & Guid.NewGuid().ToString("N") & ".ps")
         WithHome(Sub(main, home)
                      MouseClick(Descendants(home.devLinkWelcomeTutorial).OfType(Of LinkLabel).Single())
                      Dim tutorial = Application.OpenForms.OfType(Of FormTutorial).Single()
@@ -163,17 +153,9 @@ Public Class MoreToolTests
                      Assert.Equal("Tutorial page types", pages("TutorialStepPageTypes"))
                      Press(tool.ButtonPanelNavigation, "Previous")
                      Assert.IsType(Of TutorialStepPageTypes)(tool.LoadedStep)
-                     WhenShown(Of PrintPreviewDialog)(Sub(preview)
-                                                          preview.Document.PrinterSettings.PrintToFile = True
-                                                          preview.Document.PrinterSettings.PrintFileName = file
-                                                          Dim bar = preview.Controls.OfType(Of ToolBar).Single()
-                                                          Invoke(bar, "OnButtonClick", New ToolBarButtonClickEventArgs(bar.Buttons(0)))
-                                                          preview.Close()
-                                                      End Sub,
-                                                      Sub() Press(tool.ButtonPanelMain, "Print"))
+                     Assert.Contains("Tutorial page types", PrintedText(Sub() Press(tool.ButtonPanelMain, "Print")))
                      tutorial.Close()
                  End Sub)
-        Assert.Contains("Tutorial page types", PostScriptText(file))
     End Sub
 
     <Fact>

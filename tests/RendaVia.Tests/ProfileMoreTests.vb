@@ -56,17 +56,22 @@ Public Class ProfileMoreTests
 
     ' ---- Practice Profile: the staffing grid ----
 
+    ' The print is a table of every row (most are scrolled out of view), each name in full (cut off on screen), over pages.
     <Fact>
-    Public Sub TheStaffingGridPrintsAPreviewAndExportsItsRows()
+    Public Sub TheStaffingGridPrintsEveryRowInFullAndExportsItsRows()
         TestSupport.FreshDataFolders()
         Using db As New DB
-            db.SaveUpdateStaff(-1, Today.Year, 4, "Ann Lee", True, Nothing, Nothing, 2, 1.5, 1)
+            For i = 1 To 40
+                db.SaveUpdateStaff(-1, Today.Year, 4, "Ann Lee number " & i & " with a long name", True, Nothing, Nothing, 2, 1.5, 1)
+            Next
         End Using
         ProfileTests.WithTool(Function(h) h.TileItemPracticeProfile,
                  Sub(tool)
                      ProfileTests.Section(tool, "Staffing Mix")
                      Assert.IsType(Of CommonStepStaffMix)(tool.LoadedStep)
-                     PrintsAndExports(tool, "StaffingMix.xls", "Ann Lee")
+                     Dim printed = PrintsAndExports(tool, "StaffingMix.xls", "Ann Lee")
+                     Assert.All(Enumerable.Range(1, 40), Sub(i) Assert.Contains("Ann Lee number " & i & " with a long name", printed))
+                     Assert.Contains("Pages: 2 of 2", printed)
                  End Sub, fresh:=False)
     End Sub
 
@@ -187,15 +192,11 @@ Public Class ProfileMoreTests
                  End Sub, fresh:=False)
     End Sub
 
-    ' Print shows a preview (closed); Export saves the file named like suggested (it has to hold text) in a temporary
-    ' folder, answering No to opening it.
-    Private Shared Sub PrintsAndExports(tool As ToolControl, suggested As String, text As String)
-        Dim preview As PrintPreviewDialog = Nothing
-        ProfileTests.Handling(Of PrintPreviewDialog)(Sub(f)
-                                            preview = f
-                                            f.Close()
-                                        End Sub, Sub() PressMain(tool, "Print"))
-        Assert.NotNull(preview)
+    ' Print shows a preview, printed to a file (it has to hold text); Export saves the file named like suggested (it has
+    ' to hold text too) in a temporary folder, answering No to opening it. Returns the printed text.
+    Private Shared Function PrintsAndExports(tool As ToolControl, suggested As String, text As String) As String
+        Dim printed = PrintedText(Sub() PressMain(tool, "Print"))
+        Assert.Contains(text, printed)
         Dim target = Path.Combine(Path.GetTempPath(), "export-" & Guid.NewGuid().ToString("N") & ".xls"), asked As New List(Of String)
         Using timer As New Timer With {.Interval = 50}
             AddHandler timer.Tick, Sub()
@@ -218,7 +219,8 @@ Public Class ProfileMoreTests
         Dim raw = System.Text.Encoding.GetEncoding(28591).GetString(File.ReadAllBytes(target)) ' the sheet's strings, 8- or 16-bit
         Assert.True(raw.Contains(text) OrElse raw.Contains(String.Join(vbNullChar, text.ToCharArray())), text & " is not in the file")
         File.Delete(target)
-    End Sub
+        Return printed
+    End Function
 
     ' Clicks the button with this caption in the tool's main bar (Print, Export, Chart).
     Private Shared Sub PressMain(tool As ToolControl, caption As String)

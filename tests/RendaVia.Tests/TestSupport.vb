@@ -194,6 +194,19 @@ Friend Module Driving
         m.Invoke(target, {e})
     End Sub
 
+    ''' <summary>Runs action, which opens a print preview; prints it to a file and returns the printed text.</summary>
+    Function PrintedText(action As Action) As String
+        Dim file = Path.Combine(Path.GetTempPath(), "printed-" & Guid.NewGuid().ToString("N") & ".ps")
+        WhenShown(Of PrintPreviewDialog)(Sub(preview)
+                                             preview.Document.PrinterSettings.PrintToFile = True
+                                             preview.Document.PrinterSettings.PrintFileName = file
+                                             Dim bar = preview.Controls.OfType(Of ToolBar).Single()
+                                             Invoke(bar, "OnButtonClick", New ToolBarButtonClickEventArgs(bar.Buttons(0)))
+                                             preview.Close()
+                                         End Sub, action)
+        Return PostScriptText(file)
+    End Function
+
     ''' <summary>The text of a printer's file: it is PostScript, which ghostscript (the PDF printer uses it) reads back.</summary>
     Function PostScriptText(file As String) As String
         Using gs = Process.Start(New ProcessStartInfo("ps2ascii", """" & file & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})

@@ -137,7 +137,7 @@ Public Class VendorMoreTests
     End Sub
 
     <Fact>
-    Public Sub TheCriticalIssuesLogIsCopiedFromTheTemplateReloadKeepsABackupAndExportWritesTheEdits()
+    Public Sub TheCriticalIssuesLogIsCopiedFromTheTemplateReloadKeepsABackupExportWritesTheEditsAndItPrintsLandscape()
         TestSupport.FreshDataFolders()
         Dim copy = Common.TemplateDocumentEditableFQN("CriticalIssuesTrackingLog.xlsx")
         Dim exported = Path.Combine(Common.UserDocumentsFolder(), "issues.xls")
@@ -153,6 +153,11 @@ Public Class VendorMoreTests
                                       ProjectManagementTests.TypeInto(grid, grid.Rows(6).Cells(5), "Open")
                                       SavingAs(exported, Sub() Driving.Click(page.devHyperLinkExport))
                                       Assert.Equal("Open", Loaded(exported).Cells("F7").DisplayText)
+                                      Driving.WhenShown(Of PrintPreviewDialog)(Sub(preview)
+                                                                                   Dim bounds = preview.Document.DefaultPageSettings.Bounds
+                                                                                   preview.Close()
+                                                                                   Assert.True(bounds.Width > bounds.Height, "the sheet set to landscape prints on a portrait page")
+                                                                               End Sub, Sub() Driving.Click(page.devHyperLinkPrint))
 
                                       Dim reload = Driving.Descendants(page).OfType(Of ToolStrip).SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)).First(Function(i) i.Text = "Reload Template")
                                       Dim asked = TestSupport.Answering(DialogResult.Yes, Sub() reload.PerformClick())
