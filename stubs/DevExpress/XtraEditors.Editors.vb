@@ -238,7 +238,7 @@ Namespace DevExpress.XtraEditors
             _buttons.Controls.Clear()
             For Each b In Properties.Buttons
                 Dim eb = b
-                Dim btn As New Button With {.Text = If(String.IsNullOrEmpty(eb.Caption), If(eb.Kind = ButtonPredefines.Ellipsis, "...", "▾"), eb.Caption),
+                Dim btn As New Button With {.Text = If(String.IsNullOrEmpty(eb.Caption), Glyph(eb.Kind), eb.Caption),
                     .Image = eb.Image, .Visible = eb.Visible, .Enabled = eb.Enabled, .Margin = Padding.Empty, .Width = If(eb.Width > 0, eb.Width, 22), .Height = Height}
                 AddHandler btn.Click, Sub(s, a)
                                           Dim args As New ButtonPressedEventArgs(eb)
@@ -248,6 +248,15 @@ Namespace DevExpress.XtraEditors
                 _buttons.Controls.Add(btn)
             Next
         End Sub
+        ' The mark a button of this kind shows when it has no caption.
+        Private Shared Function Glyph(kind As ButtonPredefines) As String
+            Select Case kind
+                Case ButtonPredefines.Ellipsis : Return "..."
+                Case ButtonPredefines.Right : Return "▸"
+                Case ButtonPredefines.Delete : Return "✕"
+                Case Else : Return "▾"
+            End Select
+        End Function
     End Class
 
     Public Class SpinEdit

@@ -151,6 +151,10 @@ Public Class HomeTests
                                       Dim bar = Home(main).FavoritesBarControl1
                                       MouseClick(All(Of LinkLabel)(Home(main).devLinkSearch).Single())
                                       Assert.True(bar.devPanelSearch.Visible)
+                                      Dim buttons = Descendants(bar.devButtonEditSearch).OfType(Of Button).ToList()
+                                      Assert.Equal({"✕", "▸"}, buttons.Select(Function(b) b.Text)) ' clear, and the right arrow the page points to
+                                      MouseClick(buttons(1))
+                                      Assert.Equal("*", bar.devButtonEditSearch.Text)
                                       bar.devButtonEditSearch.Text = "staff"
                                       Dim hits = bar.devListSearchResults.Items.Cast(Of Object).Select(Function(i) i.ToString()).ToList()
                                       Assert.Contains("<b>Common Staff</b><br>Practice Profile Tool", hits)
