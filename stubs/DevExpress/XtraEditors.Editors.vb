@@ -264,6 +264,8 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             MyBase.New(New NumericUpDown() With {.Minimum = -999999999D, .Maximum = 999999999D}, New RepositoryItemSpinEdit())
             AddHandler Spin.ValueChanged, Sub(s, e) UserChanged(Spin.Value)
+            ' Mono's box keeps a lone typed key as text only: the typed number is taken when the box is left.
+            AddHandler Spin.Leave, Sub(s, e) If IsNumeric(Spin.Text) Then Spin.Value = Math.Max(Spin.Minimum, Math.Min(Spin.Maximum, CDec(Spin.Text)))
         End Sub
         Public Shadows ReadOnly Property Properties As RepositoryItemSpinEdit
             Get
@@ -299,7 +301,6 @@ Namespace DevExpress.XtraEditors
             Spin.DecimalPlaces = If(p.IsFloatValue, 2, 0)
             If p.Increment > 0D Then Spin.Increment = p.Increment
             Spin.ReadOnly = p.ReadOnly
-            Spin.TextAlign = HorizontalAlignment.Right
         End Sub
     End Class
 

@@ -205,15 +205,19 @@ Public Class ProfileTests
     End Sub
 
     <Fact>
-    Public Sub APayerMixNotTotallingAHundredIsRefused()
+    Public Sub APayerMixNotTotallingAHundredIsRefusedAndOneThatDoesIsSaved()
         WithTool(Function(h) h.TileItemPracticeProfile,
                  Sub(tool)
                      Section(tool, "Payer Mix and Incentives")
                      Dim page = Assert.IsType(Of CommonStepPayerMix)(tool.LoadedStep)
-                     page.SpinEditIndemnity.EditValue = 90
+                     Driving.TypeAndLeave(page.SpinEditIndemnity, "90")
                      Dim asked = TestSupport.Answering(DialogResult.OK, Sub() Press(tool.ButtonPanelNavigation, 1))
                      Assert.Contains("Please specify a payer mix that equals 100%.", asked.Single())
                      Assert.Same(page, tool.LoadedStep)
+                     Driving.TypeAndLeave(page.SpinEditPPO, "5")
+                     Driving.TypeAndLeave(page.SpinEditHMO, "5")
+                     Assert.Empty(TestSupport.Answering(DialogResult.OK, Sub() Press(tool.ButtonPanelNavigation, 1)))
+                     Assert.Equal("5", tool.DB.GetResponse(Common.Tools.SharedNotToolSpecific, "payers_hmo", 1))
                  End Sub)
     End Sub
 

@@ -151,6 +151,18 @@ Friend Module Driving
         If Not c.IsDisposed Then wndProc.Invoke(c, {Message.Create(c.Handle, &H202, IntPtr.Zero, at)})
     End Sub
 
+    ''' <summary>Types text key by key over an editor's text (selected, as a double click does), then leaves it with Tab.</summary>
+    Sub TypeAndLeave(edit As Control, text As String)
+        Dim box = Descendants(edit).OfType(Of TextBox).First()
+        box.Focus()
+        box.SelectAll()
+        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        For Each key In text
+            wndProc.Invoke(box, {Message.Create(box.Handle, &H102, New IntPtr(AscW(key)), IntPtr.Zero)})
+        Next
+        edit.Parent.SelectNextControl(edit, True, True, False, True)
+    End Sub
+
     ''' <summary>Clicks the middle of the text shown (a link's text) in a rich-edit control, with no key held.</summary>
     Sub ClickLink(edit As DevExpress.XtraRichEdit.RichEditControl, linkText As String)
         Dim i = edit.Text.IndexOf(linkText, StringComparison.Ordinal)
