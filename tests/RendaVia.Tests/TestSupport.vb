@@ -163,6 +163,18 @@ Friend Module Driving
         edit.Parent.SelectNextControl(edit, True, True, False, True)
     End Sub
 
+    ''' <summary>Opens a date editor's calendar with its drop-down button and clicks where the calendar shows a day (or Today).</summary>
+    Sub ClickCalendar(edit As Control, area As MonthCalendar.HitArea, Optional day As Date = Nothing)
+        Dim picker = Descendants(edit).OfType(Of DateTimePicker).Single()
+        MouseClick(picker, New Drawing.Point(picker.Width - 8, picker.Height \ 2))
+        Dim calendar = CType(GetType(DateTimePicker).GetField("month_calendar", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(picker), MonthCalendar)
+        Dim at = (From y In Enumerable.Range(0, calendar.Height) From x In Enumerable.Range(0, calendar.Width)
+                  Let hit = calendar.HitTest(x, y)
+                  Where hit.HitArea = area AndAlso (area <> MonthCalendar.HitArea.Date OrElse hit.Time.Date = day)
+                  Select New Drawing.Point(x, y)).First()
+        MouseClick(calendar, at)
+    End Sub
+
     ''' <summary>Clicks the middle of the text shown (a link's text) in a rich-edit control, with no key held.</summary>
     Sub ClickLink(edit As DevExpress.XtraRichEdit.RichEditControl, linkText As String)
         Dim i = edit.Text.IndexOf(linkText, StringComparison.Ordinal)

@@ -80,6 +80,24 @@ Public Class VendorSelectionTests
         Return seen
     End Function
 
+    <Fact>
+    Public Sub CharterDatesArePickedFromTheCalendarAndItsTodayFillsAnEmptyBox()
+        TestSupport.FreshDataFolders()
+        Dim day = New Date(Today.Year, Today.Month, 1)
+        Dim main As New FormMain
+        TestSupport.RunForm(main, Sub()
+                                      Dim tool = VendorSelectionDriving.Open(main)
+                                      Driving.ClickSection(tool, "Project Charter and Scope")
+                                      For i = 1 To 3 : VendorSelectionDriving.ClickNext(tool) : Next
+                                      Dim page = Assert.IsType(Of VendorSelectionStepCharterAndScope3)(tool.LoadedStep)
+                                      Driving.ClickCalendar(page.devDateReadinessAssessmentStart, MonthCalendar.HitArea.Date, day)
+                                      Driving.ClickCalendar(page.devDateWorkflowRedesignStart, MonthCalendar.HitArea.TodayLink)
+                                      VendorSelectionDriving.ClickNext(tool)
+                                      Assert.Equal(day, CDate(tool.DB.GetResponse(Common.Tools.VendorSelection, "charter_readiness_assessment_start_date")))
+                                      Assert.Equal(Today, CDate(tool.DB.GetResponse(Common.Tools.VendorSelection, "charter_workflow_redesign_start_date")))
+                                  End Sub)
+    End Sub
+
 End Class
 
 ''' <summary>The user's ways through the Vendor Selection Tool, shared by its tests.</summary>
