@@ -423,7 +423,12 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             MyBase.New(New ComboBox(), New RepositoryItemComboBox())
             AddHandler Combo.TextChanged, Sub(s, e) UserChanged(Combo.Text)
-            AddHandler Combo.SelectedIndexChanged, Sub(s, e) If Not Updating Then RaiseEvent SelectedIndexChanged(Me, e)
+            ' A pick from the list (Mono changes no text of a drop-down list for it) is the value before the event.
+            AddHandler Combo.SelectedIndexChanged, Sub(s, e)
+                                                       If Updating Then Return
+                                                       If Combo.SelectedIndex >= 0 Then UserChanged(Combo.SelectedItem)
+                                                       RaiseEvent SelectedIndexChanged(Me, e)
+                                                   End Sub
             AddHandler Combo.DropDown, Sub(s, e) FillList()
         End Sub
         Public Shadows ReadOnly Property Properties As RepositoryItemComboBox

@@ -53,6 +53,8 @@ Public Class ContinuousImprovementTests
                                       WithDialog(Of FormPopupChart)(Sub(f)
                                                                         titles = f.ChartControl1.Titles.Cast(Of DevExpress.XtraCharts.ChartTitle).Select(Function(t) t.Text).ToArray()
                                                                         points = Assert.Single(f.ChartControl1.Series.Cast(Of DevExpress.XtraCharts.Series)).Points.ToList()
+                                                                        Driving.PickFromList(f.devComboBoxEditChartType, "Line")
+                                                                        Assert.IsType(Of DevExpress.XtraCharts.LineSeriesView)(f.ChartControl1.Series(0).View)
                                                                         f.Close()
                                                                     End Sub, Sub() ClickCell(page.devGrid, 0, "Amount", -3))
                                       Assert.Equal({"Revenue and Expenses", CStr(page.GridView1.GetRowCellValue(0, "Account"))}, titles)

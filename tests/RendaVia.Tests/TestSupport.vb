@@ -151,6 +151,14 @@ Friend Module Driving
         If Not c.IsDisposed Then wndProc.Invoke(c, {Message.Create(c.Handle, &H202, IntPtr.Zero, at)})
     End Sub
 
+    ''' <summary>Picks an item of an editor's drop-down list with the mouse: the list dropped down, the item clicked.</summary>
+    Sub PickFromList(edit As Control, item As String)
+        Dim combo = Descendants(edit).OfType(Of ComboBox).Single()
+        combo.DroppedDown = True
+        Dim list = CType(GetType(ComboBox).GetField("listbox_ctrl", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(combo), Control)
+        MouseClick(list, New Drawing.Point(5, combo.ItemHeight * combo.FindStringExact(item) + combo.ItemHeight \ 2))
+    End Sub
+
     ''' <summary>Types text key by key over an editor's text (selected, as a double click does), then leaves it with Tab.</summary>
     Sub TypeAndLeave(edit As Control, text As String)
         Dim box = Descendants(edit).OfType(Of TextBox).First()
