@@ -238,7 +238,7 @@ Namespace DevExpress.XtraEditors
             _buttons.Controls.Clear()
             For Each b In Properties.Buttons
                 Dim eb = b
-                Dim btn As New Button With {.Text = If(String.IsNullOrEmpty(eb.Caption), If(eb.Kind = ButtonPredefines.Ellipsis, "...", "▾"), eb.Caption),
+                Dim btn As New Button With {.Text = If(String.IsNullOrEmpty(eb.Caption), Glyph(eb.Kind), eb.Caption),
                     .Image = eb.Image, .Visible = eb.Visible, .Enabled = eb.Enabled, .Margin = Padding.Empty, .Width = If(eb.Width > 0, eb.Width, 22), .Height = Height}
                 AddHandler btn.Click, Sub(s, a)
                                           Dim args As New ButtonPressedEventArgs(eb)
@@ -248,6 +248,15 @@ Namespace DevExpress.XtraEditors
                 _buttons.Controls.Add(btn)
             Next
         End Sub
+        ' The mark a button of this kind shows when it has no caption.
+        Private Shared Function Glyph(kind As ButtonPredefines) As String
+            Select Case kind
+                Case ButtonPredefines.Ellipsis : Return "..."
+                Case ButtonPredefines.Right : Return "▸"
+                Case ButtonPredefines.Delete : Return "✕"
+                Case Else : Return "▾"
+            End Select
+        End Function
     End Class
 
     Public Class SpinEdit
@@ -255,6 +264,8 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             MyBase.New(New NumericUpDown() With {.Minimum = -999999999D, .Maximum = 999999999D}, New RepositoryItemSpinEdit())
             AddHandler Spin.ValueChanged, Sub(s, e) UserChanged(Spin.Value)
+            ' Mono's box keeps a lone typed key as text only: the typed number is taken when the box is left.
+            AddHandler Spin.Leave, Sub(s, e) If IsNumeric(Spin.Text) Then Spin.Value = Math.Max(Spin.Minimum, Math.Min(Spin.Maximum, CDec(Spin.Text)))
         End Sub
         Public Shadows ReadOnly Property Properties As RepositoryItemSpinEdit
             Get
@@ -290,7 +301,6 @@ Namespace DevExpress.XtraEditors
             Spin.DecimalPlaces = If(p.IsFloatValue, 2, 0)
             If p.Increment > 0D Then Spin.Increment = p.Increment
             Spin.ReadOnly = p.ReadOnly
-            Spin.TextAlign = HorizontalAlignment.Right
         End Sub
     End Class
 
@@ -300,7 +310,12 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             MyBase.New(New DateTimePicker() With {.Format = DateTimePickerFormat.Custom, .CustomFormat = " "}, New RepositoryItemDateEdit())
             AddHandler Picker.ValueChanged, Sub(s, e) UserChanged(Picker.Value.Date)
-            AddHandler Picker.CloseUp, Sub(s, e) If EditValue Is Nothing Then UserChanged(Picker.Value.Date)
+            ' Mono's drop-down calendar lays out no day text in its cells (each line must fit whole), and a click on a
+            ' day or on Today raises its DateSelected, not the picker's CloseUp.
+            Dim calendar = CType(GetType(DateTimePicker).GetField("month_calendar", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Picker), MonthCalendar)
+            Dim cellFormat = CType(GetType(MonthCalendar).GetField("centered_format", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(calendar), StringFormat)
+            cellFormat.FormatFlags = cellFormat.FormatFlags And Not StringFormatFlags.LineLimit
+            AddHandler calendar.DateSelected, Sub(s, e) UserChanged(e.Start.Date)
             AddHandler Picker.KeyDown, Sub(s, e) If e.KeyCode = Keys.Delete OrElse e.KeyCode = Keys.Back Then UserChanged(Nothing)
         End Sub
         Public Shadows ReadOnly Property Properties As RepositoryItemDateEdit
@@ -408,7 +423,12 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             MyBase.New(New ComboBox(), New RepositoryItemComboBox())
             AddHandler Combo.TextChanged, Sub(s, e) UserChanged(Combo.Text)
-            AddHandler Combo.SelectedIndexChanged, Sub(s, e) If Not Updating Then RaiseEvent SelectedIndexChanged(Me, e)
+            ' A pick from the list (Mono changes no text of a drop-down list for it) is the value before the event.
+            AddHandler Combo.SelectedIndexChanged, Sub(s, e)
+                                                       If Updating Then Return
+                                                       If Combo.SelectedIndex >= 0 Then UserChanged(Combo.SelectedItem)
+                                                       RaiseEvent SelectedIndexChanged(Me, e)
+                                                   End Sub
             AddHandler Combo.DropDown, Sub(s, e) FillList()
         End Sub
         Public Shadows ReadOnly Property Properties As RepositoryItemComboBox

@@ -151,6 +151,38 @@ Friend Module Driving
         If Not c.IsDisposed Then wndProc.Invoke(c, {Message.Create(c.Handle, &H202, IntPtr.Zero, at)})
     End Sub
 
+    ''' <summary>Picks an item of an editor's drop-down list with the mouse: the list dropped down, the item clicked.</summary>
+    Sub PickFromList(edit As Control, item As String)
+        Dim combo = Descendants(edit).OfType(Of ComboBox).Single()
+        combo.DroppedDown = True
+        Dim list = CType(GetType(ComboBox).GetField("listbox_ctrl", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(combo), Control)
+        MouseClick(list, New Drawing.Point(5, combo.ItemHeight * combo.FindStringExact(item) + combo.ItemHeight \ 2))
+    End Sub
+
+    ''' <summary>Types text key by key over an editor's text (selected, as a double click does), then leaves it with Tab.</summary>
+    Sub TypeAndLeave(edit As Control, text As String)
+        Dim box = Descendants(edit).OfType(Of TextBox).First()
+        box.Focus()
+        box.SelectAll()
+        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        For Each key In text
+            wndProc.Invoke(box, {Message.Create(box.Handle, &H102, New IntPtr(AscW(key)), IntPtr.Zero)})
+        Next
+        edit.Parent.SelectNextControl(edit, True, True, False, True)
+    End Sub
+
+    ''' <summary>Opens a date editor's calendar with its drop-down button and clicks where the calendar shows a day (or Today).</summary>
+    Sub ClickCalendar(edit As Control, area As MonthCalendar.HitArea, Optional day As Date = Nothing)
+        Dim picker = Descendants(edit).OfType(Of DateTimePicker).Single()
+        MouseClick(picker, New Drawing.Point(picker.Width - 8, picker.Height \ 2))
+        Dim calendar = CType(GetType(DateTimePicker).GetField("month_calendar", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(picker), MonthCalendar)
+        Dim at = (From y In Enumerable.Range(0, calendar.Height) From x In Enumerable.Range(0, calendar.Width)
+                  Let hit = calendar.HitTest(x, y)
+                  Where hit.HitArea = area AndAlso (area <> MonthCalendar.HitArea.Date OrElse hit.Time.Date = day)
+                  Select New Drawing.Point(x, y)).First()
+        MouseClick(calendar, at)
+    End Sub
+
     ''' <summary>Clicks the middle of the text shown (a link's text) in a rich-edit control, with no key held.</summary>
     Sub ClickLink(edit As DevExpress.XtraRichEdit.RichEditControl, linkText As String)
         Dim i = edit.Text.IndexOf(linkText, StringComparison.Ordinal)
