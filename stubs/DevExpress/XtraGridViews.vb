@@ -771,7 +771,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 rows.Add(cols.Select(Function(c)
                                          Dim v = GetRowCellValue(hh, c)
                                          Dim t = DisplayTextOf(hh, c, v)
-                                         If v IsNot Nothing AndAlso Not IsDBNull(v) AndAlso IsNumeric(v) AndAlso Not TypeOf v Is Boolean AndAlso t = FormatValue(c, v) AndAlso String.IsNullOrEmpty(c.DisplayFormat.FormatString) Then Return v
+                                         If v IsNot Nothing AndAlso Not IsDBNull(v) AndAlso IsNumeric(v) AndAlso Not TypeOf v Is Boolean AndAlso t = Convert.ToString(v) AndAlso String.IsNullOrEmpty(c.DisplayFormat.FormatString) Then Return v
                                          Return CObj(t)
                                      End Function).ToArray())
             Next

@@ -66,7 +66,7 @@ Public Class ProfileMoreTests
                  Sub(tool)
                      ProfileTests.Section(tool, "Staffing Mix")
                      Assert.IsType(Of CommonStepStaffMix)(tool.LoadedStep)
-                     PrintsAndExports(tool, "StaffingMix.xls", "Ann Lee")
+                     PrintsAndExports(tool, "StaffingMix.xls", "Ann Lee", "Nurse")
                  End Sub, fresh:=False)
     End Sub
 
@@ -187,9 +187,9 @@ Public Class ProfileMoreTests
                  End Sub, fresh:=False)
     End Sub
 
-    ' Print shows a preview (closed); Export saves the file named like suggested (it has to hold text) in a temporary
+    ' Print shows a preview (closed); Export saves the file named like suggested (it has to hold each text) in a temporary
     ' folder, answering No to opening it.
-    Private Shared Sub PrintsAndExports(tool As ToolControl, suggested As String, text As String)
+    Private Shared Sub PrintsAndExports(tool As ToolControl, suggested As String, ParamArray texts As String())
         Dim preview As PrintPreviewDialog = Nothing
         ProfileTests.Handling(Of PrintPreviewDialog)(Sub(f)
                                             preview = f
@@ -216,7 +216,9 @@ Public Class ProfileMoreTests
         End Using
         Assert.Equal({"Export file created. Would you like to open it now in Excel?"}, asked)
         Dim raw = System.Text.Encoding.GetEncoding(28591).GetString(File.ReadAllBytes(target)) ' the sheet's strings, 8- or 16-bit
-        Assert.True(raw.Contains(text) OrElse raw.Contains(String.Join(vbNullChar, text.ToCharArray())), text & " is not in the file")
+        For Each expected In texts
+            Assert.True(raw.Contains(expected) OrElse raw.Contains(String.Join(vbNullChar, expected.ToCharArray())), expected & " is not in the file")
+        Next
         File.Delete(target)
     End Sub
 
