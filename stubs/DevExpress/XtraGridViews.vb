@@ -321,6 +321,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 If Columns.Count = 0 AndAlso List IsNot Nothing Then PopulateColumns()
             End If
             _unbound.Clear()
+            _focused = DevExpress.XtraGrid.GridControl.InvalidRowHandle ' new rows: none was left, as on the first binding
             Rebuild()
             If Rows.Count > 0 Then SetFocus(0, True) Else SetFocus(DevExpress.XtraGrid.GridControl.InvalidRowHandle, True)
         End Sub

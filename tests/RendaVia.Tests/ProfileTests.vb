@@ -85,6 +85,7 @@ Public Class ProfileTests
                      TypeCell(page.devGrid, 1, "StaffTypeID", "Nurse")
                      TypeCell(page.devGrid, 1, "TotalEmployees", "2")
                      TypeCell(page.devGrid, 1, "FTE", "1.5")
+                     page.devLookUpEditYear.EditValue = 2021 ' another year: the row is saved and the new rows are shown unchecked
                      Press(tool.ButtonPanelNavigation, 1)
                      End Sub)
                      Assert.Empty(seen)
