@@ -415,6 +415,15 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return e.RepositoryItem
         End Function
 
+        ' A cell's editor, asked for after those of the row's other cells: rows may share one editor whose buttons the
+        ' program sets for each row as it is asked, so clicks and painting read them as set for this row.
+        Private Function RowEditorFor(h As Integer, col As GridColumn) As Object
+            For Each c In _cols.Where(Function(x) x IsNot col)
+                EditorFor(h, c)
+            Next
+            Return EditorFor(h, col)
+        End Function
+
         Private Shared Function KindOf(item As Object) As String
             Return If(item Is Nothing, "", item.GetType().Name.Replace("RepositoryItem", ""))
         End Function
@@ -702,7 +711,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Dim r = _dgv.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False)
                 RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(New MouseEventArgs(e.Button, e.Clicks, r.X + e.X, r.Y + e.Y, e.Delta), d.Handle, _cols(e.ColumnIndex)))
                 ' A click on one of a button editor's buttons (drawn at the cell's right) raises ButtonClick for that button.
-                Dim item = TryCast(_dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).Tag, DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)
+                Dim item = TryCast(RowEditorFor(d.Handle, _cols(e.ColumnIndex)), DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit)
                 Dim hit = If(item Is Nothing OrElse KindOf(item) <> "ButtonEdit", Nothing, EditorButtonRects(item, New Rectangle(0, 0, r.Width, r.Height)).FirstOrDefault(Function(b) b.Value.Contains(e.Location)).Key)
                 If KindOf(_dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).Tag) = "RichTextEdit" Then ShowRichEditor(e.RowIndex, e.ColumnIndex) : Return
                 If hit IsNot Nothing Then
@@ -826,7 +835,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     End If
                     If KindOf(cell.Tag) = "ButtonEdit" Then
                         If Not e.Handled Then e.Paint(e.ClipBounds, DataGridViewPaintParts.All)
-                        For Each b In EditorButtonRects(cell.Tag, e.CellBounds)
+                        For Each b In EditorButtonRects(If(TryCast(RowEditorFor(d.Handle, col), DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit), cell.Tag), e.CellBounds)
                             ButtonRenderer.DrawButton(e.Graphics, b.Value, System.Windows.Forms.VisualStyles.PushButtonState.Normal)
                             If b.Key.Image IsNot Nothing Then e.Graphics.DrawImage(b.Key.Image, Rectangle.Inflate(b.Value, -2, -2))
                             TextRenderer.DrawText(e.Graphics, If(b.Key.Caption, "").PadRight(1).Substring(0, 1), e.CellStyle.Font, b.Value, SystemColors.ControlText)

@@ -14,6 +14,8 @@ Public Class ContinuousImprovementMoreTests
         TestSupport.RunForm(main, Sub()
                                       Dim track = OpenTrackPerformance(main)
                                       Dim row = RowOf(track.GridView1, ProviderMeasure)
+                                      ' A practice average typed on a practice row leaves the provider row its button (the rows share one editor).
+                                      ContinuousImprovementTests.TypeInCell(track.devGrid, RowOf(track.GridView1, "Increase collections"), "PracticeAverage", "55")
                                       Dim asked = TestSupport.Answering(DialogResult.OK, Sub() ContinuousImprovementTests.ClickCell(track.devGrid, row, "Goal", -21))
                                       Assert.Contains("No active providers are defined", Assert.Single(asked))
                                       AddProviders(year)
