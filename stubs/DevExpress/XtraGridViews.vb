@@ -321,6 +321,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 If Columns.Count = 0 AndAlso List IsNot Nothing Then PopulateColumns()
             End If
             _unbound.Clear()
+            _focused = DevExpress.XtraGrid.GridControl.InvalidRowHandle ' new rows: none was left, as on the first binding
             Rebuild()
             If Rows.Count > 0 Then SetFocus(0, True) Else SetFocus(DevExpress.XtraGrid.GridControl.InvalidRowHandle, True)
         End Sub
@@ -776,7 +777,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 rows.Add(cols.Select(Function(c)
                                          Dim v = GetRowCellValue(hh, c)
                                          Dim t = DisplayTextOf(hh, c, v)
-                                         If v IsNot Nothing AndAlso Not IsDBNull(v) AndAlso IsNumeric(v) AndAlso Not TypeOf v Is Boolean AndAlso t = FormatValue(c, v) AndAlso String.IsNullOrEmpty(c.DisplayFormat.FormatString) Then Return v
+                                         If v IsNot Nothing AndAlso Not IsDBNull(v) AndAlso IsNumeric(v) AndAlso Not TypeOf v Is Boolean AndAlso t = Convert.ToString(v) AndAlso String.IsNullOrEmpty(c.DisplayFormat.FormatString) Then Return v
                                          Return CObj(t)
                                      End Function).ToArray())
             Next

@@ -69,7 +69,7 @@ Public Class ProfileMoreTests
                  Sub(tool)
                      ProfileTests.Section(tool, "Staffing Mix")
                      Assert.IsType(Of CommonStepStaffMix)(tool.LoadedStep)
-                     Dim printed = PrintsAndExports(tool, "StaffingMix.xls", "Ann Lee")
+                     Dim printed = PrintsAndExports(tool, "StaffingMix.xls", "Ann Lee", "Nurse")
                      Assert.All(Enumerable.Range(1, 40), Sub(i) Assert.Contains("Ann Lee number " & i & " with a long name", printed))
                      Assert.Contains("Pages: 2 of 2", printed)
                  End Sub, fresh:=False)
@@ -192,11 +192,11 @@ Public Class ProfileMoreTests
                  End Sub, fresh:=False)
     End Sub
 
-    ' Print shows a preview, printed to a file (it has to hold text); Export saves the file named like suggested (it has
-    ' to hold text too) in a temporary folder, answering No to opening it. Returns the printed text.
-    Private Shared Function PrintsAndExports(tool As ToolControl, suggested As String, text As String) As String
+    ' Print shows a preview, printed to a file (it has to hold the first text); Export saves the file named like suggested (it
+    ' has to hold each text) in a temporary folder, answering No to opening it. Returns the printed text.
+    Private Shared Function PrintsAndExports(tool As ToolControl, suggested As String, ParamArray texts As String()) As String
         Dim printed = PrintedText(Sub() PressMain(tool, "Print"))
-        Assert.Contains(text, printed)
+        Assert.Contains(texts(0), printed)
         Dim target = Path.Combine(Path.GetTempPath(), "export-" & Guid.NewGuid().ToString("N") & ".xls"), asked As New List(Of String)
         Using timer As New Timer With {.Interval = 50}
             AddHandler timer.Tick, Sub()
@@ -217,7 +217,9 @@ Public Class ProfileMoreTests
         End Using
         Assert.Equal({"Export file created. Would you like to open it now in Excel?"}, asked)
         Dim raw = System.Text.Encoding.GetEncoding(28591).GetString(File.ReadAllBytes(target)) ' the sheet's strings, 8- or 16-bit
-        Assert.True(raw.Contains(text) OrElse raw.Contains(String.Join(vbNullChar, text.ToCharArray())), text & " is not in the file")
+        For Each expected In texts
+            Assert.True(raw.Contains(expected) OrElse raw.Contains(String.Join(vbNullChar, expected.ToCharArray())), expected & " is not in the file")
+        Next
         File.Delete(target)
         Return printed
     End Function
