@@ -306,6 +306,11 @@ Namespace DevExpress.XtraEditors
                 If value = SplitPanelVisibility.Panel2 Then Panel2.Dock = DockStyle.Fill Else Panel2.Dock = DockStyle.Right
             End Set
         End Property
+        ' Each panel keeps its MinSize, wherever the splitter is placed or dragged and however the control is sized.
+        Protected Overrides Sub OnLayout(e As LayoutEventArgs)
+            If Panel2.Dock = DockStyle.Right Then Panel2.Width = Math.Max(Panel2.MinSize, Math.Min(Panel2.Width, Width - _splitter.Width - Panel1.MinSize))
+            MyBase.OnLayout(e)
+        End Sub
         Protected Overrides Sub OnPaintBackground(e As PaintEventArgs)
             Apply(Me, Appearance, False)
             MyBase.OnPaintBackground(e)

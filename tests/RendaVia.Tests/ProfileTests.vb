@@ -80,6 +80,12 @@ Public Class ProfileTests
                      Dim seen = TestSupport.Answering(DialogResult.OK, Sub()
                      Section(tool, "Staffing Mix")
                      Dim page = Assert.IsType(Of CommonStepStaffMix)(tool.LoadedStep)
+                     ' At 1280 pixels, the width the program maximizes to here, the help panel shows beside the page, which
+                     ' keeps the width the tool sets.
+                     tool.FindForm().Width = 1280
+                     Application.DoEvents()
+                     Assert.True(tool.SplitContainerControl1.Panel2.Visible)
+                     Assert.Equal(715, page.Width)
                      page.devLookUpEditYear.EditValue = 2022 ' the year list runs 2012-2022
                      TypeCell(page.devGrid, 0, "StaffName", "Ann Lee")
                      TypeCell(page.devGrid, 1, "StaffTypeID", "Nurse")
