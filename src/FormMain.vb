@@ -153,7 +153,7 @@ Public Class FormMain
     End Sub
 
     ' KeyPreview (set in Load) brings every key here first; the shortcut events go to whichever
-    ' tool or viewer subscribed and is still shown (tools never unsubscribe when they are left).
+    ' tool or viewer subscribed and is shown in this window (tools never unsubscribe when they are left).
     Private Sub FormMain_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyData
             Case Keys.Alt Or Keys.J : RaiseToShown(AltJPressedEvent)
@@ -170,7 +170,7 @@ Public Class FormMain
     Private Sub RaiseToShown(handlers As [Delegate])
         If handlers Is Nothing Then Return
         For Each d In handlers.GetInvocationList()
-            If Not TypeOf d.Target Is Control OrElse CType(d.Target, Control).FindForm() IsNot Nothing Then d.DynamicInvoke()
+            If Not TypeOf d.Target Is Control OrElse CType(d.Target, Control).FindForm() Is Me Then d.DynamicInvoke()
         Next
     End Sub
 

@@ -52,15 +52,19 @@ Public Class HomeTests
     End Sub
 
     <Fact>
-    Public Sub AltNOnTheMainFormMovesTheOpenToolToItsNextStepAndNoToolLeftBefore()
+    Public Sub AltNOnTheMainFormMovesOnlyTheToolItShows()
         Dim main = StartMain()
         Dim altN = Function() TestSupport.Answering(DialogResult.OK, Sub() GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(main, {New KeyEventArgs(Keys.Alt Or Keys.N)}))
         TestSupport.RunForm(main, Sub()
+                                      MouseClick(All(Of LinkLabel)(Home(main).devLinkWelcomeTutorial).Single())
+                                      Dim gettingStarted = All(Of TutorialTool)(Application.OpenForms.OfType(Of FormTutorial).Single()).Single()
+                                      Dim welcome = gettingStarted.LoadedStep
                                       Home(main).TileItemPracticeProfile.PerformItemClick()
                                       Dim profile = CType(main.pnlTool.Controls(0), ToolControl)
                                       Assert.IsType(Of PracticeProfileStepIntroduction)(profile.LoadedStep)
                                       Assert.Empty(altN())
                                       Assert.IsType(Of CommonStepContactInformation)(profile.LoadedStep)
+                                      Assert.Same(welcome, gettingStarted.LoadedStep)
 
                                       Press(profile, "Home")
                                       Home(main).TileItemPracticePlans.PerformItemClick()
