@@ -92,7 +92,7 @@ Namespace DevExpress.XtraEditors
         ' AllowHtmlString: the markup the program writes, <color=r,g,b>...</color>, <b>...</b> and <br>, drawn left to right.
         Private Sub PaintHtml(g As Graphics)
             Dim x As Single = Padding.Left, y As Single = Padding.Top, fore = ForeColor, bold = False
-            Dim format = New StringFormat(StringFormat.GenericTypographic) With {.FormatFlags = StringFormatFlags.MeasureTrailingSpaces}
+            Dim format = New StringFormat(StringFormat.GenericTypographic) With {.FormatFlags = StringFormatFlags.MeasureTrailingSpaces, .HotkeyPrefix = If(UseMnemonic, System.Drawing.Text.HotkeyPrefix.Hide, System.Drawing.Text.HotkeyPrefix.None)}
             For Each part In System.Text.RegularExpressions.Regex.Split(Text, "(<[^>]*>)")
                 Dim tag = part.ToLowerInvariant().Replace(" ", "")
                 If tag.StartsWith("<color=") Then
