@@ -268,6 +268,76 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Sub
         End Class
 
+        ' A date editor's cell: shows the text cell's display text and edits with a drop-down date picker.
+        Friend Class DateCell
+            Inherits DataGridViewTextBoxCell
+            Public Overrides ReadOnly Property EditType As Type
+                Get
+                    Return GetType(DateEditingControl)
+                End Get
+            End Property
+            ' The picker takes the cell's text and fills the cell (Mono's text cell would put its own text box in).
+            Public Overrides Sub InitializeEditingControl(rowIndex As Integer, initialFormattedValue As Object, style As DataGridViewCellStyle)
+                CType(DataGridView.EditingControl, DateEditingControl).EditingControlFormattedValue = initialFormattedValue
+            End Sub
+            Public Overrides Sub PositionEditingControl(setLocation As Boolean, setSize As Boolean, cellBounds As Rectangle, cellClip As Rectangle, style As DataGridViewCellStyle,
+                                                        singleVerticalBorderAdded As Boolean, singleHorizontalBorderAdded As Boolean, isFirstDisplayedColumn As Boolean, isFirstDisplayedRow As Boolean)
+                DataGridView.EditingControl.Bounds = cellBounds
+            End Sub
+            ' The picked text as it is, which the view turns into the column's type ("" into no date): Mono's own parse
+            ' reads "" as 1/1/0001 in a cell that holds a date.
+            Public Overrides Function ParseFormattedValue(formattedValue As Object, style As DataGridViewCellStyle, formattedValueTypeConverter As TypeConverter, valueTypeConverter As TypeConverter) As Object
+                Return formattedValue
+            End Function
+        End Class
+
+        ' A date cell's editor: a picker with the date editor's calendar. Its value is the short date text ("" when
+        ' empty, as Delete leaves it); a day or Today picked, or a date keyed in, is the cell's value at once.
+        Friend Class DateEditingControl
+            Inherits DateTimePicker
+            Implements IDataGridViewEditingControl
+            Private _setting As Boolean
+            Public Sub New()
+                Format = DateTimePickerFormat.Custom
+                Dim calendar = DevExpress.XtraEditors.DateEdit.MendedCalendar(Me)
+                AddHandler calendar.DateSelected, Sub(s, e) Pick(e.Start.ToShortDateString())
+                AddHandler ValueChanged, Sub(s, e) If Not _setting AndAlso Not calendar.Visible Then Pick(Value.ToShortDateString()) ' not the month scrolled to
+                AddHandler KeyDown, Sub(s, e) If e.KeyCode = Keys.Delete OrElse e.KeyCode = Keys.Back Then Pick("")
+            End Sub
+            Private Sub Pick(text As String)
+                EditingControlFormattedValue = text
+                EditingControlValueChanged = True
+                EditingControlDataGridView.CommitEdit(DataGridViewDataErrorContexts.Commit)
+            End Sub
+            Public Property EditingControlFormattedValue As Object Implements IDataGridViewEditingControl.EditingControlFormattedValue
+                Get
+                    Return If(CustomFormat = " ", "", Value.ToShortDateString())
+                End Get
+                Set(v As Object)
+                    _setting = True
+                    If IsDate(v) Then Value = CDate(v)
+                    CustomFormat = If(IsDate(v), Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern, " ")
+                    _setting = False
+                End Set
+            End Property
+            Public Function GetEditingControlFormattedValue(context As DataGridViewDataErrorContexts) As Object Implements IDataGridViewEditingControl.GetEditingControlFormattedValue
+                Return EditingControlFormattedValue
+            End Function
+            Public Property EditingControlDataGridView As DataGridView Implements IDataGridViewEditingControl.EditingControlDataGridView
+            Public Property EditingControlRowIndex As Integer Implements IDataGridViewEditingControl.EditingControlRowIndex
+            Public Property EditingControlValueChanged As Boolean Implements IDataGridViewEditingControl.EditingControlValueChanged
+            Public ReadOnly Property EditingPanelCursor As Cursor Implements IDataGridViewEditingControl.EditingPanelCursor
+            Public ReadOnly Property RepositionEditingControlOnValueChange As Boolean Implements IDataGridViewEditingControl.RepositionEditingControlOnValueChange
+            Public Sub ApplyCellStyleToEditingControl(style As DataGridViewCellStyle) Implements IDataGridViewEditingControl.ApplyCellStyleToEditingControl
+                Font = style.Font
+            End Sub
+            Public Function EditingControlWantsInputKey(keyData As Keys, dataGridViewWantsInputKey As Boolean) As Boolean Implements IDataGridViewEditingControl.EditingControlWantsInputKey
+                Return Not dataGridViewWantsInputKey
+            End Function
+            Public Sub PrepareEditingControlForEdit(selectAll As Boolean) Implements IDataGridViewEditingControl.PrepareEditingControlForEdit
+            End Sub
+        End Class
+
         Friend Overrides ReadOnly Property HostControl As Control
             Get
                 Return _dgv
@@ -465,6 +535,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     For Each i In item.Items : t.Rows.Add(i.Value, i.Description) : Next
                     cell = New DataGridViewComboBoxCell() With {.DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing, .FlatStyle = FlatStyle.Flat, .DataSource = t, .DisplayMember = "Description", .ValueMember = "Value"}
                     v = ConvertTo(v, vt)
+                Case "DateEdit"
+                    cell = New DateCell()
                 Case "HyperLinkEdit"
                     cell = New DataGridViewLinkCell() With {.TrackVisitedState = False}
                 Case "PictureEdit"

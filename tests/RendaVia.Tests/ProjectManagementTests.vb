@@ -3,23 +3,25 @@
 Public Class ProjectManagementTests
 
     <Fact>
-    Public Sub TimelineDatesTypedInTheGridAreSavedAndTheGanttChartHoldsOneBarPerDatedTask()
+    Public Sub TimelineDatesPickedInTheGridAreSavedAndTheGanttChartHoldsOneBarPerDatedTask()
         TestSupport.FreshDataFolders()
         Dim main As New FormMain
-        Dim bars As New Dictionary(Of String, String())
+        Dim bars As New Dictionary(Of String, String()), first = New Date(Today.Year, Today.Month, 1), last = first.AddMonths(1).AddDays(-1)
         TestSupport.RunForm(main, Sub()
                                       CType(main.pnlTool.Controls(0), Home_Screen).TileItemProjectManagementPlan.PerformItemClick()
                                       Dim tool = CType(main.pnlTool.Controls(0), ProjectManagementTool)
                                       ClickNext(tool) : ClickNext(tool)
                                       Dim timeline = Assert.IsType(Of CommonStepTimeline)(tool.LoadedStep)
                                       Dim grid = Grids(timeline.devGrid).First()
-                                      TypeInto(grid, "Select EHR vendor", "Planned Start Date", "1/5/2026")
-                                      TypeInto(grid, "Select EHR vendor", "Planned End Date", "2/10/2026")
-                                      TypeInto(grid, "Train staff", "Planned Start Date", "3/2/2026")
-                                      TypeInto(grid, "Train staff", "Planned End Date", "3/20/2026")
-                                      TypeInto(grid, "Train staff", "Actual Start Date", "3/9/2026")
-                                      TypeInto(grid, "Train staff", "Actual End Date", "3/27/2026")
-                                      Assert.Equal("37 days", CellOf(grid, "Select EHR vendor", "Planned Duration").FormattedValue)
+                                      ' Each date is picked from its cell's calendar: a day of the month shown, or Today on the empty cell.
+                                      PickInto(grid, "Select EHR vendor", "Planned Start Date", first)
+                                      PickInto(grid, "Select EHR vendor", "Planned End Date", last)
+                                      PickInto(grid, "Train staff", "Planned Start Date", first)
+                                      PickInto(grid, "Train staff", "Planned End Date", last)
+                                      PickInto(grid, "Train staff", "Actual Start Date", first)
+                                      PickInto(grid, "Train staff", "Actual End Date")
+                                      Assert.Equal(last.Day & " days", CellOf(grid, "Select EHR vendor", "Planned Duration").FormattedValue)
+                                      Assert.Equal(Today.Day & " days", CellOf(grid, "Train staff", "Actual Duration").FormattedValue)
 
                                       ' The Gantt Chart button opens FormGantChart1 as a dialog: read its series, then close it.
                                       Using timer As New Timer With {.Interval = 50}
@@ -41,12 +43,13 @@ Public Class ProjectManagementTests
         Assert.Equal({"Train staff"}, bars("Actual"))
         Using db As New DB
             Dim cmd = db.DBData.Connection.CreateCommand()
-            cmd.CommandText = "SELECT PlannedStartDate, PlannedEndDate, ActualStartDate FROM EHRImplementationTimeline WHERE Task = 'Train staff'"
+            cmd.CommandText = "SELECT PlannedStartDate, PlannedEndDate, ActualStartDate, ActualEndDate FROM EHRImplementationTimeline WHERE Task = 'Train staff'"
             Dim rows As New DataTable
             rows.Load(cmd.ExecuteReader())
-            Assert.Equal(#3/2/2026#, CDate(rows.Rows(0)("PlannedStartDate")))
-            Assert.Equal(#3/20/2026#, CDate(rows.Rows(0)("PlannedEndDate")))
-            Assert.Equal(#3/9/2026#, CDate(rows.Rows(0)("ActualStartDate")))
+            Assert.Equal(first, CDate(rows.Rows(0)("PlannedStartDate")))
+            Assert.Equal(last, CDate(rows.Rows(0)("PlannedEndDate")))
+            Assert.Equal(first, CDate(rows.Rows(0)("ActualStartDate")))
+            Assert.Equal(Today, CDate(rows.Rows(0)("ActualEndDate")))
         End Using
     End Sub
 
@@ -77,8 +80,12 @@ Public Class ProjectManagementTests
         grid.EndEdit()
     End Sub
 
-    Private Shared Sub TypeInto(grid As DataGridView, task As String, header As String, text As String)
-        TypeInto(grid, CellOf(grid, task, header), text)
+    ' Picks a date as the user does: a click on the cell opens its editor, whose calendar is dropped down and clicked on
+    ' the day (or on Today).
+    Private Shared Sub PickInto(grid As DataGridView, task As String, header As String, Optional day As Date? = Nothing)
+        Dim cell = CellOf(grid, task, header), r = grid.GetCellDisplayRectangle(cell.ColumnIndex, cell.RowIndex, False)
+        Driving.MouseClick(grid, New Drawing.Point(r.X + r.Width \ 2, r.Y + r.Height \ 2))
+        Driving.ClickCalendar(grid.EditingControl, If(day.HasValue, MonthCalendar.HitArea.Date, MonthCalendar.HitArea.TodayLink), day.GetValueOrDefault())
     End Sub
 
 End Class
