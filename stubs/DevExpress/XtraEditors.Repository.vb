@@ -117,6 +117,9 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemDateEdit
         Inherits RepositoryItemPopupBase
+        Public Sub New()
+            DisplayFormat.FormatString = "d" ' a date shows as a short date unless the designer sets a format
+        End Sub
         Public ReadOnly Property CalendarTimeProperties As New RepositoryItemTimeEdit
         Public ReadOnly Property VistaTimeProperties As New RepositoryItemTimeEdit
     End Class

@@ -62,14 +62,15 @@ Public Class ProfileMoreTests
         TestSupport.FreshDataFolders()
         Using db As New DB
             For i = 1 To 40
-                db.SaveUpdateStaff(-1, Today.Year, 4, "Ann Lee number " & i & " with a long name", True, Nothing, Nothing, 2, 1.5, 1)
+                db.SaveUpdateStaff(-1, Today.Year, 4, "Ann Lee number " & i & " with a long name", True, If(i = 1, #3/2/2026#, Nothing), Nothing, 2, 1.5, 1)
             Next
         End Using
         ProfileTests.WithTool(Function(h) h.TileItemPracticeProfile,
                  Sub(tool)
                      ProfileTests.Section(tool, "Staffing Mix")
                      Assert.IsType(Of CommonStepStaffMix)(tool.LoadedStep)
-                     Dim printed = PrintsAndExports(tool, "StaffingMix.xls", "Ann Lee", "Nurse")
+                     Dim printed = PrintsAndExports(tool, "StaffingMix.xls", "Ann Lee", "Nurse", "3/2/2026")
+                     Assert.DoesNotContain("12:00:00", printed) ' a start date shows as a short date
                      Assert.All(Enumerable.Range(1, 40), Sub(i) Assert.Contains("Ann Lee number " & i & " with a long name", printed))
                      Assert.Contains("Pages: 2 of 2", printed)
                  End Sub, fresh:=False)
