@@ -239,7 +239,8 @@ Namespace DevExpress.XtraEditors
             For Each b In Properties.Buttons
                 Dim eb = b
                 Dim btn As New Button With {.Text = If(String.IsNullOrEmpty(eb.Caption), Glyph(eb.Kind), eb.Caption),
-                    .Image = eb.Image, .Visible = eb.Visible, .Enabled = eb.Enabled, .Margin = Padding.Empty, .Width = If(eb.Width > 0, eb.Width, 22), .Height = Height}
+                    .Image = eb.Image, .Visible = eb.Visible, .Enabled = eb.Enabled, .Margin = Padding.Empty, .Width = If(eb.Width > 0, eb.Width, 22), .Height = Height,
+                    .BackColor = SystemColors.Control, .ForeColor = SystemColors.ControlText}
                 AddHandler btn.Click, Sub(s, a)
                                           Dim args As New ButtonPressedEventArgs(eb)
                                           RaiseEvent ButtonClick(Me, args)

@@ -157,6 +157,7 @@ Public Class HomeTests
                                       Assert.True(bar.devPanelSearch.Visible)
                                       Dim buttons = Descendants(bar.devButtonEditSearch).OfType(Of Button).ToList()
                                       Assert.Equal({"✕", "▸"}, buttons.Select(Function(b) b.Text)) ' clear, and the right arrow the page points to
+                                      Assert.All(buttons, Sub(b) Assert.True(b.BackColor.GetBrightness() - b.ForeColor.GetBrightness() > 0.5, "the mark shows on its button's face, not on the navy panel"))
                                       MouseClick(buttons(1))
                                       Assert.Equal("*", bar.devButtonEditSearch.Text)
                                       bar.devButtonEditSearch.Text = "staff"
