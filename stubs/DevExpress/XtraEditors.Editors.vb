@@ -60,28 +60,29 @@ Namespace DevExpress.XtraEditors
                 Return _value
             End Get
             Set(value As Object)
-                SetEditValue(value)
+                SetEditValue(value, True)
                 ShowValue()
             End Set
         End Property
 
-        ''' <summary>Changes the value through EditValueChanging and EditValueChanged; False when a handler cancels.</summary>
-        Protected Function SetEditValue(value As Object) As Boolean
+        ''' <summary>Changes the value through EditValueChanging and EditValueChanged (shown first when show); False when a handler cancels.</summary>
+        Protected Function SetEditValue(value As Object, show As Boolean) As Boolean
             value = NormalizeValue(value)
             If Object.Equals(value, _value) Then Return True
             Dim e As New ChangingEventArgs(_value, value)
             RaiseEvent EditValueChanging(Me, e)
             If e.Cancel Then Return False
             _value = e.NewValue
+            If show Then ShowValue()
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             _props.RaiseEditValueChanged(Me, EventArgs.Empty)
             Return True
         End Function
 
-        ''' <summary>Called by the editors when the user changes the hosted control.</summary>
-        Protected Sub UserChanged(value As Object)
+        ''' <summary>Called by the editors when the user changes the hosted control (shown anew when show).</summary>
+        Protected Sub UserChanged(value As Object, Optional show As Boolean = False)
             If Updating Then Return
-            If Not SetEditValue(value) Then ShowValue()
+            If Not SetEditValue(value, show) Then ShowValue()
         End Sub
 
         Protected Overridable Function NormalizeValue(value As Object) As Object
@@ -309,9 +310,9 @@ Namespace DevExpress.XtraEditors
         Inherits TextEdit
         Public Sub New()
             MyBase.New(New DateTimePicker() With {.Format = DateTimePickerFormat.Custom, .CustomFormat = " "}, New RepositoryItemDateEdit())
-            AddHandler Picker.ValueChanged, Sub(s, e) UserChanged(Picker.Value.Date)
-            AddHandler MendedCalendar(Picker).DateSelected, Sub(s, e) UserChanged(e.Start.Date)
-            AddHandler Picker.KeyDown, Sub(s, e) If e.KeyCode = Keys.Delete OrElse e.KeyCode = Keys.Back Then UserChanged(Nothing)
+            AddHandler Picker.ValueChanged, Sub(s, e) UserChanged(Picker.Value.Date, True)
+            AddHandler MendedCalendar(Picker).DateSelected, Sub(s, e) UserChanged(e.Start.Date, True)
+            AddHandler Picker.KeyDown, Sub(s, e) If e.KeyCode = Keys.Delete OrElse e.KeyCode = Keys.Back Then UserChanged(Nothing, True)
         End Sub
         ' A picker's drop-down calendar with its day text laid out: Mono's lays out none in its cells (each line must
         ' fit whole). A click on a day or on Today raises the calendar's DateSelected, not the picker's CloseUp.
@@ -351,10 +352,6 @@ Namespace DevExpress.XtraEditors
                 Dim d = CDate(value)
                 If d >= Picker.MinDate AndAlso d <= Picker.MaxDate Then Picker.Value = d
             End If
-        End Sub
-        Protected Overrides Sub OnHandleCreated(e As EventArgs)
-            MyBase.OnHandleCreated(e)
-            AddHandler EditValueChanged, Sub(s, a) ShowValue()
         End Sub
     End Class
 
@@ -555,8 +552,7 @@ Namespace DevExpress.XtraEditors
             For k = 0 To _list.Items.Count - 1
                 CType(_list.Items(k), CheckedListBoxItem).CheckState = _list.GetItemCheckState(k)
             Next
-            UserChanged(CheckedText())
-            ShowValue()
+            UserChanged(CheckedText(), True)
         End Sub
         Private Function CheckedText() As String
             Return String.Join(Properties.SeparatorChar & " ", Properties.Items.Where(Function(i) i.CheckState = CheckState.Checked).Select(Function(i) Convert.ToString(i.Value)))

@@ -239,7 +239,7 @@ Public Class ProfileTests
     End Sub
 
     <Fact>
-    Public Sub AnOtherConditionWithoutSpecifyIsRefused()
+    Public Sub AnOtherConditionWithoutSpecifyIsRefusedAndItsSpecifyIsKeptOnReopening()
         WithTool(Function(h) h.TileItemPracticeProfile,
                  Sub(tool)
                      Section(tool, "Diseases and Conditions")
@@ -249,6 +249,12 @@ Public Class ProfileTests
                      Dim asked = TestSupport.Answering(DialogResult.OK, Sub() Press(tool.ButtonPanelNavigation, 1))
                      Assert.Contains("Please enter a value for Specify for the first condition.", asked.Single())
                      Assert.Same(page, tool.LoadedStep)
+                     Driving.TypeAndLeave(page.txtSpecialityOther, "Asthma")
+                     Press(tool.ButtonPanelNavigation, 1)
+                     Press(tool.ButtonPanelNavigation, 0)
+                     page = Assert.IsType(Of CommonStepDiseasesAndConditions)(tool.LoadedStep)
+                     Assert.True(page.txtSpecialityOther.Enabled)
+                     Assert.Equal("Asthma", page.txtSpecialityOther.Text)
                  End Sub)
     End Sub
 
