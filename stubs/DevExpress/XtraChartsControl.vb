@@ -83,6 +83,7 @@ Namespace DevExpress.XtraCharts
                         End Using
                     End Sub
                 dlg.Document = doc
+                doc.PrintController = DevExpress.XtraPrinting.PreviewController.For(dlg)
                 ' Mono's preview leaves its print button (tag 0) undone: it prints here.
                 For Each bar In dlg.Controls.OfType(Of ToolBar)()
                     AddHandler bar.ButtonClick, Sub(s, e) If Equals(e.Button.Tag, 0) Then doc.PrintController = New StandardPrintController() : doc.Print()

@@ -97,7 +97,11 @@ Public Class ContentToolTests
                      home.TileItemPCHMAndACORoadmap.PerformItemClick()
                      Dim tool = Assert.IsType(Of RoadMapTool)(main.pnlTool.Controls(0))
                      Press(tool.ButtonPanelNavigation, "Next")
+                     ' The preview leaves no "Printing" box open: a busy window manager shows one even once it is hidden.
+                     Dim boxes = Function() Application.OpenForms.Cast(Of Form).Count(Function(f) f.Text = "Printing")
+                     Dim before = boxes()
                      Assert.Contains("Roadmap pcmh page", PrintedText(Sub() Press(tool.ButtonPanelMain, "Print")))
+                     Assert.Equal(before, boxes())
                  End Sub)
     End Sub
 

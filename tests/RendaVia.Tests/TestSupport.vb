@@ -230,6 +230,7 @@ Friend Module Driving
     Function PrintedText(action As Action) As String
         Dim file = Path.Combine(Path.GetTempPath(), "printed-" & Guid.NewGuid().ToString("N") & ".ps")
         WhenShown(Of PrintPreviewDialog)(Sub(preview)
+                                             preview.PrintPreviewControl.Refresh() ' its pages shown, as the user sees them
                                              preview.Document.PrinterSettings.PrintToFile = True
                                              preview.Document.PrinterSettings.PrintFileName = file
                                              Dim bar = preview.Controls.OfType(Of ToolBar).Single()
