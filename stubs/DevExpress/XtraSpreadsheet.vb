@@ -40,6 +40,7 @@ Namespace DevExpress.XtraSpreadsheet
         Private ReadOnly _grid As New DataGridView With {.Dock = DockStyle.Fill, .VirtualMode = True, .AllowUserToAddRows = False,
             .AllowUserToDeleteRows = False, .AllowUserToResizeRows = False, .RowHeadersWidth = 56, .BackgroundColor = SystemColors.Window}
         Private ReadOnly _tabs As New TabControl With {.Dock = DockStyle.Bottom, .Height = 24, .Alignment = TabAlignment.Bottom}
+        Private ReadOnly _sf As New StringFormat With {.LineAlignment = StringAlignment.Center, .FormatFlags = StringFormatFlags.NoWrap}
         Friend Evaluator As IFormulaEvaluator
         Friend ReadOnly Formatter As New DataFormatter(Globalization.CultureInfo.CurrentCulture)
 
@@ -51,6 +52,7 @@ Namespace DevExpress.XtraSpreadsheet
             AddHandler _grid.CellValueNeeded, Sub(s, e) e.Value = ActiveWorksheet.Cells(e.RowIndex, e.ColumnIndex).DisplayText
             AddHandler _grid.CellValuePushed, AddressOf GridCellPushed
             AddHandler _grid.CellFormatting, AddressOf GridCellFormatting
+            AddHandler _grid.CellPainting, AddressOf GridCellPainting
             AddHandler _tabs.SelectedIndexChanged, Sub(s, e) If _tabs.SelectedIndex >= 0 AndAlso _wb IsNot Nothing Then ShowSheet(_tabs.SelectedIndex)
             Dim wb As New XSSFWorkbook()
             wb.CreateSheet("Sheet1")
@@ -166,6 +168,30 @@ Namespace DevExpress.XtraSpreadsheet
             If TypeOf cell.Value Is Double Then e.CellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
         End Sub
 
+        ' A cell's text is drawn by DrawCellText, so that it runs on across the empty cells to its right (a number keeps the grid's own look).
+        Private Sub GridCellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs)
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse TypeOf _active.Cells(e.RowIndex, e.ColumnIndex).Value Is Double Then Return
+            e.Paint(e.ClipBounds, e.PaintParts And Not DataGridViewPaintParts.ContentForeground)
+            Using b As New SolidBrush(If((e.State And DataGridViewElementStates.Selected) <> 0, e.CellStyle.SelectionForeColor, e.CellStyle.ForeColor))
+                DrawCellText(e.Graphics, e.RowIndex, e.ColumnIndex, e.CellBounds, e.CellStyle.Font, b)
+            End Using
+            e.Handled = True
+        End Sub
+
+        ''' <summary>Draws within a cell's bounds its own text, or the part of a text from its left that runs on across empty cells to it
+        ''' (numbers don't run on).</summary>
+        Private Sub DrawCellText(g As Graphics, r As Integer, c As Integer, bounds As Rectangle, font As Font, brush As Brush)
+            Dim k = c, left = 0
+            While k > 0 AndAlso _active.Cells(r, k).DisplayText = ""
+                k -= 1 : left += _grid.Columns(k).Width
+            End While
+            If k < c AndAlso TypeOf _active.Cells(r, k).Value IsNot String Then Return
+            Dim state = g.Save()
+            g.IntersectClip(bounds)
+            g.DrawString(_active.Cells(r, k).DisplayText, font, brush, New RectangleF(bounds.X - left + 2, bounds.Y, left + 10000, bounds.Height), _sf)
+            g.Restore(state)
+        End Sub
+
         ''' <summary>Runs a bar command: FileSave, FileUndo, FileRedo.</summary>
         Friend Sub RunCommand(name As String)
             Select Case name
@@ -213,7 +239,6 @@ Namespace DevExpress.XtraSpreadsheet
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             Dim g = e.Graphics, sh = _active.Sheet, y = 0
             g.Clear(Color.White)
-            Dim sf As New StringFormat With {.LineAlignment = StringAlignment.Center, .Trimming = StringTrimming.EllipsisCharacter, .FormatFlags = StringFormatFlags.NoWrap}
             For r = 0 To Math.Min(sh.LastRowNum, _grid.RowCount - 1)
                 Dim h = _grid.Rows(r).Height, x = 0
                 For c = 0 To _grid.ColumnCount - 1
@@ -224,7 +249,7 @@ Namespace DevExpress.XtraSpreadsheet
                         End Using
                     End If
                     g.DrawRectangle(Pens.LightGray, rect)
-                    g.DrawString(cell.DisplayText, _grid.Font, Brushes.Black, New RectangleF(x + 2, y, w - 3, h), sf)
+                    DrawCellText(g, r, c, rect, _grid.Font, Brushes.Black)
                     x += w
                     If x > Width Then Exit For
                 Next

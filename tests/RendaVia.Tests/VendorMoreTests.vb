@@ -1,6 +1,7 @@
 ' The Vendor Selection and Vendor Management jobs the first tests left: the EHR plan's sample texts and plan document,
 ' the RFP document, reference checks, the critical issues log's template reload and export, the tracking and template
 ' pages.
+Imports System.Drawing
 <Collection("Program")>
 Public Class VendorMoreTests
 
@@ -137,7 +138,7 @@ Public Class VendorMoreTests
     End Sub
 
     <Fact>
-    Public Sub TheCriticalIssuesLogIsCopiedFromTheTemplateReloadKeepsABackupExportWritesTheEditsAndItPrintsLandscape()
+    Public Sub TheCriticalIssuesLogIsCopiedFromTheTemplateReloadKeepsABackupExportWritesTheEditsTextRunsOnAndItPrintsLandscape()
         TestSupport.FreshDataFolders()
         Dim copy = Common.TemplateDocumentEditableFQN("CriticalIssuesTrackingLog.xlsx")
         Dim exported = Path.Combine(Common.UserDocumentsFolder(), "issues.xls")
@@ -151,6 +152,11 @@ Public Class VendorMoreTests
                                       Dim sheet = page.EmbeddedSpreadsheetControl1.SpreadsheetControl
                                       Dim grid = ProjectManagementTests.Grids(sheet).First()
                                       ProjectManagementTests.TypeInto(grid, grid.Rows(6).Cells(5), "Open")
+                                      ProjectManagementTests.TypeInto(grid, grid.Rows(6).Cells(0), "Lab interface down")
+                                      ' The issue runs on across the empty B7, on screen and in print (the sheet paints its cells to be printed).
+                                      Dim b7 = grid.GetCellDisplayRectangle(1, 6, False)
+                                      Assert.True(Inked(grid, b7))
+                                      Assert.True(Inked(sheet, New Rectangle(b7.X - grid.RowHeadersWidth, b7.Y - grid.ColumnHeadersHeight, b7.Width, b7.Height)))
                                       SavingAs(exported, Sub() Driving.Click(page.devHyperLinkExport))
                                       Assert.Equal("Open", Loaded(exported).Cells("F7").DisplayText)
                                       Driving.WhenShown(Of PrintPreviewDialog)(Sub(preview)
@@ -169,6 +175,14 @@ Public Class VendorMoreTests
                                       Assert.Equal("Open", Loaded(backup).Cells("F7").DisplayText)
                                   End Sub)
     End Sub
+
+    ' Whether the control draws dark pixels inside the rectangle (grid lines are light).
+    Private Shared Function Inked(c As Control, r As Rectangle) As Boolean
+        Using bmp As New Bitmap(c.Width, c.Height)
+            c.DrawToBitmap(bmp, New Rectangle(Point.Empty, c.Size))
+            Return Enumerable.Range(r.X + 2, r.Width - 4).Any(Function(x) Enumerable.Range(r.Y + 2, r.Height - 4).Any(Function(y) bmp.GetPixel(x, y).GetBrightness() < 0.4))
+        End Using
+    End Function
 
     Private Shared Function Loaded(file As String) As DevExpress.Spreadsheet.Worksheet
         Dim sheet As New DevExpress.XtraSpreadsheet.SpreadsheetControl
