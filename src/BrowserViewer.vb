@@ -99,7 +99,7 @@ Public Class BrowserViewer
         Catch ex As Exception
             ' Any exception from the folder lookup or from Navigate ends here and is not rethrown,
             ' so the constructor still completes and the control shows an empty browser.
-            MsgBox("Document '" + My.Settings.Help_Document + "' not found.", MsgBoxStyle.Exclamation, "Practice Transformation Toolkit")
+            MsgBox("Document '" + Me._documentName + "' not found.", MsgBoxStyle.Exclamation, "Practice Transformation Toolkit")
         Finally
             ' Finally runs this on success and on failure alike, and because Navigate returns
             ' before the page has finished loading, it runs as soon as the request is issued.
@@ -115,7 +115,11 @@ Public Class BrowserViewer
         Try
             Dim appFolder As String = GetApplicationFolderLocation()
             Dim documentsDirectory As String = IO.Path.Combine(appFolder, "Documents")
-            Process.Start(IO.Path.Combine(documentsDirectory, Me._documentName))
+            If _documentIsURL Then
+                Process.Start(Me._documentName)
+            Else
+                Process.Start(IO.Path.Combine(documentsDirectory, Me._documentName))
+            End If
         Catch ex As Exception
             MsgBox("Unable to open document in external application.", MsgBoxStyle.Exclamation, "Practice Transformation Toolkit")
         End Try
@@ -209,9 +213,17 @@ Public Class BrowserViewer
     End Sub
 
     Private Sub ExitFullScreen(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' This removes the strip but does not dispose it; showing the bars again brings the layout
-        ' back to how it was before full screen.
+        ' This removes the strip and disposes it once the click has finished; showing the bars
+        ' again brings the layout back to how it was before full screen.
+        Dim fullScreenPanel As Control = Me.Controls("PanelFullScreen")
         Me.Controls.RemoveByKey("PanelFullScreen")
+        If fullScreenPanel IsNot Nothing Then
+            For Each child As Control In fullScreenPanel.Controls
+                Dim childFont As Font = child.Font
+                Me.BeginInvoke(New Action(AddressOf childFont.Dispose))
+            Next
+            Me.BeginInvoke(New Action(AddressOf fullScreenPanel.Dispose))
+        End If
         Me.PanelHeader.Visible = True
         Me.PanelButtons.Visible = True
     End Sub
