@@ -754,8 +754,9 @@ Public Class Common
         ' The form is shown modally, and any error while creating or showing it is reported in
         ' a plain MessageBox rather than thrown. The function returns Nothing on every path.
         Try
-            Dim msg As New FormScrollableTextMessageBox(title, caption, message, icon)
-            msg.ShowDialog()
+            Using msg As New FormScrollableTextMessageBox(title, caption, message, icon)
+                msg.ShowDialog()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -1144,6 +1145,8 @@ Public Class Common
                 spreadsheetControl.SaveDocument(fileDialog.FileName)
 
             End If
+            fileDialog.Dispose()
+            spreadsheetControl.Dispose()
 
         Catch ex As Exception
             Throw ex
@@ -1186,6 +1189,7 @@ Public Class Common
 
         'Export the document
         richEditControl.SaveDocumentToUserFolder(DocumentFileName, DocumentFormat)
+        richEditControl.Dispose()
 
     End Sub
 
@@ -1254,6 +1258,7 @@ Public Class Common
             ' rethrown.
             ShowMessage(Tools.SharedNotToolSpecific, "The export file could not be created. The error was: " & ex.Message, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
         End Try
+        filedialog.Dispose()
 
     End Sub
 
@@ -1303,6 +1308,7 @@ Public Class Common
         Catch ex As Exception
             ShowMessage(Tools.ContinuousImprovement, "The export file could not be created. The error was: " & ex.Message, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
         End Try
+        filedialog.Dispose()
 
     End Sub
 #Region ":: PrintGrid()"
@@ -1376,12 +1382,12 @@ Public Class Common
         ' one page wide.
         printingSystem.Document.AutoFitToPagesWidth = 1
 
-        ' Show the report's preview.
-        PrintableComponentLink1.ShowRibbonPreviewDialog(DevExpress.LookAndFeel.UserLookAndFeel.Default)
-
-        ' ShowRibbonPreviewDialog is modal, so this line runs only after the user closes the
+        ' The wait form is closed before the modal preview opens, so it cannot sit over the
         ' preview.
         ShowLoadingMessage(False)
+
+        ' Show the report's preview.
+        PrintableComponentLink1.ShowRibbonPreviewDialog(DevExpress.LookAndFeel.UserLookAndFeel.Default)
 
     End Sub
     Public Shared Sub PrintGrid(pivotGridControl As DevExpress.XtraPivotGrid.PivotGridControl, db As DB,
@@ -1425,10 +1431,10 @@ Public Class Common
 
         printingSystem.Document.AutoFitToPagesWidth = 1
 
+        ShowLoadingMessage(False)
+
         ' Show the report's preview.
         PrintableComponentLink1.ShowRibbonPreviewDialog(DevExpress.LookAndFeel.UserLookAndFeel.Default)
-
-        ShowLoadingMessage(False)
 
     End Sub
 
@@ -1465,7 +1471,7 @@ Public Class Common
         spreadsheetControl.ActiveWorksheet.PrintOptions.CenterVertically = False
         ' The orientation is set on the active worksheet's view, which is the setting the
         ' printed worksheet follows.
-        spreadsheetControl.ActiveWorksheet.ActiveView.Orientation = DevExpress.Spreadsheet.PageOrientation.Landscape
+        spreadsheetControl.ActiveWorksheet.ActiveView.Orientation = If(PortraitOrientation, DevExpress.Spreadsheet.PageOrientation.Portrait, DevExpress.Spreadsheet.PageOrientation.Landscape)
 
         'Turn off the scaling and depend on the fit to page settings to try to favor expanded horizontal view. This will help maintain functionality.
         spreadsheetControl.ActiveWorksheet.PrintOptions.Scale = 100
@@ -1494,10 +1500,10 @@ Public Class Common
         'Fit the document to the page width.
         printingSystem.Document.AutoFitToPagesWidth = 1
 
+        ShowLoadingMessage(False)
+
         ' Show the report's preview.
         printableComponentLink.ShowRibbonPreviewDialog(DevExpress.LookAndFeel.UserLookAndFeel.Default)
-
-        ShowLoadingMessage(False)
 
     End Sub
 #End Region
@@ -1524,10 +1530,11 @@ Public Class Common
         ' Page-margin lines are hidden in the preview, the same as in the grid and spreadsheet
         ' previews.
         printableComponentLink1.PrintingSystem.PreviewFormEx.PrintControl.ShowPageMargins = False
+        ShowLoadingMessage(False)
+
         ' Show the generated document's preview.
         printableComponentLink1.ShowPreviewDialog()
-
-        ShowLoadingMessage(False)
+        richEditControl1.Dispose()
 
     End Sub
 
@@ -1559,13 +1566,12 @@ Public Class Common
         PrintableComponentLink1.PageHeaderFooter = headerFooter
 
         ' Create the chart's document
+        ShowLoadingMessage(True)
         PrintableComponentLink1.CreateDocument()
+        ShowLoadingMessage(False)
 
         ' Show the chart's preview.
-        ShowLoadingMessage(True)
         PrintableComponentLink1.ShowPreviewDialog()
-
-        ShowLoadingMessage(False)
 
     End Sub
 
@@ -1598,12 +1604,12 @@ Public Class Common
         PrintableComponentLink1.PageHeaderFooter = headerFooter
 
         ' Create the grid's document.
+        ShowLoadingMessage(True)
         PrintableComponentLink1.CreateDocument()
+        ShowLoadingMessage(False)
 
         ' Show the report's preview.
-        ShowLoadingMessage(True)
         PrintableComponentLink1.ShowPreviewDialog()
-        ShowLoadingMessage(False)
 
     End Sub
 
@@ -1625,8 +1631,9 @@ Public Class Common
         printingSystem.Links.AddRange(New Object() {PrintableComponentLink1})
         PrintableComponentLink1.Component = richEditControl
         ShowLoadingMessage(True)
-        PrintableComponentLink1.ShowPreviewDialog()
+        PrintableComponentLink1.CreateDocument()
         ShowLoadingMessage(False)
+        PrintableComponentLink1.ShowPreviewDialog()
 
     End Sub
 
@@ -1696,9 +1703,10 @@ Public Class Common
         ' A WinForms RichTextBox parses the RTF, and its Text returns the plain characters
         ' without formatting. Text that is not valid RTF throws an ArgumentException when
         ' assigned to Rtf.
-        Dim rtb As New RichTextBox
-        rtb.Rtf = RTF
-        Return rtb.Text
+        Using rtb As New RichTextBox
+            rtb.Rtf = RTF
+            Return rtb.Text
+        End Using
 
     End Function
 
