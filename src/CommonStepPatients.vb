@@ -233,6 +233,7 @@ Public Class CommonStepPatients
     ''' before they are written.
     ''' </summary>
     Private Sub devLookUpEditYear_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles devLookUpEditYear.EditValueChanged
+        If yearvalue <> 0 Then
         'BirthTo9
         Me.ToolInstance.DB.SavePatientMix(yearvalue, SpinEditBirthTo9.EditValue, "patients_birth_to_9_num", 1)
 
@@ -259,6 +260,7 @@ Public Class CommonStepPatients
 
         'PatientVisitsPast12Months
         Me.ToolInstance.DB.SavePatientMix(yearvalue, devSpinEditPVisits.EditValue, "patients_visits", 1)
+        End If
 
 
         ' Loads the new year first and then records it, so the next change saves to this year.
