@@ -109,9 +109,9 @@ Public Class CommonStepPriority
         If RadioGroupReplaceEHR.EditValue Is Nothing Then
             strMsg = strMsg & "Please select if you currently planning on upgrading or replacing your EHR. " & vbNewLine
         End If
-        ' ChkOther is not part of this test, so ticking only "Other Private Programs" still
-        ' triggers the incentive-program message.
-        If Me.ChkMedicaidMU1.Checked = False And Me.ChkMedicaidMU2.Checked = False And Me.ChkMedicareMU1.Checked = False And Me.ChkMedicareMU2.Checked = False And Me.ChkComprehensive.Checked = False And Me.ChkMedicarePrescribing.Checked = False And Me.ChkMedicareQualityReport.Checked = False And Me.ChkMedicareSharedSaving.Checked = False And Me.ChkPCMH.Checked = False And Me.ChkPayforPerformance.Checked = False And Me.ChkACO.Checked = False Then
+        ' ChkOther is part of this test, so ticking only "Other Private Programs" does not
+        ' trigger the incentive-program message.
+        If Me.ChkMedicaidMU1.Checked = False And Me.ChkMedicaidMU2.Checked = False And Me.ChkMedicareMU1.Checked = False And Me.ChkMedicareMU2.Checked = False And Me.ChkComprehensive.Checked = False And Me.ChkMedicarePrescribing.Checked = False And Me.ChkMedicareQualityReport.Checked = False And Me.ChkMedicareSharedSaving.Checked = False And Me.ChkPCMH.Checked = False And Me.ChkPayforPerformance.Checked = False And Me.ChkACO.Checked = False And Me.ChkOther.Checked = False Then
             strMsg = strMsg & "Please select which incentive programs you want to participate in the future." & vbNewLine
         End If
         ' Trim makes a box holding only spaces count as empty.
