@@ -30,6 +30,7 @@ Public Class CommonStepStaffMix
     ''' rows go unchecked on focus changes until a new row is started.
     ''' </summary>
     Dim yearcopy As Boolean = False
+    Dim refocusing As Boolean = False
 
     ''' <summary>
     ''' The base class receives the tool instance before InitializeComponent builds the grid,
@@ -418,7 +419,7 @@ Public Class CommonStepStaffMix
         'Verify the record has been saved
         Dim rowNo As Integer = e.PrevFocusedRowHandle
 
-        If rowNo >= 0 And Not yearcopy Then
+        If rowNo >= 0 And Not yearcopy And Not refocusing Then
 
             If Not IsDBNull(GridView1.GetRowCellValue(rowNo, "TotalEmployees")) And Not IsDBNull(GridView1.GetRowCellValue(rowNo, "FTE")) Then
 
@@ -481,7 +482,9 @@ Public Class CommonStepStaffMix
             If alertmsg <> "" Then
                 ShowMessage(Common.Tools.PracticeProfile, alertmsg, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 ' Returning focus to the failed row keeps the user on it until its values pass.
+                refocusing = True
                 GridView1.FocusedRowHandle = rowNo
+                refocusing = False
             End If
 
         End If
@@ -506,7 +509,7 @@ Public Class CommonStepStaffMix
     ''' Runs while the staff-type editor is still open. When StaffTypeCheck is True, IsProvider
     ''' becomes "True" and TotalEmployees is set to 1 and locked, with FTE left editable; otherwise
     ''' IsProvider becomes "False" and TotalEmployees is unlocked. These column options apply to
-    ''' every row in the grid, not just the focused one.
+    ''' every row in the grid; the TotalEmployees lock is applied per row in ShowingEditor.
     ''' </summary>
     Private Sub StaffTypechange(sender As Object, e As EventArgs) Handles RepositoryItemLookUpEditStaffType.EditValueChanged
         If ToolInstance.DB.StaffTypeCheck(sender.editvalue) Then
@@ -517,9 +520,9 @@ Public Class CommonStepStaffMix
             GridView1.Columns("IsProvider").OptionsColumn.ReadOnly = True
 
             GridView1.SetRowCellValue(GridView1.FocusedRowHandle, "TotalEmployees", 1)
-            GridView1.Columns("TotalEmployees").OptionsColumn.AllowEdit = False
-            GridView1.Columns("TotalEmployees").OptionsColumn.AllowFocus = False
-            GridView1.Columns("TotalEmployees").OptionsColumn.ReadOnly = True
+            GridView1.Columns("TotalEmployees").OptionsColumn.AllowEdit = True
+            GridView1.Columns("TotalEmployees").OptionsColumn.AllowFocus = True
+            GridView1.Columns("TotalEmployees").OptionsColumn.ReadOnly = False
 
             GridView1.Columns("FTE").OptionsColumn.AllowEdit = True
             GridView1.Columns("FTE").OptionsColumn.AllowFocus = True
@@ -546,6 +549,13 @@ Public Class CommonStepStaffMix
 
     End Sub
 
+    Private Sub TotalEmployees_ShowingEditor(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles GridView1.ShowingEditor
+        If GridView1.FocusedColumn Is GridView1.Columns("TotalEmployees") Then
+            Dim provider As Object = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "IsProvider")
+            e.Cancel = provider IsNot Nothing AndAlso Not IsDBNull(provider) AndAlso CBool(provider)
+        End If
+    End Sub
+
     ''' <summary>
     ''' Runs before the lookup accepts a new year. It moves the fiscal year and sets the grid
     ''' caption to "&lt;StartYear&gt; Staffing Mix (&lt;start&gt; to &lt;end&gt;)". If the new year
@@ -559,10 +569,6 @@ Public Class CommonStepStaffMix
 
 
             Dim year As Integer = e.NewValue
-            _fiscalYear.SetFiscalYear(year)
-
-            Dim tText As String = (_fiscalYear.StartYear.ToString + " Staffing Mix (" + _fiscalYear.StartDateAsMonthYearString + " to " + _fiscalYear.EndDateAsMonthYearString + ")")
-            devGrid.DefaultView.ViewCaption = tText
 
             ' Years that already hold rows switch without any prompt.
             If ToolInstance.DB.StaffDataExists(year, 1) Then
@@ -587,6 +593,14 @@ Public Class CommonStepStaffMix
                     e.Cancel = True
 
                 End If
+                copyform.Dispose()
+            End If
+
+            If Not e.Cancel Then
+                _fiscalYear.SetFiscalYear(year)
+
+                Dim tText As String = (_fiscalYear.StartYear.ToString + " Staffing Mix (" + _fiscalYear.StartDateAsMonthYearString + " to " + _fiscalYear.EndDateAsMonthYearString + ")")
+                devGrid.DefaultView.ViewCaption = tText
             End If
         End If
 
