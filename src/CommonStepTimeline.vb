@@ -149,6 +149,7 @@ Public Class CommonStepTimeline
         SaveData()
         Dim gantchart As New FormGantChart1(_dataSet.Tables(0), ToolInstance.DB)
         gantchart.ShowDialog()
+        gantchart.Dispose()
 
     End Sub
 
@@ -252,7 +253,7 @@ Public Class CommonStepTimeline
                         e.Column.FieldName = "ActualEndDate" Then
             Const borderThickness As Integer = 1
             Dim CellBounds = CType(e.Cell, DevExpress.XtraGrid.Views.Grid.ViewInfo.GridCellInfo).Bounds
-            Dim borderBrush As Brush = New SolidBrush(Common.FieldBorderColor)
+            Dim borderBrush As Brush = e.Cache.GetSolidBrush(Common.FieldBorderColor)
             Call DrawCellBorders(e.Graphics, borderBrush, CellBounds, borderThickness)
         End If
 
@@ -275,6 +276,7 @@ Public Class CommonStepTimeline
         'fill in rectangle with background color to make only border remain
         backgroundBrush = New SolidBrush(Common.FieldBackgroundColor)
         g.FillRectangle(backgroundBrush, borderRectangle)
+        backgroundBrush.Dispose()
 
     End Sub
 
