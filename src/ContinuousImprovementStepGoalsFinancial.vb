@@ -182,6 +182,8 @@ Public Class ContinuousImprovementStepGoalsFinancial
 
 
 #Region "Grid Code"
+    Private ReadOnly _citationFont As Font = New Font("Tahoma", 7.8, FontStyle.Underline)
+
     ''' <summary>
     ''' An Average cell is styled as a link only when its row has a Citation; this matches the hand
     ''' cursor and the click handler below.
@@ -190,7 +192,7 @@ Public Class ContinuousImprovementStepGoalsFinancial
         If e.Column.FieldName = "Average" Then
             If Not Common.IsDBNullOrNothingOrEmpty(GridView1.GetRowCellValue(e.RowHandle, "Citation")) Then
                 e.Appearance.ForeColor = Color.Blue
-                e.Appearance.Font = New Font("Tahoma", 7.8, FontStyle.Underline)
+                e.Appearance.Font = _citationFont
             End If
         End If
     End Sub
@@ -242,6 +244,8 @@ Public Class ContinuousImprovementStepGoalsFinancial
         If info.InRowCell AndAlso info.Column.FieldName = "Average" Then
             If Not Common.IsDBNullOrNothingOrEmpty(GridView1.GetRowCellValue(info.RowHandle, "Citation")) Then
                 Cursor = Cursors.Hand
+            Else
+                Cursor = Cursors.Default
             End If
         Else
             Cursor = Cursors.Default
