@@ -16,6 +16,7 @@ Public Class ContinuousImprovementStepGoalsMUMenuSetOLD
     ''' </summary>
     Dim _dataAdapter As OleDbDataAdapter
     Dim _dataSet As New DataSet()
+    Dim _popupFont As New System.Drawing.Font("Tahoma", 7.8!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point)
 
     Public Sub New(ByVal toolInstance As ToolControl)
         MyBase.New(toolInstance)
@@ -128,7 +129,7 @@ Public Class ContinuousImprovementStepGoalsMUMenuSetOLD
             Dim haspopup = CType(GridView1.GetRowCellValue(e.RowHandle, "HasPopup"), Boolean)
             If haspopup Then
                 e.Appearance.ForeColor = System.Drawing.Color.Blue
-                e.Appearance.Font = New System.Drawing.Font("Tahoma", 7.8!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point)
+                e.Appearance.Font = _popupFont
             End If
         End If
     End Sub
