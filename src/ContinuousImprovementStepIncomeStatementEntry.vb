@@ -299,7 +299,7 @@ Public Class ContinuousImprovementStepIncomeStatementEntry
         ' still draws the value on top.
         If e.Column.FieldName = "Amount" Then
             Dim amountBounds = DirectCast(e.Cell, GridCellInfo).Bounds
-            Dim borderBrush = New SolidBrush(Common.FieldBorderColor)
+            Dim borderBrush = e.Cache.GetSolidBrush(Common.FieldBorderColor)
             DrawCellBorders(e.Graphics, borderBrush, amountBounds, 1)
         End If
 
@@ -317,8 +317,9 @@ Public Class ContinuousImprovementStepIncomeStatementEntry
         'Fill the outer portion (border) with the specified brush (if any)
         g.FillRectangle(borderbrush, cellbounds)
         'Fill the inner portion with the background color
-        Dim background As Brush = New SolidBrush(Common.FieldBackgroundColor)
-        g.FillRectangle(background, fillAreaBounds)
+        Using background As Brush = New SolidBrush(Common.FieldBackgroundColor)
+            g.FillRectangle(background, fillAreaBounds)
+        End Using
     End Sub
 
 #End Region
@@ -401,6 +402,7 @@ Public Class ContinuousImprovementStepIncomeStatementEntry
                 Dim objChart As New FormPopupChart(popupChartData, Me.ToolInstance.DB, _fiscalYear)
 
                 objChart.ShowDialog()
+                objChart.Dispose()
 
             End If
 
@@ -452,6 +454,12 @@ Public Class ContinuousImprovementStepIncomeStatementEntry
         ' Saves against the old year's adapter and data set before EditValueChanged replaces them.
         If _dataSet.HasChanges Then
             SaveData()
+            ' Unsaved edits remain, so the year is kept and the data set is not replaced.
+            If _dataSet.HasChanges Then
+                e.Cancel = True
+                Common.ShowLoadingMessage(False)
+                Exit Sub
+            End If
         End If
 
         If e.NewValue IsNot Nothing Then
@@ -490,6 +498,7 @@ Public Class ContinuousImprovementStepIncomeStatementEntry
                         'if type is cancel or No - just carry on
                         e.Cancel = True
                     End If
+                    copyForm.Dispose()
                 End If
 
             End If
@@ -540,7 +549,7 @@ Public Class ContinuousImprovementStepIncomeStatementEntry
 
             ' OLE DB parameters are positional, so Amount must be added before the ID to match the
             ' two ? marks in the SQL.
-            _dataAdapter.UpdateCommand.Parameters.Add("@Amount", OleDbType.Single, 8, "Amount")
+            _dataAdapter.UpdateCommand.Parameters.Add("@Amount", OleDbType.Double, 8, "Amount")
             ' The ID is taken from the original row version, so the WHERE clause matches the row
             ' as it was loaded.
             Dim param3 As OleDbParameter = _dataAdapter.UpdateCommand.Parameters.Add("@IncomeStatementID", OleDbType.Integer)
