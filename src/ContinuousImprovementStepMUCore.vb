@@ -187,7 +187,7 @@ Public Class ContinuousImprovementStepMUCore
         If Not IsDBNull(view.GetRowCellValue(e.RowHandle, "MeasureType")) Then
             Dim practiceMeasureType As String = CType(view.GetRowCellValue(e.RowHandle, "MeasureType"), String)
             If practiceMeasureType = "YesNo" And e.Column.FieldName = "Practice" Then
-                If e.Value = 0 Then
+                If IsDBNull(e.Value) OrElse e.Value = 0 Then
                     e.DisplayText = "No"
                 Else
                     e.DisplayText = "Yes"
