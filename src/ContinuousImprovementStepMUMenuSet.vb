@@ -222,7 +222,7 @@ Public Class ContinuousImprovementStepMUMenuSet
         If Not IsDBNull(View.GetRowCellValue(e.RowHandle, "MeasureType")) Then
             ' Only "YesNo" and "Value" rows are reformatted. Other types show the raw value.
             ColumnText = View.GetRowCellValue(e.RowHandle, "MeasureType")
-            If ColumnText = "YesNo" And e.Column.FieldName = "Practice" Then
+            If ColumnText = "YesNo" And e.Column.FieldName = "Practice" And Not IsDBNull(e.Value) Then
                 ' Any non-zero value displays as "Yes".
                 If e.Value = 0 Then
                     e.DisplayText = "No"
