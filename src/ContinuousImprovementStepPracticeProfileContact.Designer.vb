@@ -276,7 +276,7 @@ Partial Class ContinuousImprovementStepPracticeProfileContact
         Me.txtZipCode.EnterMoveNextControl = True
         Me.txtZipCode.Location = New System.Drawing.Point(520, 394)
         Me.txtZipCode.Name = "txtZipCode"
-        Me.txtZipCode.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.txtZipCode.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
         Me.txtZipCode.Properties.MaxLength = 15
         Me.txtZipCode.Size = New System.Drawing.Size(142, 22)
         Me.txtZipCode.TabIndex = 19
