@@ -34,10 +34,11 @@ Public Class ContinuousImprovementStepPrioritiesTechnical
     End Sub
 
     ''' <summary>
-    ''' With no Return statement, the function yields the Boolean default, False.
+    ''' There is nothing to validate on this step, so the function always returns True.
     ''' </summary>
     Public Overrides Function ValidateData() As Boolean
         'not applicable
+        Return True
     End Function
 
 End Class
