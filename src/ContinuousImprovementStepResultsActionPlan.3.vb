@@ -81,6 +81,7 @@ Partial Public Class ContinuousImprovementStepResultsActionPlan
              Dim fieldborderbrush As Brush = New SolidBrush(Common.FieldBorderColor)
              'Draw the backgroundcolor below the border.
              DrawCellBorders(e.Graphics, fieldborderbrush, e.Bounds, 1)
+             fieldborderbrush.Dispose()
              'Draw the text.
              e.Appearance.DrawString(e.Cache, e.DisplayText, e.Bounds)
              'Set Handled to True.
@@ -102,10 +103,13 @@ Partial Public Class ContinuousImprovementStepResultsActionPlan
          'Draw the background.
          bgbrush = New SolidBrush(Common.FieldBackgroundColor)
          g.FillRectangle(bgbrush, backgroundBounds)
+         bgbrush.Dispose()
          'Make sure we don't repaint this region again.
+         Dim clipState As System.Drawing.Drawing2D.GraphicsState = g.Save()
          g.ExcludeClip(backgroundBounds)
          'Draw the border.
          g.FillRectangle(borderbrush, cellbounds)
+         g.Restore(clipState)
      End Sub
 
      ''' <summary>
@@ -125,6 +129,7 @@ Partial Public Class ContinuousImprovementStepResultsActionPlan
      ''' </summary>
      Private Sub InitializeChart()
 
+         If Me._chartControl IsNot Nothing Then Me._chartControl.Dispose()
          Me._chartControl = New DevExpress.XtraCharts.ChartControl()
 
          AddHandler _chartControl.CustomDrawAxisLabel, AddressOf ChartControl_CustomDrawAxisLabel
