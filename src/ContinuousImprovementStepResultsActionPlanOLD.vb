@@ -173,6 +173,8 @@ Partial Public Class ContinuousImprovementStepResultsActionPlanOLD
         Common.ShowLoadingMessage(False)
     End Sub
 
+    Private _saveFailed As Boolean = False
+
     ''' <summary>
     ''' Writes the improvement steps and removal flags for all five categories back to
     ''' CI_MeasuresGoalsObjectives. The categories are saved in tab order. A failure in one category
@@ -180,6 +182,7 @@ Partial Public Class ContinuousImprovementStepResultsActionPlanOLD
     ''' </summary>
     Public Overrides Sub SaveData()
         'save to database
+        _saveFailed = False
         Try
             ' PostEditor pushes the value still in the open cell editor into the row, and
             ' UpdateCurrentRow ends the row edit. Without these two calls, the cell being typed in
@@ -208,6 +211,7 @@ Partial Public Class ContinuousImprovementStepResultsActionPlanOLD
 
 
         Catch ex As Exception
+            _saveFailed = True
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
 
         End Try
@@ -227,6 +231,10 @@ Partial Public Class ContinuousImprovementStepResultsActionPlanOLD
         Common.ShowLoadingMessage(True)
 
         SaveData()
+        If _saveFailed Then
+            Common.ShowLoadingMessage(False)
+            Return
+        End If
 
         _dataAdapterPrint = New OleDb.OleDbDataAdapter()
         _dataAdapterPrint.SelectCommand = New OleDb.OleDbCommand("Select * from CI_view_ActionPlan_Print", _dbData.Connection)
