@@ -57,6 +57,8 @@ Partial Public Class ContinuousImprovementStepResultsSummary1
         End If
     End Sub
 
+    Private ReadOnly _goalPopupFont As Font = New Font("Tahoma", 7.8F, System.Drawing.FontStyle.Underline, GraphicsUnit.Point)
+
     ''' <summary>
     ''' Draws the goal objective cell in blue, underlined 7.8 point Tahoma when the row's HasPopup
     ''' value is True; other cells and rows keep the grid's default look.
@@ -66,7 +68,7 @@ Partial Public Class ContinuousImprovementStepResultsSummary1
             Dim flag As Boolean = CType(GridView1.GetRowCellValue(e.RowHandle, "HasPopup"), Boolean)
             If flag Then
                 e.Appearance.ForeColor = Color.Blue
-                e.Appearance.Font = New Font("Tahoma", 7.8F, System.Drawing.FontStyle.Underline, GraphicsUnit.Point)
+                e.Appearance.Font = _goalPopupFont
             End If
         End If
     End Sub
