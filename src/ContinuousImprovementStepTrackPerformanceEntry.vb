@@ -90,9 +90,9 @@ Public Class ContinuousImprovementStepTrackPerformanceEntry
     End Sub
 
     ''' <summary>
-    ''' Switches between the two ways of picking a period. In Year mode the grid is not loaded
-    ''' directly. Setting EditValue to the fiscal start year raises EditValueChanged when the value
-    ''' actually changes, and that handler loads the grid. For quarter or month tracking the picker
+    ''' Switches between the two ways of picking a period. In Year mode the grid is loaded directly
+    ''' only when the lookup already holds the fiscal start year. Otherwise setting EditValue raises
+    ''' EditValueChanged, and that handler loads the grid. For quarter or month tracking the picker
     ''' is initialised with a callback that reports whether any measures are selected for a year,
     ''' and the grid is loaded here.
     ''' </summary>
@@ -102,7 +102,11 @@ Public Class ContinuousImprovementStepTrackPerformanceEntry
             devLabelYear.Visible = True
             devLookUpEditYear.Visible = True
             devLookUpEditYear.Properties.DataSource = ToolInstance.DB.GetYearValues(_selectedFiscalYear)
-            devLookUpEditYear.EditValue = _selectedFiscalYear.StartYear
+            If Object.Equals(devLookUpEditYear.EditValue, CObj(_selectedFiscalYear.StartYear)) Then
+                LoadGrid()
+            Else
+                devLookUpEditYear.EditValue = _selectedFiscalYear.StartYear
+            End If
         Else
             devLabelYear.Visible = False
             devLookUpEditYear.Visible = False
@@ -112,6 +116,7 @@ Public Class ContinuousImprovementStepTrackPerformanceEntry
             ' The lambda lets the picker ask the database whether a given year has measures
             ' selected for tracking.
             CiDatePicker1.Init(ToolInstance.DB, _selectedFiscalYear, _trackingPeriod, Function(x) ToolInstance.DB.MeasuresSelectedForTrackPerformanceExist(x, 1))
+            RemoveHandler CiDatePicker1.DateSelected, AddressOf DatePickerDateSelected
             AddHandler CiDatePicker1.DateSelected, AddressOf DatePickerDateSelected
             LoadGrid()
         End If
@@ -263,7 +268,7 @@ Public Class ContinuousImprovementStepTrackPerformanceEntry
         ' stand out from the other cells.
         If e.Column.FieldName = "PracticeAverage" Then
             Dim cellBounds As Object = CType(e.Cell, GridCellInfo).Bounds
-            Dim backBrush As Brush = New SolidBrush(Common.FieldBorderColor)
+            Dim backBrush As Brush = e.Cache.GetSolidBrush(Common.FieldBorderColor)
             DrawCellBorders(e.Graphics, backBrush, cellBounds, 1)
         End If
 
@@ -447,7 +452,7 @@ Public Class ContinuousImprovementStepTrackPerformanceEntry
     ''' </summary>
     Private Sub GridView1_CustomUnboundColumnData(ByVal sender As Object, ByVal e As CustomColumnDataEventArgs) Handles GridView1.CustomUnboundColumnData
         If e.IsGetData And e.Column.FieldName = "SparklineData" Then
-            Dim templateID As Integer = GridView1.GetRowCellValue(e.ListSourceRowIndex, "MeasureTemplateID")
+            Dim templateID As Integer = GridView1.GetListSourceRowCellValue(e.ListSourceRowIndex, "MeasureTemplateID")
             e.Value = ToolInstance.DB.GetCISparklineData(templateID, _trackingPeriod, _selectedFiscalYear, 1)
         End If
     End Sub
@@ -461,8 +466,9 @@ Public Class ContinuousImprovementStepTrackPerformanceEntry
     Private Sub DrawCellBorders(g As Graphics, borderbrush As Brush, cellbounds As Rectangle, borderThickness As Integer)
         Dim innercellbounds As Rectangle = Rectangle.Inflate(cellbounds, -borderThickness, -borderThickness)
         g.FillRectangle(borderbrush, cellbounds)
-        Dim backBrush As Brush = New SolidBrush(Common.FieldBackgroundColor)
-        g.FillRectangle(backBrush, innercellbounds)
+        Using backBrush As Brush = New SolidBrush(Common.FieldBackgroundColor)
+            g.FillRectangle(backBrush, innercellbounds)
+        End Using
     End Sub
 
     Private Sub lblEHRChampion_Click(sender As System.Object, e As System.EventArgs) Handles lblHelpLink.Click
@@ -503,6 +509,7 @@ Public Class ContinuousImprovementStepTrackPerformanceEntry
                             GridView1.PostEditor()
                             GridView1.UpdateCurrentRow()
                         End If
+                        selectProviderForm.Dispose()
                     Else
                         Common.ShowMessage(Common.Tools.ContinuousImprovement, "No active providers are defined for the selected year to record performance data.", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                     End If
@@ -595,6 +602,7 @@ Public Class ContinuousImprovementStepTrackPerformanceEntry
                 Dim dChart As New FormPopupChart(cDat, ToolInstance.DB, _selectedFiscalYear)
                 Common.ShowLoadingMessage(False)
                 dChart.ShowDialog()
+                dChart.Dispose()
             End If
 
         Catch ex As Exception
@@ -644,7 +652,7 @@ Public Class ContinuousImprovementStepTrackPerformanceEntry
     ''' <summary>
     ''' Reloads the grid for the current period. Pending edits are saved before _dataSet is
     ''' replaced, since they would be lost with the old DataSet otherwise. When no measures are
-    ''' selected for the year, only the view caption changes.
+    ''' selected for the year, the grid is cleared and the view caption changes.
     ''' </summary>
     Private Sub LoadGrid()
         Common.ShowLoadingMessage(True)
@@ -663,10 +671,9 @@ Public Class ContinuousImprovementStepTrackPerformanceEntry
             If _trackingPeriod = ContinuousImprovementCommon.TrackingPeriods.Year Then
                 viewCaption = "Track Performance for " & _selectedFiscalYear.StartYear.ToString() & " (" & _selectedFiscalYear.StartDateAsAbbreviatedMonthYearString() & " to " & _selectedFiscalYear.EndDateAsAbbreviatedMonthYearString() & ")"
             ElseIf _trackingPeriod = ContinuousImprovementCommon.TrackingPeriods.Month Then
-                ' Builds a month/01/year string from the picker and formats it with "MMMM" to get
-                ' the month name; picker month 3 gives "March". The string is parsed with the
-                ' current culture's date rules.
-                viewCaption = "Track Performance for " & CDate(CiDatePicker1.Month.ToString() & "/01/" & CiDatePicker1.Year.ToString()).ToString("MMMM") & " " & _selectedFiscalYear.StartYear.ToString()
+                ' Builds the first day of the picker's month and year and formats it with "MMMM"
+                ' to get the month name; picker month 3 gives "March".
+                viewCaption = "Track Performance for " & New Date(CInt(CiDatePicker1.Year), CInt(CiDatePicker1.Month), 1).ToString("MMMM") & " " & _selectedFiscalYear.StartYear.ToString()
             ElseIf _trackingPeriod = ContinuousImprovementCommon.TrackingPeriods.Quarter Then
                 viewCaption = _selectedFiscalYear.StartYear.ToString & " Track Performance for Q" & CiDatePicker1.Quarter & " " & _selectedFiscalYear.StartYear.ToString
             End If
@@ -730,6 +737,8 @@ Public Class ContinuousImprovementStepTrackPerformanceEntry
 
         Else
             devGrid.DefaultView.ViewCaption = "No goals have been selected for tracking in the selected year." & vbCrLf & "Goals can be set on the Goal Setting - Data Entry page."
+            _dataSet = New DataSet()
+            devGrid.DataSource = Nothing
         End If
 
         Common.ShowLoadingMessage(False)
@@ -760,6 +769,7 @@ Public Class ContinuousImprovementStepTrackPerformanceEntry
             _trackingPeriod = ContinuousImprovementCommon.GetTrackingPeriod(ToolInstance.DB)
             ConfigureDateUI()
         End If
+        tp.Dispose()
 
     End Sub
 
