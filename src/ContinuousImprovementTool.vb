@@ -214,6 +214,14 @@ Partial Public Class ContinuousImprovementTool
 
     End Sub
 
+    Private Sub ContinuousImprovementTool_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        'disable the keyboard events
+        RemoveHandler FormMain.AltNPressed, AddressOf GotoNextStepShortCutKeyPressed
+        RemoveHandler FormMain.AltPPressed, AddressOf GotoPreviousStepShortCutKeyPressed
+        RemoveHandler FormMain.AltTPressed, AddressOf PrintShortCutKeyPressed
+        RemoveHandler FormMain.AltEPressed, AddressOf ExportShortCutKeyPressed
+    End Sub
+
     ''' <summary>
     ''' Each shortcut acts only when the matching button is enabled. Alt+P on the introduction,
     ''' where LoadStep disables Previous, does nothing, and so does Alt+N on the final page.
@@ -274,39 +282,39 @@ Partial Public Class ContinuousImprovementTool
                 ' On the practice-profile data pages, invalid data ends the method here. Nothing
                 ' is saved, no step is loaded and CurrentStep is unchanged. Saving happens only
                 ' after validation passes.
-                If Not stepCommonContactInformation.ValidateData() Then Exit Sub
+                If Not stepCommonContactInformation.ValidateData() Then ShowLoadingMessage(False) : Exit Sub
                 stepCommonContactInformation.SaveData()
 
                 loadStep = Steps.CommonOperational
 
             Case Steps.CommonOperational
-                If Not stepCommonOperational.ValidateData() Then Exit Sub
+                If Not stepCommonOperational.ValidateData() Then ShowLoadingMessage(False) : Exit Sub
                 stepCommonOperational.SaveData()
 
                 loadStep = Steps.CommonStaff
             Case Steps.CommonStaff
-                If Not stepCommonStaff.ValidateData() Then Exit Sub
+                If Not stepCommonStaff.ValidateData() Then ShowLoadingMessage(False) : Exit Sub
                 stepCommonStaff.SaveData()
 
                 loadStep = Steps.CommonPatients
             Case Steps.CommonPatients
-                If Not stepCommonPatients.ValidateData() Then Exit Sub
+                If Not stepCommonPatients.ValidateData() Then ShowLoadingMessage(False) : Exit Sub
                 stepCommonPatients.SaveData()
 
                 loadStep = Steps.CommonDiseaseConditions
             Case Steps.CommonDiseaseConditions
-                If Not stepCommonDiseaseConditions.ValidateData() Then Exit Sub
+                If Not stepCommonDiseaseConditions.ValidateData() Then ShowLoadingMessage(False) : Exit Sub
                 stepCommonDiseaseConditions.SaveData()
 
                 loadStep = Steps.CommonPayer
 
             Case Steps.CommonPayer
-                If Not stepCommonPayer.ValidateData() Then Exit Sub
+                If Not stepCommonPayer.ValidateData() Then ShowLoadingMessage(False) : Exit Sub
                 stepCommonPayer.SaveData()
 
                 loadStep = Steps.CommonPriority
             Case Steps.CommonPriority
-                If Not stepCommonPriority.ValidateData() Then Exit Sub
+                If Not stepCommonPriority.ValidateData() Then ShowLoadingMessage(False) : Exit Sub
                 stepCommonPriority.SaveData()
 
                 loadStep = Steps.PracticeProfileComplete
@@ -414,7 +422,7 @@ Partial Public Class ContinuousImprovementTool
             Case Steps.CommonStaff
                 ' CommonStaff validates before moving backward too, so invalid staff data blocks
                 ' leaving that page in either direction.
-                If Not stepCommonStaff.ValidateData() Then Exit Sub
+                If Not stepCommonStaff.ValidateData() Then ShowLoadingMessage(False) : Exit Sub
                 stepCommonStaff.SaveData()
                 loadStep = Steps.CommonOperational
             Case Steps.CommonPatients
@@ -503,6 +511,7 @@ Partial Public Class ContinuousImprovementTool
     ''' </summary>
     Private Sub GotoSection(ByVal sender As Object, ByVal e As NavigateSectionEventArgs) Handles ToolSectionMenuControl1.NavigateSectionRequest
         SaveStep()
+        If saveStepFailed Then Exit Sub
         Select Case Trim(e.RequestedSection.Text)
             Case sectionTitleIntroduction
                 LoadStep(Steps.ToolIntroduction)
@@ -582,16 +591,17 @@ Partial Public Class ContinuousImprovementTool
     ''' <summary>
     ''' Saves whatever control the base currently has loaded, regardless of CurrentStep, and only if
     ''' that control derives from ToolStepControl. Any exception from SaveData is caught and shown
-    ''' as a message. SaveStep reports no outcome, so callers go on to load the next step whether or
-    ''' not the save succeeded.
+    ''' as a message. A failed save sets saveStepFailed, and callers then stay on the current step.
     ''' </summary>
     Private Sub SaveStep()
+        saveStepFailed = False
         Try
             If TypeOf Me.LoadedStep Is ToolStepControl Then
                 'Save data on this step before navigating to another step
                 DirectCast(Me.LoadedStep, ToolStepControl).SaveData()
             End If
         Catch ex As Exception
+            saveStepFailed = True
             ShowMessage(Tools.SharedNotToolSpecific, "Could not save data on this page.", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             Exit Sub
         End Try
@@ -603,6 +613,7 @@ Partial Public Class ContinuousImprovementTool
     ''' </summary>
     Private Sub GotoPage(ByVal sender As Object, ByVal e As FormJumpToPage.JumpToPageEventArgs) Handles _formJumpToPage.JumpToPageRequested
         Me.SaveStep()
+        If saveStepFailed Then Exit Sub
         Me.LoadStep(e.PageID)
     End Sub
 
@@ -613,6 +624,7 @@ Partial Public Class ContinuousImprovementTool
     ''' LoadStep fails.
     ''' </summary>
     Dim tabpos As Integer = 0
+    Private saveStepFailed As Boolean = False
     ''' <summary>
     ''' The summary page raises Link_Click with a tab index. Storing it before LoadStep lets the
     ''' detail page open on that tab.
