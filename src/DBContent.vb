@@ -237,7 +237,7 @@ Public Class DBContent
     ''' </summary>
     Protected Overridable Sub Dispose(ByVal disposing As Boolean)
         If Not Me.disposedValue Then
-            If disposing Then
+            If disposing AndAlso _connection IsNot Nothing Then
                 _connection.Close()
                 _connection = Nothing
             End If
