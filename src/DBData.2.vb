@@ -192,19 +192,18 @@ Partial Public Class DBData
                     .Add("@PracticeID", OleDb.OleDbType.Integer).Value = PracticeID
                     .Add("@DataEntryType", OleDb.OleDbType.VarChar).Value = row(1)
                     If CopyYear.HasValue Then
-                        ' The lookup matches only on template and year, not practice, and takes
-                        ' the first row found. If CopyYear has no row for this template, it
-                        ' returns Nothing, and indexing it throws. The catch then reports the
-                        ' error and stops the loop.
-                        Dim copyrow As DataRow = GetGoalSettingRecord(CInt(row(0)), CopyYear)
-                        If IsDBNullOrNothingOrEmpty(copyrow("Goal")) Then
+                        ' The lookup matches on template, year and practice, and takes the
+                        ' first row found. If CopyYear has no row for this template, it
+                        ' returns Nothing, and Goal and IsSelected are bound as null.
+                        Dim copyrow As DataRow = GetGoalSettingRecord(CInt(row(0)), CopyYear.Value, PracticeID)
+                        If copyrow Is Nothing OrElse IsDBNullOrNothingOrEmpty(copyrow("Goal")) Then
                             .Add("@Goal", OleDb.OleDbType.Integer).Value = DBNull.Value
                         Else
-                            ' Goal is bound as an Integer, so a fractional goal is rounded by
-                            ' CInt. For example, 82.6 becomes 83.
-                            .Add("@Goal", OleDb.OleDbType.Integer).Value = CInt(copyrow("Goal"))
+                            ' Goal is bound as a Double, so a fractional goal keeps its
+                            ' fraction. For example, 82.6 stays 82.6.
+                            .Add("@Goal", OleDb.OleDbType.Double).Value = CDbl(copyrow("Goal"))
                         End If
-                        If IsDBNullOrNothingOrEmpty(copyrow("IsSelected")) Then
+                        If copyrow Is Nothing OrElse IsDBNullOrNothingOrEmpty(copyrow("IsSelected")) Then
                             ' A null IsSelected is bound with Integer type and a DBNull value. A
                             ' present value is bound as Boolean.
                             .Add("@IsSelected", OleDb.OleDbType.Integer).Value = DBNull.Value
@@ -257,13 +256,14 @@ Partial Public Class DBData
     End Function
 
     ''' <summary>
-    ''' Returns the first matching plan row with all of its columns, or Nothing when there is none
-    ''' or an error occurs. AddGoalSetting reads Goal and IsSelected from it by column name.
+    ''' Returns the first plan row for the template, year and practice with all of its columns, or
+    ''' Nothing when there is none or an error occurs. AddGoalSetting reads Goal and IsSelected from
+    ''' it by column name.
     ''' </summary>
-    Private Function GetGoalSettingRecord(ByVal MeasureTemplateID As Integer, ByVal Year As Integer) As DataRow
+    Private Function GetGoalSettingRecord(ByVal MeasureTemplateID As Integer, ByVal Year As Integer, ByVal PracticeID As Integer) As DataRow
         Dim sql As String
         Try
-            sql = "SELECT * FROM CI_GoalSettingActionPlan where MeasureTemplateID = " & MeasureTemplateID & " and YearValue = " & Year.ToString
+            sql = "SELECT * FROM CI_GoalSettingActionPlan where MeasureTemplateID = " & MeasureTemplateID & " and YearValue = " & Year.ToString & " and PracticeID = " & PracticeID
             Using Adapter As New OleDb.OleDbDataAdapter(sql, _connection)
                 Using DS As New DataSet
                     Adapter.Fill(DS, "Tool")
