@@ -222,11 +222,12 @@ Partial Public Class DBData : Implements IDisposable
             Dim sbInsert As StringBuilder
 
             'First insert the current selected measures into the practice log
-            sqlDisplay = "SELECT * from CI_GoalSettingActionPlan where IsSelected = true and YearValue = ?"
-            ' This query filters only on IsSelected and YearValue. Each resulting row supplies the
+            sqlDisplay = "SELECT * from CI_GoalSettingActionPlan where IsSelected = true and YearValue = ? and PracticeID = ?"
+            ' This query filters on IsSelected, YearValue and PracticeID. Each resulting row supplies the
             ' MeasureTemplateID and GoalSettingActionPlanID for an insert.
             da = New OleDbDataAdapter(sqlDisplay, _connection)
             da.SelectCommand.Parameters.Add("@YearValue", OleDbType.Integer).Value = Year
+            da.SelectCommand.Parameters.Add("@PracticeID", OleDbType.Integer).Value = PracticeID
             da.Fill(ds, "MeasuresSelected")
 
             ' The check and insert happen row by row on separate commands with no transaction. If
@@ -264,7 +265,7 @@ Partial Public Class DBData : Implements IDisposable
                                 ' yields April 30, and February in a leap year yields February 29.
                                 ' This month-end date is what the fiscal-year range filters
                                 ' compare against.
-                                .Add("@PerformanceDate", OleDbType.Date).Value = CDate(Month.ToString & "/01/" & Year).AddMonths(1).AddDays(-1)
+                                .Add("@PerformanceDate", OleDbType.Date).Value = New DateTime(Year, Month, 1).AddMonths(1).AddDays(-1)
                             Case TrackingPeriods.Quarter
                                 ' Quarterly rows take their date from the FiscalYear object's
                                 ' end-of-quarter date for the given quarter number, not from the
