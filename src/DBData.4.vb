@@ -77,7 +77,7 @@ Partial Public Class DBData
             SQL.AppendLine("           MeasureTemplateID = CI_GoalSettingActionPlan.MeasureTemplateID and ")
             ' The date bounds come from the same FiscalYear whose StartYear selects the plans
             ' below, so the average and the plan rows cover the same year.
-            SQL.AppendLine("           PerformanceDate >= #" & FiscalYear.StartDate.ToShortDateString & "# and PerformanceDate <= #" & FiscalYear.EndDate.ToShortDateString & "#) ")
+            SQL.AppendLine("           PerformanceDate >= #" & FiscalYear.StartDate.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# and PerformanceDate <= #" & FiscalYear.EndDate.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#) ")
             SQL.AppendLine("           AS PracticeAverage, ")
             SQL.AppendLine("          CI_MeasureTemplate.SortValue as MeasureSortValue, ")
             SQL.AppendLine("          CI_MeasureTemplate.NQF, ")
@@ -369,7 +369,7 @@ Partial Public Class DBData
             Dim command As New OleDbCommand(SQL, _connection)
             With command.Parameters
                 ' QuestionID is added before MUType to match the order of the markers in the SQL.
-                .Add("@QuestionID", OleDbType.VarChar).Value = questionid
+                .Add("@QuestionID", OleDbType.Integer).Value = questionid
                 .Add("@MUType", OleDbType.Integer).Value = qtype
             End With
 
