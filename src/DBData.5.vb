@@ -342,7 +342,7 @@ Partial Public Class DBData
 
     ''' <summary>
     ''' Copies the staff rows stored under CopyYear into Year in two steps. The first statement
-    ''' duplicates every Staff row whose YearValue equals CopyYear but leaves YearValue out of the
+    ''' duplicates every Staff row of the practice whose YearValue equals CopyYear but leaves YearValue out of the
     ''' column list, so the copies get no year. The second then stamps Year onto every row whose
     ''' YearValue is Null. The steps must run in this order, and any row that already had a Null
     ''' YearValue is stamped as well.
@@ -354,7 +354,7 @@ Partial Public Class DBData
             Dim mySQL As String
             Dim del As OleDbCommand
             mySQL = "insert into Staff (PracticeID, StaffTypeID, StaffName, IsActive, StartDate, EndDate, TotalEmployees, FTE) " & _
-            " select PracticeID, StaffTypeID, StaffName, IsActive, StartDate, EndDate, TotalEmployees, FTE from Staff where YearValue = " & CopyYear & ";"
+            " select PracticeID, StaffTypeID, StaffName, IsActive, StartDate, EndDate, TotalEmployees, FTE from Staff where YearValue = " & CopyYear & " and PracticeID = " & PracticeID & ";"
 
             del = New System.Data.OleDb.OleDbCommand(mySQL, _connection)
             iRecordsInserted = del.ExecuteNonQuery()
@@ -511,10 +511,10 @@ Partial Public Class DBData
                     .Add("@PatientNum", OleDbType.Integer).Value = PatientNum
                     .Add("@PracticeID", OleDbType.Integer).Value = PracticeID
                     .Add("@YearValue", OleDbType.Integer).Value = Year
-                    ' The Variable bound here is not passed through the Nothing-to-empty
-                    ' replacement used by the check, so the check and the update can see different
-                    ' values when Variable is Nothing.
-                    .Add("@Variable", OleDbType.VarChar).Value = Variable
+                    ' The Variable bound here gets the same Nothing-to-empty replacement used by
+                    ' the check, so the check and the update see the same value when Variable is
+                    ' Nothing.
+                    .Add("@Variable", OleDbType.VarChar).Value = If(Variable, "")
                 End With
 
                 iRecordsInserted = oleDc.ExecuteNonQuery()
