@@ -144,7 +144,7 @@ Partial Public Class DBData
       Dim ds As New DataSet
       adapter.Fill(ds)
       If ds.Tables(0).Rows.Count > 0 Then
-        If ds.Tables(0).Rows(0)("LastLoadedPracticeID") IsNot Nothing Then
+        If Not IsDBNull(ds.Tables(0).Rows(0)("LastLoadedPracticeID")) Then
           Return CInt(ds.Tables(0).Rows(0)("LastLoadedPracticeID"))
         Else
           Return 1 'first practice in the table
