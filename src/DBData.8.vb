@@ -222,8 +222,8 @@ Partial Public Class DBData
     End Function
 
     ''' <summary>
-    ''' Uses the same Favorites join and LinkInfo format as GetFavorites. Only the ordering differs:
-    ''' by page section sort value, then step.
+    ''' Lists every tool page with its tool title, in the same LinkInfo format as GetFavorites,
+    ''' ordered by page section sort value, then step.
     ''' </summary>
     Public Function GetToolsPageIndex() As DataTable
         Try
@@ -232,10 +232,9 @@ Partial Public Class DBData
             Dim ds As DataSet
 
             SelectSQL = New StringBuilder
-            SelectSQL.AppendLine("   SELECT JumpToPage.PageTitle, Tool.ToolTitle, Favorites.ToolID & ',' & Favorites.StepID as LinkInfo ")
-            SelectSQL.AppendLine("     FROM ((Favorites ")
-            SelectSQL.AppendLine("          INNER JOIN Tool on Favorites.ToolID = Tool.ToolID) ")
-            SelectSQL.AppendLine("          INNER JOIN JumpToPage on JumpToPage.ToolID = Favorites.ToolID AND JumpToPage.StepID = Favorites.StepID) ")
+            SelectSQL.AppendLine("   SELECT JumpToPage.PageTitle, Tool.ToolTitle, JumpToPage.ToolID & ',' & JumpToPage.StepID as LinkInfo ")
+            SelectSQL.AppendLine("     FROM (JumpToPage ")
+            SelectSQL.AppendLine("          INNER JOIN Tool on JumpToPage.ToolID = Tool.ToolID) ")
             SelectSQL.AppendLine(" ORDER BY JumpToPage.SectionSortValue, JumpToPage.StepID ")
             da = New OleDbDataAdapter(SelectSQL.ToString, _connection)
             ds = New DataSet()
