@@ -115,13 +115,16 @@ Partial Public Class DBData
             ' SequentialAccess requires columns to be read in order. That holds here because only
             ' column 0 is read.
             reader = cmd.ExecuteReader(CommandBehavior.SequentialAccess)
-            ' The result of Read is ignored. If no topic matches, reader(0) throws and the
-            ' exception goes to the caller.
-            reader.Read()
-            ' CStr on a database null throws, so a topic with no guidance text also ends in an
-            ' exception.
-            guidance = CStr(reader(0))
-            reader.Close()
+            Try
+                ' The result of Read is ignored. If no topic matches, reader(0) throws and the
+                ' exception goes to the caller.
+                reader.Read()
+                ' CStr on a database null throws, so a topic with no guidance text also ends in an
+                ' exception.
+                guidance = CStr(reader(0))
+            Finally
+                reader.Close()
+            End Try
             Return guidance
         Catch ex As Exception
             Throw ex
@@ -169,7 +172,7 @@ Partial Public Class DBData
         ' The guard means only the first Dispose(True) closes the connection. The flag is set even
         ' when disposing is False, and then nothing is closed.
         If Not Me.disposedValue Then
-            If disposing Then
+            If disposing AndAlso _connection IsNot Nothing Then
                 _connection.Close()
                 _connection = Nothing
             End If
