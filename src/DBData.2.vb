@@ -161,8 +161,8 @@ Partial Public Class DBData
     ''' <summary>
     ''' Creates one CI_GoalSettingActionPlan row for each row in CI_MeasureTemplate, for the given
     ''' year and practice, copying DataEntryType from the template. When CopyYear is given, each new
-    ''' row also takes Goal and IsSelected from that template's row in CopyYear. Each insert runs on
-    ''' its own, so rows inserted before an error stay in the table.
+    ''' row also takes Goal and IsSelected from that template's row in CopyYear. All inserts run in
+    ''' one transaction, so an error rolls back the rows inserted before it.
     ''' </summary>
     Public Sub AddGoalSetting(ByVal Year As Integer, Optional ByVal CopyYear As Integer? = Nothing, Optional ByVal PracticeID As Integer = 1)
         Dim rowcount As Integer
@@ -173,6 +173,7 @@ Partial Public Class DBData
             sql = "SELECT MeasureTemplateID, DataEntryType From CI_MeasureTemplate"
             Dim adapter As New OleDb.OleDbDataAdapter(sql, _connection)
             adapter.Fill(ds, "TemplateIDs")
+            _transaction = _connection.BeginTransaction()
 
             For Each row As DataRow In ds.Tables(0).Rows
                 If CopyYear.HasValue Then
@@ -183,7 +184,7 @@ Partial Public Class DBData
                     sql = "insert into CI_GoalSettingActionPlan (MeasureTemplateID, YearValue, PracticeID, DataEntryType) values (?,?,?,?)"
                 End If
 
-                Dim commandInsert As New OleDb.OleDbCommand(sql, _connection)
+                Dim commandInsert As New OleDb.OleDbCommand(sql, _connection, _transaction)
                 ' OLE DB binds parameters by position, not by name. The order of these Add calls
                 ' must match the order of the ? marks in the insert text.
                 With commandInsert.Parameters
@@ -220,11 +221,17 @@ Partial Public Class DBData
                     MsgBox("Could not insert value.")
                 End If
             Next
+            _transaction.Commit()
+            _transaction = Nothing
 
             ' Number of templates processed, which is also the number of inserts attempted.
             rowcount = ds.Tables(0).Rows.Count
 
         Catch ex As Exception
+            If _transaction IsNot Nothing Then
+                _transaction.Rollback()
+                _transaction = Nothing
+            End If
             MessageBox.Show(DBerrorMessagePrefix & ex.Message, DBerrorMessageCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
@@ -258,13 +265,14 @@ Partial Public Class DBData
     ''' <summary>
     ''' Returns the first plan row for the template, year and practice with all of its columns, or
     ''' Nothing when there is none or an error occurs. AddGoalSetting reads Goal and IsSelected from
-    ''' it by column name.
+    ''' it by column name, inside its transaction.
     ''' </summary>
     Private Function GetGoalSettingRecord(ByVal MeasureTemplateID As Integer, ByVal Year As Integer, ByVal PracticeID As Integer) As DataRow
         Dim sql As String
         Try
             sql = "SELECT * FROM CI_GoalSettingActionPlan where MeasureTemplateID = " & MeasureTemplateID & " and YearValue = " & Year.ToString & " and PracticeID = " & PracticeID
             Using Adapter As New OleDb.OleDbDataAdapter(sql, _connection)
+                Adapter.SelectCommand.Transaction = _transaction
                 Using DS As New DataSet
                     Adapter.Fill(DS, "Tool")
                     If DS.Tables(0).Rows.Count > 0 Then

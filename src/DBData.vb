@@ -10,6 +10,7 @@ Partial Public Class DBData : Implements IDisposable
     ''' class runs on it, so the object must be constructed before any call.
     ''' </summary>
     Private _connection As OleDbConnection
+    Private _transaction As OleDbTransaction
     Public ReadOnly Property ConnectionString
         Get
             Dim temp As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|DB_RendaVia_Data.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<DATABASE_PASSWORD>;"
@@ -236,6 +237,7 @@ Partial Public Class DBData : Implements IDisposable
             ' including templates added after earlier years were created.
             da = New OleDbDataAdapter(sql, _connection)
             da.Fill(ds, "TemplateIDs")
+            _transaction = _connection.BeginTransaction()
 
             '-- Loop through each row, and insert into CI_IncomeStatement table
             For Each tempID As DataRow In ds.Tables(0).Rows
@@ -248,7 +250,7 @@ Partial Public Class DBData : Implements IDisposable
                     sql = "insert into CI_IncomeStatement (IncomeStatementTemplateID, YearValue, PracticeID) values (?,?,?)"
                 End If
 
-                cmd = New OleDbCommand(sql, _connection)
+                cmd = New OleDbCommand(sql, _connection, _transaction)
                 With cmd.Parameters
                     ' The parameters are added in the same order as the columns in the insert
                     ' statement because OLE DB matches ? placeholders by position.
@@ -256,19 +258,18 @@ Partial Public Class DBData : Implements IDisposable
                     .Add("@YearValue", OleDbType.Integer).Value = Year
                     .Add("@PracticeID", OleDbType.Integer).Value = PracticeID
                     If CopyYear IsNot Nothing Then
-                        ' The source amount is matched on template and year only, not on
-                        ' PracticeID. A null stored amount comes back as Nothing and is written as
+                        ' The source amount is matched on template, year and PracticeID. A null
+                        ' stored amount comes back as Nothing and is written as
                         ' DBNull, while a year with no row comes back as 0 and is written as 0.
-                        Dim getAverage As Decimal? = GetIncomeStatementAcountAmount(CInt(tempID(0)), CInt(CopyYear))
-                        Dim singleAverage As Single? = CType(getAverage, Single?)
-                        If singleAverage Is Nothing Then
+                        Dim getAverage As Decimal? = GetIncomeStatementAcountAmount(CInt(tempID(0)), CInt(CopyYear), PracticeID)
+                        If getAverage Is Nothing Then
                             .Add("@Amount", OleDbType.Currency).Value = DBNull.Value
-                        Else : .Add("@Amount", OleDbType.Currency).Value = singleAverage
+                        Else : .Add("@Amount", OleDbType.Currency).Value = getAverage
                         End If
                     End If
                 End With
-                ' Each row is inserted as its own command with no transaction, so an exception
-                ' partway through leaves the rows inserted so far in place.
+                ' All rows are inserted in one transaction, so an exception partway through
+                ' rolls back the rows inserted so far.
                 rows = cmd.ExecuteNonQuery
                 ' Comparing the Integer row count with Nothing is the same as comparing it with 0,
                 ' so the message appears for each row the insert did not add, and the loop
@@ -277,25 +278,32 @@ Partial Public Class DBData : Implements IDisposable
                     MsgBox("Could not insert value.")
                 End If
             Next
+            _transaction.Commit()
+            _transaction = Nothing
 
             inserted = ds.Tables(0).Rows.Count
         Catch ex As Exception
+            If _transaction IsNot Nothing Then
+                _transaction.Rollback()
+                _transaction = Nothing
+            End If
             MessageBox.Show(DBerrorMessagePrefix & ex.Message, DBerrorMessageCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
 
     End Sub
 
     ''' <summary>
-    ''' Returns Nothing for a null or empty stored amount, 0 when no row exists for the template and
-    ''' year, or otherwise the first matching amount as a Decimal.
+    ''' Returns Nothing for a null or empty stored amount, 0 when no row exists for the template,
+    ''' year and practice, or otherwise the first matching amount as a Decimal.
     ''' </summary>
-    Private Function GetIncomeStatementAcountAmount(ByVal IncomeStatementTemplateID As Integer, ByVal Year As Integer) As Decimal?
+    Private Function GetIncomeStatementAcountAmount(ByVal IncomeStatementTemplateID As Integer, ByVal Year As Integer, ByVal PracticeID As Integer) As Decimal?
         Try
             Dim sql As String
-            ' If several practices have rows for the same template and year, whichever row the
-            ' query returns first is used.
-            sql = "SELECT Amount FROM CI_IncomeStatement where IncomeStatementTemplateID = " & IncomeStatementTemplateID & " and YearValue = " & Year.ToString
+            sql = "SELECT Amount FROM CI_IncomeStatement where IncomeStatementTemplateID = " & IncomeStatementTemplateID & " and YearValue = " & Year.ToString & " and PracticeID = " & PracticeID
             Using da As New OleDbDataAdapter(sql, _connection)
+                ' Runs inside AddIncomeStatement's transaction, as Jet requires of every command on
+                ' the connection while it is pending.
+                da.SelectCommand.Transaction = _transaction
                 Using ds As New DataSet()
                     da.Fill(ds, "Tool")
                     If ds.Tables(0).Rows.Count > 0 Then
@@ -431,14 +439,12 @@ Partial Public Class DBData : Implements IDisposable
             stb.AppendLine("       CI_IncomeStatement.YearValue, CI_IncomeStatement.PracticeID, CI_IncomeStatementAverage.Average * " & GetProviderFTECount(Year) & " AS NationalAverage ")
             stb.AppendLine("  FROM (CI_IncomeStatement ")
             stb.AppendLine("        INNER JOIN CI_IncomeStatementTemplate ON CI_IncomeStatementTemplate.IncomeStatementTemplateID = CI_IncomeStatement.IncomeStatementTemplateID) ")
-            ' The average is joined on template only; the year of the average is narrowed to
-            ' NationalAverageYear in the WHERE clause, so each statement line meets at most one
-            ' average row for that year.
-            stb.AppendLine("       LEFT JOIN CI_IncomeStatementAverage ON CI_IncomeStatementAverage.IncomeStatementTemplateID = CI_IncomeStatement.IncomeStatementTemplateID ")
-            ' Because the WHERE clause tests CI_IncomeStatementAverage.YearValue, only statement
-            ' lines that have an average row for NationalAverageYear are returned, sorted by the
-            ' template's Sort value.
-            stb.AppendLine(" WHERE CI_IncomeStatement.YearValue = " & Year & " and PracticeID = " & PracticeID & " and CI_IncomeStatementAverage.YearValue = " & NationalAverageYear.ToString & " order by Sort asc")
+            ' The average rows are narrowed to NationalAverageYear before the join on template,
+            ' so each statement line meets at most one average row for that year.
+            stb.AppendLine("       LEFT JOIN (SELECT * FROM CI_IncomeStatementAverage WHERE YearValue = " & NationalAverageYear.ToString & ") AS CI_IncomeStatementAverage ON CI_IncomeStatementAverage.IncomeStatementTemplateID = CI_IncomeStatement.IncomeStatementTemplateID ")
+            ' Statement lines without an average row for NationalAverageYear are still returned,
+            ' sorted by the template's Sort value.
+            stb.AppendLine(" WHERE CI_IncomeStatement.YearValue = " & Year & " and PracticeID = " & PracticeID & " order by Sort asc")
             Return stb.ToString
         Catch ex As Exception
             MessageBox.Show(DBerrorMessagePrefix & ex.Message, DBerrorMessageCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)

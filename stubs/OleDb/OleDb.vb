@@ -228,6 +228,11 @@ Namespace Global.System.Data.OleDb
             _conn = connection
         End Sub
 
+        Public Sub New(cmdText As String, connection As OleDbConnection, transaction As OleDbTransaction)
+            Me.New(cmdText, connection)
+            _tx = transaction
+        End Sub
+
         Public Overrides Property CommandText As String
         Public Overrides Property CommandTimeout As Integer
         Public Overrides Property CommandType As CommandType = CommandType.Text
