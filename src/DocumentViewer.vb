@@ -136,6 +136,10 @@ Public Class DocumentViewer
 
     End Sub
 
+    Private Sub DocumentViewer_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        RemoveHandler FormMain.AltTPressed, AddressOf PrintShortCutKeyPressed
+    End Sub
+
     Private Sub PrintShortCutKeyPressed()
         Me.PrintDocument()
 
@@ -309,7 +313,18 @@ Public Class DocumentViewer
     Private Sub ExitFullScreen(sender As Object, e As EventArgs)
         ' Removes the strip that has this name from this control's Controls collection, then
         ' brings back the header and button panels that full screen hid.
+        Dim oldStrips() As Control = Me.Controls.Find("PanelFullScreen", False)
         Me.Controls.RemoveByKey("PanelFullScreen")
+        If oldStrips.Length > 0 Then
+            Dim oldFonts As New List(Of Font)
+            For Each child As Control In oldStrips(0).Controls
+                oldFonts.Add(child.Font)
+            Next
+            oldStrips(0).Dispose()
+            For Each oldFont As Font In oldFonts
+                oldFont.Dispose()
+            Next
+        End If
         PanelHeader.Visible = True
         PanelButtons.Visible = True
 
