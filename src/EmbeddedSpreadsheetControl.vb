@@ -132,7 +132,7 @@ Public Class EmbeddedSpreadsheetControl
             Common.ShowLoadingMessage(True)
 
             'build a new backup filename
-            Dim newDocumentname = Path.GetFileNameWithoutExtension(_userDocumentName) & "_" & Now.ToString("yyyyMMddhhmmss") & Path.GetExtension(_userDocumentName)
+            Dim newDocumentname = Path.GetFileNameWithoutExtension(_userDocumentName) & "_" & Now.ToString("yyyyMMddHHmmss") & Path.GetExtension(_userDocumentName)
             ' The backup name is the user file's stem, an underscore, fourteen timestamp digits
             ' and the original extension. The stamp keeps earlier backups from being overwritten.
             Dim newdocumentFQN = Path.Combine(Common.UserDocumentsFolder(), newDocumentname)
