@@ -23,11 +23,15 @@ Public Class EmbeddedWebBrowser
             Common.ShowLoadingMessage(True)
             ' Keeps script errors from the third-party page from raising dialogs.
             Me.WebBrowser1.ScriptErrorsSuppressed = True
+            AddHandler Me.WebBrowser1.DocumentCompleted, AddressOf WebBrowser1_DocumentCompleted
             Me.WebBrowser1.Navigate("http://www.healthit.gov/providers-professionals/ehr-incentives-certification")
-            ' Navigate returns once the request starts, so this hides the message before the page
+            ' Navigate returns once the request starts, so the message is hidden when the document
             ' has finished loading.
-            Common.ShowLoadingMessage(False)
 
         End If
+    End Sub
+
+    Private Sub WebBrowser1_DocumentCompleted(sender As Object, e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs)
+        Common.ShowLoadingMessage(False)
     End Sub
 End Class
