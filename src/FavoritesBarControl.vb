@@ -287,7 +287,9 @@ Public Class FavoritesBarControl
             ' Re-reads the table so the cached copy matches the store after the delete.
             _favoritesDataTable = _db.GetFavorites
             ' Empties the hidden favorites list so it holds no stale links.
+            SupressEventFiring = True
             devListBoxFavorites.Items.Clear()
+            SupressEventFiring = False
             ShowFavoritesInstruction()
         End If
 
