@@ -271,9 +271,10 @@ Public Class FormCIProviderDataEntry
             ' The cell bounds come from the grid's cell info and are passed on as the rectangle to
             ' fill.
             Dim ri As Object = CType(e.Cell, GridCellInfo).Bounds
-            Dim b As Brush = New SolidBrush(Common.FieldBackgroundColor)
-            ' e.Handled stays False, so the grid still draws the value over this fill.
-            DrawCellBorders(e.Graphics, b, ri, 1)
+            Using b As Brush = New SolidBrush(Common.FieldBackgroundColor)
+                ' e.Handled stays False, so the grid still draws the value over this fill.
+                DrawCellBorders(e.Graphics, b, ri, 1)
+            End Using
 
         End If
     End Sub
@@ -285,8 +286,9 @@ Public Class FormCIProviderDataEntry
         g.FillRectangle(borderbrush, cellbounds)
 
         'set the background color
-        Dim bg As Brush = New SolidBrush(Common.FieldBackgroundColor)
-        g.FillRectangle(bg, cell_r)
+        Using bg As Brush = New SolidBrush(Common.FieldBackgroundColor)
+            g.FillRectangle(bg, cell_r)
+        End Using
     End Sub
 
     Private Sub GridView1_CustomDrawFooterCell(ByVal sender As Object, ByVal e As FooterCellCustomDrawEventArgs) Handles GridView1.CustomDrawFooterCell
@@ -341,7 +343,7 @@ Public Class FormCIProviderDataEntry
         'the numerator and demonoinator contain values.
         If e.Column.FieldName = "GoalAchieved" And e.IsGetData Then
             ' The displayed yes/no value is whatever NumeratorValue holds.
-            e.Value = GridView1.GetRowCellValue(e.ListSourceRowIndex, "NumeratorValue")
+            e.Value = GridView1.GetListSourceRowCellValue(e.ListSourceRowIndex, "NumeratorValue")
         End If
         If e.Column.FieldName = "GoalAchieved" And e.IsSetData Then
             ' Writing NumeratorValue raises CellValueChanged for that column, which recomputes
