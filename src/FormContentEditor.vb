@@ -55,6 +55,14 @@ Public Class FormContentEditor
         ' LoadText and SaveText read the returned rows by position, so columns must stay in the
         ' order id, key, value type.
         Dim table As DataTable = _db.GetLookupVariablesForTool(cmbTool.EditValue)
+
+        '' ask to save if changes have been made, while the current entry's row is still loaded
+        If DevEditorControl.RichEditControl.Modified Then
+            If MessageBox.Show("Save text changes?", "EHR Tools", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
+                SaveText(cmbLookup.EditValue)
+            End If
+            DevEditorControl.RichEditControl.Modified = False
+        End If
         
         With cmbLookup
             .Properties.DataSource = table
@@ -133,7 +141,7 @@ Public Class FormContentEditor
     Private Sub SaveText(lookupID As Integer)
 
         '' save lookupID text to db
-        If Not IsNothing(lookupID) Then
+        If Not IsNothing(lookupID) And lookupID <> Nothing Then
 
             '' get current row from source using lookupID
             Dim rowView As DataRowView = cmbLookup.Properties.GetDataSourceRowByKeyValue(lookupID)
