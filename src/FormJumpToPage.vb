@@ -99,9 +99,9 @@ Public Class FormJumpToPage
   ''' </summary>
   Private Sub GridView1_CustomColumnDisplayText(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.CustomColumnDisplayTextEventArgs) Handles GridView1.CustomColumnDisplayText
     If e.Column.Name = "GridColumnSection" Then
-      If e.DisplayText.Substring(1, 1) = " " Then
+      If e.DisplayText.Length > 1 AndAlso e.DisplayText.Substring(1, 1) = " " Then
         e.DisplayText = e.DisplayText.Substring(2)
-      ElseIf e.DisplayText.Substring(2, 1) = " " Then
+      ElseIf e.DisplayText.Length > 2 AndAlso e.DisplayText.Substring(2, 1) = " " Then
         e.DisplayText = e.DisplayText.Substring(3)
       End If
     End If
@@ -147,7 +147,9 @@ Public Class FormJumpToPage
     Dim intensity = 3
     ' Fills with translucent black: 3 / 10 * 255 = 76.5, which the Integer conversion rounds to 76
     ' alpha, roughly 30% opacity.
-    e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(intensity / 10 * 255, 0, 0, 0)), 0, 0, _mainFormSize.Width, _mainFormSize.Height)
+    Using brush As New SolidBrush(Color.FromArgb(intensity / 10 * 255, 0, 0, 0))
+      e.Graphics.FillRectangle(brush, 0, 0, _mainFormSize.Width, _mainFormSize.Height)
+    End Using
   End Sub
 
   Private Sub RepositoryItemHyperLinkEditJump_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RepositoryItemHyperLinkEditJump.Click
@@ -184,8 +186,9 @@ Public Class FormJumpToPage
   End Sub
 
   Private Sub RaiseJumpToPageEvent()
-    ' Reads the focused data row, so a data row must be focused when this is called.
+    ' Reads the focused data row, and does nothing when no data row is focused.
     Dim row As DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
+    If row Is Nothing Then Return
     Dim args As New JumpToPageEventArgs
 
     args.PageID = row("StepID")
