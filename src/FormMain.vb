@@ -153,7 +153,7 @@ Public Class FormMain
     End Sub
 
     ' KeyPreview (set in Load) brings every key here first; the shortcut events go to whichever
-    ' tool or viewer subscribed and is shown in this window (tools never unsubscribe when they are left).
+    ' tool or viewer subscribed and is shown in this window (a tool unsubscribes when it is disposed).
     Private Sub FormMain_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyData
             Case Keys.Alt Or Keys.J : RaiseToShown(AltJPressedEvent)
@@ -202,7 +202,13 @@ Public Class FormMain
         ' NOTE: Parent Loading
         pnlTool.Hide()
         pnlTool.Dock = DockStyle.Fill
+        Dim oldControls(pnlTool.Controls.Count - 1) As Control
+        pnlTool.Controls.CopyTo(oldControls, 0)
         pnlTool.Controls.Clear()
+        For Each oldControl As Control In oldControls
+            oldControl.Dispose()
+        Next
+        If _home_screen IsNot Nothing Then _home_screen.Dispose()
 
         ' A new Home_Screen is built on every return home and receives the shared _db.
         _home_screen = New Home_Screen(_db)
@@ -537,6 +543,7 @@ Public Class FormMain
         Dim AMI As New FormAppInfo(_db, displayVersion, Common.Tools.Help, "help_app_about")
 
         AMI.ShowDialog()
+        AMI.Dispose()
 
     End Sub
 
@@ -546,6 +553,7 @@ Public Class FormMain
         ' Shown modally with the shared database connection.
         Dim UM As New FormUninstallInfo(_db)
         UM.ShowDialog()
+        UM.Dispose()
 
     End Sub
 
@@ -868,6 +876,7 @@ Public Class FormMain
         ' Opened modally with this form as owner; the loading message is cleared only after the
         ' editor closes.
         CM.ShowDialog(Me)
+        CM.Dispose()
 
         Common.ShowLoadingMessage(False)
 

@@ -72,7 +72,7 @@ Public Class HomeTests
                                       Assert.IsType(Of PracticePlansStepIntroduction)(plans.LoadedStep)
                                       Assert.Empty(altN())
                                       Assert.IsType(Of PracticePlansStepPrivacy)(plans.LoadedStep)
-                                      Assert.IsType(Of CommonStepContactInformation)(profile.LoadedStep)
+                                      Assert.True(profile.IsDisposed) ' the tool left for home is released, so no key reaches it
                                   End Sub)
     End Sub
 
