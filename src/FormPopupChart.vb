@@ -229,6 +229,8 @@ Public Class FormPopupChart
 
         Catch ex As Exception
             ShowMessage(Common.Tools.ContinuousImprovement, "The export file could not be saved. The error was: " & ex.Message, MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
+        Finally
+            saveFileDialog.Dispose()
         End Try
 
 
@@ -361,8 +363,8 @@ Public Class FormPopupChart
 
                 ' lessThanFilter keeps IDs at or above min, and GreaterThanFilter keeps IDs at or
                 ' below max. ANDed together, they keep only points inside the range.
-                Dim lessThanFilter As DataFilter = New DataFilter("SectionTopicID", "System.Integer", DataFilterCondition.GreaterThanOrEqual, min)
-                Dim GreaterThanFilter As DataFilter = New DataFilter("SectionTopicID", "System.Integer", DataFilterCondition.LessThanOrEqual, max)
+                Dim lessThanFilter As DataFilter = New DataFilter("SectionTopicID", "System.Int32", DataFilterCondition.GreaterThanOrEqual, min)
+                Dim GreaterThanFilter As DataFilter = New DataFilter("SectionTopicID", "System.Int32", DataFilterCondition.LessThanOrEqual, max)
                 For Each series As Series In ChartControl1.Series
                     series.DataFilters.Clear()
                     ' BeginUpdate and EndUpdate wrap the changes so that each series applies its
@@ -400,12 +402,12 @@ Public Class FormPopupChart
                     ' Met uses greater-or-equal and Missed uses strictly-less. With a goal of 80,
                     ' a value of 80 counts as met and a value of 79 counts as missed, so each
                     ' point falls in exactly one group.
-                    goalFilter = New DataFilter("GraphValue", "System.Integer", DataFilterCondition.GreaterThanOrEqual, _chartData.GoalLineValue)
+                    goalFilter = New DataFilter("GraphValue", "System.Int32", DataFilterCondition.GreaterThanOrEqual, _chartData.GoalLineValue)
                     DirectCast(ChartControl1.Diagram, XYDiagram).AxisX.Title.Text = "Filtered to show dates when goal was met."
                     DirectCast(ChartControl1.Diagram, XYDiagram).AxisX.Title.Font = titlefont
                     DirectCast(ChartControl1.Diagram, XYDiagram).AxisX.Title.Visible = True
                 ElseIf devComboBoxEditFilter.EditValue = "Missed Goal" Then
-                    goalFilter = New DataFilter("GraphValue", "System.Integer", DataFilterCondition.LessThan, _chartData.GoalLineValue)
+                    goalFilter = New DataFilter("GraphValue", "System.Int32", DataFilterCondition.LessThan, _chartData.GoalLineValue)
                     DirectCast(ChartControl1.Diagram, XYDiagram).AxisX.Title.Text = "Filtered to show dates when goal was not met."
                     DirectCast(ChartControl1.Diagram, XYDiagram).AxisX.Title.Font = titlefont
                     DirectCast(ChartControl1.Diagram, XYDiagram).AxisX.Title.Visible = True
@@ -434,12 +436,12 @@ Public Class FormPopupChart
                 Dim goalFilter As DataFilter = Nothing
 
                 If devComboBoxEditFilter.EditValue = "Met Goal" Then
-                    goalFilter = New DataFilter("GraphValue", "System.Integer", DataFilterCondition.GreaterThanOrEqual, _chartData.GoalLineValue)
+                    goalFilter = New DataFilter("GraphValue", "System.Int32", DataFilterCondition.GreaterThanOrEqual, _chartData.GoalLineValue)
                     DirectCast(ChartControl1.Diagram, XYDiagram).AxisX.Title.Text = "Filtered to show dates when goal was met."
                     DirectCast(ChartControl1.Diagram, XYDiagram).AxisX.Title.Font = titlefont
                     DirectCast(ChartControl1.Diagram, XYDiagram).AxisX.Title.Visible = True
                 ElseIf devComboBoxEditFilter.EditValue = "Missed Goal" Then
-                    goalFilter = New DataFilter("GraphValue", "System.Integer", DataFilterCondition.LessThan, _chartData.GoalLineValue)
+                    goalFilter = New DataFilter("GraphValue", "System.Int32", DataFilterCondition.LessThan, _chartData.GoalLineValue)
                     DirectCast(ChartControl1.Diagram, XYDiagram).AxisX.Title.Text = "Filtered to show dates when goal was not met."
                     DirectCast(ChartControl1.Diagram, XYDiagram).AxisX.Title.Font = titlefont
                     DirectCast(ChartControl1.Diagram, XYDiagram).AxisX.Title.Visible = True
@@ -507,7 +509,8 @@ Public Class FormPopupChart
                     Next
                 End If
             Catch ex As Exception
-
+                ShowMessage(Common.Tools.ContinuousImprovement, "The trend line could not be shown. The error was: " & ex.Message, MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
+                devCheckEditTrendLine.Checked = False
             End Try
         Else
             For Each indicator As Indicator In indicators
