@@ -25,7 +25,7 @@ Public Class FormScrollableTextMessageBox
                     PictureEdit1.Image = My.Resources.edit
             End Select
             ' Replaces the designer's 9-point text font with a 10-point one.
-            devRichEditControl.Appearance.Text.Font = New System.Drawing.Font("Segoe", 10, System.Drawing.FontStyle.Regular)
+            devRichEditControl.Appearance.Text.Font = New System.Drawing.Font("Segoe UI", 10, System.Drawing.FontStyle.Regular)
             devRichEditControl.Text = message
         End If
     End Sub
@@ -37,5 +37,6 @@ Public Class FormScrollableTextMessageBox
     Private Sub HyperLinkEdit1_OpenLink_1(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles HyperLinkEdit1.OpenLink
         ' Copies the editor's whole current text, as plain text, to the clipboard.
         Clipboard.SetText(devRichEditControl.Text)
+        e.Handled = True
     End Sub
 End Class
