@@ -143,7 +143,7 @@ Public Class FiscalYear
             ' of _year+1, which lies in Q3.
             Dim calendarYear As Integer = _year
             If Date.Today.Month < _startmonth Then calendarYear = _year + 1
-            Dim dt As Date = New Date(calendarYear, Date.Today.Month, Date.Today.Day)
+            Dim dt As Date = New Date(calendarYear, Date.Today.Month, Math.Min(Date.Today.Day, Date.DaysInMonth(calendarYear, Date.Today.Month)))
 
             If dt >= Me.Q1StartDate AndAlso dt <= Me.Q1EndDate Then Return 1
             If dt >= Me.Q2StartDate AndAlso dt <= Me.Q2EndDate Then Return 2
