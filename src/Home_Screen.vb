@@ -485,7 +485,9 @@ Public Class Home_Screen
             ' The logo is drawn only when the control is taller than 580 pixels, at 400 pixels in
             ' from the parent form's right edge and 180 up from its bottom. The result is recorded
             ' for the help line.
-            e.Graphics.DrawImage(My.Resources.UpdatedLogo2, (Me.ParentForm.Width - HelpLineTextVerticalOffset), (Me.ParentForm.Height - 180))
+            Using logoImage As Bitmap = My.Resources.UpdatedLogo2
+                e.Graphics.DrawImage(logoImage, (Me.ParentForm.Width - HelpLineTextVerticalOffset), (Me.ParentForm.Height - 180))
+            End Using
             logoDisplayed = True
             logoXPosition = Me.ParentForm.Width - HelpLineTextVerticalOffset
         Else
@@ -522,8 +524,13 @@ Public Class Home_Screen
             ' The group icon sits 130 pixels in from the parent form's right edge, and the name is
             ' right-aligned to end 10 pixels past the icon's left edge. For example, on a
             ' 1006-wide form the icon is at x 876, so a 200-pixel-wide name starts at 686.
-            If hasValue Then e.Graphics.DrawImage(My.Resources.group_48_white, (Me.ParentForm.Width - imageWidth), yLocation)
+            If hasValue Then
+                Using groupIcon As Bitmap = My.Resources.group_48_white
+                    e.Graphics.DrawImage(groupIcon, (Me.ParentForm.Width - imageWidth), yLocation)
+                End Using
+            End If
             If hasValue Then e.Graphics.DrawString(lblPracticeName, practiceNameFont, Brushes.White, (Me.ParentForm.Width - imageWidth) - textWidth.Width + 10, yLocation)
+            practiceNameFont.Dispose()
             '===============================
         End If
 
