@@ -158,6 +158,14 @@ Public Class PracticePlansTool
 
     End Sub
 
+    Private Sub PracticePlansTool_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        'disable the keyboard events
+        RemoveHandler FormMain.AltNPressed, AddressOf GotoNextStepShortCutKeyPressed
+        RemoveHandler FormMain.AltPPressed, AddressOf GotoPreviousStepShortCutKeyPressed
+        RemoveHandler FormMain.AltTPressed, AddressOf PrintShortCutKeyPressed
+        RemoveHandler FormMain.AltEPressed, AddressOf ExportShortCutKeyPressed
+    End Sub
+
     ''' <summary>
     ''' On the completion step LoadStep disables NextButton, so Alt+N does nothing there.
     ''' </summary>
@@ -453,7 +461,7 @@ Public Class PracticePlansTool
                 'So the next button must be disabled for the last step. Do that now by setting the Enabled property of NextButton to false:
                 Me.NextButton.Enabled = False
                 'Select the appropriate section in the Menu
-                HighlightSection(SectionNames(Sections.ToolComplete), 50, 0)
+                HighlightSection(SectionNames(Sections.ToolComplete), 100, 0)
 
                 'Load the Controls
                 stepComplete = New PracticePlansStepComplete(Me)
