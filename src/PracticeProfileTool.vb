@@ -161,6 +161,14 @@ Public Class PracticeProfileTool
 
     End Sub
 
+    Private Sub PracticeProfileTool_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        'disable the keyboard events
+        RemoveHandler FormMain.AltNPressed, AddressOf GotoNextStepShortCutKeyPressed
+        RemoveHandler FormMain.AltPPressed, AddressOf GotoPreviousStepShortCutKeyPressed
+        RemoveHandler FormMain.AltTPressed, AddressOf PrintShortCutKeyPressed
+        RemoveHandler FormMain.AltEPressed, AddressOf ExportShortCutKeyPressed
+    End Sub
+
     Private Sub GotoNextStepShortCutKeyPressed()
         If Me.NextButton.Enabled = True Then
             GotoNextStep()
@@ -258,38 +266,38 @@ Public Class PracticeProfileTool
 
 
             Case Steps.CommonContactInformation
-                If stepCommonContactInformation.ValidateData() = False Then Exit Sub
+                If stepCommonContactInformation.ValidateData() = False Then Common.ShowLoadingMessage(False) : Exit Sub
                 stepCommonContactInformation.SaveData()
                 targetStep = Steps.CommonOperational
 
             Case Steps.CommonOperational
-                If stepCommonOperational.ValidateData() = False Then Exit Sub
+                If stepCommonOperational.ValidateData() = False Then Common.ShowLoadingMessage(False) : Exit Sub
                 stepCommonOperational.SaveData()
                 targetStep = Steps.CommonStaff
 
             Case Steps.CommonStaff
-                If stepCommonStaff.ValidateData() = False Then Exit Sub
+                If stepCommonStaff.ValidateData() = False Then Common.ShowLoadingMessage(False) : Exit Sub
                 stepCommonStaff.SaveData()
                 targetStep = Steps.CommonPatients
 
             Case Steps.CommonPatients
-                If stepCommonPatients.ValidateData = False Then Exit Sub
+                If stepCommonPatients.ValidateData = False Then Common.ShowLoadingMessage(False) : Exit Sub
                 stepCommonPatients.SaveData()
                 targetStep = Steps.CommonDiseaseConditions
 
             Case Steps.CommonDiseaseConditions
-                If stepCommonDiseaseConditions.ValidateData = False Then Exit Sub
+                If stepCommonDiseaseConditions.ValidateData = False Then Common.ShowLoadingMessage(False) : Exit Sub
                 stepCommonDiseaseConditions.SaveData()
                 targetStep = Steps.CommonPayer
 
             Case Steps.CommonPayer
-                If stepCommonPayer.ValidateData = False Then Exit Sub
+                If stepCommonPayer.ValidateData = False Then Common.ShowLoadingMessage(False) : Exit Sub
                 stepCommonPayer.SaveData()
                 targetStep = Steps.CommonPriority
 
             ' The last data page leads to the completion page, where LoadStep disables Next.
             Case Steps.CommonPriority
-                If stepCommonPriority.ValidateData = False Then Exit Sub
+                If stepCommonPriority.ValidateData = False Then Common.ShowLoadingMessage(False) : Exit Sub
                 stepCommonPriority.SaveData()
                 targetStep = Steps.ToolComplete
 
@@ -333,7 +341,7 @@ Public Class PracticeProfileTool
             Case Steps.CommonStaff
                 ' If validation fails the user stays on the staffing page, just as when moving
                 ' forward.
-                If stepCommonStaff.ValidateData() = False Then Exit Sub
+                If stepCommonStaff.ValidateData() = False Then Common.ShowLoadingMessage(False) : Exit Sub
                 stepCommonStaff.SaveData()
                 targetStep = Steps.CommonOperational
 
