@@ -273,7 +273,7 @@ Public Class PracticeReadinessStepLeadershipSurvey
 
         If e.Column.FieldName = "fieldnamegoeshere" Then
             cellbounds = CType(e.Cell, DevExpress.XtraGrid.Views.Grid.ViewInfo.GridCellInfo).Bounds
-            borderbrush = New SolidBrush(FieldBorderColor)
+            borderbrush = e.Cache.GetSolidBrush(FieldBorderColor)
             DrawCellBorders(e.Graphics, borderbrush, cellbounds, 1)
 
         End If
@@ -291,6 +291,7 @@ Public Class PracticeReadinessStepLeadershipSurvey
         g.FillRectangle(borderbrush, cellbounds)
         Dim brush1 As Brush = New SolidBrush(FieldBackgroundColor)
         g.FillRectangle(brush1, insideRect)
+        brush1.Dispose()
 
     End Sub
     Public Overrides Function ValidateData() As Boolean
@@ -313,7 +314,7 @@ Public Class PracticeReadinessStepLeadershipSurvey
         End If
     End Sub
     Public Sub Export()
-        Common.ExportGridToExcelFile(Me.devGrid, "PracticeReadinessStaffSurvey.xls")
+        Common.ExportGridToExcelFile(Me.devGrid, "PracticeReadinessLeadershipSurvey.xls")
     End Sub
     ''' <summary>
     ''' The link is shown only while the help panel is hidden, so help is never offered twice.
@@ -362,6 +363,7 @@ Public Class PracticeReadinessStepLeadershipSurvey
     End Sub
 
     Private Sub devHyperLinkPrint_OpenLink(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles devHyperLinkPrint.OpenLink
+        e.Handled = True
         ' Previews a Word document of the survey form, not the grid.
         Common.PrintPreviewDocument("Leadership Organizational Readiness Survey.docx", DevExpress.XtraRichEdit.DocumentFormat.OpenXml)
     End Sub
