@@ -113,7 +113,7 @@ Public Class PracticeReadinessStepResults
             ' The score lookup runs on every call for every unbound column, before the column is
             ' checked; an empty string means no score, which leaves both the Score and Guidance
             ' cells blank.
-            Dim PracSectionTopicScore As String = ToolInstance.DB.PracticeReadinessNonZeroAverageScorebySectionTopic(CInt(GridView1.GetRowCellValue(e.ListSourceRowIndex, "SectionTopicID")))
+            Dim PracSectionTopicScore As String = ToolInstance.DB.PracticeReadinessNonZeroAverageScorebySectionTopic(CInt(GridView1.GetListSourceRowCellValue(e.ListSourceRowIndex, "SectionTopicID")))
             If e.Column.FieldName = "FormattedScore" AndAlso e.IsGetData Then
                 If PracSectionTopicScore <> "" Then
                     ' e.Value starts empty, so the cell becomes the score to one decimal, a line
@@ -127,7 +127,7 @@ Public Class PracticeReadinessStepResults
                 If PracSectionTopicScore <> "" Then
                     ' The ID is read again here because Guidance and Links both need the integer
                     ' key, not the formatted score string.
-                    Dim SectionTopicID As Integer = CInt(GridView1.GetRowCellValue(e.ListSourceRowIndex, "SectionTopicID"))
+                    Dim SectionTopicID As Integer = CInt(GridView1.GetListSourceRowCellValue(e.ListSourceRowIndex, "SectionTopicID"))
                     Dim Guidance As String = ToolInstance.DB.GetPracticeReadinessGuidanceText(SectionTopicID)
                     e.Value &= Guidance
 
@@ -224,7 +224,7 @@ Public Class PracticeReadinessStepResults
     Private Sub GridView1_CustomDrawCell(sender As System.Object, e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs) Handles GridView1.CustomDrawCell
         If e.Column.FieldName = "fieldnamegoeshere" Then
             Dim cellbounds = CType(e.Cell, DevExpress.XtraGrid.Views.Grid.ViewInfo.GridCellInfo).Bounds
-            Dim br As New System.Drawing.SolidBrush(Common.FieldBorderColor)
+            Dim br As Brush = e.Cache.GetSolidBrush(Common.FieldBorderColor)
             DrawCellBorders(e.Graphics, br, cellbounds)
         End If
     End Sub
@@ -234,6 +234,7 @@ Public Class PracticeReadinessStepResults
         g.FillRectangle(borderbrush, cellbounds) 'used to draw border
         Dim br2 As System.Drawing.Brush = New SolidBrush(Common.FieldBackgroundColor)
         g.FillRectangle(br2, Rect) 'fill inside of border with field backcolor
+        br2.Dispose()
     End Sub
     ''' <summary>
     ''' Validate data on this step.  If invalid, return false.  This will keep the user from moving to the previous step.
@@ -305,11 +306,12 @@ Public Class PracticeReadinessStepResults
             series.Data = ToolInstance.DB.GetPracticeReadinessChartData()
             chartData.ChartSeries.Add(series)
 
-            Dim chartForm As New FormPopupChart(chartData, Me.ToolInstance.DB, New FiscalYear(Now, Me.ToolInstance.DB))
+            Using chartForm As New FormPopupChart(chartData, Me.ToolInstance.DB, New FiscalYear(Now, Me.ToolInstance.DB))
 
-            Common.ShowLoadingMessage(False)
-            chartForm.ShowDialog()
-            chartForm.BringToFront()
+                Common.ShowLoadingMessage(False)
+                chartForm.ShowDialog()
+                chartForm.BringToFront()
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
@@ -372,6 +374,7 @@ Public Class PracticeReadinessStepResults
         Dim edit As DevExpress.XtraEditors.RichTextEdit = TryCast(TryCast(Me.GridView1, ColumnView).ActiveEditor, RichTextEdit)
         If edit IsNot Nothing Then
             Dim edit1 As RichEditControl = DirectCast(edit.Controls(0), RichEditControl)
+            RemoveHandler edit1.HyperlinkClick, AddressOf richEditControl_HyperlinkClick
             AddHandler edit1.HyperlinkClick, AddressOf richEditControl_HyperlinkClick
         End If
     End Sub
