@@ -195,6 +195,7 @@ Public Class PracticeReadinessStepStaffSurvey
             Me.devButtonEdit.Enabled = True
             Me.devButtonDelete.Enabled = True
         End If
+        frmAddNewSurvey.Dispose()
     End Sub
 
     Private Sub devLookupExistingEvaluations_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles devButtonEdit.Click
@@ -209,6 +210,7 @@ Public Class PracticeReadinessStepStaffSurvey
             Me.devButtonEdit.Enabled = True
             Me.devButtonDelete.Enabled = True
         End If
+        frmAddNewSurvey.Dispose()
     End Sub
 
     Private Sub devButtonDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles devButtonDelete.Click
@@ -224,11 +226,15 @@ Public Class PracticeReadinessStepStaffSurvey
             devGrid.DataSource = Nothing
             ShowMessage(Common.Tools.PracticeReadiness, "Survey " + Me._surveyID.ToString + " has been deleted.", MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
         End If
+        frmAddNewSurvey.Dispose()
         ' This check runs whether or not the dialog was confirmed.
         Me.devButtonAdd.Enabled = True
         If ToolInstance.DB.GetPracticeReadinessSurveyCount("S") > 0 Then
             Me.devButtonEdit.Enabled = True
             Me.devButtonDelete.Enabled = True
+        Else
+            Me.devButtonEdit.Enabled = False
+            Me.devButtonDelete.Enabled = False
         End If
     End Sub
 
@@ -314,7 +320,7 @@ Public Class PracticeReadinessStepStaffSurvey
     Private Sub GridView1_CustomDrawCell(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs) Handles GridView1.CustomDrawCell
         If e.Column.FieldName = "fieldnamegoeshere" Then
             Dim cellBounds = CType(e.Cell, DevExpress.XtraGrid.Views.Grid.ViewInfo.GridCellInfo).Bounds
-            Dim CellBorderColor As New SolidBrush(FieldBorderColor)
+            Dim CellBorderColor As Brush = e.Cache.GetSolidBrush(FieldBorderColor)
 
             DrawCellBorders(e.Graphics, CellBorderColor, cellBounds, 1)
         End If
@@ -331,6 +337,7 @@ Public Class PracticeReadinessStepStaffSurvey
         g.FillRectangle(borderbrush, cellbounds)
         backbrush = New SolidBrush(FieldBackgroundColor)
         g.FillRectangle(backbrush, insideCellbounds)
+        backbrush.Dispose()
     End Sub
 
 
@@ -406,6 +413,7 @@ Public Class PracticeReadinessStepStaffSurvey
 #End Region
 
     Private Sub devHyperLinkPrint_OpenLink(sender As Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles devHyperLinkPrint.OpenLink
+        e.Handled = True
         ' Prints the blank paper survey document rather than the grid, so it needs no survey to be
         ' loaded.
         PrintPreviewDocument("Staff Organizational Readiness Survey.docx", DocumentFormat.OpenXml)
