@@ -189,7 +189,7 @@ Public Class ProviderIncentiveStepSelectPrograms
                 Dim devPicture As New PictureEdit
                 Dim g As Graphics = devCheckBox.CreateGraphics()
 
-                devCheckBox.Font = New Font("Seguoe UI", 8.0F, FontStyle.Regular)
+                devCheckBox.Font = New Font("Segoe UI", 8.0F, FontStyle.Regular)
                 ' This name is what GetProgramCheckboxValue searches for, while the Tag set below
                 ' is what SetChecked and isChecked compare against; both carry the same key.
                 devCheckBox.Name = "devCheckBox_" & DR.Item("key").ToString
@@ -198,6 +198,7 @@ Public Class ProviderIncentiveStepSelectPrograms
                 ' added on top. For example, a measured width of 120.6 rounds to 121, which gives
                 ' a width of 136.
                 Dim programSize As SizeF = g.MeasureString(devCheckBox.Text, devCheckBox.Font)
+                g.Dispose()
                 devCheckBox.Margin = New System.Windows.Forms.Padding(0)
                 devCheckBox.Padding = New System.Windows.Forms.Padding(0)
 
