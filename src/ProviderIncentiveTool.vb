@@ -146,6 +146,14 @@ Public Class ProviderIncentiveTool
 
     End Sub
 
+    Private Sub ProviderIncentiveTool_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        'disable the keyboard events
+        RemoveHandler My.Forms.FormMain.AltNPressed, AddressOf GotoNextStepShortCutKeyPressed
+        RemoveHandler My.Forms.FormMain.AltPPressed, AddressOf GotoPreviousStepShortCutKeyPressed
+        RemoveHandler My.Forms.FormMain.AltTPressed, AddressOf PrintShortCutKeyPressed
+        RemoveHandler My.Forms.FormMain.AltEPressed, AddressOf ExportShortCutKeyPressed
+    End Sub
+
     ''' <summary>
     ''' A jump request saves the current page, then loads the requested page ID with no eligibility
     ''' check.
@@ -192,7 +200,10 @@ Public Class ProviderIncentiveTool
                 nextStep = Steps.CheckEligibility
             Case Steps.CheckEligibility
                 ' Invalid eligibility data keeps the user on this page.
-                If (stepCheckEligibility.ValidateData = False) Then Exit Sub
+                If (stepCheckEligibility.ValidateData = False) Then
+                    ShowLoadingMessage(False)
+                    Exit Sub
+                End If
                 stepCheckEligibility.SaveData()
                 nextStep = Steps.SelectPrograms
             Case Steps.SelectPrograms
@@ -243,7 +254,7 @@ Public Class ProviderIncentiveTool
                 ' The back target from Other Programs uses the same match flag that chose the
                 ' forward path. The flag is read from the Select Programs instance created when
                 ' that page was last loaded.
-                If (stepSelectPrograms.IsMatchingProgramsFound) Then
+                If (stepSelectPrograms IsNot Nothing AndAlso stepSelectPrograms.IsMatchingProgramsFound) Then
                     previousStep = Steps.ProgramDetails
                 Else
                     previousStep = Steps.SelectPrograms
@@ -275,7 +286,7 @@ Public Class ProviderIncentiveTool
     End Sub
     Private Sub PrintShortCutKeyPressed()
         If (PrintButton.Enabled = True) Then
-            PrintGrid()
+            PrintSheet()
         End If
     End Sub
     Private Sub ExportShortCutKeyPressed()
@@ -488,7 +499,7 @@ Public Class ProviderIncentiveTool
             Case Steps.Complete
                 ' Disabling Next here matches GotoNextStep, which has no case for Complete.
                 NextButton.Enabled = False ' Disable Next Button by default for this Page
-                HighlightSection(sectionList.Find(Function(s) s.Title = sectionTitleComplete).Title, 25, 100)
+                HighlightSection(sectionList.Find(Function(s) s.Title = sectionTitleComplete).Title, 100, 100)
                 stepComplete = New ProviderIncentiveStepToolComplete(Me)
                 MyBase.LoadStep(stepComplete)
 
