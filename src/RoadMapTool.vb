@@ -113,6 +113,14 @@ Public Class RoadMapTool
         Me.Focus()
 
     End Sub
+
+    Private Sub RoadMapTool_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        'disable the keyboard events
+        RemoveHandler FormMain.AltNPressed, AddressOf Me.GotoNextStepShortCutKeyPressed
+        RemoveHandler FormMain.AltPPressed, AddressOf Me.GotoPreviousStepShortCutKeyPressed
+        RemoveHandler FormMain.AltTPressed, AddressOf Me.PrintShortCutKeyPressed
+        RemoveHandler FormMain.AltEPressed, AddressOf Me.ExportShortCutKeyPressed
+    End Sub
 #End Region
 
 #Region "Keyboard/Mouse Events"
