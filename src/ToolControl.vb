@@ -431,6 +431,7 @@ Partial Public Class ToolControl
             _formSummary1 = New FormSummary1(Me._db)
             _formSummary1.LoadTopic(Common.Tools.IntroductionToAssessment, lookupkey, fieldName, dataset1, dataset2)
             _formSummary1.ShowDialog()
+            _formSummary1.Dispose()
         Else
             Me.devRichEditControlHelp.ResetText()
         End If
@@ -685,7 +686,7 @@ Partial Public Class ToolControl
         ' The alert is centred horizontally on this control with its bottom edge at mid-height; at
         ' location 0,0 and size 1006 by 723, a 250 by 100 alert gets X = 503 - 125 = 378 and Y =
         ' 361.5 - 100 = 261.5, which CInt rounds to 262.
-        e.Location = New Point(CInt(Me.Location.X + Me.Width / 2.0 - e.AlertForm.Width / 2.0), CInt(Me.Location.Y + Me.Height / 2.0 - e.AlertForm.Height))
+        e.Location = New Point(CInt(Me.PointToScreen(Point.Empty).X + Me.Width / 2.0 - e.AlertForm.Width / 2.0), CInt(Me.PointToScreen(Point.Empty).Y + Me.Height / 2.0 - e.AlertForm.Height))
     End Sub
 
     'Updates the progress bar to the new value
@@ -753,6 +754,10 @@ Partial Public Class ToolControl
         End If
 
     End Sub
+
+    Private Sub ToolControl_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        RemoveHandler FormMain.AltJPressed, AddressOf Me.ShowJumpToPageDialog
+    End Sub
     Private Sub WindowsUIButtonPanelNavigation_ButtonClick(sender As Object, e As ButtonEventArgs) Handles ButtonPanelNavigation.ButtonClick
 
         ' Any button other than the first is treated as Next.
@@ -796,7 +801,7 @@ Partial Public Class ToolControl
             _formJumpToPage = New FormJumpToPage(_toolID, Me.FindForm.Size, _db)
             _formJumpToPage.Size = Me.FindForm.Size
             _formJumpToPage.ShowDialog()
-
+            _formJumpToPage.Dispose()
         End If
     End Sub
 
@@ -837,12 +842,12 @@ Partial Public Class ToolControl
         RaiseEvent LaunchToolRequest(Me, e)
     End Sub
 
-    'returns the share of myEnum's values reached by value, rounded to a whole number
+    'returns the percentage of myEnum's values reached by value, rounded to a whole number
     Protected Function calculateProgressBarPercent(ByVal value As Integer, ByVal myEnum As Type) As Integer
 
         ' The count of names in the enum is the total; for value 2 in an enum of five names, (2 +
-        ' 1) / 5 = 0.6, which CInt rounds to 1, while value 1 gives 0.4, which rounds to 0.
-        Return CInt((value + 1) / System.Enum.GetNames(myEnum).Length)
+        ' 1) * 100 / 5 = 60, while value 1 gives 40.
+        Return CInt((value + 1) * 100 / System.Enum.GetNames(myEnum).Length)
     End Function
 
     'used by subclasses to populate the menu.  A string array is passed in and the menu is drawn.
