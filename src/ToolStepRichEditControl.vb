@@ -149,7 +149,7 @@ Public Class ToolStepRichEditControl
     ''' set again only if the last paragraph starts outside the visible area.
     ''' </summary>
     Private Sub devRichEditControl_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles devRichEditControl.Paint
-        If Not Common.IsDesignMode Then
+        If Not Common.IsDesignMode AndAlso _toolInstance IsNot Nothing Then
             _toolInstance.ShowScrollMessage = False 'If the bounds point to the editor's type-in area. This is workaround to cirumnavigate the fact that the RichEditControl does not have a scroll-started event.
             ' A one-paragraph document never gets the hint, whatever its length.
             If devRichEditControl.Document.Paragraphs.Count > 1 Then
