@@ -73,6 +73,7 @@ Public Class TutorialTool : Inherits RendaVia.ToolControl
     ''' new instance assigned in LoadStep is hooked automatically and the previous one unhooked.
     ''' </summary>
     Private WithEvents stepGettingStarted As TutorialStepGettingStarted
+    Private hookedMainForm As FormMain
     'END TOOL SPECIFIC............................................................................................
 
 
@@ -109,6 +110,7 @@ Public Class TutorialTool : Inherits RendaVia.ToolControl
             DisplayPanelsAccordingToFormSize()
             ' The shortcut handlers below act only when the matching button is enabled, so Alt+N
             ' on the last page and Alt+P on the first do nothing, just like the buttons.
+            hookedMainForm = My.Forms.FormMain
             AddHandler My.Forms.FormMain.AltNPressed, AddressOf GotoNextStepShortCutKeyPressed
             AddHandler My.Forms.FormMain.AltPPressed, AddressOf GotoPreviousStepShortCutKeyPressed
             AddHandler My.Forms.FormMain.AltTPressed, AddressOf PrintShortCutKeyPressed
@@ -135,6 +137,15 @@ Public Class TutorialTool : Inherits RendaVia.ToolControl
                 Me.devCheckShowTutorialAtStartup.Checked = False
             End If
             Me.Focus()
+        End If
+    End Sub
+    Private Sub TutorialTool_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        If hookedMainForm IsNot Nothing Then
+            RemoveHandler hookedMainForm.AltNPressed, AddressOf GotoNextStepShortCutKeyPressed
+            RemoveHandler hookedMainForm.AltPPressed, AddressOf GotoPreviousStepShortCutKeyPressed
+            RemoveHandler hookedMainForm.AltTPressed, AddressOf PrintShortCutKeyPressed
+            RemoveHandler hookedMainForm.AltEPressed, AddressOf ExportShortCutKeyPressed
+            hookedMainForm = Nothing
         End If
     End Sub
     Private Sub GotoNextStepShortCutKeyPressed()
