@@ -64,6 +64,7 @@ Public Class VendorManagementTrackingCumm3
     End Sub
 
     Private Sub devHyperLinkEditExport_OpenLink(sender As Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles devHyperLinkExport.OpenLink
+        e.Handled = True
         ' Saves first so the workbook exported by name carries the current edits.
         Me.SaveData()
         Common.ExportSpreadsheet(Common.TemplateDocumentEditableFQN(stepDocumentName))
