@@ -248,6 +248,7 @@ Public Class VendorManagementTrackingCumm5
             Dim nullrect As New System.Drawing.Rectangle
             Dim c1 As New System.Drawing.SolidBrush(Common.FieldBorderColor)
             DrawCellBorders(e.Graphics, c1, cellbounds, 1)
+            c1.Dispose()
         End If
     End Sub
 
@@ -267,6 +268,7 @@ Public Class VendorManagementTrackingCumm5
 
         'Draw it!
         g.FillRectangle(backbrush, r)
+        backbrush.Dispose()
     End Sub
 
 End Class
