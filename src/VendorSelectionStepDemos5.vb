@@ -194,6 +194,7 @@ Public Class VendorSelectionStepDemos5
             devLookupExistingEvaluations.EditValue = Nothing
 
         End If
+        formAdd.Dispose()
 
     End Sub
 
@@ -335,6 +336,7 @@ Public Class VendorSelectionStepDemos5
             Dim brush As New SolidBrush(Common.FieldBorderColor)
 
             DrawCellBorders(e.Graphics, brush, cellBounds, 1)
+            brush.Dispose()
         End If
     End Sub
 
@@ -346,6 +348,7 @@ Public Class VendorSelectionStepDemos5
         g.FillRectangle(borderbrush, cellbounds)
         Dim backbrush As New SolidBrush(Common.FieldBackgroundColor)
         g.FillRectangle(backbrush, textbounds)
+        backbrush.Dispose()
     End Sub
 
 
@@ -386,6 +389,7 @@ Public Class VendorSelectionStepDemos5
     End Sub
 
     Private Sub devHyperLinkPrint_OpenLink(sender As System.Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles devHyperLinkPrint.OpenLink
+        e.Handled = True
         ' Previews a document file rather than the grid, so it prints a blank form that does not
         ' depend on any loaded evaluation.
         Common.PrintPreviewDocument("Vendor Demonstration Evaluation.docx", DevExpress.XtraRichEdit.DocumentFormat.OpenXml)
