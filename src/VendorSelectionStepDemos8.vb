@@ -104,6 +104,9 @@ Public Class VendorSelectionStepDemos8
 
     Private Sub devHyperLinkEditExport_OpenLink(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles devHyperLinkExport.OpenLink
 
+        'Prevent Default Hyperlink Event from Occuring
+        e.Handled = True
+
         'Export Document
         Common.ExportDocument(stepDocumentName, stepDocumentFormat)
 
