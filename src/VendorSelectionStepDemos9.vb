@@ -178,6 +178,7 @@ Public Class VendorSelectionStepDemos9
             Me.devButtonDelete.Enabled = True
             Me.devLookupExistingEvaluations.EditValue = Nothing
         End If
+        newEval.Dispose()
     End Sub
 
     ''' <summary>
@@ -301,6 +302,7 @@ Public Class VendorSelectionStepDemos9
             Dim bounds As Object = DirectCast(e.Cell, DevExpress.XtraGrid.Views.Grid.ViewInfo.GridCellInfo).Bounds
             Dim lineBrush As New SolidBrush(FieldBorderColor)
             DrawCellBorders(e.Graphics, lineBrush, bounds, 1)
+            lineBrush.Dispose()
         End If
     End Sub
 
@@ -313,6 +315,7 @@ Public Class VendorSelectionStepDemos9
         g.FillRectangle(borderbrush, cellbounds)
         Dim backBrush As Brush = New SolidBrush(FieldBackgroundColor)
         g.FillRectangle(backBrush, rInner)
+        backBrush.Dispose()
     End Sub
 
     ''' <summary>
@@ -349,6 +352,7 @@ Public Class VendorSelectionStepDemos9
         PrintGrid(devGrid, ToolInstance.DB, "Reference Scoring", False)
     End Sub
     Private Sub devHyperLinkPrint_OpenLink(sender As Object, e As OpenLinkEventArgs) Handles devHyperLinkPrint.OpenLink
+        e.Handled = True
         PrintPreviewDocument("vendor_reference.docx", DevExpress.XtraRichEdit.DocumentFormat.OpenXml)
     End Sub
     ''' <summary>
