@@ -72,6 +72,7 @@ Public Class VendorSelectionStepEHRPlan6
         Common.PrintPreviewDocument(Common.TemplateDocumentEditableFQN(stepDocumentName), stepDocumentFormat)
     End Sub
     Private Sub devHyperLinkEditExport_OpenLink(sender As Object, e As OpenLinkEventArgs) Handles devHyperLinkExport.OpenLink
+        e.Handled = True
         SaveData()
         Common.ExportDocument(Common.TemplateDocumentEditableFQN(stepDocumentName), stepDocumentFormat)
     End Sub
