@@ -52,6 +52,7 @@ Public Class VendorSelectionStepRequirementsForRFP2
     End Sub
 
     Private Sub devHyperLinkEditExport_OpenLink(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles devHyperLinkExport.OpenLink
+        e.Handled = True
         SaveData()
         Common.ExportDocument(Common.TemplateDocumentEditableFQN(VendorSelectionStepRequirementsForRFP2.stepDocumentName), stepDocumentFormat)
     End Sub
