@@ -59,6 +59,32 @@ Public Class DBTests
     End Sub
 
     <Fact>
+    Public Sub ACopiedIncomeStatementKeepsLargeAmountsAndListsLinesWithoutANationalAverage()
+        _db.AddIncomeStatement(2013)
+        Dim first As DataRow = _db.GetIncomeStatementData(2013).Rows(0)
+        Dim update = _db.ConfigureUpdateCommand("Update CI_IncomeStatement set Amount = ? where IncomeStatementID = ?")
+        update.Parameters.AddWithValue("@Amount", 12345678.91D)
+        update.Parameters.AddWithValue("@IncomeStatementID", first("IncomeStatementID"))
+        update.ExecuteNonQuery()
+        _db.ConfigureUpdateCommand("delete from CI_IncomeStatementAverage where IncomeStatementTemplateID = " & first("IncomeStatementTemplateID").ToString()).ExecuteNonQuery()
+
+        _db.AddIncomeStatement(2014, 2013)
+        Dim year2014 As DataTable = _db.GetIncomeStatementData(2014)
+        Assert.Equal(CInt(_db.ConfigureUpdateCommand("select count(*) from CI_IncomeStatementTemplate").ExecuteScalar()), year2014.Rows.Count)
+        Dim copied = year2014.Select("IncomeStatementTemplateID = " & first("IncomeStatementTemplateID").ToString())(0)
+        Assert.Equal(12345678.91D, CDec(copied("Amount")))
+        Assert.True(IsDBNull(copied("NationalAverage")))
+    End Sub
+
+    <Fact>
+    Public Sub ACopiedGoalYearKeepsFractionalGoals()
+        _db.AddGoalSetting(2013)
+        _db.ConfigureUpdateCommand("update CI_GoalSettingActionPlan set IsSelected = 1, Goal = 82.5 where YearValue = 2013 and MeasureTemplateID = 1").ExecuteNonQuery()
+        _db.AddGoalSetting(2014, 2013)
+        Assert.Equal(82.5, CDbl(_db.GetGoalSettingData(2014).Select("MeasureTemplateID = 1")(0)("Goal")))
+    End Sub
+
+    <Fact>
     Public Sub StaffRowsAreSavedCheckedAndDeleted()
         _db.StaffInsert(2013)
         Assert.True(_db.StaffDataExists(2013))
