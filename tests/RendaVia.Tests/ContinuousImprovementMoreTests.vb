@@ -66,6 +66,39 @@ Public Class ContinuousImprovementMoreTests
     End Sub
 
     <Fact>
+    Public Sub TrackingByYearAgainAfterQuartersShowsTheYearsRows()
+        Dim year = SelectedProviderMeasure()
+        Dim main As New FormMain
+        TestSupport.RunForm(main, Sub()
+                                      Dim track = OpenTrackPerformance(main)
+                                      For Each period In {3, 2, 3}
+                                          ContinuousImprovementTests.WithDialog(Of FormCITrackingPeriod)(Sub(f)
+                                                                                     f.RadioGroupTrackingPeriod.EditValue = period
+                                                                                     f.devButtonSave.PerformClick()
+                                                                                 End Sub, Sub() track.devHyperLinkTrackingPeriod.PerformOpenLink())
+                                      Next
+                                      Assert.StartsWith("Track Performance for " & year & " (", track.GridView1.ViewCaption)
+                                  End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AYearWithNoTrackedMeasuresShowsNoRows()
+        Dim year = SelectedProviderMeasure()
+        Dim main As New FormMain
+        TestSupport.RunForm(main, Sub()
+                                      Dim track = OpenTrackPerformance(main)
+                                      ContinuousImprovementTests.WithDialog(Of FormCITrackingPeriod)(Sub(f)
+                                                                                 f.RadioGroupTrackingPeriod.EditValue = 3
+                                                                                 f.devButtonSave.PerformClick()
+                                                                             End Sub, Sub() track.devHyperLinkTrackingPeriod.PerformOpenLink())
+                                      Assert.Equal(2, track.GridView1.DataRowCount)
+                                      Dim asked = TestSupport.Answering(DialogResult.OK, Sub() track.devLookUpEditYear.EditValue = year - 1)
+                                      Assert.Contains("No goals have been selected", Assert.Single(asked))
+                                      Assert.Equal(0, track.GridView1.DataRowCount)
+                                  End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TheChartPopupTogglesItsLinesLegendAndProvidersAndSavesItsImage()
         Dim year = SelectedProviderMeasure()
         AddProviders(year)
