@@ -53,6 +53,24 @@ Public Class MoreToolTests
     End Sub
 
     <Fact>
+    Public Sub PreviousOnOtherProgramsOpenedFromTheMenuGoesBackToSelectPrograms()
+        WithHome(Sub(main, home)
+                     home.TileItemProviderIncentive.PerformItemClick()
+                     Dim tool = Assert.IsType(Of ProviderIncentiveTool)(main.pnlTool.Controls(0))
+                     Press(tool.ButtonPanelNavigation, "Next")
+                     Dim eligibility = Assert.IsType(Of ProviderIncentiveStepCheckEligibility)(tool.LoadedStep)
+                     eligibility.cmbMedicaidProvider.EditValue = "0"
+                     eligibility.cmbMedicareProvider.EditValue = "1"
+                     eligibility.cmbState.EditValue = "Ohio"
+                     Press(tool.ButtonPanelNavigation, "Previous")
+                     ClickSection(tool, "Other Programs")
+                     Assert.IsType(Of ProviderIncentiveStepOtherPrograms)(tool.LoadedStep)
+                     Press(tool.ButtonPanelNavigation, "Previous")
+                     Assert.IsType(Of ProviderIncentiveStepSelectPrograms)(tool.LoadedStep)
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TheIntroductionsLinksWaitForEligibilityAndWithNoProgramTickedDetailsAreSkippedAndEmpty()
         WithHome(Sub(main, home)
                      home.TileItemProviderIncentive.PerformItemClick()

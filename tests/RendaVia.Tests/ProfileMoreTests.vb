@@ -54,6 +54,21 @@ Public Class ProfileMoreTests
                  End Sub)
     End Sub
 
+    <Fact>
+    Public Sub AnOtherPrivateProgramAloneIsAcceptedAsTheIncentiveProgram()
+        ProfileTests.WithTool(Function(h) h.TileItemPracticeProfile,
+                 Sub(tool)
+                     ProfileTests.Section(tool, "Priorities")
+                     Dim page = Assert.IsType(Of CommonStepPriority)(tool.LoadedStep)
+                     page.RadioGroupPracticePriority.EditValue = page.RadioGroupPracticePriority.Properties.Items(1).Value
+                     page.RadioGroupReplaceEHR.EditValue = page.RadioGroupReplaceEHR.Properties.Items(0).Value
+                     page.ChkOther.Checked = True
+                     page.TxtOther.Text = "Blue plan"
+                     Assert.Empty(TestSupport.Answering(DialogResult.OK, Sub() ProfileTests.Press(tool.ButtonPanelNavigation, 1)))
+                     Assert.IsType(Of PracticeProfileStepComplete)(tool.LoadedStep)
+                 End Sub)
+    End Sub
+
     ' ---- Practice Profile: the staffing grid ----
 
     ' The print is a table of every row (most are scrolled out of view), each name in full (cut off on screen), over pages.

@@ -158,6 +158,57 @@ Public Class ProfileTests
     End Sub
 
     <Fact>
+    Public Sub APractitionerRowLocksItsOwnTotalEmployeesOnly()
+        WithTool(Function(h) h.TileItemPracticeProfile,
+                 Sub(tool)
+                     Section(tool, "Staffing Mix")
+                     Dim page = Assert.IsType(Of CommonStepStaffMix)(tool.LoadedStep)
+                     For Each staff In {({"Ann Lee", "Nurse", "2"}), ({"Bob Roe", "Practitioner", Nothing})}
+                         TypeCell(page.devGrid, 0, "StaffName", staff(0))
+                         TypeCell(page.devGrid, RowOf(page.devGrid, "StaffName", staff(0)), "StaffTypeID", staff(1))
+                         If staff(2) IsNot Nothing Then TypeCell(page.devGrid, RowOf(page.devGrid, "StaffName", staff(0)), "TotalEmployees", staff(2))
+                         TypeCell(page.devGrid, RowOf(page.devGrid, "StaffName", staff(0)), "FTE", "1")
+                     Next
+                     TypeCell(page.devGrid, RowOf(page.devGrid, "StaffName", "Ann Lee"), "TotalEmployees", "3")
+                     Dim dgv = Grid(page.devGrid)
+                     Dim cell = Function(name As String) dgv.Rows(RowOf(page.devGrid, "StaffName", name)).Cells(dgv.Columns.Cast(Of DataGridViewColumn).First(Function(c) CType(c.Tag, DevExpress.XtraGrid.Columns.GridColumn).FieldName = "TotalEmployees").Index)
+                     Assert.Equal({"3", "1"}, {Convert.ToString(cell("Ann Lee").Value), Convert.ToString(cell("Bob Roe").Value)})
+                     dgv.CurrentCell = cell("Bob Roe")
+                     Assert.False(dgv.BeginEdit(True))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MovingFromAnIncompleteStaffRowToAnotherIncompleteRowAsksOnceAndStays()
+        TestSupport.FreshDataFolders()
+        Using db As New DB
+            db.SaveUpdateStaff(-1, Today.Year, 4, "Ann Lee", True, Nothing, Nothing, 3, 5, 1)
+        End Using
+        WithTool(Function(h) h.TileItemPracticeProfile,
+                 Sub(tool)
+                     Section(tool, "Staffing Mix")
+                     Dim page = Assert.IsType(Of CommonStepStaffMix)(tool.LoadedStep), view = page.GridView1
+                     TypeCell(page.devGrid, 0, "StaffName", "Cy")
+                     Dim handle = Function(name As String) Enumerable.Range(0, view.DataRowCount).First(Function(h) CStr(view.GetRowCellValue(h, "StaffName")) = name)
+                     ' Each message is answered OK; should focus go back and forth, the third makes Ann's row valid to end it.
+                     Dim asked = 0
+                     Using timer As New Timer With {.Interval = 50}
+                         AddHandler timer.Tick, Sub()
+                                                    For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible AndAlso x.DialogResult = DialogResult.None).ToList()
+                                                        asked += 1
+                                                        If asked = 3 Then view.SetRowCellValue(handle("Ann Lee"), "FTE", 1)
+                                                        f.DialogResult = DialogResult.OK
+                                                    Next
+                                                End Sub
+                         timer.Start()
+                         view.FocusedRowHandle = handle("Ann Lee")
+                     End Using
+                     Assert.Equal(1, asked)
+                     Assert.Equal(handle("Cy"), view.FocusedRowHandle)
+                 End Sub, fresh:=False)
+    End Sub
+
+    <Fact>
     Public Sub AGoalTypedInTheGoalGridIsShownAsAPercentTicksTrackAndIsSaved()
         WithTool(Function(h) h.TileItemGoalSetting,
                  Sub(tool)
