@@ -127,6 +127,14 @@ Partial Public Class ProjectManagementTool
         Me.Focus()
 
     End Sub
+
+    Private Sub ProjectManagementTool_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        'disable the keyboard events
+        RemoveHandler FormMain.AltNPressed, AddressOf GotoNextStepShortCutKeyPressed
+        RemoveHandler FormMain.AltPPressed, AddressOf GotoPreviousStepShortCutKeyPressed
+        RemoveHandler FormMain.AltTPressed, AddressOf PrintShortCutKeyPressed
+        RemoveHandler FormMain.AltEPressed, AddressOf ExportShortCutKeyPressed
+    End Sub
     ''' <summary>
     ''' Each shortcut checks the matching button first, so Alt+N on the completion page does
     ''' nothing, because LoadStep disabled Next there.
