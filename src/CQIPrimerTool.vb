@@ -158,6 +158,14 @@ Public Class CQIPrimerTool
         Me.Focus()
     End Sub
 
+    Private Sub CQIPrimerTool_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        'disable the keyboard events
+        RemoveHandler FormMain.AltNPressed, AddressOf GotoNextStepShortCutKeyPressed
+        RemoveHandler FormMain.AltPPressed, AddressOf GotoPreviousStepShortCutKeyPressed
+        RemoveHandler FormMain.AltTPressed, AddressOf PrintShortCutKeyPressed
+        RemoveHandler FormMain.AltEPressed, AddressOf ExportShortCutKeyPressed
+    End Sub
+
     ''' <summary>
     ''' The shortcut handlers check their button's Enabled state, so a key does nothing wherever
     ''' LoadStep disabled the button, e.g. Alt+N on the Complete page.
