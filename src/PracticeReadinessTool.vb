@@ -138,6 +138,14 @@ Partial Public Class PracticeReadinessTool
 
     End Sub
 
+    Private Sub PracticeReadinessTool_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        'disable the keyboard events
+        RemoveHandler FormMain.AltNPressed, AddressOf Me.GotoNextStepShortCutKeyPressed
+        RemoveHandler FormMain.AltPPressed, AddressOf Me.GotoPreviousStepShortCutKeyPressed
+        RemoveHandler FormMain.AltTPressed, AddressOf Me.PrintShortCutKeyPressed
+        RemoveHandler FormMain.AltEPressed, AddressOf Me.ExportShortCutKeyPressed
+    End Sub
+
 #Region " Shortcut keys "
     Private Sub GotoNextStepShortCutKeyPressed()
 
