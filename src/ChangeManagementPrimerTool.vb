@@ -263,6 +263,14 @@ Public Class ChangeManagementPrimerTool
 
     End Sub
 
+    Private Sub ChangeManagementPrimerTool_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        'disable the keyboard events
+        RemoveHandler FormMain.AltNPressed, AddressOf GotoNextStepShortCutKeyPressed
+        RemoveHandler FormMain.AltPPressed, AddressOf GotoPreviousStepShortCutKeyPressed
+        RemoveHandler FormMain.AltTPressed, AddressOf PrintShortCutKeyPressed
+        RemoveHandler FormMain.AltEPressed, AddressOf ExportShortCutKeyPressed
+    End Sub
+
     ''' <summary>
     ''' The shortcut handlers obey the same limits as the buttons. On the introduction Previous is
     ''' disabled, and on the completion page Next is disabled, so Alt+P or Alt+N there does nothing.
