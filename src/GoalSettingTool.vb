@@ -68,6 +68,14 @@ Partial Public Class GoalSettingTool
         Me.Focus()
 
     End Sub
+
+    Private Sub GoalSettingTool_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        'disable the keyboard events
+        RemoveHandler FormMain.AltNPressed, AddressOf GotoNextStepShortCutKeyPressed
+        RemoveHandler FormMain.AltPPressed, AddressOf GotoPreviousStepShortCutKeyPressed
+        RemoveHandler FormMain.AltTPressed, AddressOf PrintShortCutKeyPressed
+        RemoveHandler FormMain.AltEPressed, AddressOf ExportShortCutKeyPressed
+    End Sub
     Private Sub GotoNextStepShortCutKeyPressed()
         If Me.NextButton.Enabled Then GotoNextStep()
     End Sub
