@@ -258,6 +258,14 @@ Partial Public Class VendorSelectionTool
 
     End Sub
 
+    Private Sub VendorSelectionTool_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        'disable the keyboard events
+        RemoveHandler FormMain.AltNPressed, AddressOf Me.GotoNextStepShortCutKeyPressed
+        RemoveHandler FormMain.AltPPressed, AddressOf Me.GotoPreviousStepShortCutKeyPressed
+        RemoveHandler FormMain.AltTPressed, AddressOf Me.PrintShortCutKeyPressed
+        RemoveHandler FormMain.AltEPressed, AddressOf Me.ExportShortCutKeyPressed
+    End Sub
+
 #End Region
 
 #Region "Shortcut key presses"
