@@ -79,6 +79,28 @@ Public Class ContentToolTests
     End Sub
 
     <Fact>
+    Public Sub TheContentEditorSavesAnEditedPageWhenAnotherToolIsPicked()
+        WithHome(Sub(main, home)
+                     WhenShown(Of FormContentEditor)(Sub(editor)
+                                                         editor.cmbTool.EditValue = CInt(Common.Tools.PCHMAndACORoadmap)
+                                                         Dim keys = CType(editor.cmbLookup.Properties.DataSource, DataTable)
+                                                         editor.cmbLookup.EditValue = keys.Select("lookupkey = 'roadmap_pcmh_page'")(0)(0)
+                                                         Dim text = editor.DevEditorControl.RichEditControl
+                                                         text.Select(0, 0)
+                                                         text.SelectedText = "Edited in the content editor. "
+                                                         Dim asked = TestSupport.Answering(DialogResult.Yes, Sub() editor.cmbTool.EditValue = CInt(Common.Tools.ChangeManagementPrimer))
+                                                         Assert.Contains("EHR Tools|Save text changes?", asked)
+                                                         editor.Close()
+                                                     End Sub,
+                                                     Sub() Invoke(home.devPictureContentEditor, "OnClick", EventArgs.Empty))
+
+                     Using db As New DB
+                         Assert.Contains("Edited in the content editor.", Common.ConvertRTFToText(db.GetLookupValue(Common.Tools.PCHMAndACORoadmap, "roadmap_pcmh_page")))
+                     End Using
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TheZoomBarEnlargesTheContentPage()
         WithHome(Sub(main, home)
                      home.TileItemPCHMAndACORoadmap.PerformItemClick()
