@@ -42,6 +42,7 @@ Public Class ContinuousImprovementStepGoalsClinicalPrevention
     Private _diseaseType1 As String
     Private _diseaseType2 As String
     Private _diseaseType3 As String
+    Private _popupFont As New Font("Tahoma", 7.8F, FontStyle.Underline, GraphicsUnit.Point)
     ' A string used to identify the help topic (in the xml help file) for the
     ' help page displayed for this step.  Typically this string will equal the name of the topic page ("page" attribute
     ' for this topic in the index section of the .xml file.
@@ -202,7 +203,7 @@ Public Class ContinuousImprovementStepGoalsClinicalPrevention
             Dim hasPopup As Boolean = CType(GridView1.GetRowCellValue(e.RowHandle, "HasPopup"), Boolean)
             If hasPopup Then
                 e.Appearance.ForeColor = Color.Blue
-                e.Appearance.Font = New Font("Tahoma", 7.8F, FontStyle.Underline, GraphicsUnit.Point)
+                e.Appearance.Font = _popupFont
             End If
         End If
     End Sub
