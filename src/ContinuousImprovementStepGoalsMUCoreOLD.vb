@@ -18,6 +18,7 @@ Public Class ContinuousImprovementStepGoalsMUCoreOLD
     ''' these rows in place and Update can write them back.
     ''' </summary>
     Dim _dataSet As New DataSet
+    Dim _popupFont As New System.Drawing.Font("Tahoma", 7.8!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point)
 
     Public Sub New(ByVal toolInstance As ToolControl)
         MyBase.New(toolInstance)
@@ -129,7 +130,7 @@ Public Class ContinuousImprovementStepGoalsMUCoreOLD
             hasPopup = CBool(GridView1.GetRowCellValue(e.RowHandle, "HasPopup"))
             If hasPopup Then
                 e.Appearance.ForeColor = System.Drawing.Color.Blue
-                e.Appearance.Font = New System.Drawing.Font("Tahoma", 7.8!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point)
+                e.Appearance.Font = _popupFont
             End If
         End If
     End Sub
