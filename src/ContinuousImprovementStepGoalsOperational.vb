@@ -16,6 +16,7 @@ Public Class ContinuousImprovementStepGoalsOperational
     ''' SaveData writes back.
     ''' </summary>
     Private _dataSet As DataSet = New DataSet
+    Private _citationFont As Font = New Font("Tahoma", 7.8, FontStyle.Underline, GraphicsUnit.Point)
     ''' <summary>
     ''' Shared by the help topic set on load and the help link click so both show the same title.
     ''' </summary>
@@ -159,7 +160,7 @@ Public Class ContinuousImprovementStepGoalsOperational
         If e.Column.FieldName = "Average" Then
             If Not Common.IsDBNullOrNothingOrEmpty(Me.GridView1.GetRowCellValue(e.RowHandle, "Citation")) Then
                 e.Appearance.ForeColor = Color.Blue
-                e.Appearance.Font = New Font("Tahoma", 7.8, FontStyle.Underline, GraphicsUnit.Point)
+                e.Appearance.Font = _citationFont
             End If
         End If
     End Sub
