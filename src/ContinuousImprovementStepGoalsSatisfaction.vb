@@ -20,6 +20,7 @@ Public Class ContinuousImprovementStepGoalsSatisfaction
     ''' </summary>
     Private _dataAdapter As OleDb.OleDbDataAdapter
     Private _dataSet As New DataSet
+    Private _popupFont As New Font("Tahoma", 7.8!, FontStyle.Underline, GraphicsUnit.Point)
     ''' <summary>
     ''' The doubled ampersand shows as a single "&amp;" in text where "&amp;" marks a mnemonic.
     ''' SetHelpTopic and DisplayHelp both use this title, so the help panel and the help link show
@@ -185,7 +186,7 @@ Public Class ContinuousImprovementStepGoalsSatisfaction
             If hasPopup Then
                 'make the cell text look clickable
                 e.Appearance.ForeColor = Color.Blue
-                e.Appearance.Font = New Font("Tahoma", 7.8!, FontStyle.Underline, GraphicsUnit.Point)
+                e.Appearance.Font = _popupFont
             End If
         End If
 
