@@ -12,6 +12,7 @@ Partial Public Class ContinuousImprovementStepResultsSummary
 
 #Region " Properties "
     Private _dataSet As New DataSet
+    Private _popupFont As New Font("Tahoma", 7.8F, FontStyle.Underline, GraphicsUnit.Point)
 
     'totals int
     Private atime As Integer = 0
@@ -344,7 +345,7 @@ Partial Public Class ContinuousImprovementStepResultsSummary
             Dim popup As Boolean = CBool(GridView1.GetRowCellValue(e.RowHandle, "HasPopup"))
             If popup Then
                 e.Appearance.ForeColor = Color.Blue
-                e.Appearance.Font = New Font("Tahoma", 7.8F, FontStyle.Underline, GraphicsUnit.Point)
+                e.Appearance.Font = _popupFont
             End If
         End If
     End Sub
