@@ -60,6 +60,7 @@ Public Class ContinuousImprovementStepPrioritiesBaseline
    End Sub
 
    Public Overrides Function ValidateData() As Boolean
+      Return True
    End Function
 
    Private Sub GridControl1_Click(sender As Object, e As EventArgs)
