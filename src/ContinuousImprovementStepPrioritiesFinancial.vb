@@ -65,6 +65,7 @@ Public Class ContinuousImprovementStepPrioritiesFinancial
    End Sub
 
    Public Overrides Function ValidateData() As Boolean
+      Return True
    End Function
 
 #End Region
