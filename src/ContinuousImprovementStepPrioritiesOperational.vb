@@ -30,6 +30,6 @@ Public Class ContinuousImprovementStepPrioritiesOperational
 
     End Sub 'SaveData
     Public Overrides Function ValidateData() As Boolean
-
+        Return True
     End Function
 End Class
