@@ -39,7 +39,7 @@ Public Class TutorialStepGettingStarted
     End Sub
 
     Public Overrides Function ValidateData() As Boolean
-
+        Return True
     End Function
 #End Region
 
