@@ -317,7 +317,7 @@ Public Class CommonStepGoalSettingEntry
         ' Redefine background grid coloring
         If e.Column.FieldName = "IsSelected" Or _
            e.Column.FieldName = "Goal" Then
-            DrawCellBorders(e.Graphics, New SolidBrush(Common.FieldBackgroundColor), e.Cell.Bounds, 1)
+            DrawCellBorders(e.Graphics, e.Cache.GetSolidBrush(Common.FieldBackgroundColor), e.Cell.Bounds, 1)
         End If
 
     End Sub
@@ -476,6 +476,7 @@ Public Class CommonStepGoalSettingEntry
         g.FillRectangle(borderbrush, cellbounds)
         Dim fillbrush As Brush = New SolidBrush(Common.FieldBackgroundColor)
         g.FillRectangle(fillbrush, inner)
+        fillbrush.Dispose()
 
     End Sub
 
@@ -519,6 +520,7 @@ Public Class CommonStepGoalSettingEntry
 
                 Dim popupChart As New FormPopupChart(data, ToolInstance.DB, _fiscalYear)
                 popupChart.ShowDialog()
+                popupChart.Dispose()
 
             End If
         Catch ex As Exception
@@ -581,6 +583,7 @@ Public Class CommonStepGoalSettingEntry
                     ' Cancelling keeps the previous year and leaves its grid in place.
                     e.Cancel = True
                 End If
+                copy.Dispose()
             End If
 
         End If
