@@ -319,6 +319,7 @@ Public Class CommonStepContactInformation
         ' ShowDialog is modal and blocks this step until the chart form closes.
         Dim frm As New FormPopupChart(popupChartData, ToolInstance.DB, Nothing)
         frm.ShowDialog()
+        frm.Dispose()
 
     End Sub
 
