@@ -49,6 +49,7 @@ Public Class VendorManagementProjectPlan1
         If (openFileDialog.ShowDialog() = DialogResult.OK) Then
             System.Diagnostics.Process.Start(openFileDialog.FileName)
         End If
+        openFileDialog.Dispose()
     End Sub
 
     ''' <summary>
@@ -65,5 +66,6 @@ Public Class VendorManagementProjectPlan1
         If (openFileDialog.ShowDialog() = DialogResult.OK) Then
             System.Diagnostics.Process.Start(openFileDialog.FileName)
         End If
+        openFileDialog.Dispose()
     End Sub
 End Class
