@@ -314,6 +314,7 @@ Public Class VendorSelectionStepCharterAndScope3
 
         Dim f As New FormGantChart(devDateReadinessAssessmentStart.EditValue, devDateReadinessAssessmentFinish.EditValue, devDateWorkflowRedesignStart.EditValue, devDateWorkflowRedesignFinish.EditValue, devDateVendorSelectionStart.EditValue, devDateVendorSelectionFinish.EditValue, devDateTrainingStart.EditValue, devDateTrainingFinish.EditValue, devDateGoLiveStart.EditValue)
         f.ShowDialog()
+        f.Dispose()
     End Sub
 
     ''' <summary>
