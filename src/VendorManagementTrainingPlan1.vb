@@ -70,6 +70,7 @@ Public Class VendorManagementTrainingPlan1
     End Sub
 
     Private Sub devHyperLinkEditExport_OpenLink(sender As Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles devHyperLinkExport.OpenLink
+        e.Handled = True
         SaveData()
         Common.ExportDocument(stepDocumentName, stepDocumentFormat)
     End Sub
