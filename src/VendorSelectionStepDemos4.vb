@@ -92,6 +92,7 @@ Public Class VendorSelectionStepDemos4
     End Sub
 
     Private Sub devHyperLinkEditExport_OpenLink(sender As System.Object, e As DevExpress.XtraEditors.Controls.OpenLinkEventArgs) Handles devHyperLinkExport.OpenLink
+        e.Handled = True
         ' Saving first ensures the exported file includes edits made since the last save.
         SaveData()
         ' This is to export the Edit version so we can save changes the user has made.
