@@ -161,8 +161,8 @@ Partial Public Class DBData
     ''' <summary>
     ''' Creates one CI_GoalSettingActionPlan row for each row in CI_MeasureTemplate, for the given
     ''' year and practice, copying DataEntryType from the template. When CopyYear is given, each new
-    ''' row also takes Goal and IsSelected from that template's row in CopyYear. Each insert runs on
-    ''' its own, so rows inserted before an error stay in the table.
+    ''' row also takes Goal and IsSelected from that template's row in CopyYear. All inserts run in
+    ''' one transaction, so an error rolls back the rows inserted before it.
     ''' </summary>
     Public Sub AddGoalSetting(ByVal Year As Integer, Optional ByVal CopyYear As Integer? = Nothing, Optional ByVal PracticeID As Integer = 1)
         Dim rowcount As Integer
@@ -173,6 +173,7 @@ Partial Public Class DBData
             sql = "SELECT MeasureTemplateID, DataEntryType From CI_MeasureTemplate"
             Dim adapter As New OleDb.OleDbDataAdapter(sql, _connection)
             adapter.Fill(ds, "TemplateIDs")
+            _transaction = _connection.BeginTransaction()
 
             For Each row As DataRow In ds.Tables(0).Rows
                 If CopyYear.HasValue Then
@@ -183,7 +184,7 @@ Partial Public Class DBData
                     sql = "insert into CI_GoalSettingActionPlan (MeasureTemplateID, YearValue, PracticeID, DataEntryType) values (?,?,?,?)"
                 End If
 
-                Dim commandInsert As New OleDb.OleDbCommand(sql, _connection)
+                Dim commandInsert As New OleDb.OleDbCommand(sql, _connection, _transaction)
                 ' OLE DB binds parameters by position, not by name. The order of these Add calls
                 ' must match the order of the ? marks in the insert text.
                 With commandInsert.Parameters
@@ -192,19 +193,18 @@ Partial Public Class DBData
                     .Add("@PracticeID", OleDb.OleDbType.Integer).Value = PracticeID
                     .Add("@DataEntryType", OleDb.OleDbType.VarChar).Value = row(1)
                     If CopyYear.HasValue Then
-                        ' The lookup matches only on template and year, not practice, and takes
-                        ' the first row found. If CopyYear has no row for this template, it
-                        ' returns Nothing, and indexing it throws. The catch then reports the
-                        ' error and stops the loop.
-                        Dim copyrow As DataRow = GetGoalSettingRecord(CInt(row(0)), CopyYear)
-                        If IsDBNullOrNothingOrEmpty(copyrow("Goal")) Then
+                        ' The lookup matches on template, year and practice, and takes the
+                        ' first row found. If CopyYear has no row for this template, it
+                        ' returns Nothing, and Goal and IsSelected are bound as null.
+                        Dim copyrow As DataRow = GetGoalSettingRecord(CInt(row(0)), CopyYear.Value, PracticeID)
+                        If copyrow Is Nothing OrElse IsDBNullOrNothingOrEmpty(copyrow("Goal")) Then
                             .Add("@Goal", OleDb.OleDbType.Integer).Value = DBNull.Value
                         Else
-                            ' Goal is bound as an Integer, so a fractional goal is rounded by
-                            ' CInt. For example, 82.6 becomes 83.
-                            .Add("@Goal", OleDb.OleDbType.Integer).Value = CInt(copyrow("Goal"))
+                            ' Goal is bound as a Double, so a fractional goal keeps its
+                            ' fraction. For example, 82.6 stays 82.6.
+                            .Add("@Goal", OleDb.OleDbType.Double).Value = CDbl(copyrow("Goal"))
                         End If
-                        If IsDBNullOrNothingOrEmpty(copyrow("IsSelected")) Then
+                        If copyrow Is Nothing OrElse IsDBNullOrNothingOrEmpty(copyrow("IsSelected")) Then
                             ' A null IsSelected is bound with Integer type and a DBNull value. A
                             ' present value is bound as Boolean.
                             .Add("@IsSelected", OleDb.OleDbType.Integer).Value = DBNull.Value
@@ -221,11 +221,17 @@ Partial Public Class DBData
                     MsgBox("Could not insert value.")
                 End If
             Next
+            _transaction.Commit()
+            _transaction = Nothing
 
             ' Number of templates processed, which is also the number of inserts attempted.
             rowcount = ds.Tables(0).Rows.Count
 
         Catch ex As Exception
+            If _transaction IsNot Nothing Then
+                _transaction.Rollback()
+                _transaction = Nothing
+            End If
             MessageBox.Show(DBerrorMessagePrefix & ex.Message, DBerrorMessageCaption, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End Try
     End Sub
@@ -257,14 +263,16 @@ Partial Public Class DBData
     End Function
 
     ''' <summary>
-    ''' Returns the first matching plan row with all of its columns, or Nothing when there is none
-    ''' or an error occurs. AddGoalSetting reads Goal and IsSelected from it by column name.
+    ''' Returns the first plan row for the template, year and practice with all of its columns, or
+    ''' Nothing when there is none or an error occurs. AddGoalSetting reads Goal and IsSelected from
+    ''' it by column name, inside its transaction.
     ''' </summary>
-    Private Function GetGoalSettingRecord(ByVal MeasureTemplateID As Integer, ByVal Year As Integer) As DataRow
+    Private Function GetGoalSettingRecord(ByVal MeasureTemplateID As Integer, ByVal Year As Integer, ByVal PracticeID As Integer) As DataRow
         Dim sql As String
         Try
-            sql = "SELECT * FROM CI_GoalSettingActionPlan where MeasureTemplateID = " & MeasureTemplateID & " and YearValue = " & Year.ToString
+            sql = "SELECT * FROM CI_GoalSettingActionPlan where MeasureTemplateID = " & MeasureTemplateID & " and YearValue = " & Year.ToString & " and PracticeID = " & PracticeID
             Using Adapter As New OleDb.OleDbDataAdapter(sql, _connection)
+                Adapter.SelectCommand.Transaction = _transaction
                 Using DS As New DataSet
                     Adapter.Fill(DS, "Tool")
                     If DS.Tables(0).Rows.Count > 0 Then
