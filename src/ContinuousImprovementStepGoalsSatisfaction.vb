@@ -143,7 +143,7 @@ Public Class ContinuousImprovementStepGoalsSatisfaction
             ' command, which matches the grid forbidding added and deleted rows.
             _dataAdapter.Update(_dataSet)
 
-            _dbData.Connection.Close()  'Story 1702 - Fix DB connection issues
+            _dbData.Connection.Close()
 
         Catch ex As Exception
 
