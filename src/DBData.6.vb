@@ -327,7 +327,7 @@ Partial Public Class DBData
       dt.Columns.Add("Display", GetType(System.String))
       dt.Columns.Add("Value", GetType(System.Int32))
 
-      For index As Integer = 2012 To 2022
+      For index As Integer = Common.ApplicationMinimumYear To Common.ApplicationMaximumYear
         dt.Rows.Add(index.ToString, index)
       Next
 
@@ -351,7 +351,7 @@ Partial Public Class DBData
       ' handed back to SetFiscalYear after the loop.
       Dim currentYear As Integer = fiscalYear.StartYear
 
-      For index As Integer = 2012 To 2022
+      For index As Integer = Common.ApplicationMinimumYear To Common.ApplicationMaximumYear
         ' Changes the shared object for this pass of the loop; the next line reads the range text
         ' for this index.
         fiscalYear.SetFiscalYear(index)
