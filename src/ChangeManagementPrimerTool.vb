@@ -233,7 +233,7 @@ Public Class ChangeManagementPrimerTool
 
         ' Step 1 is Steps.intro_page1, the default start. LoadStep overwrites CurrentStep either
         ' way.
-        Me.CurrentStep = 1
+        Me.CurrentStep = Steps.intro_page1
 
         ' A nonzero InitialStep is used directly as a Steps number; for example, 10 opens Paper To
         ' EHR page 1. A value with no matching case in LoadStep shows no page but is still stored

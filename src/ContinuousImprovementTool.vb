@@ -189,7 +189,7 @@ Partial Public Class ContinuousImprovementTool
         DrawSections(sectionList)
 
         'Just started the tool
-        CurrentStep = 1
+        CurrentStep = Steps.ToolIntroduction
 
         'Set the current step
         If InitialStep = 0 Then

@@ -46,7 +46,7 @@ Partial Public Class GoalSettingTool
 
         DrawSections(sectionList)
 
-        CurrentStep = 1
+        CurrentStep = Steps.ToolIntroduction
 
         'Load first step
         If InitialStep = 0 Then

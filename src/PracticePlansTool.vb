@@ -126,7 +126,7 @@ Public Class PracticePlansTool
 
         ' 1 is Steps.Introduction, and LoadStep overwrites CurrentStep with whichever step it
         ' loads.
-        CurrentStep = 1
+        CurrentStep = Steps.Introduction
 
         'Automatically load step 1, step 1 contains introductory text
         If InitialStep = 0 Then

@@ -134,7 +134,7 @@ Public Class PracticeProfileTool
         DrawSections(sectionList)
 
         ' Load the current step to the StepPanel
-        CurrentStep = 1
+        CurrentStep = Steps.Introduction
 
         ' A value of 0 starts at the introduction; any other value is loaded as a step number,
         ' e.g. 4 opens the staffing mix page.

@@ -110,7 +110,7 @@ Partial Public Class PracticeReadinessTool
         ' The menu entries are drawn in list order, which matches the Sections numbering.
         Me.DrawSections(sectionList)
 
-        Me.CurrentStep = 1
+        Me.CurrentStep = Steps.ToolIntroduction
 
         ''Loading the intial step
         If InitialStep = Nothing Then

@@ -103,7 +103,7 @@ Partial Public Class ProjectManagementTool
 
         ' Defaults to the introduction (1). LoadStep then overwrites CurrentStep with whichever
         ' step it actually loads.
-        CurrentStep = 1
+        CurrentStep = Steps.ToolIntroduction
 
         'Load first step
         If InitialStep = 0 Then

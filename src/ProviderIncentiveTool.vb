@@ -115,7 +115,7 @@ Public Class ProviderIncentiveTool
             MyBase.DrawSections(sectionList)
 
             ' Set initial step number (defaults to 1)
-            MyBase.CurrentStep = 1
+            MyBase.CurrentStep = Steps.Introduction
 
             'if initial step is 0 then set it to 1
             If (InitialStep = 0) Then

@@ -103,7 +103,7 @@ Public Class TutorialTool : Inherits RendaVia.ToolControl
             DrawSections(sectionList)
             ' LoadStep sets CurrentStep again to the page it loads; the five sections must already
             ' be in sectionList for its title lookup.
-            CurrentStep = 1
+            CurrentStep = Steps.Welcome
             LoadStep(CType(CurrentStep, Steps))
 
             ToolSectionMenuWidth = 225

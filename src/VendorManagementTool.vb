@@ -159,7 +159,7 @@ Public Class VendorManagementTool
         DrawSections(sectionList)
 
         ' LoadStep below overwrites CurrentStep with the step it actually loads.
-        CurrentStep = 1
+        CurrentStep = Steps.Introduction
 
         If InitialStep = 0 Then
             LoadStep(Steps.Introduction)

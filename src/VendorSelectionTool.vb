@@ -231,7 +231,7 @@ Partial Public Class VendorSelectionTool
 
         ' Sets CurrentStep to 1 (Steps.Introduction) as the fallback start page. LoadStep
         ' overwrites it with whichever page is actually loaded.
-        Me.CurrentStep = 1
+        Me.CurrentStep = Steps.Introduction
 
         ' For example, InitialStep 20 opens Steps.Demos directly, while 0 (omitted) opens the
         ' Introduction.
