@@ -11,7 +11,7 @@ Partial Public Class CommonStepOperational : Inherits ToolStepControl
         ToolInstance.DB.SaveResponse(Common.Tools.PracticeProfile, "organization_type_code", CType(cmbOrganizationType.EditValue, String), 1)
         ' Saved even when the box is disabled. Because cmbOrganizationType_EditValueChanged
         ' empties it whenever the type is not Other, an empty string is stored in that case.
-        ToolInstance.DB.SaveResponse(Common.Tools.PracticeProfile, "organization_type_other", CType(txtOtherOrganization.Text, String), 1)
+        ToolInstance.DB.SaveResponse(Common.Tools.PracticeProfile, "organization_type_other", txtOtherOrganization.Text, 1)
 
         ToolInstance.DB.SaveResponse(Common.Tools.PracticeProfile, "speciality_family_practice", IIf(chkSpecialityFamilyPractice.Checked, "1", ""), 1)
         ToolInstance.DB.SaveResponse(Common.Tools.PracticeProfile, "speciality_Emergency_Medicine", IIf(chkSpecialityEmergencyMedicine.Checked, "1", ""), 1)

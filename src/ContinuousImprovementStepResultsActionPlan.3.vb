@@ -385,7 +385,7 @@ Partial Public Class ContinuousImprovementStepResultsActionPlan
      Public Overrides Sub SaveData()
 
          Try
-             Dim myview As DevExpress.XtraGrid.Views.Base.BaseView = CType(Me.devGrid.FocusedView, System.Object)
+             Dim myview As DevExpress.XtraGrid.Views.Base.BaseView = Me.devGrid.FocusedView
 
              'Force the grid to post all its data to the dataset without going to a validation row.
              If Not (myview.PostEditor AndAlso myview.UpdateCurrentRow()) Then Exit Sub

@@ -117,7 +117,7 @@ Public Class FormGantChart
 
             ' Uses the same IsDate check and date as the go-live point, so the line and the point
             ' always fall together.
-            Dim constantLine3 As New ConstantLine(CType("Go-live!", String), CDate(date9))
+            Dim constantLine3 As New ConstantLine("Go-live!", CDate(date9))
             constantLine3.ShowInLegend = False
             constantLine3.Title.Alignment = ConstantLineTitleAlignment.Near
             diagram.AxisY.ConstantLines.Add(constantLine3)

@@ -199,7 +199,7 @@ Namespace DevExpress.Spreadsheet
                 Try
                     Return _ws.Owner.Formatter.FormatCellValue(c, _ws.Owner.Evaluator)
                 Catch ex As Exception
-                    Return CStr(Value.ToString())
+                    Return Value.ToString()
                 End Try
             End Get
         End Property
