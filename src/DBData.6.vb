@@ -499,9 +499,7 @@ Partial Public Class DBData
   ''' WHERE questiontype = 3".
   ''' </summary>
   Public Function GetVendorManagementAssessmentSQL(ByVal MType As String) As String
-    Dim sql As String = ""
-    sql = "Select * from VM_PostGoLiveAssessment WHERE questiontype = " & MType
-    Return sql
+    Return "Select * from VM_PostGoLiveAssessment WHERE questiontype = " & MType
   End Function
 
   ''' <summary>
