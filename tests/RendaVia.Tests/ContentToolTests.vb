@@ -51,7 +51,6 @@ Public Class ContentToolTests
     <Fact>
     Public Sub TheContentEditorSavesAnEditedPageThatTheToolThenShows()
         WithHome(Sub(main, home)
-                     Dim saved As List(Of String) = Nothing
                      WhenShown(Of FormContentEditor)(Sub(editor)
                                                          editor.cmbTool.EditValue = CInt(Common.Tools.PCHMAndACORoadmap)
                                                          Dim keys = CType(editor.cmbLookup.Properties.DataSource, DataTable)
