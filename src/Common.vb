@@ -864,8 +864,6 @@ Public Class Common
     ''' <returns>TRUE if value is a DBNULL, NULL, Nothing, or Empty.String.</returns>
     ''' <remarks></remarks>
     Public Shared Function IsDBNullOrNothingOrEmpty(value As Object) As Boolean
-        Dim retVal As Boolean = False
-
         ' The checks run in order: DBNull, then Nothing, then an empty String. Only strings
         ' can count as empty, so a zero, an empty array or a one-space string " " all return
         ' False.

@@ -452,8 +452,6 @@ Public Class CommonStepGoalSettingEntry
         ' Here we show a lookup edit textbox for yes/no measures,
         ' or a button edit textbox for all other types.
 
-        Dim detailView As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
-
         If e.Column.FieldName = "Goal" Then
             If Not ContinuousImprovementCommon.IsYesNoMeasure(Me.GridView1, e.RowHandle) Then
                 e.RepositoryItem = RepositoryItemButtonEditGoal

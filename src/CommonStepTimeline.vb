@@ -178,7 +178,6 @@ Public Class CommonStepTimeline
     ''' no text assigned.
     ''' </summary>
     Private Sub GridView1_CustomDrawgroup(sender As Object, e As FooterCellCustomDrawEventArgs) Handles GridView1.CustomDrawRowFooterCell
-        Dim height As Integer = e.Bounds.Height
         Const minusValue = -1
         Dim brush As Brush
         brush = e.Cache.GetSolidBrush(Common.ApplicationBackColor)

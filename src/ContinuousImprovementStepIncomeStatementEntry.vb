@@ -267,7 +267,6 @@ Public Class ContinuousImprovementStepIncomeStatementEntry
         ' Draws the group footer cells itself, so every footer cell gets the application back
         ' colour instead of the grid skin.
         Dim displayStr As String
-        Dim height As Integer = e.Bounds.Height
         Dim footerBrush As Brush = e.Cache.GetSolidBrush(Common.ApplicationBackColor)
         Dim rect As Rectangle = e.Bounds
         ' The fill is inset one pixel, leaving the cell edge as a dividing line.

@@ -116,7 +116,6 @@ Public Class ContinuousImprovementStepMUMenuSet
     Public Overrides Sub LoadData()
 
         Try
-            Dim sSQL = "Select * from CI_MU_MenuSet"
 
             ' Load the data adapter to get the table info
             _dataAdapter = New OleDbDataAdapter

@@ -250,7 +250,6 @@ Public Class ContinuousImprovementStepTrackPerformanceEntry
     ''' </summary>
     Private Sub GridView1_CustomDrawgroup(sender As Object, e As FooterCellCustomDrawEventArgs) Handles GridView1.CustomDrawRowFooterCell
         Dim fillBrush As Brush
-        Dim rowHeight As Integer = e.Bounds.Height
         fillBrush = e.Cache.GetSolidBrush(Common.ApplicationBackColor)
         Dim r As Rectangle = e.Bounds
         r.Inflate(-1, -1)
@@ -523,7 +522,6 @@ Public Class ContinuousImprovementStepTrackPerformanceEntry
                 Dim cDat As New ChartData
                 Dim sD As New ChartData.SeriesData
                 Dim pcp As New CurrentPractice(ToolInstance.DB)
-                Dim pcpName As Boolean = False
 
 
                 ' set measure name based on blank or not blank pcp practice

@@ -18,7 +18,6 @@ Partial Public Class DBData
     Public Sub StaffInsert(Year As Integer, PracticeID As Integer)
         Dim del As OleDbCommand
         Dim rowsAffected As Integer = 0
-        Dim rowsInserted As Integer = 0
         Dim mySQL As String
         mySQL = "insert into Staff (PracticeID, YearValue) values (" & PracticeID & "," & Year & ")"
         del = New System.Data.OleDb.OleDbCommand(mySQL, _connection)
@@ -156,7 +155,6 @@ Partial Public Class DBData
     ''' </summary>
     Public Sub SaveUpdateStaff(PracticeID As Integer, StaffID As Integer, Year As Integer, StaffTypeID As Integer, StaffName As String, IsActive As Boolean, StartDate As Date, EndDate As Date, TotalEmployees As Integer, FTE As Double)
         Try
-            Dim iRecordsDeleted As Integer = 0
             Dim iRecordsInserted As Integer = 0
             Dim oleDc As OleDbCommand
             Dim mySQL As String
@@ -349,7 +347,6 @@ Partial Public Class DBData
     ''' </summary>
     Public Sub AddStaff(ByVal Year As Integer, CopyYear As Integer, ByVal PracticeID As Integer)
         Try
-            Dim dsCustomerType As New DataSet()
             Dim iRecordsInserted As Integer = 0
             Dim mySQL As String
             Dim del As OleDbCommand
@@ -419,7 +416,6 @@ Partial Public Class DBData
             ' Passing an empty Variable makes the existence check count only rows whose Variable
             ' is the empty string.
             Dim varCount As Integer = Me.GetPatientMixStatus(PracticeID, Year, "")
-            Dim iRecordsDeleted As Integer = 0
             Dim iRecordsInserted As Integer = 0
             Dim oleDc As OleDbCommand
             Dim mySQL As String
@@ -495,7 +491,6 @@ Partial Public Class DBData
     Public Sub SavePatientMix(Year As Integer, PatientNum As Integer, Variable As String, PracticeID As Integer)
         Try
             Dim varCount As Integer = Me.GetPatientMixStatus(PracticeID, Year, Variable)
-            Dim iRecordsDeleted As Integer = 0
             Dim iRecordsInserted As Integer = 0
             Dim oleDc As OleDbCommand
             Dim mySQL As String

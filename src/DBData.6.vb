@@ -18,7 +18,6 @@ Partial Public Class DBData
   Public Sub SaveIncome(Amount As Integer, YearID As Integer, ID As Integer)
     Try
       Dim RowsAffected As Integer = 0
-      Dim Inserted As Integer = 0
       Dim sql As String
       ' Only Amount goes through a placeholder; YearID and ID are written into the text. For
       ' example, YearID 2015 and ID 7 give "... YearID = 2015 and IncomeStatementTemplateID = 7".

@@ -116,7 +116,6 @@ Public Class FormContentEditor
             Dim rowView As DataRowView = cmbLookup.Properties.GetDataSourceRowByKeyValue(lookupID)
 
             '' get lookup key and type
-            Dim lookupKey As String = rowView.Item(1).ToString
             ' Column 2 picks the format, and ToUpper makes "rtf" and "RTF" match alike.
             Dim lookupValueType As String = rowView.Item(2).ToString
             Dim lookupValue As String = _db.GetLookupValue(lookupID)
@@ -147,7 +146,6 @@ Public Class FormContentEditor
             Dim rowView As DataRowView = cmbLookup.Properties.GetDataSourceRowByKeyValue(lookupID)
 
             '' get lookup key and type
-            Dim lookupKey As String = rowView.Item(1).ToString
             Dim lookupValueType As String = rowView.Item(2).ToString
 
             '' update db

@@ -484,8 +484,6 @@ Public Class FormMain
 
         Common.ShowLoadingMessage(True)
 
-        Dim Position As Integer = _home_screen.TileControlPosition
-
         pnlTool.Controls.Clear()
 
         ' Same construction, using the evaluation document setting; this is also the target of

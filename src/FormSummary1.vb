@@ -279,10 +279,6 @@ Public Class FormSummary1
     Private Sub ButtonSave_Click(sender As Object, e As EventArgs) Handles ButtonSave.Click
 
         Try
-            Dim cmd As OleDbCommand
-            Dim rowcount As Integer = 0
-            Dim rowcount2 As Integer = 0
-            Dim updateStatement As String
 
             'update input
             GridView2.FocusedColumn = GridView2.Columns(0)

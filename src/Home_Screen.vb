@@ -336,7 +336,6 @@ Public Class Home_Screen
         Static lastHelpMessage As String = HelpMessage
         Dim boundsX As Integer = 0
         Dim viewInfo As TileGroupViewInfo = Nothing
-        Dim boundsWidth As Integer
         '== Trimprint strings.
         Dim strFormat As New StringFormat()
         strFormat.Trimming = StringTrimming.EllipsisWord

@@ -343,7 +343,6 @@ Public Class PracticePlansTool
     End Sub
 
     Private Sub PrintSheet() Handles MyBase.PrintButtonClicked
-        Dim recNum As Integer = Me.CurrentStep
     End Sub
 
     ''' <summary>

@@ -250,7 +250,6 @@ Public Class PracticeReadinessStepLeadershipSurvey
     ''' then draws the text 2 more pixels in from each side. Handled stops the default drawing.
     ''' </summary>
     Private Sub GridView1_CustomDrawgroup(sender As Object, e As DevExpress.XtraGrid.Views.Grid.FooterCellCustomDrawEventArgs) Handles GridView1.CustomDrawRowFooterCell
-        Dim H As Integer = e.Bounds.Height
         ' "fill" background of the footer cell
         Dim br As Brush = e.Cache.GetSolidBrush(ApplicationBackColor)
         Dim r = e.Bounds
@@ -357,7 +356,6 @@ Public Class PracticeReadinessStepLeadershipSurvey
     End Function
 
     Private Sub TrackBarControl1_BeforeShowValueToolTip(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.TrackBarValueToolTipEventArgs) Handles RepositoryItemTrackBar1.BeforeShowValueToolTip
-        Dim v As String = ""
         ' Reads the active editor's value, so a slider at 3 shows "Disagree".
         e.ShowArgs.ToolTip = String.Format("{0}", TranslateTrackBarValuesToText(CInt(Me.GridView1.ActiveEditor.EditValue)))
     End Sub

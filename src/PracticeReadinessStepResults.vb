@@ -211,7 +211,6 @@ Public Class PracticeReadinessStepResults
     End Sub
 
     Private Sub GridView1_CustomDrawgroup(sender As Object, e As FooterCellCustomDrawEventArgs) Handles GridView1.CustomDrawRowFooterCell
-        Dim LineHeight = e.Bounds.Height
         Dim sb As Brush = e.Cache.GetSolidBrush(Common.ApplicationBackColor)
         Dim r As Rectangle = e.Bounds
         r.Inflate(-1, -1)
@@ -283,7 +282,6 @@ Public Class PracticeReadinessStepResults
             Dim chartData As New ChartData
             Dim series As New ChartData.SeriesData
             Dim practice As New CurrentPractice(Me.ToolInstance.DB)
-            Dim firstSeriesAdded As Boolean = False
             ' The practice name is appended to the title only when one exists, so a practice with
             ' no name leaves the title as ChartData provides it.
             If practice.Name <> "" Then

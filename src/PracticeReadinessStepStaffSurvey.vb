@@ -299,7 +299,6 @@ Public Class PracticeReadinessStepStaffSurvey
     End Sub
 
     Private Sub GridView1_CustomDrawgroup(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.FooterCellCustomDrawEventArgs) Handles GridView1.CustomDrawRowFooterCell
-        Dim width As Integer = e.Bounds.Height
         ' Each footer cell is filled with the application back color, inset by 1 pixel so the
         ' cell's edge stays visible.
         Dim backBrush As Brush = e.Cache.GetSolidBrush(ApplicationBackColor)
@@ -405,7 +404,6 @@ Public Class PracticeReadinessStepStaffSurvey
     End Function
 
     Private Sub TrackBarControl1_BeforeShowValueToolTip(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.TrackBarValueToolTipEventArgs) Handles RepositoryItemTrackBar1.BeforeShowValueToolTip
-        Dim sTip As String = ""
         ' The tooltip reads the open slider editor's current value, so dragging to 3 shows
         ' "Disagree" for screen readers and sighted users alike.
         e.ShowArgs.ToolTip = String.Format("{0}", TranslateTrackBarValuesToText(CInt(GridView1.ActiveEditor.EditValue)))

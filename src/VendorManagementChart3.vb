@@ -21,7 +21,6 @@ Public Class VendorManagementChart3
     End Sub
 
     Public Overrides Sub LoadData()
-        Dim stepDocumentFQN As String = IO.Path.Combine(Common.GetApplicationDocumentsFolderLocation(), stepDocumentName)
         Me.EditableDocControl1.LoadDocument(stepDocumentName, stepDocumentFormat, Nothing)
     End Sub
 

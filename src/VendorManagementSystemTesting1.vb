@@ -52,7 +52,6 @@ Public Class VendorManagementSystemTesting1
     Public Overrides Sub LoadData()
 
         ' don't need to load any data into the data source
-        Dim filelocation As String = IO.Path.Combine(Common.GetApplicationDocumentsFolderLocation(), Me.stepDocumentName)
 
         ' Loads the document by its bare file name in the step's format, with no extra options.
         Me.EditableDocControl1.LoadDocument(stepDocumentName, stepDocumentFormat, Nothing)

@@ -26,8 +26,6 @@ Public Class VendorManagementTrackingCumm1
 
 
     Public Overrides Sub LoadData()
-        Dim stepDocumentFilename As String = IO.Path.Combine(Common.GetApplicationDocumentsFolderLocation(), stepDocumentName)
-
         ' Only the bare document name and the RTF format are passed here; the third argument is
         ' Nothing.
         EditableDocControl1.LoadDocument(stepDocumentName, stepDocumentFormat, Nothing)

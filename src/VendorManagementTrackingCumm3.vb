@@ -30,7 +30,6 @@ Public Class VendorManagementTrackingCumm3
     ''' Loads the step document into the spreadsheet.
     ''' </summary>
     Public Overrides Sub LoadData()
-        Dim doc As String = System.IO.Path.Combine(Common.GetApplicationDocumentsFolderLocation(), stepDocumentName)
         Me.EmbeddedSpreadsheetControl1.LoadDocument(stepDocumentName)
     End Sub
 

@@ -226,7 +226,6 @@ Public Class VendorManagementTrackingCumm5
     ''' drawn inset 2 px more on each side. Handled stops the default painting.
     ''' </summary>
     Private Sub GridView1_CustomDrawGroup(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.FooterCellCustomDrawEventArgs) Handles GridView1.CustomDrawRowFooterCell
-        Dim rhBounds As Integer = e.Bounds.Height
         Dim brush As Brush = e.Cache.GetSolidBrush(Common.ApplicationBackColor)
         Dim rect As Rectangle = e.Bounds
         rect.Inflate(-1, -1)
@@ -245,7 +244,6 @@ Public Class VendorManagementTrackingCumm5
     Private Sub GridView1_CustomDrawCell(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs) Handles GridView1.CustomDrawCell
         If e.Column.FieldName = "Note" Then
             Dim cellbounds = CType(e.Cell, DevExpress.XtraGrid.Views.Grid.ViewInfo.GridCellInfo).Bounds
-            Dim nullrect As New System.Drawing.Rectangle
             Dim c1 As New System.Drawing.SolidBrush(Common.FieldBorderColor)
             DrawCellBorders(e.Graphics, c1, cellbounds, 1)
             c1.Dispose()

@@ -43,8 +43,6 @@ Public Class VendorSelectionStepDemos2
     ''' read from.
     ''' </summary>
     Public Overrides Sub LoadData()
-        Dim tmp1 As String = IO.Path.Combine(GetApplicationDocumentsFolderLocation(), Me.stepDocumentName)
-
         Me.EditableDocControl1.LoadDocument(stepDocumentName, stepDocumentFormat, Nothing)
     End Sub
 

@@ -62,7 +62,6 @@ Public Class VendorSelectionStepDemos4
         ' Override LoadData in each child class of ToolStepControl.
         ' Load the data from the data store using the tool-specific code in the child class.
         ' Bind the data to the controls for this step.
-        Dim pathPlusFilename As String = Path.Combine(Common.GetApplicationDocumentsFolderLocation(), stepDocumentName)
         Me.EditableDocControl1.LoadDocument(stepDocumentName, stepDocumentFormat, Nothing)
     End Sub
 

@@ -309,7 +309,6 @@ Public Class VendorSelectionStepDemos5
     ''' Custom draw the grid's row footer cells with the app's background color
     ''' </summary>
     Private Sub GridView1_CustomDrawgroup(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.FooterCellCustomDrawEventArgs) Handles GridView1.CustomDrawRowFooterCell
-        Dim r As Integer = e.Bounds.Height
         Dim brush2 As Brush = e.Cache.GetSolidBrush(Common.ApplicationBackColor)
 
         Dim r1 As Rectangle = e.Bounds
@@ -375,8 +374,6 @@ Public Class VendorSelectionStepDemos5
     End Function
 
     Private Sub TrackBarControl1_BeforeShowValueToolTip(ByVal sender As Object, ByVal e As TrackBarValueToolTipEventArgs) Handles RepositoryItemTrackBar1.BeforeShowValueToolTip
-        Dim strToolTip As String = ""
-
         ' The tooltip appears while the track bar is the grid's active editor, so the value is
         ' read from it rather than from the row.
         e.ShowArgs.ToolTip = String.Format("{0}", TranslateTrackBarValuesToText(CInt(GridView1.ActiveEditor.EditValue)))

@@ -275,8 +275,6 @@ Public Class VendorSelectionStepDemos9
     ''' gets a further 2 pixels of horizontal padding. Setting Handled stops the default painting.
     ''' </summary>
     Private Sub GridView1_CustomDrawgroup(sender As Object, e As FooterCellCustomDrawEventArgs) Handles GridView1.CustomDrawRowFooterCell
-        Dim itemTop As Integer = e.Bounds.Height
-
         Dim myBrush As Brush = e.Cache.GetSolidBrush(ApplicationBackColor)
 
         ' Fill the back with a solid color. 
@@ -341,8 +339,6 @@ Public Class VendorSelectionStepDemos9
     End Function
 
     Private Sub TrackBarControl1_BeforeShowValueToolTip(sender As Object, e As TrackBarValueToolTipEventArgs) Handles RepositoryItemTrackBar1.BeforeShowValueToolTip
-
-        Dim tooltip As String = ""
 
         ' The text comes from the active editor's current value, which is the value being dragged.
         e.ShowArgs.ToolTip = [String].Format("{0}", TranslateTrackBarValuesToText(GridView1.ActiveEditor.EditValue))

@@ -34,7 +34,6 @@ Public Class VendorSelectionStepSiteVisits1
         Me.AutoConfigureTaggedControls(False, False, False, False, False)
     End Sub
     Public Overrides Sub LoadData()
-        Dim templateDocumentFQN As String = System.IO.Path.Combine(Common.GetApplicationDocumentsFolderLocation(), stepDocumentName)
         EditableDocControl1.LoadDocument(stepDocumentName, stepDocumentFormat, Nothing)
     End Sub
     ''' <summary>
