@@ -160,7 +160,7 @@ Public Class PracticeReadinessStepLeadershipSurvey
             Else
                 ' Before the first LoadData the DataSet has no tables, so nothing is sent.
                 If _dataSet.Tables.Count > 0 Then
-                    Dim status As Integer = _dataAdapter.Update(_dataSet)
+                    _dataAdapter.Update(_dataSet)
                 End If
             End If
 

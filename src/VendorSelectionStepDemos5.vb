@@ -158,7 +158,7 @@ Public Class VendorSelectionStepDemos5
             If _dataSet.Tables.Count > 0 Then
                 ' Sends only modified rows, one UPDATE each, and calls AcceptChanges on success,
                 ' so later calls resend nothing.
-                Dim rows As Integer = _dataAdapter.Update(_dataSet)
+                _dataAdapter.Update(_dataSet)
             End If
         Catch ex As Exception
             MsgBox(ex.Message)

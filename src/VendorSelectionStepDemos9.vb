@@ -152,7 +152,7 @@ Public Class VendorSelectionStepDemos9
 
             ' Update's return value, the number of rows written, is not used.
             If _dataSet.Tables.Count > 0 Then
-                Dim t As Integer = _dataAdapter.Update(_dataSet)
+                _dataAdapter.Update(_dataSet)
             End If
 
         Catch ex As Exception
