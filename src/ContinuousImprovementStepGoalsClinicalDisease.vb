@@ -123,10 +123,10 @@ Public Class ContinuousImprovementStepGoalsClinicalDisease : Inherits ToolStepCo
 
     Public Overrides Sub SaveData()
         Try
-            Dim geizmo As DevExpress.XtraGrid.Views.Base.BaseView
-            geizmo = Me.devGrid.FocusedView
+            Dim view As DevExpress.XtraGrid.Views.Base.BaseView
+            view = Me.devGrid.FocusedView
             'this value will become true if the above calls succeed, false if the above fail (validation rules and routines failed)
-            Dim canUpdate As Boolean = (geizmo.PostEditor And geizmo.UpdateCurrentRow)
+            Dim canUpdate As Boolean = (view.PostEditor And view.UpdateCurrentRow)
             If canUpdate = False Then Exit Sub
 
             'Insert the changes into the table.
