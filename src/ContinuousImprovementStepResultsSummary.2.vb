@@ -15,9 +15,9 @@ Partial Public Class ContinuousImprovementStepResultsSummary
     Private _popupFont As New Font("Tahoma", 7.8F, FontStyle.Underline, GraphicsUnit.Point)
 
     'totals int
-    Private atime As Integer = 0
+    Private laborHoursTotal As Integer = 0
     ''' <summary>
-    ''' atime and alife hold the labor-time and mortality totals from the last LoadData. LoadData
+    ''' laborHoursTotal and alife hold the labor-time and mortality totals from the last LoadData. LoadData
     ''' never resets them, so a query with no row or an empty Total leaves the value from the
     ''' previous load in place.
     ''' </summary>
@@ -176,7 +176,7 @@ Partial Public Class ContinuousImprovementStepResultsSummary
 
             ' The Financial_Lbr result carries two totals. TotalL is the dollar labor benefit that
             ' is shown and added to the net figure. Total is read from a second run of the same
-            ' query into atime.
+            ' query into laborHoursTotal.
             If sumData.Rows(0).Item("TotalL").ToString <> "" Then
                 fLD = CDbl(sumData.Rows(0).Item("TotalL"))
                 Me.LblLabor.Text = "$" & String.Format(fLD.ToString("N0", System.Globalization.CultureInfo.InvariantCulture)) & ControlChars.CrLf
@@ -192,7 +192,7 @@ Partial Public Class ContinuousImprovementStepResultsSummary
                 ' CInt rounds a fractional Total to the nearest integer, sending .5 to the even
                 ' neighbour, so 7.5 becomes 8 and 6.5 becomes 6. It throws OverflowException
                 ' outside the Integer range.
-                atime = CInt(sumData.Rows(0).Item("Total"))
+                laborHoursTotal = CInt(sumData.Rows(0).Item("Total"))
             End If
         End If
 

@@ -69,7 +69,7 @@ Partial Public Class ContinuousImprovementStepResultsSummary : Inherits ToolStep
             lblClinicalComplete = True
         End If
 
-        If value <= atime Then
+        If value <= laborHoursTotal Then
             Me.ArcScaleNeedleComponentHourOperational.Value = value
             lblOperational.Text = value.ToString & " hours"
             value = value + 1
