@@ -17,11 +17,11 @@ Partial Public Class ContinuousImprovementStepResultsSummary
     'totals int
     Private laborHoursTotal As Integer = 0
     ''' <summary>
-    ''' laborHoursTotal and alife hold the labor-time and mortality totals from the last LoadData. LoadData
+    ''' laborHoursTotal and livesTotal hold the labor-time and mortality totals from the last LoadData. LoadData
     ''' never resets them, so a query with no row or an empty Total leaves the value from the
     ''' previous load in place.
     ''' </summary>
-    Private alife As Integer = 0
+    Private livesTotal As Integer = 0
 
     ''' <summary>
     ''' Passed with the help topic key when the step loads, as the title shown in the help panel.
@@ -203,8 +203,8 @@ Partial Public Class ContinuousImprovementStepResultsSummary
 
             If sumData.Rows(0).Item("Total").ToString <> "" Then
                 ' The mortality total comes from the separate getSumDataM query. It is stored in
-                ' alife and not shown on any label here.
-                alife = CInt(sumData.Rows(0).Item("Total"))
+                ' livesTotal and not shown on any label here.
+                livesTotal = CInt(sumData.Rows(0).Item("Total"))
             End If
         End If
 

@@ -61,7 +61,7 @@ Partial Public Class ContinuousImprovementStepResultsSummary : Inherits ToolStep
 
         ' The lives count is assigned to the digital gauge's Text property, which implicitly
         ' converts the Int32 to a string.
-        If clinical <= alife Then
+        If clinical <= livesTotal Then
             DigitalGaugeClinical.Text = clinical
             lblClinical.Text = clinical.ToString & " lives"
             clinical = clinical + 1
