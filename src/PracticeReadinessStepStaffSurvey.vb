@@ -131,27 +131,27 @@ Public Class PracticeReadinessStepStaffSurvey
         ' TopicSortValue fields can be read even though they are not shown.
         Dim row1 As DataRowView = TryCast(TryCast(GridView1.DataSource, DataView)(e.ListSourceRowIndex1), DataRowView)
         Dim row2 As DataRowView = TryCast(TryCast(GridView1.DataSource, DataView)(e.ListSourceRowIndex2), DataRowView)
-        Dim tmp1 As Single
-        Dim tmp2 As Single
-        Dim tmp3 As Single
-        Dim tmp4 As Single
+        Dim sectionSort1 As Single
+        Dim sectionSort2 As Single
+        Dim topicSort1 As Single
+        Dim topicSort2 As Single
 
         If e.Column.FieldName = "Section" Then
             ' A missing sort value counts as 0, so such sections come first; comparing as Single
             ' puts 2 before 10, where a text sort would put "10" first.
-            tmp1 = CSng(IIf(IsDBNullOrNothingOrEmpty(row1("SectionSortValue")), 0, row1("SectionSortValue")))
-            tmp2 = CSng(IIf(IsDBNullOrNothingOrEmpty(row2("SectionSortValue")), 0, row2("SectionSortValue")))
+            sectionSort1 = CSng(IIf(IsDBNullOrNothingOrEmpty(row1("SectionSortValue")), 0, row1("SectionSortValue")))
+            sectionSort2 = CSng(IIf(IsDBNullOrNothingOrEmpty(row2("SectionSortValue")), 0, row2("SectionSortValue")))
 
             e.Handled = True
-            e.Result = System.Collections.Comparer.Default.Compare(tmp1, tmp2)
+            e.Result = System.Collections.Comparer.Default.Compare(sectionSort1, sectionSort2)
 
             'we have to check the value of the second column with this statement... otherwise the secondary sort will become flaky
         ElseIf e.Column.FieldName = "Topic" Then
-            tmp3 = CSng(IIf(IsDBNullOrNothingOrEmpty(row1("TopicSortValue")), 0, row1("TopicSortValue")))
-            tmp4 = CSng(IIf(IsDBNullOrNothingOrEmpty(row2("TopicSortValue")), 0, row2("TopicSortValue")))
+            topicSort1 = CSng(IIf(IsDBNullOrNothingOrEmpty(row1("TopicSortValue")), 0, row1("TopicSortValue")))
+            topicSort2 = CSng(IIf(IsDBNullOrNothingOrEmpty(row2("TopicSortValue")), 0, row2("TopicSortValue")))
 
             e.Handled = True
-            e.Result = System.Collections.Comparer.Default.Compare(tmp3, tmp4)
+            e.Result = System.Collections.Comparer.Default.Compare(topicSort1, topicSort2)
         End If
 
     End Sub
