@@ -261,10 +261,10 @@ Partial Public Class DBData : Implements IDisposable
                         ' The source amount is matched on template, year and PracticeID. A null
                         ' stored amount comes back as Nothing and is written as
                         ' DBNull, while a year with no row comes back as 0 and is written as 0.
-                        Dim getAverage As Decimal? = GetIncomeStatementAcountAmount(CInt(tempID(0)), CInt(CopyYear), PracticeID)
-                        If getAverage Is Nothing Then
+                        Dim copiedAmount As Decimal? = GetIncomeStatementAcountAmount(CInt(tempID(0)), CInt(CopyYear), PracticeID)
+                        If copiedAmount Is Nothing Then
                             .Add("@Amount", OleDbType.Currency).Value = DBNull.Value
-                        Else : .Add("@Amount", OleDbType.Currency).Value = getAverage
+                        Else : .Add("@Amount", OleDbType.Currency).Value = copiedAmount
                         End If
                     End If
                 End With
