@@ -240,7 +240,7 @@ Partial Public Class DBData : Implements IDisposable
             _transaction = _connection.BeginTransaction()
 
             '-- Loop through each row, and insert into CI_IncomeStatement table
-            For Each tempID As DataRow In ds.Tables(0).Rows
+            For Each templateRow As DataRow In ds.Tables(0).Rows
                 ' Without CopyYear the Amount column is left out of the insert, so new rows get
                 ' the column's default; with CopyYear, each amount is taken from that year's row
                 ' for the same template.
@@ -254,14 +254,14 @@ Partial Public Class DBData : Implements IDisposable
                 With cmd.Parameters
                     ' The parameters are added in the same order as the columns in the insert
                     ' statement because OLE DB matches ? placeholders by position.
-                    .Add("@IncomeStatementTemplateID", OleDbType.Integer).Value = tempID(0)
+                    .Add("@IncomeStatementTemplateID", OleDbType.Integer).Value = templateRow(0)
                     .Add("@YearValue", OleDbType.Integer).Value = Year
                     .Add("@PracticeID", OleDbType.Integer).Value = PracticeID
                     If CopyYear IsNot Nothing Then
                         ' The source amount is matched on template, year and PracticeID. A null
                         ' stored amount comes back as Nothing and is written as
                         ' DBNull, while a year with no row comes back as 0 and is written as 0.
-                        Dim copiedAmount As Decimal? = GetIncomeStatementAcountAmount(CInt(tempID(0)), CInt(CopyYear), PracticeID)
+                        Dim copiedAmount As Decimal? = GetIncomeStatementAcountAmount(CInt(templateRow(0)), CInt(CopyYear), PracticeID)
                         If copiedAmount Is Nothing Then
                             .Add("@Amount", OleDbType.Currency).Value = DBNull.Value
                         Else : .Add("@Amount", OleDbType.Currency).Value = copiedAmount
