@@ -93,7 +93,7 @@ Partial Public Class ContinuousImprovementStepResultsSummary : Inherits ToolStep
     Private Sub LblExpense_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblExpense.Click
         RaiseEvent Link_Click(sender, 1)
     End Sub
-    Private Sub LblLabor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblLbr.Click
+    Private Sub LblLbr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblLbr.Click
         RaiseEvent Link_Click(sender, 2)
     End Sub
     Private Sub LblTime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblTime.Click
