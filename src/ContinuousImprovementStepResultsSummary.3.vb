@@ -105,7 +105,7 @@ Partial Public Class ContinuousImprovementStepResultsSummary : Inherits ToolStep
     ''' Hovering a clickable label sets the cursor of the whole control, not just the label, and
     ''' leaving the label restores the default.
     ''' </summary>
-    Private Sub lblProvider_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblRevenue.MouseEnter
+    Private Sub LblRevenue_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblRevenue.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
     Private Sub lblProvider_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblRevenue.MouseLeave
