@@ -108,7 +108,7 @@ Partial Public Class ContinuousImprovementStepResultsSummary : Inherits ToolStep
     Private Sub LblRevenue_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblRevenue.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
-    Private Sub lblProvider_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblRevenue.MouseLeave
+    Private Sub LblRevenue_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblRevenue.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
     Private Sub lblExpense_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblExpense.MouseEnter
