@@ -117,7 +117,7 @@ Partial Public Class ContinuousImprovementStepResultsSummary : Inherits ToolStep
     Private Sub lblExpense_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblExpense.MouseLeave
     Me.Cursor = Cursors.Default
     End Sub
-    Private Sub lblLabor_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblLbr.MouseEnter
+    Private Sub LblLbr_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblLbr.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
     Private Sub lblLabor_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblLbr.MouseLeave
