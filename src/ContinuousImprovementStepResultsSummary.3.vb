@@ -120,7 +120,7 @@ Partial Public Class ContinuousImprovementStepResultsSummary : Inherits ToolStep
     Private Sub LblLbr_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblLbr.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
-    Private Sub lblLabor_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblLbr.MouseLeave
+    Private Sub LblLbr_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblLbr.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
     Private Sub lblTime_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblTime.MouseEnter
