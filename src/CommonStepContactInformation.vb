@@ -195,12 +195,12 @@ Public Class CommonStepContactInformation
 
 
     ''' <summary>
-    ''' Handles clicks on lblEHRDirector despite its name. It pulls the RTF help text for the EHR
+    ''' Handles clicks on lblEHRDirector. It pulls the RTF help text for the EHR
     ''' director from the lookup table, converts it to plain text and shows it through
     ''' ToolTipController1. Empty help text is replaced with a fallback sentence, and the footer
     ''' stays empty in both cases.
     ''' </summary>
-    Private Sub LabelControl3_Click(sender As Object, e As EventArgs) Handles lblEHRDirector.Click
+    Private Sub lblEHRDirector_Click(sender As Object, e As EventArgs) Handles lblEHRDirector.Click
         Dim s As DevExpress.Utils.ToolTipControllerShowEventArgs = New DevExpress.Utils.ToolTipControllerShowEventArgs
         Dim title, txt As String
         title = "EHR Director"
