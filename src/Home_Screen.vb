@@ -770,7 +770,7 @@ Public Class Home_Screen
     ''' Handles the content editor picture, which Load makes visible only when a debugger is
     ''' attached.
     ''' </summary>
-    Private Sub PictureEdit1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles devPictureContentEditor.Click
+    Private Sub devPictureContentEditor_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles devPictureContentEditor.Click
         RaiseEvent ContentEditorButton_Clicked()
     End Sub
 
