@@ -198,7 +198,7 @@ Public Class PracticeReadinessStepStaffSurvey
         frmAddNewSurvey.Dispose()
     End Sub
 
-    Private Sub devLookupExistingEvaluations_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles devButtonEdit.Click
+    Private Sub devButtonEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles devButtonEdit.Click
         Dim frmAddNewSurvey As New FormPRAddEditDeleteSurvey(FormPRAddEditDeleteSurvey.RecordModTypes.Edit, ToolInstance.DB)
         If frmAddNewSurvey.ShowDialog = Windows.Forms.DialogResult.Yes Then
             Me.SaveData()
