@@ -761,10 +761,9 @@ Public Class ToolStepControl
     End Sub
 
     ''' <summary>
-    ''' Handles Resize, not Scroll, despite the name. It overloads the Scroll handler by parameter
-    ''' type and re-evaluates the hint whenever the visible area changes size.
+    ''' Re-evaluates the scroll hint whenever the visible area changes size.
     ''' </summary>
-    Private Sub xtraScrollableControl1_Scroll(sender As Object, e As EventArgs) Handles ScrollableControl.Resize
+    Private Sub ScrollableControl_Resize(sender As Object, e As EventArgs) Handles ScrollableControl.Resize
         If Not (_toolInstance Is Nothing) Then
             ' Compares the visible height (ClientRectangle) with the full scrollable content
             ' height (DisplayRectangle).
