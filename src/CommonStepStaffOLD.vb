@@ -371,10 +371,10 @@ Public Class CommonStepStaffOLD
         End If
     End Sub
     ''' <summary>
-    ''' This method is also a Changing handler under a Changed name, bound to the practice manager
+    ''' This method is also a Changing handler, bound to the practice manager
     ''' FTE editor.
     ''' </summary>
-    Private Sub devTextpracticestaffFTE_EditValueChanged(sender As Object, e As ChangingEventArgs) Handles devTextPracticeManagerFTE.EditValueChanging
+    Private Sub devTextPracticeManagerFTE_EditValueChanging(sender As Object, e As ChangingEventArgs) Handles devTextPracticeManagerFTE.EditValueChanging
 
         Dim newval As Single
 
