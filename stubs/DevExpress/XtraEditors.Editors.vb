@@ -312,12 +312,12 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             MyBase.New(New DateTimePicker() With {.Format = DateTimePickerFormat.Custom, .CustomFormat = " "}, New RepositoryItemDateEdit())
             AddHandler Picker.ValueChanged, Sub(s, e) UserChanged(Picker.Value.Date, True)
-            AddHandler MendedCalendar(Picker).DateSelected, Sub(s, e) UserChanged(e.Start.Date, True)
+            AddHandler DropDownCalendar(Picker).DateSelected, Sub(s, e) UserChanged(e.Start.Date, True)
             AddHandler Picker.KeyDown, Sub(s, e) If e.KeyCode = Keys.Delete OrElse e.KeyCode = Keys.Back Then UserChanged(Nothing, True)
         End Sub
         ' A picker's drop-down calendar with its day text laid out: Mono's lays out none in its cells (each line must
         ' fit whole). A click on a day or on Today raises the calendar's DateSelected, not the picker's CloseUp.
-        Friend Shared Function MendedCalendar(picker As DateTimePicker) As MonthCalendar
+        Friend Shared Function DropDownCalendar(picker As DateTimePicker) As MonthCalendar
             Dim calendar = CType(GetType(DateTimePicker).GetField("month_calendar", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(picker), MonthCalendar)
             Dim cellFormat = CType(GetType(MonthCalendar).GetField("centered_format", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(calendar), StringFormat)
             cellFormat.FormatFlags = cellFormat.FormatFlags And Not StringFormatFlags.LineLimit

@@ -299,7 +299,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Private _setting As Boolean
             Public Sub New()
                 Format = DateTimePickerFormat.Custom
-                Dim calendar = DevExpress.XtraEditors.DateEdit.MendedCalendar(Me)
+                Dim calendar = DevExpress.XtraEditors.DateEdit.DropDownCalendar(Me)
                 AddHandler calendar.DateSelected, Sub(s, e) Pick(e.Start.ToShortDateString())
                 AddHandler ValueChanged, Sub(s, e) If Not _setting AndAlso Not calendar.Visible Then Pick(Value.ToShortDateString()) ' not the month scrolled to
                 AddHandler KeyDown, Sub(s, e) If e.KeyCode = Keys.Delete OrElse e.KeyCode = Keys.Back Then Pick("")
