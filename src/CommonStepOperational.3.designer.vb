@@ -1,4 +1,0 @@
-Partial Class CommonStepOperational
-    Inherits RendaVia.ToolStepControl
-
-End Class
