@@ -1,4 +1,0 @@
-Partial Class ContinuousImprovementStepResultsActionPlanOLD
-    Inherits RendaVia.ToolStepControl
-
-End Class

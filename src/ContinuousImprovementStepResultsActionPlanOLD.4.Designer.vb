@@ -1,4 +1,0 @@
-Partial Class ContinuousImprovementStepResultsActionPlanOLD
-    Inherits ToolStepControl
-
-End Class
