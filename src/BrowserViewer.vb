@@ -155,10 +155,11 @@ Public Class BrowserViewer
     End Sub
 
     Private Sub ZoomTrackBar_EditValueChanged_1(sender As Object, e As System.EventArgs) Handles ZoomTrackBar.EditValueChanged
-        ' The browser takes focus first so that the keystroke queued by SendKeys reaches it rather
-        ' than the track bar; the track bar's value itself is not passed on.
+        ' The browser takes focus first so that the keystrokes queued by SendKeys reach it rather
+        ' than the track bar: Ctrl+0 resets the page to 100%, the bar's lowest position (1), and
+        ' Ctrl+keypad-plus then zooms in one step for each position above it.
         WebBrowser.Focus()
-        SendKeys.Send("^S")
+        SendKeys.Send("^0^{ADD " & (ZoomTrackBar.Value - 1) & "}")
 
     End Sub
 
