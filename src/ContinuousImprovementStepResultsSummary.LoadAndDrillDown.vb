@@ -129,7 +129,7 @@ Partial Public Class ContinuousImprovementStepResultsSummary
     ''' Each category total is read for the selected year and written to its label as whole dollars.
     ''' The net figure is then computed and all five grids are rebound. A total counts only when its
     ''' query returns a row whose column is not empty. Otherwise its local stays 0 and its label
-    ''' keeps the text it had before.
+    ''' shows $0.
     ''' </summary>
     Public Overrides Sub LoadData()
 
@@ -151,12 +151,12 @@ Partial Public Class ContinuousImprovementStepResultsSummary
 
             If sumData.Rows(0).Item("Total").ToString <> "" Then
                 fRevenue = CDbl(sumData.Rows(0).Item("Total"))
-                ' N0 with the invariant culture rounds to whole units and groups with commas, so
-                ' 1234567.6 shows as $1,234,568. The outer String.Format gets no arguments and
-                ' returns that text unchanged, and a line break is appended.
-                Me.LblRevenueSum.Text = "$" & String.Format(fRevenue.ToString("N0", System.Globalization.CultureInfo.InvariantCulture)) & ControlChars.CrLf
             End If
         End If
+        ' N0 with the invariant culture rounds to whole units and groups with commas, so
+        ' 1234567.6 shows as $1,234,568. The outer String.Format gets no arguments and
+        ' returns that text unchanged, and a line break is appended.
+        Me.LblRevenueSum.Text = "$" & String.Format(fRevenue.ToString("N0", System.Globalization.CultureInfo.InvariantCulture)) & ControlChars.CrLf
 
         'get total in expense
         sumData = CType(getSumData("Financial_Exp"), DataTable)
@@ -165,9 +165,9 @@ Partial Public Class ContinuousImprovementStepResultsSummary
 
             If sumData.Rows(0).Item("Total").ToString <> "" Then
                 fExpense = CDbl(sumData.Rows(0).Item("Total"))
-                Me.LblExpenses.Text = "$" & String.Format(fExpense.ToString("N0", System.Globalization.CultureInfo.InvariantCulture)) & ControlChars.CrLf
             End If
         End If
+        Me.LblExpenses.Text = "$" & String.Format(fExpense.ToString("N0", System.Globalization.CultureInfo.InvariantCulture)) & ControlChars.CrLf
 
         'get total in labor - benefit
         sumData = CType(getSumData("Financial_Lbr"), DataTable)
@@ -179,9 +179,9 @@ Partial Public Class ContinuousImprovementStepResultsSummary
             ' query into laborHoursTotal.
             If sumData.Rows(0).Item("TotalL").ToString <> "" Then
                 fLD = CDbl(sumData.Rows(0).Item("TotalL"))
-                Me.LblLabor.Text = "$" & String.Format(fLD.ToString("N0", System.Globalization.CultureInfo.InvariantCulture)) & ControlChars.CrLf
             End If
         End If
+        Me.LblLabor.Text = "$" & String.Format(fLD.ToString("N0", System.Globalization.CultureInfo.InvariantCulture)) & ControlChars.CrLf
 
         'get total in labor time - benefit
         sumData = CType(getSumData("Financial_Lbr"), DataTable)
@@ -215,9 +215,9 @@ Partial Public Class ContinuousImprovementStepResultsSummary
 
             If sumData.Rows(0).Item("Total").ToString <> "" Then
                 fITCost = CDbl(sumData.Rows(0).Item("Total"))
-                Me.LblITCosts.Text = "$" & String.Format(fITCost.ToString("N0", System.Globalization.CultureInfo.InvariantCulture)) & ControlChars.CrLf
             End If
         End If
+        Me.LblITCosts.Text = "$" & String.Format(fITCost.ToString("N0", System.Globalization.CultureInfo.InvariantCulture)) & ControlChars.CrLf
 
         ' Worked example: revenue 100,000, expense 20,000, labor 30,000 and IT 40,000 give 100,000
         ' + 20,000 + 30,000 - 40,000 = 110,000, shown as $110,000. Only the IT cost is subtracted.

@@ -126,6 +126,10 @@ Public Class ContinuousImprovementTests
                                       ClickButton(tool, "Next")
                                       Dim totals = Assert.IsType(Of ContinuousImprovementStepResultsSummary)(tool.LoadedStep)
                                       Assert.Equal({"$205,000", "$15,000", "$190,000"}, {totals.LblRevenueSum, totals.LblITCosts, totals.LblInvestment}.Select(Function(l) l.Text.Trim()))
+                                      ' A year without data shows $0, not the amounts of the year shown before it.
+                                      totals.devLookUpEditYear.EditValue = year - 1
+                                      Assert.Equal({"$0", "$0", "$0"}, {totals.LblRevenueSum, totals.LblITCosts, totals.LblInvestment}.Select(Function(l) l.Text.Trim()))
+                                      totals.devLookUpEditYear.EditValue = year
                                       ClickButton(tool, "Next")
                                       Dim summary = Assert.IsType(Of ContinuousImprovementStepResultsSummary1)(tool.LoadedStep)
                                       Assert.Equal("$205,000", Shown(summary.devGridFinancial, 0, "ROIToDate").Value)
