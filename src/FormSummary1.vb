@@ -133,8 +133,8 @@ Public Class FormSummary1
     End Sub
 
     ''' <summary>
-    ''' An alternative to LoadTopic. It binds only the upper grid, and only when the help text is
-    ''' not blank; otherwise the rich edit shows a fixed message.
+    ''' An alternative to LoadTopic. It binds only the upper grid, whatever the help text; a blank
+    ''' help text makes the rich edit show a fixed message.
     ''' </summary>
     Sub LoadHelpText(ByVal lookupKey As Integer, ByVal fieldName As String, ByVal dataset1 As Object)
         Dim Description As String = _db.GetHelpText(lookupKey)
@@ -142,10 +142,10 @@ Public Class FormSummary1
         LblFieldName.Text = fieldName
         Common.SetRichEditControlDefaultSettings(devRichEditControl, 1)
         devRichEditControl.Views.SimpleView.BackColor = Color.White
+        DevGrid.DataSource = dataset1
 
         If Description.Trim <> "" Then
             devRichEditControl.RtfText = Description
-            DevGrid.DataSource = dataset1
         Else
             devRichEditControl.Text = "No help found."
         End If

@@ -151,6 +151,20 @@ Public Class ContinuousImprovementTests
                                   End Sub)
     End Sub
 
+    <Fact>
+    Public Sub TheDetailsWindowShowsItsRowsWhenItsHelpTextIsBlank()
+        TestSupport.FreshDataFolders()
+        Dim rows As New DataTable
+        rows.Columns.Add("Goal")
+        rows.Columns.Add("Amount", GetType(Double))
+        rows.Rows.Add("Increase Revenue", 5000.0)
+        Using db As New DB, form As New FormSummary1(db)
+            form.LoadHelpText(0, "Increase Revenue", rows) ' there is no question 0, so no help text
+            Assert.Equal("No help found.", form.devRichEditControl.Text)
+            Assert.Equal(5000.0, CDbl(form.GridView1.GetRowCellValue(0, "Amount")))
+        End Using
+    End Sub
+
     ' The text and style the grid shows for a cell, as its formatting gives them.
     Private Shared Function Shown(grid As Control, rowHandle As Integer, fieldName As String) As DataGridViewCellFormattingEventArgs
         Dim dgv = GridOf(grid)
