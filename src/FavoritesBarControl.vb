@@ -302,6 +302,7 @@ Public Class FavoritesBarControl
     ''' <param name="e"></param>
     Private Sub devLinkFavorites_OpenLink(sender As Object, e As OpenLinkEventArgs)
 
+        _favoritesDataTable = _db.GetFavorites
         If _favoritesDataTable.Rows.Count > 0 Then
             ShowFavorites()
         Else

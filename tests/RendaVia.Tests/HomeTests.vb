@@ -170,6 +170,22 @@ Public Class HomeTests
     End Sub
 
     <Fact>
+    Public Sub TheBarsFavoritesLinkListsTheFavoritesWhenTheBarOpenedOnSearch()
+        Dim main = StartMain()
+        Using db As New DB
+            db.MarkUnMarkPageAsFavorite(True, Common.Tools.PracticeReadiness, 2)
+        End Using
+        TestSupport.RunForm(main, Sub()
+                                      Dim bar = Home(main).FavoritesBarControl1
+                                      MouseClick(All(Of LinkLabel)(Home(main).devLinkSearch).Single())
+                                      Assert.True(bar.devPanelSearch.Visible)
+                                      GetType(FavoritesBarControl).GetMethod("devLinkFavorites_OpenLink", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(bar, {bar, New DevExpress.XtraEditors.Controls.OpenLinkEventArgs("Favorites")})
+                                      Assert.True(bar.devPanelFavorites.Visible)
+                                      Assert.Equal(1, bar.devListBoxFavorites.Items.Count)
+                                  End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AGroupsIntroductionLinkLiesClearOfTheHeaderAndOpensThatPhasesIntroduction()
         Dim main = StartMain()
         TestSupport.RunForm(main, Sub()
