@@ -377,13 +377,17 @@ Partial Public Class ContinuousImprovementStepResultsActionPlan
 
      End Sub
 
+     Private _saveFailed As Boolean = False
+
      ''' <summary>
      ''' Commits any open editor and the current card row, then sends changed rows through the
      ''' adapter's update command. If the editor or row cannot be posted, nothing is saved and no
-     ''' message is shown. Database errors appear in a message box.
+     ''' message is shown. Database errors appear in a message box. Either way _saveFailed is left
+     ''' True, so a year change keeps the year and the unsaved edits.
      ''' </summary>
      Public Overrides Sub SaveData()
 
+         _saveFailed = True
          Try
              Dim myview As DevExpress.XtraGrid.Views.Base.BaseView = Me.devGrid.FocusedView
 
@@ -392,6 +396,7 @@ Partial Public Class ContinuousImprovementStepResultsActionPlan
 
              'Update the dataset if data has been added.
              If Me._dataSet.Tables.Count > 0 Then Me._dataAdapter.Update(Me._dataSet)
+             _saveFailed = False
 
          Catch ex As Exception
              MsgBox(ex.Message)
@@ -464,11 +469,18 @@ Partial Public Class ContinuousImprovementStepResultsActionPlan
      End Sub
 
      ''' <summary>
+     ''' Pending edits are saved first, while the old year's cards are loaded; a failed save cancels
+     ''' the change, so the year and the unsaved edits are kept.
      ''' Rejects a year with no measures selected for performance tracking. It shows a message and
      ''' cancels the change, so the previous year stays selected and EditValueChanged and LoadGrid
      ''' do not run.
      ''' </summary>
      Private Sub devLookUpEditYear_EditValueChanging(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ChangingEventArgs) Handles devLookUpEditYear.EditValueChanging
+         Me.SaveData()
+         If _saveFailed Then
+             e.Cancel = True
+             Exit Sub
+         End If
          If Me.ToolInstance.DB.MeasuresSelectedForTrackPerformanceExist(CInt(e.NewValue), 1) = False Then
              Common.ShowMessage(Common.Tools.ContinuousImprovement, "No goals have been selected for developing an Action Plan in the selected year." & vbNewLine & "Goals can be set on the Goal Setting - Data Entry page.", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
              e.Cancel = True

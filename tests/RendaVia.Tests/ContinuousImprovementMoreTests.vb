@@ -192,6 +192,33 @@ Public Class ContinuousImprovementMoreTests
     End Sub
 
     <Fact>
+    Public Sub AnActionPlanYearChangeWhoseSaveFailsKeepsTheYearAndTheEdits()
+        Dim year = SelectedProviderMeasure()
+        Using db As New DB
+            db.AddGoalSetting(year - 1, year)
+            db.SaveResponse(Common.Tools.WelcomeAndTutorial, "ShowTutorialAtStartUp", "0")
+        End Using
+        Dim main As New FormMain
+        TestSupport.RunForm(main, Sub()
+                                      Dim tool = ContinuousImprovementTests.OpenTool(main)
+                                      ContinuousImprovementTests.ClickSection(tool, "Action Plan")
+                                      ContinuousImprovementTests.ClickButton(tool, "Next")
+                                      Dim plan = Assert.IsType(Of ContinuousImprovementStepResultsActionPlan)(tool.LoadedStep)
+                                      Dim steps = ContinuousImprovementTests.AllControls(plan.devGrid).OfType(Of TextBox).First(Function(b) b.Multiline)
+                                      steps.Focus()
+                                      steps.Text = "Call patients with balances"
+                                      ' The user goes from the box to the year list; leaving the box posts its text.
+                                      plan.devLookUpEditYear.Focus()
+                                      ' The data file turns read-only: every write fails.
+                                      tool.DB.ConfigureUpdateCommand("PRAGMA query_only = 1").ExecuteNonQuery()
+                                      Dim asked = TestSupport.Answering(DialogResult.OK, Sub() plan.devLookUpEditYear.EditValue = year - 1)
+                                      Assert.Equal(year, CInt(plan.devLookUpEditYear.EditValue))
+                                      Assert.Equal("Call patients with balances", CStr(plan.LayoutView1.GetRowCellValue(0, "StepsForImprovement")))
+                                      Assert.Contains("readonly", Assert.Single(asked))
+                                  End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TheCompletePageLinksBackToTheToolsPages()
         TestSupport.FreshDataFolders()
         Dim main As New FormMain
