@@ -21,6 +21,7 @@ Public Class CommonStepTimeline
     ''' table, so they always see the most recently filled data.
     ''' </summary>
     Private _dataSet As New DataSet()
+    Private _saveFailed As Boolean = False
 
     Public Sub New(ByRef toolInstance As ToolControl)
         MyBase.New(toolInstance)
@@ -55,7 +56,8 @@ Public Class CommonStepTimeline
 
     ''' <summary>
     ''' Any pending edits are saved first, because the dataset is discarded and refilled below.
-    ''' Skipping that save would silently drop unsaved date changes.
+    ''' Skipping that save would silently drop unsaved date changes. If that save fails, nothing is
+    ''' reloaded, so the unsaved dates stay.
     ''' </summary>
     Public Overrides Sub LoadData()
 
@@ -63,7 +65,13 @@ Public Class CommonStepTimeline
         Common.ShowLoadingMessage(True)
 
         ' Data Adapter
-        If _dataSet.HasChanges Then Me.SaveData()
+        If _dataSet.HasChanges Then
+            Me.SaveData()
+            If _saveFailed Then
+                Common.ShowLoadingMessage(False)
+                Exit Sub
+            End If
+        End If
         Me.devGrid.DefaultView.ViewCaption = "Implementation Plan"
 
         'clean out the dataset
@@ -111,15 +119,18 @@ Public Class CommonStepTimeline
 
     ''' <summary>
     ''' Only an update command is configured. The grid forbids adding and deleting rows, so modified
-    ''' rows are the ones written back.
+    ''' rows are the ones written back. _saveFailed is left True if the editor or row cannot be
+    ''' posted or the update fails.
     ''' </summary>
     Public Overrides Sub SaveData()
+        _saveFailed = True
         Try
             Dim currentView As BaseView = devGrid.FocusedView
             ' VB's And evaluates both calls, so the editor value is posted and the row committed
             ' before the result is tested. If either call returns False, nothing is written.
             If Not (currentView.PostEditor() And currentView.UpdateCurrentRow()) Then Exit Sub
             _dataAdapter.Update(_dataSet)
+            _saveFailed = False
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -132,21 +143,24 @@ Public Class CommonStepTimeline
 
 
     ''' <summary>
-    ''' Saves first so the printed grid reflects the committed dates.
+    ''' Saves first so the printed grid reflects the committed dates; nothing is printed if the
+    ''' save fails.
     ''' </summary>
     Public Sub Print()
         'commit changes
         SaveData()
+        If _saveFailed Then Exit Sub
 
         Common.PrintGrid(Me.devGrid, "Implementation Timeline", ToolInstance.DB, Me.ParentForm)
     End Sub
 
     ''' <summary>
     ''' Saves first, then hands the same DataTable to the chart dialog. The chart therefore shows
-    ''' the dates as they were just saved.
+    ''' the dates as they were just saved. If the save fails, no chart is shown.
     ''' </summary>
     Public Sub chart()
         SaveData()
+        If _saveFailed Then Exit Sub
         Dim gantchart As New FormGantChart1(_dataSet.Tables(0), ToolInstance.DB)
         gantchart.ShowDialog()
         gantchart.Dispose()

@@ -53,6 +53,21 @@ Public Class ProjectManagementTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TheGanttChartIsNotShownWhenTheTimelineCannotBeSaved()
+        Driving.WithHome(Sub(main, home)
+                             home.TileItemProjectManagementPlan.PerformItemClick()
+                             Dim tool = CType(main.pnlTool.Controls(0), ProjectManagementTool)
+                             ClickNext(tool) : ClickNext(tool)
+                             Dim grid = Grids(Assert.IsType(Of CommonStepTimeline)(tool.LoadedStep).devGrid).First()
+                             PickInto(grid, "Train staff", "Planned Start Date", New Date(Today.Year, Today.Month, 1))
+                             ' The data file turns read-only: every write fails.
+                             tool.DB.ConfigureUpdateCommand("PRAGMA query_only = 1").ExecuteNonQuery()
+                             Dim asked = TestSupport.Answering(DialogResult.OK, Sub() ButtonOf(tool.ButtonPanelMain, 2).PerformClick())
+                             Assert.Contains("readonly", Assert.Single(asked))
+                         End Sub)
+    End Sub
+
     Friend Shared Sub ClickNext(tool As ToolControl)
         ButtonOf(tool.ButtonPanelNavigation, 1).PerformClick()
     End Sub
