@@ -152,26 +152,29 @@ Public Class FormCIProviderDataEntry
         Common.ShowLoadingMessage(False)
     End Sub
 
-    Public Sub SaveData()
+    Public Function SaveData() As Boolean
         '...save any changes
         Try
             Dim gridView As BaseView = Me.devGrid.FocusedView
 
             ' And does not short-circuit, so UpdateCurrentRow runs even when PostEditor returns
             ' False, but Update runs only when both succeed.
-            If gridView.PostEditor() And gridView.UpdateCurrentRow() Then _
+            If gridView.PostEditor() And gridView.UpdateCurrentRow() Then
                 _dataAdapter.Update(_dataSet)
+                Return True
+            End If
 
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
-    End Sub
+        Return False
+    End Function
 
 
     Private Sub devButtonYes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles devButtonSave.Click
-        SaveData()
-        ' Yes reports that Save was chosen, and the caller can then read ProviderAverage; MsgBox,
-        ' not this result, reports a failed save.
+        ' A failed save keeps the dialog open, so Yes means the rows were saved and the caller can
+        ' then read ProviderAverage.
+        If Not SaveData() Then Exit Sub
         Me.DialogResult = Windows.Forms.DialogResult.Yes
         Me.Close()
     End Sub

@@ -37,6 +37,30 @@ Public Class ContinuousImprovementMoreTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ProviderDataWhoseSaveFailsKeepsTheDialogOpen()
+        AddProviders(SelectedProviderMeasure())
+        Using db As New DB
+            db.SaveResponse(Common.Tools.WelcomeAndTutorial, "ShowTutorialAtStartUp", "0")
+        End Using
+        Dim main As New FormMain
+        TestSupport.RunForm(main, Sub()
+                                      Dim track = OpenTrackPerformance(main)
+                                      Dim asked As List(Of String) = Nothing, stillOpen = False
+                                      ContinuousImprovementTests.WithDialog(Of FormCIProviderDataEntry)(Sub(f)
+                                                                                    ContinuousImprovementTests.TypeInCell(f.devGrid, 0, "NumeratorValue", "3")
+                                                                                    ContinuousImprovementTests.TypeInCell(f.devGrid, 0, "DenominatorValue", "4")
+                                                                                    ' The data file turns read-only: every write fails.
+                                                                                    track.ToolInstance.DB.ConfigureUpdateCommand("PRAGMA query_only = 1").ExecuteNonQuery()
+                                                                                    asked = TestSupport.Answering(DialogResult.OK, Sub() f.devButtonSave.PerformClick())
+                                                                                    stillOpen = f.Visible AndAlso f.DialogResult = DialogResult.None
+                                                                                    f.devButtonCancel.PerformClick()
+                                                                                End Sub, Sub() ContinuousImprovementTests.ClickCell(track.devGrid, RowOf(track.GridView1, ProviderMeasure), "Goal", -21))
+                                      Assert.True(stillOpen)
+                                      Assert.Contains("readonly", Assert.Single(asked))
+                                  End Sub)
+    End Sub
+
     <Theory>
     <InlineData(2, "QuarterValue")>
     <InlineData(1, "MonthValue")>

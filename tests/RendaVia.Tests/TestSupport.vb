@@ -57,11 +57,11 @@ Public Module TestSupport
     ''' dialog's caption and text, as "caption|text".
     ''' </summary>
     Public Function Answering(answer As DialogResult, action As Action) As List(Of String)
-        Dim seen As New List(Of String)
+        Dim seen As New List(Of String), before = Application.OpenForms.Cast(Of Form).ToList()
         Using timer As New Timer With {.Interval = 50}
             AddHandler timer.Tick, Sub()
                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                           If f.Modal AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None Then
+                                           If f.Modal AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None AndAlso Not before.Contains(f) Then
                                                seen.Add(f.Text & "|" & DialogText(f))
                                                Dim button = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.DialogResult = answer)
                                                If button IsNot Nothing Then button.PerformClick() Else f.DialogResult = answer
