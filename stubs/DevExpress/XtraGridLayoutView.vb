@@ -158,7 +158,9 @@ Namespace DevExpress.XtraGrid.Views.Layout
                     If Not col.IsEditable OrElse item.ReadOnly Then Exit Select
                     ' An editable memo field is typed into on the card; the value is posted when the box is left.
                     Dim tb As New TextBox() With {.Multiline = True, .ScrollBars = ScrollBars.Vertical, .Width = width, .Height = 60, .Text = If(IsDBNull(v), "", Convert.ToString(v))}
-                    Dim post As Action = Sub() If Not tb.IsDisposed AndAlso tb.Text <> Convert.ToString(GetRowCellValue(h, col)) Then UserEdit(h, col, tb.Text)
+                    ' The box posts only to its own row: once the view is bound anew, handle h is another row.
+                    Dim row = GetDataRow(h)
+                    Dim post As Action = Sub() If Not tb.IsDisposed AndAlso GetDataRow(h) Is row AndAlso tb.Text <> Convert.ToString(GetRowCellValue(h, col)) Then UserEdit(h, col, tb.Text)
                     _posts.Add(post)
                     AddHandler tb.Validated, Sub() post()
                     AddHandler tb.Disposed, Sub() _posts.Remove(post)

@@ -217,6 +217,29 @@ Public Class ContinuousImprovementMoreTests
 
     <Fact>
     Public Sub AnActionPlanYearChangeWhoseSaveFailsKeepsTheYearAndTheEdits()
+        TypingInTheActionPlan(Sub(plan, year)
+                                  ' The user goes from the box to the year list; leaving the box posts its text.
+                                  plan.devLookUpEditYear.Focus()
+                                  ' The data file turns read-only: every write fails.
+                                  plan.ToolInstance.DB.ConfigureUpdateCommand("PRAGMA query_only = 1").ExecuteNonQuery()
+                                  Dim asked = TestSupport.Answering(DialogResult.OK, Sub() plan.devLookUpEditYear.EditValue = year - 1)
+                                  Assert.Equal(year, CInt(plan.devLookUpEditYear.EditValue))
+                                  Assert.Equal("Call patients with balances", CStr(plan.LayoutView1.GetRowCellValue(0, "StepsForImprovement")))
+                                  Assert.Contains("readonly", Assert.Single(asked))
+                              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TextLeftInAnActionPlanCardStaysWithItsYear()
+        TypingInTheActionPlan(Sub(plan, year)
+                                  ' The year is picked while the box still has the focus.
+                                  plan.devLookUpEditYear.EditValue = year - 1
+                                  Assert.True(IsDBNull(plan.LayoutView1.GetRowCellValue(0, "StepsForImprovement")))
+                              End Sub)
+    End Sub
+
+    ' Opens the action plan of a year whose year before has cards too, and types into the first card's steps box.
+    Private Shared Sub TypingInTheActionPlan(steps As Action(Of ContinuousImprovementStepResultsActionPlan, Integer))
         Dim year = SelectedProviderMeasure()
         Using db As New DB
             db.AddGoalSetting(year - 1, year)
@@ -228,17 +251,10 @@ Public Class ContinuousImprovementMoreTests
                                       ContinuousImprovementTests.ClickSection(tool, "Action Plan")
                                       ContinuousImprovementTests.ClickButton(tool, "Next")
                                       Dim plan = Assert.IsType(Of ContinuousImprovementStepResultsActionPlan)(tool.LoadedStep)
-                                      Dim steps = ContinuousImprovementTests.AllControls(plan.devGrid).OfType(Of TextBox).First(Function(b) b.Multiline)
-                                      steps.Focus()
-                                      steps.Text = "Call patients with balances"
-                                      ' The user goes from the box to the year list; leaving the box posts its text.
-                                      plan.devLookUpEditYear.Focus()
-                                      ' The data file turns read-only: every write fails.
-                                      tool.DB.ConfigureUpdateCommand("PRAGMA query_only = 1").ExecuteNonQuery()
-                                      Dim asked = TestSupport.Answering(DialogResult.OK, Sub() plan.devLookUpEditYear.EditValue = year - 1)
-                                      Assert.Equal(year, CInt(plan.devLookUpEditYear.EditValue))
-                                      Assert.Equal("Call patients with balances", CStr(plan.LayoutView1.GetRowCellValue(0, "StepsForImprovement")))
-                                      Assert.Contains("readonly", Assert.Single(asked))
+                                      Dim box = ContinuousImprovementTests.AllControls(plan.devGrid).OfType(Of TextBox).First(Function(b) b.Multiline)
+                                      box.Focus()
+                                      box.Text = "Call patients with balances"
+                                      steps(plan, year)
                                   End Sub)
     End Sub
 
